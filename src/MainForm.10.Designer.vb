@@ -1,0 +1,77 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+    Implements WMPLib.IWMPCdrom
+
+
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItemandroid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem43 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem48 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem56 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem57 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AndroidToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoogleAppStoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AmazonAppStoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents panel_unit As System.Windows.Forms.Panel
+    Public WithEvents btncancel As System.Windows.Forms.Button
+    Public WithEvents btnrefresh_unitc As System.Windows.Forms.Button
+    Public WithEvents btnrefresh_unitg As System.Windows.Forms.Button
+    Public WithEvents lab_unitgroup As System.Windows.Forms.Label
+    Public WithEvents lab_unitsconvert As System.Windows.Forms.Label
+    Public WithEvents lab_entconvert As System.Windows.Forms.Label
+    Public WithEvents labunitconvert As System.Windows.Forms.Label
+    Public WithEvents btn_calcresults As System.Windows.Forms.Button
+    Public WithEvents lab_valueconvert As System.Windows.Forms.Label
+    Public WithEvents btndelete1 As System.Windows.Forms.Button
+    Public WithEvents btndelete As System.Windows.Forms.Button
+    Public WithEvents lab_resultsln As System.Windows.Forms.Label
+    Public WithEvents lab_resulttxt As System.Windows.Forms.Label
+    Public WithEvents txtconvert As System.Windows.Forms.TextBox
+    Public WithEvents lab_disuntconv As System.Windows.Forms.Label
+    Public WithEvents cmb_unitslist1 As System.Windows.Forms.ComboBox
+    Public WithEvents cmd_unitsgroupadd As System.Windows.Forms.ComboBox
+    Public WithEvents lab_title As System.Windows.Forms.Label
+    Public WithEvents txt_unitvalue As System.Windows.Forms.TextBox
+    Friend WithEvents cmb_covertlist As System.Windows.Forms.ComboBox
+    Public WithEvents btnbackuppath As System.Windows.Forms.Button
+    Public WithEvents btnimportexport As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbcc4 As System.Windows.Forms.Label
+    Friend WithEvents lbcc3 As System.Windows.Forms.Label
+    Friend WithEvents lbcc2 As System.Windows.Forms.Label
+    Friend WithEvents lbcc1 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lbinstru_2 As System.Windows.Forms.Label
+    Friend WithEvents tbox_molw As System.Windows.Forms.TextBox
+    Friend WithEvents lab_32 As System.Windows.Forms.Label
+    Friend WithEvents lab_31 As System.Windows.Forms.Label
+    Friend WithEvents lab_30 As System.Windows.Forms.Label
+    Friend WithEvents lab_29 As System.Windows.Forms.Label
+    Friend WithEvents lab_28 As System.Windows.Forms.Label
+    Friend WithEvents lab_27 As System.Windows.Forms.Label
+    Friend WithEvents Lab_26 As System.Windows.Forms.Label
+    Friend WithEvents Lab_25 As System.Windows.Forms.Label
+    Friend WithEvents Lab_24 As System.Windows.Forms.Label
+    Friend WithEvents Lab_23 As System.Windows.Forms.Label
+    Friend WithEvents Lab_22 As System.Windows.Forms.Label
+    Friend WithEvents Lab_21 As System.Windows.Forms.Label
+    Friend WithEvents Lab_20 As System.Windows.Forms.Label
+    Friend WithEvents Lab_19 As System.Windows.Forms.Label
+    Friend WithEvents Lab_18 As System.Windows.Forms.Label
+    Friend WithEvents Lab_17 As System.Windows.Forms.Label
+    Friend WithEvents Lab_16 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,65 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents treeburn As System.Windows.Forms.TreeView
+    Friend WithEvents lbtotalspace As System.Windows.Forms.Label
+    Friend WithEvents lbfreespace As System.Windows.Forms.Label
+    Friend WithEvents grpcdtypeburn As System.Windows.Forms.GroupBox
+    Friend WithEvents radaudio As System.Windows.Forms.RadioButton
+    Friend WithEvents raddata As System.Windows.Forms.RadioButton
+    Friend WithEvents lbcdromname As System.Windows.Forms.Label
+    Friend WithEvents txtcdvolume As System.Windows.Forms.TextBox
+    Friend WithEvents lbspacerqd As System.Windows.Forms.Label
+    Friend WithEvents lbsizeblank As System.Windows.Forms.Label
+    Friend WithEvents lbdrivetime As System.Windows.Forms.Label
+    Friend WithEvents progburnbar As System.Windows.Forms.ProgressBar
+    Friend WithEvents ToolStripburn As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStriplbDrive As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripcmdburncd As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents btnejectcd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnfileexplorer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnselectallfilestburn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnremovefiles As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripBtnclearfilelist As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lbfilesizes As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripBtnchkfilesize As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripbtnburnselectedburn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripBtnstopburn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnerasecd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lbstatusburn As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripbtnrefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents timburning As System.Windows.Forms.Timer
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents mnudiskfolder As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents WindowsExploreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFilesToPlayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripadditem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddSubItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripremoveitem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItemswwebmedia As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LaunchInWebrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents webbrowsercontmenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OpenInNewTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddToFavsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuprintdialog As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnucopyweb As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnupasteweb As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnucutweb As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnupagecache As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUseCachePage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRegainPageAgain As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CompoundsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SymbolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrawToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents TabPgraphs As System.Windows.Forms.TabPage
+    Public WithEvents txttyping As System.Windows.Forms.TextBox
+    Public WithEvents Tprosim As System.Windows.Forms.Timer
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ldstarttime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbendtime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbcurrenttime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents AddTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextFontColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineStyleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatternToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DashToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DashDotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DashDotDotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DotToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SolidToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartCapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RoundAnchorSTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArrowAnchorSTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EndCapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RoundAnchorENToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArrowAnchorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoneToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WidthToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStriplinewidthprosim As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStrip3graphs As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton2newgraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3savegraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2copygraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2pastegraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2printgraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSplitButton3toolsgraph As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents DataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeriesdataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton2opengraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2Settingsgraph As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PChart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents AddTextToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SquareToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CircleToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1graphprintpreview As System.Windows.Forms.ToolStripButton
+End Class

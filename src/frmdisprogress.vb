@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no logic. Whoever shows this form sets the docked bar, and the form has no control box.
+''' </summary>
+Public Class frmdisprogress
+
+End Class
