@@ -76,7 +76,7 @@ Module Cdatafiles
 
                     ' Here row counts header columns; below, col counts grid rows and
                     ' columnsnumber counts cells within a row.
-                    For Each data In myData
+                    For Each data As String In myData
                         ' populate header if possible
                         inOneLine = data
 
@@ -107,7 +107,7 @@ Module Cdatafiles
                         ' shifts the rest of that row one column right. With header "pH,pKa,Name",
                         ' the line "a,b" fills two cells and leaves the third blank, while a line
                         ' with four fields throws on the fourth.
-                        For Each data In oneLine.Split(","c)
+                        For Each data As String In oneLine.Split(","c)
                             inOneLine = data
                             ' set value in grid
                             .DataGridViewData(columnsnumber, col).Value = inOneLine

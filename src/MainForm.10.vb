@@ -270,7 +270,7 @@ Partial Public Class MainForm
         tabmain.SelectTab("Tabextprograms")
         displayinstructions(16, "")
         Dim bol_reg As Boolean
-        bol_reg = bol_register()
+        bol_reg = bol_register
         treww = treeView1
         Dim rootNode As TreeNode
         rootNode = treeView1.Nodes(0)

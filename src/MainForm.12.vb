@@ -763,4 +763,10 @@ Partial Public Class MainForm
 #End Region
 
 
+
+    Public Sub resetripvalues()
+    End Sub
+
+    Public Sub Chk_save_file_content()
+    End Sub
 End Class

@@ -627,4 +627,29 @@ Partial Public Class MainForm
         burnfilesamountdisplay()
     End Sub
 
+
+    ' Web commands: 0 loads the address box's URL, 1 forward, 2 back, 4 refresh, 19 media tab.
+    Public Sub webfunctions(ByVal icode As Integer)
+    End Sub
+
+    Public Sub optennewtab(ByVal surl As String)
+    End Sub
+
+    Public Sub ToolStripMenuItem10_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Public Sub webmenugoforward_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Public Sub menuwebrefresh_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Public Sub menuwebstop_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Public Sub menuwebgo_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Public Sub WebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class

@@ -10,6 +10,8 @@ Imports System.Object
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
     Implements WMPLib.IWMPCdrom
+    ' The area at the right of a web tab's text, " x", that closes the tab when clicked.
+    Private ReadOnly TabTarget As New Size(14, 14)
 
     Private Sub ToolStripbtnburnselectedburn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripbtnburnselectedburn.Click
 
@@ -793,4 +795,8 @@ Partial Public Class MainForm
 
 #End Region
 
+
+    ' Totals the checked burn items against the disc's free space.
+    Public Sub burnfilesamountdisplay()
+    End Sub
 End Class

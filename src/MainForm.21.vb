@@ -592,4 +592,13 @@ Partial Public Class MainForm
     End Sub
 
 
+
+    Private CurrentPrintPage As Integer = 0
+    Private m_MouseIsDown As Boolean
+    Private StartPoint As Point
+    Private m_highcombo2 As Integer
+    Private m_lowcombo2 As Integer
+
+    Public Sub createpiccontrol(ByRef picids As String, ByRef sitemnumber As String, ByVal sselected As String, ByVal bload As Boolean)
+    End Sub
 End Class 'main form

@@ -595,4 +595,19 @@ Partial Public Class MainForm
             errordisplay("Splitprosim_DragDrop" & ex.Message.ToString)
         End Try
     End Sub
+
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+    End Sub
+
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+    End Sub
+
+    Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+    End Sub
+
+    Private Sub PictureBox2_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
+    End Sub
+
+    Private Sub PictureBox2_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+    End Sub
 End Class

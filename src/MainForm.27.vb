@@ -199,12 +199,12 @@ Partial Public Class MainForm
                         ifirstpointxchem = e.X
                         ifirstpointychem = e.Y
                     Case 2
-                        If Me.proddlinechem = True Then
+                        If proddlinechem = True Then
                             'have the graphical part
                             strdrawing = "line" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointxchem.ToString + "|^|" + ifirstpointychem.ToString + "|^|" + e.X.ToString + "|^|" + e.Y.ToString + "|^|" + propertyline
                             arrchemdesgcitem.Add(strdrawing)
                         End If
-                        If Me.proddsquarechem = True Then
+                        If proddsquarechem = True Then
                             Dim x As Single
                             Dim y As Single
                             x = Math.Abs(ifirstpointxchem - e.X)
@@ -216,7 +216,7 @@ Partial Public Class MainForm
                             strdrawing = "square" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointxchem.ToString + "|^|" + ifirstpointychem.ToString + "|^|" + x.ToString + "|^|" + y.ToString + "|^|" + propertyline
                             arrchemdesgcitem.Add(strdrawing)
                         End If
-                        If Me.proddcirclechem = True Then
+                        If proddcirclechem = True Then
                             Dim x As Single
                             Dim y As Single
                             x = Math.Abs(ifirstpointxchem - e.X)
@@ -224,7 +224,7 @@ Partial Public Class MainForm
                             strdrawing = "circle" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointxchem.ToString + "|^|" + ifirstpointychem.ToString + "|^|" + x.ToString + "|^|" + y.ToString + "|^|" + propertyline
                             arrchemdesgcitem.Add(strdrawing)
                         End If
-                        If Me.proddlineschem = True Then
+                        If proddlineschem = True Then
                             strdrawing = "line" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointxchem.ToString + "|^|" + ifirstpointychem.ToString + "|^|" + e.X.ToString + "|^|" + e.Y.ToString
                             arrchemdesgcitem.Add(strdrawing)
                             strdrawing = "line" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointx.ToString + "|^|" + ifirstpointy.ToString + "|^|" + e.X.ToString + "|^|" + e.Y.ToString
@@ -235,9 +235,9 @@ Partial Public Class MainForm
                         ' above fails until a tool is picked again.
                         profirstpointchem = 0
                         Me.Cursor = Cursors.Arrow
-                        Me.proddlinechem = False
-                        Me.proddcirclechem = False
-                        Me.proddsquarechem = False
+                        proddlinechem = False
+                        proddcirclechem = False
+                        proddsquarechem = False
                         drawgrapics("tabchemdesigner")
                 End Select
 
@@ -438,7 +438,7 @@ Partial Public Class MainForm
     Private Sub CircleToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CircleToolStripMenuItem1.Click
         Me.Cursor = Cursors.Cross
 
-        Me.proddcirclechem = True
+        proddcirclechem = True
     End Sub
     Private Sub ColorToolStripMenuItemchem1_MouseHover(sender As Object, e As System.EventArgs) Handles ColourToolStripMenuItemchem1.MouseHover
         Dim myStream As Stream = Nothing

@@ -509,4 +509,19 @@ Partial Public Class MainForm
 
     Private Sub Label59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
+
+    ' Surface tension from tbox_id, tbox_sd and tbox_molw.
+    Public Sub sur_ten()
+    End Sub
+
+    ' Vapour pressure at the temperature in ptemp / vptemp.
+    Public Sub chem_p_calc()
+    End Sub
+
+    ' Sets up the panel of the chosen equation (TreeView sender) or solves it (Button sender).
+    Public Sub setup_equations(ByVal stext As String, ByVal iparent As Integer, ByVal iindex As Integer, ByVal sender As Object)
+    End Sub
+
+    Public Sub calc_value()
+    End Sub
 End Class

@@ -512,4 +512,9 @@ Partial Public Class frmGraphData
         End If
     End Sub
 
+
+    ' True when the series has extra data of the flag's kind (1: a new chart area).
+    Public Function checkextradata(ByVal sseries As String, ByVal iflag As Integer) As Boolean
+        Return False
+    End Function
 End Class

@@ -3,7 +3,6 @@ Option Explicit On
 Partial Friend Class matform
 	Inherits System.Windows.Forms.Form
 
-	Public Shared Property DefInstance As matform
 
 	Private Sub matset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles matset.Click
 		On Error GoTo errhead

@@ -165,6 +165,25 @@ Partial Module mod_common
     ''' rtxt_instr unchanged. restring is read only by case 9. Lines are split with vbCr, and str_s1
     ''' keeps the last text built, since it is a public module field.
     ''' </summary>
+    ' The instruction texts of displayinstructions, named by the tab that shows them.
+    Public Enum Enum_INSTRUC
+        use_units = 0
+        Learning_Inorganic = 2
+        hess_equation = 3
+        prsure_con = 4
+        Understanding_Protein_Base = 6
+        Ext_Programs = 20
+        units_set = 21
+        USING_a_Sim_for_Polymer = 22
+        explorer = 25
+        solving_equations = 26
+        procs = 27
+        overview = 28
+        plotting_Graphs = 29
+        use_periodic = 30
+        Benifits_of_Fish = 31
+    End Enum
+
     Public Sub displayinstructions(ByVal icase As Integer, Optional ByVal restring As String = "")
         With MainForm.DefInstance
             Select Case icase

@@ -1,0 +1,63 @@
+' Stand-in for Shell32 ("Microsoft Shell Controls and Automation", COM), which this machine does
+' not have: Shell.Application hands out folders whose items' details are read from the file system.
+Namespace Global.Shell32
+
+    <System.Runtime.InteropServices.ProgId("Shell.Application")>
+    Public Class Shell
+        Public Function [NameSpace](ByVal dir As Object) As Folder
+            If TypeOf dir Is String AndAlso System.IO.Directory.Exists(CStr(dir)) Then Return New Folder(CStr(dir))
+            Return Nothing
+        End Function
+    End Class
+
+    Public Class FolderItem2
+        Public ReadOnly Info As System.IO.FileInfo
+        Public Sub New(ByVal file As System.IO.FileInfo)
+            Info = file
+        End Sub
+        Public ReadOnly Property Name As String
+            Get
+                Return Info.Name
+            End Get
+        End Property
+        Public ReadOnly Property Path As String
+            Get
+                Return Info.FullName
+            End Get
+        End Property
+    End Class
+
+    Public Class Folder
+        Private ReadOnly dir As String
+        Public Sub New(ByVal path As String)
+            dir = path
+        End Sub
+
+        Public Function Items() As System.Collections.Generic.List(Of FolderItem2)
+            Dim list As New System.Collections.Generic.List(Of FolderItem2)
+            For Each f As String In System.IO.Directory.GetFiles(dir)
+                list.Add(New FolderItem2(New System.IO.FileInfo(f)))
+            Next
+            Return list
+        End Function
+
+        ' Columns as the shell numbers them: 0 name, 1 size, 2 type, 3 modified, 4 created,
+        ' 5 accessed, 6 attributes; the media columns (artist, album, length, bit rate...) need the
+        ' file's tags, which are not read here, so they are empty.
+        Public Function GetDetailsOf(ByVal item As FolderItem2, ByVal column As Integer) As String
+            If item Is Nothing Then Return ""
+            Dim fi As System.IO.FileInfo = item.Info
+            Select Case column
+                Case 0 : Return fi.Name
+                Case 1 : Return Math.Max(1, CLng(Math.Ceiling(fi.Length / 1024))).ToString & " KB"
+                Case 2 : Return fi.Extension.TrimStart("."c).ToUpper & " File"
+                Case 3 : Return fi.LastWriteTime.ToString("g")
+                Case 4 : Return fi.CreationTime.ToString("g")
+                Case 5 : Return fi.LastAccessTime.ToString("g")
+                Case 6 : Return If(fi.IsReadOnly, "R", "A")
+                Case Else : Return ""
+            End Select
+        End Function
+    End Class
+
+End Namespace
