@@ -342,13 +342,13 @@ Partial Public Class MainForm
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem20.Click
         mnuselect = "&UNLOCK"
         ' The unlock dialog is modal; the main form waits until it closes.
         frmpass.DefInstance.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem21.Click
         mnuselect = "A&BOUT " & UCase(program_name)
         frmabout.DefInstance.ShowDialog()
     End Sub

@@ -306,7 +306,7 @@ Partial Public Class MainForm
 #Region "Close and Application Events"
 
 
-    Private Sub mainform_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub mainform_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim cmwmp As WMPLib.IWMPCdrom = Nothing
         Dim msgresult As Integer
         Dim cmwmpburn As WMPLib.IWMPCdromBurn = Nothing

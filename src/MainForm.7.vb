@@ -182,7 +182,7 @@ ErrHandler:
                         Call setup_sidetree(0)
                         treww = treeView1
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.explorer, "")
-                    Case "tabcalculator"
+                    Case "tabcalc"
                         mnuselect_previous = "C&ALCULATOR"
                         Call setup_sidetree(2)
                         treww = treeView1

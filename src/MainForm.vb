@@ -51,6 +51,97 @@ Partial Public Class MainForm
         End Set
     End Property
 
+    ''' <summary>
+    ''' Start-up: the program's names and registry key, the saved options, the unregistered nag
+    ''' (splash), then the window's own set-up.
+    ''' </summary>
+    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        program_name = "ChemMaths"
+        reg_version = "11.0"
+        program_val = "0"
+        reg_key = "SOFTWARE\Contoso Tools\" & program_name
+        installpath = Application.StartupPath
+        readsettings()
+        If Not bol_register Then frmsplash.DefInstance.ShowDialog()
+        setup_windows()
+        createcontectmnu()
+        changecolorback()
+        changefontsize()
+        setlayout(ioreitmain)
+    End Sub
+
+    ''' <summary>
+    ''' Reads back the options frmsettings saves under reg_key, creating the key on first run.
+    ''' </summary>
+    Private Sub readsettings()
+        Dim rkey As Microsoft.Win32.RegistryKey = Nothing
+        arrextensions = "mp31|wma1|wav1|mid1|avi1|wmv1|mpg1|mpeg1|asf1|m3u1|cda1|aif1|au1|snd1".Split("|"c)
+        arrprocolsweb = "http1|https1|mms1|rtsp1|ftp1".Split("|"c)
+        strunit_set = "0.0000"
+        Try
+            rkey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(reg_key)
+            regdlist = CStr(rkey.GetValue("deflist", ""))
+            Dim ptypes As String = CStr(rkey.GetValue("ptypes", ""))
+            If ptypes <> "" Then arrextensions = ptypes.Split("|"c)
+            iplaynow = CInt(rkey.GetValue("iplaynow", 0))
+            ihidemenu = CInt(rkey.GetValue("autohidemenu", 0))
+            imouseclick = CInt(rkey.GetValue("mouseclick", 0))
+            imousedclick = CInt(rkey.GetValue("mousedclick", 1))
+            iautoadd = CInt(rkey.GetValue("autoadd", 0))
+            ialsontop = CInt(rkey.GetValue("alsontop", 0))
+            iautostart = CInt(rkey.GetValue("autostart", 1))
+            isurscript = CInt(rkey.GetValue("surscript", isurscript))
+            ichkdrag = CInt(rkey.GetValue("chkdrag", 0))
+            ichksearch = CInt(rkey.GetValue("chksearch", 0))
+            ichkshortcut = CInt(rkey.GetValue("chkshortcut", 0))
+            irvists = CInt(rkey.GetValue("rvisits", 10))
+            icache = CInt(rkey.GetValue("chkcache", 0))
+            strhome = CStr(rkey.GetValue("homepage", strhome))
+            strunit_set = CStr(rkey.GetValue("unitstr", strunit_set))
+            ioreitmain = CInt(rkey.GetValue("oreitmain", ioreitmain))
+            iwebdbclk = CInt(rkey.GetValue("iwebdbclk", iwebdbclk))
+        Catch ex As Exception
+            programissue(ex.Message, "readsettings")
+        Finally
+            If rkey IsNot Nothing Then rkey.Close()
+        End Try
+        strindex = strunit_set
+        TopMost = (ialsontop = 1)
+    End Sub
+
+    ''' <summary>
+    ''' The side tree: the chosen node goes to the set-up of the tree that the current tab built.
+    ''' </summary>
+    Private Sub treeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treeView1.AfterSelect
+        Dim node As TreeNode = e.Node
+        Dim iparent As Integer = If(node.Parent Is Nothing, -1, node.Parent.Index)
+        tree_node_selected = node.Text
+        Select Case mnuselect_previous.ToUpper
+            Case "&MAIN FUNCTIONS"
+                If iparent >= 0 Then setup_units_options(node.Text, iparent, node.Index)
+            Case "&EQUATION SOLVERS"
+                If iparent >= 0 Then
+                    chk_user()
+                    i_parent_node = iparent
+                    setup_equations(node.Text, iparent, node.Index, treeView1)
+                End If
+            Case "&MEDIA", "&WEB"
+                setup_media_options(node.Text, sender, e)
+            Case "C&ALCULATOR"
+                setup_calculator_options(node.Text, sender, e)
+            Case "&PROSIM"
+                setup_prosim_options(node.Text, sender, e)
+            Case "CHEMICAL &DESIGNER"
+                setup_chemdes_options(node.Text, sender, e)
+            Case "&GRAPHS"
+                setup_graphs_options(node.Text, sender, e)
+            Case "EXTPROGRAMS"
+                Cextprograms(node.Text, If(node.Parent Is Nothing, "", node.Parent.Text), node.Index)
+            Case "EXTUNITSET"
+                Cunitsprograms(node.Text, If(node.Parent Is Nothing, "", node.Parent.Text), node.Index)
+        End Select
+    End Sub
+
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()

@@ -40,7 +40,7 @@ Class frmpass
 
         Select Case program_val
             Case Is = 0
-                If txtpass.Text.ToUpper.Contains(chemchkjk) Then
+                If chemchkjk IsNot Nothing AndAlso txtpass.Text.ToUpper.Contains(chemchkjk) Then
                     Try
                         reg_key = Registry.LocalMachine.OpenSubKey(mod_common.reg_key, True)
                         reg_key.SetValue("chemstart", numsr & "#1" & numsr & "01110")
@@ -66,7 +66,7 @@ Class frmpass
                     txtpass.Focus()
                 End If
             Case Is = 1
-                If txtpass.Text.ToUpper.Contains(chemchkjk) Then
+                If chemchkjk IsNot Nothing AndAlso txtpass.Text.ToUpper.Contains(chemchkjk) Then
                     Try
                         reg_key = Registry.LocalMachine.OpenSubKey(mod_common.reg_key, True)
                         reg_key.SetValue("chemstart", numsr & "#1" & numsr & "01110")
@@ -91,7 +91,7 @@ Class frmpass
                     txtpass.Focus()
                 End If
             Case Is = 2
-                If txtpass.Text.ToUpper.Contains(chemchkjk) Then
+                If chemchkjk IsNot Nothing AndAlso txtpass.Text.ToUpper.Contains(chemchkjk) Then
                     Try
                         reg_key = Registry.LocalMachine.OpenSubKey(mod_common.reg_key, True)
                         reg_key.SetValue("chemstart", numsr & "#1" & numsr & "01110")
@@ -117,7 +117,7 @@ Class frmpass
                     txtpass.Focus()
                 End If
             Case Is = 3
-                If txtpass.Text.ToUpper.Contains(chemchkjk) Then
+                If chemchkjk IsNot Nothing AndAlso txtpass.Text.ToUpper.Contains(chemchkjk) Then
                     Try
                         reg_key = Registry.LocalMachine.OpenSubKey(mod_common.reg_key, True)
                         reg_key.SetValue("chemstart", numsr & "#1" & numsr & "01110")

@@ -439,6 +439,7 @@ End Sub
 Public Sub chk_user()
 
 	If MainForm.DefInstance.Text.Contains("Unregistered") Then
+        frmaboutregversion.ShowDialog()
     End If
 
 End Sub

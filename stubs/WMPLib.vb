@@ -2,8 +2,7 @@
 ' this machine does not have. It plays nothing aloud but keeps a player's state: the open media and
 ' playlist, the play state (raising PlayStateChange), position, settings and modes. Named playlists
 ' last between runs in a text file under the user's application-data folder. A CD drive exists only
-' when CHEMMATHS_CD_FOLDER names a folder that stands for its disc; ripping and burning only change
-' state for now.
+' when CHEMMATHS_CD_FOLDER names a folder standing for its disc; ripping and burning only change state.
 Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.IO
@@ -12,18 +11,18 @@ Namespace Global.WMPLib
 
     Public Enum WMPPlayState
         wmppsUndefined = 0
-        wmppsStopped = 1
-        wmppsPaused = 2
-        wmppsPlaying = 3
-        wmppsScanForward = 4
-        wmppsScanReverse = 5
-        wmppsBuffering = 6
-        wmppsWaiting = 7
-        wmppsMediaEnded = 8
-        wmppsTransitioning = 9
-        wmppsReady = 10
-        wmppsReconnecting = 11
-        wmppsLast = 12
+        wmppsStopped
+        wmppsPaused
+        wmppsPlaying
+        wmppsScanForward
+        wmppsScanReverse
+        wmppsBuffering
+        wmppsWaiting
+        wmppsMediaEnded
+        wmppsTransitioning
+        wmppsReady
+        wmppsReconnecting
+        wmppsLast
     End Enum
 
     Public Enum WMPBurnState
@@ -39,7 +38,7 @@ Namespace Global.WMPLib
         wmpbsDownloading
     End Enum
 
-    ' wmprsBusy is not one of the player's own states; the program tests it (MainForm.11.vb), and
+    ' wmprsBusy is not one of the player's own states: the program tests it (MainForm.11.vb) and
     ' this stand-in never reports it.
     Public Enum WMPRipState
         wmprsUnknown = 0
@@ -117,7 +116,7 @@ Namespace Global.WMPLib
         Function getMode(ByVal modeName As String) As Boolean
     End Interface
 
-    ' MainForm implements this one too, so it keeps exactly these three members.
+    ' MainForm implements this one too (MainForm.10.vb), so it keeps exactly these three members.
     Public Interface IWMPCdrom
         ReadOnly Property driveSpecifier As String
         Sub eject()
@@ -151,119 +150,101 @@ Namespace Global.WMPLib
         Sub [erase]()
     End Interface
 
-    ''' <summary>One media item: its source, name, duration when known, and attributes by name.</summary>
+    ''' <summary>Attributes by name, case ignored, in the order first set; unknown ones read as "".</summary>
+    Public MustInherit Class WMPAttributes
+        Protected ReadOnly Info As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Protected ReadOnly Names As New List(Of String)
+
+        Protected Function ReadInfo(ByVal attribute As String) As String
+            Dim value As String = Nothing
+            Return If(Info.TryGetValue(If(attribute, ""), value), value, "")
+        End Function
+
+        Protected Sub WriteInfo(ByVal attribute As String, ByVal value As String)
+            If Not Info.ContainsKey(attribute) Then Names.Add(attribute)
+            Info(attribute) = If(value, "")
+        End Sub
+    End Class
+
+    ''' <summary>One media item: its source, a name, a duration (0 unless known) and attributes.</summary>
     Public Class WMPMedia
+        Inherits WMPAttributes
         Implements IWMPMedia
 
         Private Shared ReadOnly fixedNames() As String = {"SourceURL", "Title", "Duration"}
-        Private ReadOnly url As String
-        Private mediaName As String
         Private length As Double
-        Private ReadOnly keys As New List(Of String)
-        Private ReadOnly info As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-        ' The file that holds the media's data (for a CD track, the file in the disc folder).
+        ' The file holding the media's data: for a CD track, the file in the disc folder.
         Friend LocalFile As String
 
         Public Sub New(ByVal url As String)
-            Me.New(url, NameFromUrl(url))
+            sourceURL = If(url, "")
+            name = NameFromUrl(sourceURL)
+            LocalFile = sourceURL
         End Sub
 
-        Public Sub New(ByVal url As String, ByVal name As String)
-            Me.url = If(url, "")
-            mediaName = If(name, "")
-            LocalFile = Me.url
-        End Sub
-
-        ' The last part of a path or URL, either slash, without its extension.
+        ' The last part of a path or URL (either slash), without its extension.
         Friend Shared Function NameFromUrl(ByVal url As String) As String
             Dim s As String = If(url, "").TrimEnd("/"c, "\"c)
-            Dim cut As Integer = s.LastIndexOfAny(New Char() {"/"c, "\"c})
-            If cut >= 0 Then s = s.Substring(cut + 1)
+            s = s.Substring(s.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)
             Dim dot As Integer = s.LastIndexOf("."c)
-            If dot > 0 Then s = s.Substring(0, dot)
-            Return s
+            Return If(dot > 0, s.Substring(0, dot), s)
         End Function
 
-        ' Seconds as "mm:ss"; minutes may pass 59.
+        ' Seconds as "mm:ss"; the minutes may pass 59.
         Friend Shared Function FormatTime(ByVal seconds As Double) As String
             Dim whole As Long = CLng(Math.Floor(Math.Max(0, seconds)))
             Return String.Format("{0:00}:{1:00}", whole \ 60, whole Mod 60)
         End Function
 
         Public ReadOnly Property sourceURL As String Implements IWMPMedia.sourceURL
-            Get
-                Return url
-            End Get
-        End Property
-
         Public Property name As String Implements IWMPMedia.name
-            Get
-                Return mediaName
-            End Get
-            Set(ByVal value As String)
-                mediaName = If(value, "")
-            End Set
-        End Property
-
         Public ReadOnly Property duration As Double Implements IWMPMedia.duration
             Get
                 Return length
             End Get
         End Property
-
         Public ReadOnly Property durationString As String Implements IWMPMedia.durationString
             Get
                 Return FormatTime(length)
             End Get
         End Property
-
         Public ReadOnly Property attributeCount As Integer Implements IWMPMedia.attributeCount
             Get
-                Return fixedNames.Length + keys.Count
+                Return fixedNames.Length + Names.Count
             End Get
         End Property
 
         Public Function getAttributeName(ByVal index As Integer) As String Implements IWMPMedia.getAttributeName
-            If index < fixedNames.Length Then Return fixedNames(index)
-            Return keys(index - fixedNames.Length)
+            Return If(index < fixedNames.Length, fixedNames(index), Names(index - fixedNames.Length))
         End Function
 
-        ' Unknown attributes read as "", as the program calls ToString on every answer.
         Public Function getItemInfo(ByVal attribute As String) As String Implements IWMPMedia.getItemInfo
             Select Case If(attribute, "").ToLowerInvariant()
-                Case "sourceurl" : Return url
-                Case "title", "name" : Return mediaName
+                Case "sourceurl" : Return sourceURL
+                Case "title", "name" : Return name
                 Case "duration" : Return length.ToString(CultureInfo.InvariantCulture)
                 Case "durationstring" : Return durationString
+                Case Else : Return ReadInfo(attribute)
             End Select
-            Dim value As String = Nothing
-            If info.TryGetValue(If(attribute, ""), value) Then Return value
-            Return ""
         End Function
 
         Public Sub setItemInfo(ByVal attribute As String, ByVal value As String) Implements IWMPMedia.setItemInfo
             Select Case If(attribute, "").ToLowerInvariant()
-                Case "sourceurl", "durationstring"
-                    Throw New ArgumentException("The attribute " & attribute & " is read-only.")
-                Case "title", "name"
-                    name = value
-                Case "duration"
-                    Double.TryParse(value, NumberStyles.Float, CultureInfo.InvariantCulture, length)
-                Case Else
-                    If Not info.ContainsKey(attribute) Then keys.Add(attribute)
-                    info(attribute) = If(value, "")
+                Case "sourceurl", "durationstring" : Throw New ArgumentException(attribute & " is read-only.")
+                Case "title", "name" : name = value
+                Case "duration" : Double.TryParse(value, NumberStyles.Float, CultureInfo.InvariantCulture, length)
+                Case Else : WriteInfo(attribute, value)
             End Select
         End Sub
     End Class
 
-    ''' <summary>A named list of media; a list of the library saves the library when it changes.</summary>
+    ''' <summary>A named list of media; a list in the library saves the library when it changes.</summary>
     Public Class WMPPlaylist
+        Inherits WMPAttributes
         Implements IWMPPlaylist
 
         Private listName As String
         Private ReadOnly items As New List(Of IWMPMedia)
-        Private ReadOnly keys As New List(Of String)
-        Private ReadOnly info As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         Friend Library As WMPPlaylistCollection
 
         Public Sub New(ByVal name As String)
@@ -278,12 +259,15 @@ Namespace Global.WMPLib
             items.Add(item)
         End Sub
 
+        Friend Sub setItemInfo(ByVal attribute As String, ByVal value As String)
+            WriteInfo(attribute, value)
+        End Sub
+
         Public ReadOnly Property count As Integer Implements IWMPPlaylist.count
             Get
                 Return items.Count
             End Get
         End Property
-
         Public Property name As String Implements IWMPPlaylist.name
             Get
                 Return listName
@@ -293,41 +277,20 @@ Namespace Global.WMPLib
                 Changed()
             End Set
         End Property
-
         Public ReadOnly Property Item(ByVal index As Integer) As IWMPMedia Implements IWMPPlaylist.Item
             Get
                 Return items(index)
             End Get
         End Property
-
-        Public ReadOnly Property attributeCount As Integer
-            Get
-                Return 1 + keys.Count
-            End Get
-        End Property
-
         Public ReadOnly Property attributeName(ByVal index As Integer) As String Implements IWMPPlaylist.attributeName
             Get
-                If index = 0 Then Return "Name"
-                Return keys(index - 1)
+                Return If(index = 0, "Name", Names(index - 1))
             End Get
         End Property
 
         Public Function getItemInfo(ByVal attribute As String) As String Implements IWMPPlaylist.getItemInfo
-            If String.Equals(attribute, "Name", StringComparison.OrdinalIgnoreCase) Then Return listName
-            Dim value As String = Nothing
-            If info.TryGetValue(If(attribute, ""), value) Then Return value
-            Return ""
+            Return If(String.Equals(attribute, "Name", StringComparison.OrdinalIgnoreCase), listName, ReadInfo(attribute))
         End Function
-
-        Public Sub setItemInfo(ByVal attribute As String, ByVal value As String)
-            If String.Equals(attribute, "Name", StringComparison.OrdinalIgnoreCase) Then
-                name = value
-                Return
-            End If
-            If Not info.ContainsKey(attribute) Then keys.Add(attribute)
-            info(attribute) = If(value, "")
-        End Sub
 
         Public Sub appendItem(ByVal item As IWMPMedia) Implements IWMPPlaylist.appendItem
             If item Is Nothing Then Throw New ArgumentNullException("item")
@@ -354,7 +317,6 @@ Namespace Global.WMPLib
                 Return lists.Count
             End Get
         End Property
-
         Public ReadOnly Property Item(ByVal index As Integer) As IWMPPlaylist Implements IWMPPlaylistArray.Item
             Get
                 Return lists(index)
@@ -363,8 +325,8 @@ Namespace Global.WMPLib
     End Class
 
     ''' <summary>
-    ''' The user's library of named playlists, kept in a text file: a line "#playlist:name" starts a
-    ''' list and each line after it is one item's source. It is read once and written on every change.
+    ''' The user's named playlists, kept in a text file: a line "#playlist:name" starts a list and each
+    ''' line after it is one item's source. The file is read once and written on every change.
     ''' </summary>
     Public Class WMPPlaylistCollection
         Implements IWMPPlaylistCollection
@@ -374,13 +336,10 @@ Namespace Global.WMPLib
         Private ReadOnly lists As New List(Of WMPPlaylist)
         Private ReadOnly file As String
 
-        Public Shared ReadOnly Property DefaultFile As String
-            Get
-                Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "ChemMaths", "playlists.txt")
-            End Get
-        End Property
+        Public Shared ReadOnly Property DefaultFile As String = Path.Combine(
+            Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "ChemMaths", "playlists.txt")
 
-        ' One library for every player in the process, as the player's own library is per user.
+        ' One library for every player in the process, as the real player's library is per user.
         Friend Shared ReadOnly Property ForUser As WMPPlaylistCollection
             Get
                 If userLibrary Is Nothing Then userLibrary = New WMPPlaylistCollection(DefaultFile)
@@ -394,8 +353,7 @@ Namespace Global.WMPLib
             Dim current As WMPPlaylist = Nothing
             For Each line As String In IO.File.ReadAllLines(file)
                 If line.StartsWith(Header, StringComparison.Ordinal) Then
-                    current = New WMPPlaylist(line.Substring(Header.Length))
-                    current.Library = Me
+                    current = New WMPPlaylist(line.Substring(Header.Length)) With {.Library = Me}
                     lists.Add(current)
                 ElseIf current IsNot Nothing AndAlso line.Length > 0 Then
                     current.AddLoaded(New WMPMedia(line))
@@ -420,8 +378,7 @@ Namespace Global.WMPLib
         End Sub
 
         Public Function newPlaylist(ByVal name As String) As IWMPPlaylist Implements IWMPPlaylistCollection.newPlaylist
-            Dim list As New WMPPlaylist(name)
-            list.Library = Me
+            Dim list As New WMPPlaylist(name) With {.Library = Me}
             lists.Add(list)
             Save()
             Return list
@@ -446,22 +403,13 @@ Namespace Global.WMPLib
     Public Class WMPSettings
         Implements IWMPSettings
 
-        Private start As Boolean = True
         Private pan As Integer
         Private level As Integer = 50
-        Private muted As Boolean
         Private ReadOnly modes As New Dictionary(Of String, Boolean)(StringComparer.OrdinalIgnoreCase)
         Friend Event ModeChanged(ByVal modeName As String, ByVal value As Boolean)
 
-        Public Property autoStart As Boolean Implements IWMPSettings.autoStart
-            Get
-                Return start
-            End Get
-            Set(ByVal value As Boolean)
-                start = value
-            End Set
-        End Property
-
+        Public Property autoStart As Boolean = True Implements IWMPSettings.autoStart
+        Public Property mute As Boolean Implements IWMPSettings.mute
         ' -100 (left) to 100 (right).
         Public Property balance As Integer Implements IWMPSettings.balance
             Get
@@ -471,7 +419,6 @@ Namespace Global.WMPLib
                 pan = Math.Max(-100, Math.Min(100, value))
             End Set
         End Property
-
         ' 0 to 100.
         Public Property volume As Integer Implements IWMPSettings.volume
             Get
@@ -482,17 +429,9 @@ Namespace Global.WMPLib
             End Set
         End Property
 
-        Public Property mute As Boolean Implements IWMPSettings.mute
-            Get
-                Return muted
-            End Get
-            Set(ByVal value As Boolean)
-                muted = value
-            End Set
-        End Property
-
+        ' Modes such as "loop", "shuffle" and "autoRewind"; a change raises the player's ModeChange.
         Public Sub setMode(ByVal modeName As String, ByVal value As Boolean) Implements IWMPSettings.setMode
-            If getMode(modeName) = value AndAlso modes.ContainsKey(modeName) Then Return
+            If modes.ContainsKey(modeName) AndAlso modes(modeName) = value Then Return
             modes(modeName) = value
             RaiseEvent ModeChanged(modeName, value)
         End Sub
@@ -505,7 +444,7 @@ Namespace Global.WMPLib
 
     ''' <summary>
     ''' The transport: the open playlist, its current item and position, and the play state. Nothing
-    ''' advances by itself, so the position moves only when set and media never ends on its own.
+    ''' advances by itself: the position moves only when set, and media never ends on its own.
     ''' </summary>
     Public Class WMPControls
         Implements IWMPControls3
@@ -528,31 +467,23 @@ Namespace Global.WMPLib
                 Return state
             End Get
         End Property
-
         Private ReadOnly Property Active As Boolean
             Get
                 Return state = WMPPlayState.wmppsPlaying OrElse state = WMPPlayState.wmppsScanForward OrElse state = WMPPlayState.wmppsScanReverse
             End Get
         End Property
-
-        Private Sub SetState(ByVal newState As WMPPlayState)
-            If state = newState Then Return
-            state = newState
-            RaiseEvent StateChanged(newState)
-        End Sub
-
-        ' Opens a playlist at its first item: ready, or playing when autoStart is on.
+        ' Opening a playlist makes its first item current: ready, or playing when autoStart is on.
         Friend Property Playlist As IWMPPlaylist
             Get
                 Return list
             End Get
             Set(ByVal value As IWMPPlaylist)
-                list = value
-                If list Is Nothing OrElse list.count = 0 Then
+                If value Is Nothing OrElse value.count = 0 Then
                     Close()
                     list = value
                     Return
                 End If
+                list = value
                 OpenItem(0)
                 SetState(WMPPlayState.wmppsReady)
                 If settings.autoStart Then play()
@@ -567,32 +498,29 @@ Namespace Global.WMPLib
             SetState(WMPPlayState.wmppsUndefined)
         End Sub
 
+        Private Sub SetState(ByVal newState As WMPPlayState)
+            If state = newState Then Return
+            state = newState
+            RaiseEvent StateChanged(newState)
+        End Sub
+
         Private Sub OpenItem(ByVal i As Integer)
             index = i
             media = list.Item(i)
             position = 0
         End Sub
 
-        Private Function IndexOf(ByVal item As IWMPMedia) As Integer
-            If list IsNot Nothing Then
-                For i As Integer = 0 To list.count - 1
-                    If list.Item(i) Is item Then Return i
-                Next
-            End If
-            Return -1
-        End Function
-
-        ' The index that next (+1) or previous (-1) moves to, or -1 when there is none.
+        ' The index next (+1) or previous (-1) goes to, after the loop and shuffle modes; -1 for none.
         Private Function Neighbour(ByVal delta As Integer) As Integer
             If list Is Nothing OrElse list.count = 0 Then Return -1
             Dim n As Integer = list.count
             If settings.getMode("shuffle") AndAlso n > 1 Then Return (index + 1 + random.Next(n - 1)) Mod n
             Dim target As Integer = index + delta
             If target >= 0 AndAlso target < n Then Return target
-            If settings.getMode("loop") Then Return (target + n) Mod n
-            Return -1
+            Return If(settings.getMode("loop"), (target + n) Mod n, -1)
         End Function
 
+        ' Playing goes on with the new item; otherwise it waits, ready.
         Private Sub MoveTo(ByVal target As Integer)
             If target < 0 Then Return
             Dim wasActive As Boolean = Active
@@ -639,24 +567,27 @@ Namespace Global.WMPLib
             MoveTo(Neighbour(-1))
         End Sub
 
-        ' Setting an item of the open playlist moves to it; any other item is played alone.
+        ' Setting an item of the open playlist moves to it; any other item is opened alone.
         Public Property currentItem As IWMPMedia Implements IWMPControls.currentItem
             Get
                 Return media
             End Get
             Set(ByVal value As IWMPMedia)
                 If value Is Nothing Then Return
-                Dim i As Integer = IndexOf(value)
-                If i < 0 Then
+                Dim found As Integer = -1
+                For i As Integer = 0 To If(list Is Nothing, 0, list.count) - 1
+                    If list.Item(i) Is value Then found = i
+                Next
+                If found < 0 Then
                     Dim alone As New WMPPlaylist(value.name)
                     alone.appendItem(value)
                     list = alone
-                    i = 0
+                    found = 0
                 End If
-                MoveTo(i)
+                MoveTo(found)
             End Set
         End Property
-
+        ' Seconds from the start of the current item, kept within its duration when that is known.
         Public Property currentPosition As Double Implements IWMPControls.currentPosition
             Get
                 Return position
@@ -667,23 +598,20 @@ Namespace Global.WMPLib
                 If media.duration > 0 Then position = Math.Min(position, media.duration)
             End Set
         End Property
-
         ' "" when nothing is open, else the position as "mm:ss".
         Public ReadOnly Property currentPositionString As String Implements IWMPControls.currentPositionString
             Get
-                If media Is Nothing Then Return ""
-                Return WMPMedia.FormatTime(position)
+                Return If(media Is Nothing, "", WMPMedia.FormatTime(position))
             End Get
         End Property
 
         Public Function isAvailable(ByVal name As String) As Boolean Implements IWMPControls.isAvailable
             Select Case If(name, "").ToLowerInvariant()
                 Case "play" : Return state <> WMPPlayState.wmppsPlaying AndAlso (media IsNot Nothing OrElse (list IsNot Nothing AndAlso list.count > 0))
-                Case "pause", "fastforward", "fastreverse" : Return media IsNot Nothing AndAlso Active
-                Case "stop" : Return media IsNot Nothing AndAlso (Active OrElse state = WMPPlayState.wmppsPaused)
+                Case "pause", "fastforward", "fastreverse" : Return Active
+                Case "stop" : Return Active OrElse state = WMPPlayState.wmppsPaused
                 Case "next" : Return Neighbour(1) >= 0
                 Case "previous" : Return Neighbour(-1) >= 0
-                Case "currentitem", "currentposition" : Return media IsNot Nothing
                 Case Else : Return False
             End Select
         End Function
@@ -691,7 +619,7 @@ Namespace Global.WMPLib
 
     ''' <summary>
     ''' A CD drive whose disc is a folder: each file in it, by name, is a track "wmpcd://drive/n".
-    ''' Without the folder the drive is empty. Ripping and burning change state only.
+    ''' Without the folder the drive is empty. Ripping, burning and erasing are only begun (state).
     ''' </summary>
     Public Class WMPCdrom
         Implements IWMPCdrom, IWMPCdromRip, IWMPCdromBurn
@@ -699,21 +627,17 @@ Namespace Global.WMPLib
         Private Const ErrorNotReady As Integer = &H80070015
         Private Const ErrorInvalidArg As Integer = &H80070057
         Private ReadOnly number As Integer
-        Private ReadOnly letter As String
         Private ReadOnly folder As String
         Private disc As WMPPlaylist
         Private rip As WMPRipState = WMPRipState.wmprsUnknown
         Private burn As WMPBurnState
-        Private discLabel As String = ""
-        Private format As WMPBurnFormat = WMPBurnFormat.wmpbfAudioCD
-        Private toBurn As IWMPPlaylist
         Friend Event MediaChanged(ByVal cdromNum As Integer)
         Friend Event BurnStateChanged(ByVal drive As WMPCdrom, ByVal state As WMPBurnState)
         Friend Event BurnError(ByVal drive As WMPCdrom, ByVal hrError As Integer)
 
         Friend Sub New(ByVal number As Integer, ByVal driveSpecifier As String, ByVal folder As String)
             Me.number = number
-            letter = driveSpecifier
+            Me.driveSpecifier = driveSpecifier
             Me.folder = folder
             burn = IdleState()
         End Sub
@@ -723,10 +647,14 @@ Namespace Global.WMPLib
                 Return Directory.Exists(folder)
             End Get
         End Property
-
         Private ReadOnly Property Writable As Boolean
             Get
                 Return HasDisc AndAlso (New DirectoryInfo(folder).Attributes And FileAttributes.ReadOnly) = 0
+            End Get
+        End Property
+        Private ReadOnly Property Working As Boolean
+            Get
+                Return burn = WMPBurnState.wmpbsPreparingToBurn OrElse burn = WMPBurnState.wmpbsBurning OrElse burn = WMPBurnState.wmpbsErasing
             End Get
         End Property
 
@@ -740,25 +668,21 @@ Namespace Global.WMPLib
             RaiseEvent BurnStateChanged(Me, state)
         End Sub
 
-        ' The file system holding the folder: the drive whose root is the longest prefix of its path.
+        ' The file system holding the folder: the ready drive whose root is the longest prefix of its path.
         Private Function Volume() As DriveInfo
             Dim full As String = Path.GetFullPath(folder)
             Dim best As DriveInfo = Nothing
             For Each d As DriveInfo In DriveInfo.GetDrives()
                 Dim root As String = d.RootDirectory.FullName
-                If d.IsReady AndAlso full.StartsWith(root, StringComparison.OrdinalIgnoreCase) AndAlso
+                If full.StartsWith(root, StringComparison.OrdinalIgnoreCase) AndAlso d.IsReady AndAlso
                    (best Is Nothing OrElse root.Length > best.RootDirectory.FullName.Length) Then best = d
             Next
             Return best
         End Function
 
         Public ReadOnly Property driveSpecifier As String Implements IWMPCdrom.driveSpecifier
-            Get
-                Return letter
-            End Get
-        End Property
 
-        ' The tray opens; the disc is read afresh next time and the player hears of the change.
+        ' The tray opens: the disc is read afresh next time, and the player hears of the change.
         Public Sub eject() Implements IWMPCdrom.eject
             disc = Nothing
             RaiseEvent MediaChanged(number)
@@ -766,42 +690,40 @@ Namespace Global.WMPLib
 
         Public ReadOnly Property Playlist As IWMPPlaylist Implements IWMPCdrom.Playlist
             Get
-                If disc Is Nothing Then
-                    disc = New WMPPlaylist(WMPMedia.NameFromUrl(folder))
-                    If HasDisc Then
-                        Dim files() As String = Directory.GetFiles(folder)
-                        Array.Sort(files, StringComparer.OrdinalIgnoreCase)
-                        For i As Integer = 0 To files.Length - 1
-                            Dim track As New WMPMedia("wmpcd://" & number & "/" & (i + 1), Path.GetFileNameWithoutExtension(files(i)))
-                            track.LocalFile = files(i)
-                            disc.AddLoaded(track)
-                        Next
-                    End If
+                If disc IsNot Nothing Then Return disc
+                disc = New WMPPlaylist(WMPMedia.NameFromUrl(folder))
+                If HasDisc Then
+                    Dim files() As String = Directory.GetFiles(folder)
+                    Array.Sort(files, StringComparer.OrdinalIgnoreCase)
+                    For i As Integer = 0 To files.Length - 1
+                        Dim track As New WMPMedia("wmpcd://" & number & "/" & (i + 1))
+                        track.name = Path.GetFileNameWithoutExtension(files(i))
+                        track.LocalFile = files(i)
+                        disc.AddLoaded(track)
+                    Next
                 End If
                 Return disc
             End Get
         End Property
-
         Public ReadOnly Property ripState As WMPRipState Implements IWMPCdromRip.ripState
             Get
                 Return rip
             End Get
         End Property
-
         Public ReadOnly Property ripProgress As Integer Implements IWMPCdromRip.ripProgress
             Get
                 Return 0
             End Get
         End Property
 
-        ' Marks the first track chosen with "SelectedForRip" as the one being ripped; no file is written yet.
+        ' Marks the first track set "SelectedForRip" as the one being ripped; no file is written yet.
         Public Sub startRip() Implements IWMPCdromRip.startRip
-            If Not HasDisc OrElse Playlist.count = 0 Then Return
+            If Playlist.count = 0 OrElse rip = WMPRipState.wmprsRipping Then Return
             Dim first As Integer = 0
-            For i As Integer = Playlist.count - 1 To 0 Step -1
-                If String.Equals(Playlist.Item(i).getItemInfo("SelectedForRip"), "True", StringComparison.OrdinalIgnoreCase) Then
+            For i As Integer = disc.count - 1 To 0 Step -1
+                If String.Equals(disc.Item(i).getItemInfo("SelectedForRip"), "True", StringComparison.OrdinalIgnoreCase) Then
                     first = i
-                    Playlist.Item(i).setItemInfo("RipProgress", "0")
+                    disc.Item(i).setItemInfo("RipProgress", "0")
                 End If
             Next
             disc.setItemInfo("CurrentRipTrackIndex", first.ToString(CultureInfo.InvariantCulture))
@@ -820,60 +742,30 @@ Namespace Global.WMPLib
             End Select
         End Function
 
-        ' Sizes in bytes of the folder's file system; AvailableTime in seconds of CD audio (176,400 bytes a second).
+        ' Sizes in bytes, of the folder's file system; AvailableTime in seconds of CD audio (176,400 bytes/s).
         Public Function getItemInfo(ByVal item As String) As String Implements IWMPCdromBurn.getItemInfo
             Dim vol As DriveInfo = If(HasDisc, Volume(), Nothing)
+            Dim free As Long = If(vol Is Nothing, 0L, vol.AvailableFreeSpace)
             Select Case If(item, "").ToLowerInvariant()
                 Case "blank" : Return (HasDisc AndAlso Directory.GetFileSystemEntries(folder).Length = 0).ToString()
-                Case "freespace" : Return If(vol Is Nothing, 0L, vol.AvailableFreeSpace).ToString(CultureInfo.InvariantCulture)
+                Case "freespace" : Return free.ToString(CultureInfo.InvariantCulture)
                 Case "totalspace" : Return If(vol Is Nothing, 0L, vol.TotalSize).ToString(CultureInfo.InvariantCulture)
-                Case "availabletime" : Return If(vol Is Nothing, 0L, vol.AvailableFreeSpace \ 176400L).ToString(CultureInfo.InvariantCulture)
+                Case "availabletime" : Return (free \ 176400L).ToString(CultureInfo.InvariantCulture)
                 Case Else : Return ""
             End Select
         End Function
 
-        Public Property label As String Implements IWMPCdromBurn.label
-            Get
-                Return discLabel
-            End Get
-            Set(ByVal value As String)
-                discLabel = If(value, "")
-            End Set
-        End Property
-
-        Public Property burnFormat As WMPBurnFormat Implements IWMPCdromBurn.burnFormat
-            Get
-                Return format
-            End Get
-            Set(ByVal value As WMPBurnFormat)
-                format = value
-            End Set
-        End Property
-
+        Public Property label As String = "" Implements IWMPCdromBurn.label
+        Public Property burnFormat As WMPBurnFormat = WMPBurnFormat.wmpbfAudioCD Implements IWMPCdromBurn.burnFormat
         Public Property burnPlaylist As IWMPPlaylist Implements IWMPCdromBurn.burnPlaylist
-            Get
-                Return toBurn
-            End Get
-            Set(ByVal value As IWMPPlaylist)
-                toBurn = value
-            End Set
-        End Property
-
         Public ReadOnly Property burnState As WMPBurnState Implements IWMPCdromBurn.burnState
             Get
                 Return burn
             End Get
         End Property
-
         Public ReadOnly Property burnProgress As Integer Implements IWMPCdromBurn.burnProgress
             Get
                 Return 0
-            End Get
-        End Property
-
-        Private ReadOnly Property Working As Boolean
-            Get
-                Return burn = WMPBurnState.wmpbsPreparingToBurn OrElse burn = WMPBurnState.wmpbsBurning OrElse burn = WMPBurnState.wmpbsErasing
             End Get
         End Property
 
@@ -887,7 +779,7 @@ Namespace Global.WMPLib
         Public Sub startBurn() Implements IWMPCdromBurn.startBurn
             If Not Writable Then
                 RaiseEvent BurnError(Me, ErrorNotReady)
-            ElseIf toBurn Is Nothing OrElse toBurn.count = 0 Then
+            ElseIf burnPlaylist Is Nothing OrElse burnPlaylist.count = 0 Then
                 RaiseEvent BurnError(Me, ErrorInvalidArg)
             ElseIf Not Working Then
                 SetBurnState(WMPBurnState.wmpbsPreparingToBurn)
@@ -899,7 +791,7 @@ Namespace Global.WMPLib
             If Working Then SetBurnState(WMPBurnState.wmpbsStopped)
         End Sub
 
-        ' Erasing is only begun, like burning; the folder's files are left as they are.
+        ' Erasing is only begun, like burning: the folder's files are left as they are.
         Public Sub [erase]() Implements IWMPCdromBurn.[erase]
             If Not Writable Then
                 RaiseEvent BurnError(Me, ErrorNotReady)
@@ -932,8 +824,7 @@ Namespace Global.WMPLib
 
         ' "E:", "e" and "E:\" all name drive E:; an unknown drive gives Nothing.
         Public Function getByDriveSpecifier(ByVal driveSpecifier As String) As IWMPCdrom Implements IWMPCdromCollection.getByDriveSpecifier
-            Dim wanted As String = If(driveSpecifier, "").Trim().TrimEnd("\"c, "/"c)
-            If Not wanted.EndsWith(":") Then wanted &= ":"
+            Dim wanted As String = If(driveSpecifier, "").Trim().TrimEnd("\"c, "/"c).TrimEnd(":"c) & ":"
             Return Drives.Find(Function(d) String.Equals(d.driveSpecifier, wanted, StringComparison.OrdinalIgnoreCase))
         End Function
     End Class
@@ -952,93 +843,69 @@ Namespace Global.AxWMPLib
     Public Delegate Sub _WMPOCXEvents_CdromBurnErrorEventHandler(ByVal sender As Object, ByVal e As _WMPOCXEvents_CdromBurnErrorEvent)
     Public Delegate Sub _WMPOCXEvents_CdromBurnStateChangeEventHandler(ByVal sender As Object, ByVal e As _WMPOCXEvents_CdromBurnStateChangeEvent)
 
+    ' The event arguments are filled by the player when it raises the event.
     Public Class _WMPOCXEvents_PlayStateChangeEvent
         Public newState As Integer
-        Public Sub New(ByVal newState As Integer)
-            Me.newState = newState
-        End Sub
-    End Class
-
-    ' Mouse events give the button (1 left, 2 right, 4 middle), the keys held (1 Shift, 2 Ctrl,
-    ' 4 Alt) and the point in the control's coordinates.
-    Public MustInherit Class WMPOCXMouseEvent
-        Public nButton As Short
-        Public nShiftState As Short
-        Public fX As Integer
-        Public fY As Integer
-        Protected Sub New(ByVal nButton As Short, ByVal nShiftState As Short, ByVal fX As Integer, ByVal fY As Integer)
-            Me.nButton = nButton
-            Me.nShiftState = nShiftState
-            Me.fX = fX
-            Me.fY = fY
-        End Sub
-    End Class
-
-    Public Class _WMPOCXEvents_ClickEvent
-        Inherits WMPOCXMouseEvent
-        Public Sub New(ByVal nButton As Short, ByVal nShiftState As Short, ByVal fX As Integer, ByVal fY As Integer)
-            MyBase.New(nButton, nShiftState, fX, fY)
-        End Sub
-    End Class
-
-    Public Class _WMPOCXEvents_MouseDownEvent
-        Inherits WMPOCXMouseEvent
-        Public Sub New(ByVal nButton As Short, ByVal nShiftState As Short, ByVal fX As Integer, ByVal fY As Integer)
-            MyBase.New(nButton, nShiftState, fX, fY)
-        End Sub
-    End Class
-
-    Public Class _WMPOCXEvents_MouseMoveEvent
-        Inherits WMPOCXMouseEvent
-        Public Sub New(ByVal nButton As Short, ByVal nShiftState As Short, ByVal fX As Integer, ByVal fY As Integer)
-            MyBase.New(nButton, nShiftState, fX, fY)
-        End Sub
-    End Class
-
-    Public Class _WMPOCXEvents_MouseUpEvent
-        Inherits WMPOCXMouseEvent
-        Public Sub New(ByVal nButton As Short, ByVal nShiftState As Short, ByVal fX As Integer, ByVal fY As Integer)
-            MyBase.New(nButton, nShiftState, fX, fY)
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_ModeChangeEvent
         Public ModeName As String
         Public NewValue As Boolean
-        Public Sub New(ByVal modeName As String, ByVal newValue As Boolean)
-            Me.ModeName = modeName
-            Me.NewValue = newValue
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_CdromMediaChangeEvent
         Public cdromNum As Integer
-        Public Sub New(ByVal cdromNum As Integer)
-            Me.cdromNum = cdromNum
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_CdromBurnErrorEvent
         Public pCdromBurn As WMPLib.IWMPCdromBurn
         Public hrError As Integer
-        Public Sub New(ByVal pCdromBurn As WMPLib.IWMPCdromBurn, ByVal hrError As Integer)
-            Me.pCdromBurn = pCdromBurn
-            Me.hrError = hrError
-        End Sub
     End Class
 
     Public Class _WMPOCXEvents_CdromBurnStateChangeEvent
         Public pCdromBurn As WMPLib.IWMPCdromBurn
         Public wmpbs As WMPLib.WMPBurnState
-        Public Sub New(ByVal pCdromBurn As WMPLib.IWMPCdromBurn, ByVal wmpbs As WMPLib.WMPBurnState)
-            Me.pCdromBurn = pCdromBurn
-            Me.wmpbs = wmpbs
-        End Sub
+    End Class
+
+    ' The button (1 left, 2 right, 4 middle), the keys held (1 Shift, 2 Ctrl, 4 Alt) and the point
+    ' in the control's coordinates.
+    Public MustInherit Class WMPOCXMouseEvent
+        Public nButton As Short
+        Public nShiftState As Short
+        Public fX As Integer
+        Public fY As Integer
+
+        Friend Shared Function From(Of T As {WMPOCXMouseEvent, New})(ByVal e As MouseEventArgs) As T
+            Dim args As New T With {.fX = e.X, .fY = e.Y}
+            If (e.Button And MouseButtons.Left) <> 0 Then args.nButton = args.nButton Or 1S
+            If (e.Button And MouseButtons.Right) <> 0 Then args.nButton = args.nButton Or 2S
+            If (e.Button And MouseButtons.Middle) <> 0 Then args.nButton = args.nButton Or 4S
+            If (Control.ModifierKeys And Keys.Shift) <> 0 Then args.nShiftState = args.nShiftState Or 1S
+            If (Control.ModifierKeys And Keys.Control) <> 0 Then args.nShiftState = args.nShiftState Or 2S
+            If (Control.ModifierKeys And Keys.Alt) <> 0 Then args.nShiftState = args.nShiftState Or 4S
+            Return args
+        End Function
+    End Class
+
+    Public Class _WMPOCXEvents_ClickEvent
+        Inherits WMPOCXMouseEvent
+    End Class
+
+    Public Class _WMPOCXEvents_MouseDownEvent
+        Inherits WMPOCXMouseEvent
+    End Class
+
+    Public Class _WMPOCXEvents_MouseMoveEvent
+        Inherits WMPOCXMouseEvent
+    End Class
+
+    Public Class _WMPOCXEvents_MouseUpEvent
+        Inherits WMPOCXMouseEvent
     End Class
 
     ''' <summary>
-    ''' The player as a plain control: it shows the open item's name and the play state, and turns
-    ''' its own mouse events into the player's mouse events.
+    ''' The player as a plain control: it shows the open item's name and the play state, and turns its
+    ''' own mouse events into the player's.
     ''' </summary>
     Public Class AxWindowsMediaPlayer
         Inherits System.Windows.Forms.Control
@@ -1047,10 +914,6 @@ Namespace Global.AxWMPLib
         Private ReadOnly playerSettings As New WMPLib.WMPSettings()
         Private ReadOnly transport As WMPLib.WMPControls
         Private ReadOnly drives As New WMPLib.WMPCdromCollection()
-        Private state As System.Windows.Forms.AxHost.State
-        Private mode As String = "full"
-        Private menuEnabled As Boolean = True
-        Private wholeScreen As Boolean
 
         Public Event PlayStateChange As _WMPOCXEvents_PlayStateChangeEventHandler
         Public Event ClickEvent As _WMPOCXEvents_ClickEventHandler
@@ -1064,21 +927,19 @@ Namespace Global.AxWMPLib
 
         Public Sub New()
             transport = New WMPLib.WMPControls(playerSettings)
-            AddHandler transport.StateChanged, Sub(s) OnStateChanged(s)
-            AddHandler playerSettings.ModeChanged, Sub(n, v) RaiseEvent ModeChange(Me, New _WMPOCXEvents_ModeChangeEvent(n, v))
+            AddHandler transport.StateChanged, Sub(s)
+                                                   Invalidate()
+                                                   RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent With {.newState = CInt(s)})
+                                               End Sub
+            AddHandler playerSettings.ModeChanged, Sub(n, v) RaiseEvent ModeChange(Me, New _WMPOCXEvents_ModeChangeEvent With {.ModeName = n, .NewValue = v})
             For Each drive As WMPLib.WMPCdrom In drives.Drives
-                AddHandler drive.MediaChanged, Sub(n) RaiseEvent CdromMediaChange(Me, New _WMPOCXEvents_CdromMediaChangeEvent(n))
-                AddHandler drive.BurnStateChanged, Sub(d, s) RaiseEvent CdromBurnStateChange(Me, New _WMPOCXEvents_CdromBurnStateChangeEvent(d, s))
-                AddHandler drive.BurnError, Sub(d, hr) RaiseEvent CdromBurnError(Me, New _WMPOCXEvents_CdromBurnErrorEvent(d, hr))
+                AddHandler drive.MediaChanged, Sub(n) RaiseEvent CdromMediaChange(Me, New _WMPOCXEvents_CdromMediaChangeEvent With {.cdromNum = n})
+                AddHandler drive.BurnStateChanged, Sub(d, s) RaiseEvent CdromBurnStateChange(Me, New _WMPOCXEvents_CdromBurnStateChangeEvent With {.pCdromBurn = d, .wmpbs = s})
+                AddHandler drive.BurnError, Sub(d, hr) RaiseEvent CdromBurnError(Me, New _WMPOCXEvents_CdromBurnErrorEvent With {.pCdromBurn = d, .hrError = hr})
             Next
             BackColor = Color.Black
             ForeColor = Color.White
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
-        End Sub
-
-        Private Sub OnStateChanged(ByVal newState As WMPLib.WMPPlayState)
-            Invalidate()
-            RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(CInt(newState)))
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
@@ -1087,15 +948,12 @@ Namespace Global.AxWMPLib
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
-        ' The designer's saved state; kept, and may be Nothing.
+        ' The designer's saved state: kept, and may be Nothing.
         Public Property OcxState As System.Windows.Forms.AxHost.State
-            Get
-                Return state
-            End Get
-            Set(ByVal value As System.Windows.Forms.AxHost.State)
-                state = value
-            End Set
-        End Property
+        Public Property enableContextMenu As Boolean = True
+        Public Property fullScreen As Boolean
+        ' "full", "mini", "none" or "invisible"; "invisible" draws nothing.
+        Public Property uiMode As String = "full"
 
         ' Opening a source makes it the current media, alone in a playlist; "" closes it.
         Public Property URL As String
@@ -1113,31 +971,26 @@ Namespace Global.AxWMPLib
                 transport.Playlist = list
             End Set
         End Property
-
         Public ReadOnly Property Ctlcontrols As WMPLib.IWMPControls
             Get
                 Return transport
             End Get
         End Property
-
         Public ReadOnly Property settings As WMPLib.IWMPSettings
             Get
                 Return playerSettings
             End Get
         End Property
-
         Public ReadOnly Property cdromCollection As WMPLib.IWMPCdromCollection
             Get
                 Return drives
             End Get
         End Property
-
         Public ReadOnly Property playlistCollection As WMPLib.IWMPPlaylistCollection
             Get
                 Return WMPLib.WMPPlaylistCollection.ForUser
             End Get
         End Property
-
         Public Property currentMedia As WMPLib.IWMPMedia
             Get
                 Return transport.currentItem
@@ -1146,7 +999,6 @@ Namespace Global.AxWMPLib
                 transport.currentItem = value
             End Set
         End Property
-
         Public Property currentPlaylist As WMPLib.IWMPPlaylist
             Get
                 Return transport.Playlist
@@ -1155,40 +1007,10 @@ Namespace Global.AxWMPLib
                 transport.Playlist = value
             End Set
         End Property
-
         Public ReadOnly Property playState As WMPLib.WMPPlayState
             Get
                 Return transport.PlayState
             End Get
-        End Property
-
-        Public Property enableContextMenu As Boolean
-            Get
-                Return menuEnabled
-            End Get
-            Set(ByVal value As Boolean)
-                menuEnabled = value
-            End Set
-        End Property
-
-        ' "full", "mini", "none" or "invisible"; "invisible" draws nothing.
-        Public Property uiMode As String
-            Get
-                Return mode
-            End Get
-            Set(ByVal value As String)
-                mode = If(value, "full")
-                Invalidate()
-            End Set
-        End Property
-
-        Public Property fullScreen As Boolean
-            Get
-                Return wholeScreen
-            End Get
-            Set(ByVal value As Boolean)
-                wholeScreen = value
-            End Set
         End Property
 
         Public Function newMedia(ByVal url As String) As WMPLib.IWMPMedia
@@ -1197,48 +1019,31 @@ Namespace Global.AxWMPLib
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            If String.Equals(mode, "invisible", StringComparison.OrdinalIgnoreCase) Then Return
+            If String.Equals(uiMode, "invisible", StringComparison.OrdinalIgnoreCase) Then Return
             Dim text As String = playState.ToString().Replace("wmpps", "")
             If currentMedia IsNot Nothing Then text = currentMedia.name & Environment.NewLine & text & "  " & transport.currentPositionString
             TextRenderer.DrawText(e.Graphics, text, Font, ClientRectangle, ForeColor,
                                   TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak)
         End Sub
 
-        Private Shared Function ButtonCode(ByVal button As MouseButtons) As Short
-            Dim code As Short = 0
-            If (button And MouseButtons.Left) <> 0 Then code = code Or 1S
-            If (button And MouseButtons.Right) <> 0 Then code = code Or 2S
-            If (button And MouseButtons.Middle) <> 0 Then code = code Or 4S
-            Return code
-        End Function
-
-        Private Shared Function ShiftCode() As Short
-            Dim keys As Keys = ModifierKeys
-            Dim code As Short = 0
-            If (keys And Keys.Shift) <> 0 Then code = code Or 1S
-            If (keys And Keys.Control) <> 0 Then code = code Or 2S
-            If (keys And Keys.Alt) <> 0 Then code = code Or 4S
-            Return code
-        End Function
-
         Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
             MyBase.OnMouseClick(e)
-            RaiseEvent ClickEvent(Me, New _WMPOCXEvents_ClickEvent(ButtonCode(e.Button), ShiftCode(), e.X, e.Y))
+            RaiseEvent ClickEvent(Me, WMPOCXMouseEvent.From(Of _WMPOCXEvents_ClickEvent)(e))
         End Sub
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             MyBase.OnMouseDown(e)
-            RaiseEvent MouseDownEvent(Me, New _WMPOCXEvents_MouseDownEvent(ButtonCode(e.Button), ShiftCode(), e.X, e.Y))
+            RaiseEvent MouseDownEvent(Me, WMPOCXMouseEvent.From(Of _WMPOCXEvents_MouseDownEvent)(e))
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
             MyBase.OnMouseMove(e)
-            RaiseEvent MouseMoveEvent(Me, New _WMPOCXEvents_MouseMoveEvent(ButtonCode(e.Button), ShiftCode(), e.X, e.Y))
+            RaiseEvent MouseMoveEvent(Me, WMPOCXMouseEvent.From(Of _WMPOCXEvents_MouseMoveEvent)(e))
         End Sub
 
         Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
             MyBase.OnMouseUp(e)
-            RaiseEvent MouseUpEvent(Me, New _WMPOCXEvents_MouseUpEvent(ButtonCode(e.Button), ShiftCode(), e.X, e.Y))
+            RaiseEvent MouseUpEvent(Me, WMPOCXMouseEvent.From(Of _WMPOCXEvents_MouseUpEvent)(e))
         End Sub
     End Class
 

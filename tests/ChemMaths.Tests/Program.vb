@@ -1,0 +1,52 @@
+''' <summary>
+''' Starts ChemMaths as its own start does (My.Application shows MainForm's default instance, whose
+''' Load shows the unregistered splash), and answers the modal windows the program opens.
+''' </summary>
+Public Module Program
+    Private ReadOnly answers As New Dictionary(Of String, Action(Of Form))
+    Private WithEvents ticker As Timer
+    ''' <summary>Texts of the message boxes closed since the last Clear.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button pressed on the message boxes.</summary>
+    Public MessageAnswer As DialogResult = DialogResult.OK
+
+    ''' <summary>Starts the program once; later calls return the same main window.</summary>
+    Public Function Start() As MainForm
+        If ticker Is Nothing Then
+            ticker = New Timer With {.Interval = 50}
+            ticker.Start()
+            ' Proceed on the nag splash, Close on the nag screen.
+            Answer("frmsplash", Sub(f) CType(f, frmsplash).Button1.PerformClick())
+            Answer("frmaboutregversion", Sub(f) CType(f, frmaboutregversion).Button1.PerformClick())
+        End If
+        Dim main As MainForm = MainForm.DefInstance
+        If Not main.Visible Then main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>What to do with a modal form of this type name when it opens.</summary>
+    Public Sub Answer(ByVal formType As String, ByVal action As Action(Of Form))
+        answers(formType) = action
+    End Sub
+
+    Private Sub ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ticker.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim name As String = f.GetType().Name
+            If answers.ContainsKey(name) Then
+                ' Run after this tick returns, so that a window the action opens is answered too.
+                Dim act As Action(Of Form) = answers(name)
+                answers.Remove(name)
+                f.BeginInvoke(Sub()
+                                  act(f)
+                                  answers(name) = act
+                              End Sub)
+            ElseIf name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = MessageAnswer
+                f.Close()
+            End If
+        Next
+    End Sub
+End Module
