@@ -29,6 +29,7 @@ Public Class frmsplash
         lbcopyright.Text = program_name & "V " & reg_version & " - Unregistered Copyright NorvaRix Software Design"
 
         lbpurchase.Text = "Please purchase a registered copy of " & program_name & ". Visit the NorvaRix Software Design website for details :-"
+        Lab_date.Text = installdate
     End Sub
 
     Private Sub progress()
