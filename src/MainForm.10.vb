@@ -313,6 +313,15 @@ Partial Public Class MainForm
         re = bol_register
         setup_unitset()
     End Sub
+    ''' <summary>
+    ''' Settings shows the Options tree, as the options page does; its SetUnits entry opens the
+    ''' number format.
+    ''' </summary>
+    Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
+        mnuselect_previous = "extunitset"
+        unitsset_setup()
+        displayinstructions(21, "")
+    End Sub
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         mnuselect = "&HOME"
         Dim link As String
@@ -352,7 +361,7 @@ Partial Public Class MainForm
         mnuselect = "A&BOUT " & UCase(program_name)
         frmabout.DefInstance.ShowDialog()
     End Sub
-    Private Sub AudioToolsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AudioToolsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AudioToolsToolStripMenuItem.Click
         My.Forms.frmsettings.ShowDialog()
     End Sub
     Private Sub AxWindowsMediaPlayer1_CdromBurnError(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_CdromBurnErrorEvent) Handles AxWindowsMediaPlayer1.CdromBurnError

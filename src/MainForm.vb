@@ -105,7 +105,7 @@ Partial Public Class MainForm
         Finally
             If rkey IsNot Nothing Then rkey.Close()
         End Try
-        strindex = strunit_set
+        strindex = CStr(strunit_set.Replace("E+00", "").Length - 3)
         TopMost = (ialsontop = 1)
     End Sub
 

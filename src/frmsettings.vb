@@ -150,9 +150,9 @@ Public Class frmsettings
             ' designer values.
             rkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(reg_key, True)
 
-            ' Only the "E" in the stored format is read back, and a missing value counts as
-            ' "0.0000". numdecplaces is not set from it.
+            ' A missing value counts as "0.0000"; its decimals and any "E" are shown again.
             strdispunit = CStr(rkey.GetValue("unitstr", "0.0000"))
+            numdecplaces.Value = strdispunit.Replace("E+00", "").Length - 2
 
             If strdispunit.Contains("E") Then
                 chkscinotation.Checked = True
@@ -277,7 +277,7 @@ Public Class frmsettings
             If chksupse.Checked Then
                 isurscript = 1
             Else
-                isurscript = 1
+                isurscript = 0
             End If
             rkey.SetValue("surscript", isurscript)
             If chkdrag.Checked Then
@@ -319,8 +319,8 @@ Public Class frmsettings
                 rkey.SetValue("homepage", txthomepage.Text)
                 strhome = txthomepage.Text
             End If
-            ' strtext already starts as "0", so the format has one more zero than numdecplaces.
-            ' For example, 3 gives "0.0000", or "0.0000E+00" with scientific notation.
+            ' One zero per decimal place: 3 gives "0.000", or "0.000E+00" with scientific notation.
+            strtext = ""
             For n = 1 To Convert.ToInt32(numdecplaces.Value)
                 strtext = strtext & "0"
             Next
@@ -330,7 +330,7 @@ Public Class frmsettings
                 strunit_set = "0." & strtext
             End If
             rkey.SetValue("unitstr", strunit_set)
-            strindex = strunit_set
+            strindex = CStr(numdecplaces.Value - 1)
             If radorienthorz.Checked Then
                 ioreitmain = 0
             End If

@@ -42,13 +42,13 @@ Friend Class frmunitset
     End Property
 
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
-        Dim strcount As String = "0"
+        Dim strcount As String = ""
         Dim reg As Microsoft.Win32.RegistryKey = Nothing ' defines as registry variable
         Dim count As Integer = 0
         Try
             reg = My.Computer.Registry.LocalMachine.OpenSubKey(reg_key, True)
-            ' strcount starts as "0" and each step adds a zero: 3 gives "0000", so the format is
-            ' "0.0000", or "0.0000E+00" with scientific notation; 0 gives "0.0".
+            ' Each step adds a zero: 3 gives "000", so the format is "0.000", or "0.000E+00" with
+            ' scientific notation.
             For count = 1 To numdecplaces.Value
                 strcount = strcount + "0"
             Next
@@ -61,7 +61,7 @@ Friend Class frmunitset
             If IsNothing(reg) = False Then
                 reg.Close()
             End If
-            strindex = strunit_set
+            strindex = CStr(numdecplaces.Value - 1)
             DefInstance.Close()
         Catch ex As Exception
             errordisplay("Exception error has occured, contact https://vendor.example for information. :" & ex.Message.ToString())
@@ -76,6 +76,7 @@ Friend Class frmunitset
             cmbunitset.SelectedIndex = strindex
             reg = My.Computer.Registry.LocalMachine.OpenSubKey(reg_key, True)
             str = reg.GetValue("unitstr", "0.0000")
+            numdecplaces.Value = str.Replace("E+00", "").Length - 2
             ' Scientific notation is read back from the saved format: any "E" ticks the box, and
             ' the "0.0000" fallback for a missing value leaves it clear.
             If str.Contains("E") Then

@@ -252,6 +252,7 @@ Module genfunctions
     End Sub
 
     Public Sub programissue(strerror As String, ByVal strmain As String)
+        errordisplay(strmain & " : " & strerror)
     End Sub
     ''' <summary>
     ''' Appends each drive specifier and a space to MyDriveSpecifiers, which keeps its text between

@@ -113,7 +113,7 @@ Partial Module mod_common
     ''' ShowDialog is modal, so this returns only after the settings form closes.
     ''' </summary>
     Sub setup_unitset()
-        frmsettings.ShowDialog()
+        frmunitset.DefInstance.ShowDialog()
     End Sub
     ''' <summary>
     ''' set_invisible_panels runs first. It clears treeView1, so each call rebuilds the tree from
