@@ -73,7 +73,7 @@ Partial Public Class MainForm
 
 
 
-    Private Sub TextBox_equ1_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub TextBox_equ1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox_equ1.TextChanged, TextBox_equ2.TextChanged, TextBox_equ3.TextChanged, TextBox_equ4.TextChanged, TextBox_equ5.TextChanged, TextBox_equ6.TextChanged, TextBox_equ7.TextChanged, TextBox_equ8.TextChanged, TextBox_equ9.TextChanged, TextBox_equ10.TextChanged
 
         Try
             Dim tbox1 As TextBox
@@ -519,9 +519,111 @@ Partial Public Class MainForm
     End Sub
 
     ' Sets up the panel of the chosen equation (TreeView sender) or solves it (Button sender).
+    ' Engine codes clash from one engine to another, so a leaf is known by its category (iparent)
+    ' and its position under it (iindex), which give the engine's setup code for the leaf (lists
+    ' in tree order). A leaf left with code 0 has no label code and is not available.
     Public Sub setup_equations(ByVal stext As String, ByVal iparent As Integer, ByVal iindex As Integer, ByVal sender As Object)
+        Dim icode As Integer = 0
+        If TypeOf sender Is TreeView Then
+            panel_equations.Visible = True
+            Frame2_truss.Visible = False
+            heat_options_false()
+            clear_equas_res()
+            cleardisplayres()
+            lab_equname.Text = stext
+            displayinstructions(Enum_INSTRUC.hess_equation)
+            filename = "\picclear.wmf"
+            Select Case iparent
+                Case 12 ' Electrical Equations; elect_eqs has no Case 35 for the second "Vi = N(d@/dt)"
+                    If iindex <> 34 Then icode = iindex + 1
+                    elect_eqs(icode)
+                Case 13 ' Heat Equations
+                    icode = iindex + 1
+                    heat_eq(icode)
+                Case 14 ' Phyics Equations (53 to 79 are the Asc("5") to Asc("O") cases)
+                    icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 20, 21, 22, 23, 24, 25, 26, 27, 30, 31, 32, 34, 35, 36, 37, 38, 39, 40,
+                        42, 43, 44, 45, 46, 48, 49, 50, 51, 53, 54, 55, 56, 57, 58, 59, 61, 62, 63, 65, 66, 67, 68, 69, 71, 72, 73, 74, 75, 77, 78, 79}(iindex)
+                    phy_eqs(icode)
+                Case 15 ' Batch Reaction Equations
+                    icode = New Integer() {1, 2, 3, 4, 5, 6, 8, 9, 10, 11, 12, 13, 14}(iindex)
+                    reactorcstr(icode)
+                Case 31 To 36 ' situation problems, known by their text
+                    setup_heat_options(stext, sender)
+                    Exit Sub
+            End Select
+            image_load(filename)
+            If icode = 0 Then errordisplay("This function is not available for this program For further information visit https://vendor.example")
+        ElseIf TypeOf sender Is Button Then
+            calc_values(iindex)
+        End If
     End Sub
 
+    ' Solves the chosen equation for the box whose b_ans flag is set, from the numbers in the
+    ' shown boxes (TextBox_equk into q(k-1)), and writes that box's row of results the way
+    ' setup_heat_options does. The lists give each engine's solve code for the leaves in tree order.
     Public Sub calc_value()
+        Dim icode As Integer = 0
+        Dim str_msg As String = ""
+        Dim k As Integer = Array.IndexOf(New Boolean() {b_ans_1, b_ans_2, b_ans_3, b_ans_4, b_ans_5, b_ans_6, b_ans_7}, True) + 1
+        ' A category chosen after a leaf leaves that leaf's boxes shown; nothing is solved for it.
+        If treeView1.SelectedNode.Parent Is Nothing Then Exit Sub
+        Select Case i_parent_node
+            Case 12
+                icode = New Integer() {37, 38, 39, 40, 42, 41, 43, 44, 45, 46, 47, 48, 49, 50, 51, 52, 53, 36, 35, 34, 33, 32, 242, 243, 244, 245, 246, 247, 248, 249, 250,
+                    251, 252, 253, 254, 255, 256, 257, 258, 259, 260, 261, 262, 263, 264, 265, 266, 267, 268, 269, 270, 271, 272, 273, 274}(treeView1.SelectedNode.Index)
+            Case 13
+                icode = New Integer() {76, 77, 78, 79, 80, 81, 82, 83, 84, 85, 86, 87, 88, 89, 90, 91, 92, 93, 94, 95, 96, 97, 98, 99, 100, 75, 74, 73, 72, 71, 70, 69,
+                    68, 67, 66, 65, 64, 63, 62, 61, 60, 59, 58, 57, 56, 55, 54}(treeView1.SelectedNode.Index)
+            Case 14
+                icode = New Integer() {114, 115, 116, 117, 118, 119, 120, 121, 122, 123, 124, 125, 126, 127, 128, 129, 130, 131, 132, 133, 134, 135, 136, 137, 138, 139,
+                    140, 141, 142, 143, 144, 145, 146, 147, 148, 149, 150, 151, 152, 153, 154, 155, 156, 157, 158, 113, 112, 111, 110, 109, 108, 107, 106, 105, 104,
+                    275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 285, 286, 287}(treeView1.SelectedNode.Index)
+            Case 15
+                icode = 160 + treeView1.SelectedNode.Index
+            Case 31 To 36 ' situation problems, solved by setup_heat_options below
+            Case Else
+                Exit Sub
+        End Select
+        On Error GoTo calc_err
+        With frmsolutions.DefInstance
+            Dim rows() As Label = {.lab_ans_1, .lab_ans_2, .lab_ans_3, .lab_ans_4, .lab_ans_5, .lab_ans_6, .lab_ans_7}
+            Dim values() As Label = {.lab_ans_prs_7, .lab_ans_prs_8, .lab_ans_prs_9, .lab_ans_prs_10, .lab_ans_prs_11, .lab_ans_prs_12, .lab_ans_prs_13}
+            If icode > 0 Then
+                If k = 0 Then Exit Sub
+                ' The caption goes first, so that a box that is not a number shows the error here.
+                rows(k - 1).Text = New Label() {Lab_equs1, Lab_equs2, Lab_equs3, Lab_equs4, Lab_equs5, Lab_equs6, Lab_equs7}(k - 1).Text
+                .lab_solution.Text = treeView1.SelectedNode.Text
+            End If
+            If TextBox_equ1.Visible Then q0 = CDbl(TextBox_equ1.Text)
+            If TextBox_equ2.Visible Then q1 = CDbl(TextBox_equ2.Text)
+            If TextBox_equ3.Visible Then q2 = CDbl(TextBox_equ3.Text)
+            If TextBox_equ4.Visible Then q3 = CDbl(TextBox_equ4.Text)
+            If TextBox_equ5.Visible Then q4 = CDbl(TextBox_equ5.Text)
+            If TextBox_equ6.Visible Then q5 = CDbl(TextBox_equ6.Text)
+            If TextBox_equ7.Visible Then q6 = CDbl(TextBox_equ7.Text)
+            If TextBox_equ8.Visible Then q7 = CDbl(TextBox_equ8.Text)
+            If TextBox_equ9.Visible Then q8 = CDbl(TextBox_equ9.Text)
+            If TextBox_equ10.Visible Then q9 = CDbl(TextBox_equ10.Text)
+            Select Case i_parent_node
+                Case 12
+                    elect_equs_solutions(str_msg, icode, q0, q1, q2, q3, q4, q5)
+                Case 13
+                    heat_equs_solutions(str_msg, icode, q0, q1, q2, q3, q4)
+                Case 14
+                    phyans(str_msg, icode, q0, q1, q2, q3, q4, q5)
+                Case 15
+                    reactans(str_msg, icode, q0, q1, q2, q3, q4)
+                Case Else
+                    setup_heat_options(treeView1.SelectedNode.Text, tcal)
+                    Exit Sub
+            End Select
+            ' A message from the engine (no solution for this box) shows in place of the number.
+            values(k - 1).Text = If(str_msg = "", Format(sum1, strunit_set), str_msg)
+        End With
+        anssol_true(k)
+        displayres("")
+        Exit Sub
+calc_err:
+        error_pro(0)
     End Sub
 End Class

@@ -245,14 +245,13 @@ error_pro:
 					.Lab_equs2.Text = "P (constant fluid pressure, Pa) ="
 					.Lab_equs3.Text = "V (displaced volume, m^3) ="
 					equations_text_true(3)
-				' Five labels are set but equations_text_true gets 4.
 				Case 8
 					.Lab_equs1.Text = "Q (quantity of heat transferred, J) ="
 					.Lab_equs2.Text = "m (mass of material, kg) ="
 					.Lab_equs3.Text = "c (specific heat capacity, J/(kg.K)) ="
 					.Lab_equs4.Text = "T1 (inital temperature, K) ="
 					.Lab_equs5.Text = "T2 (final temperature, K) ="
-					equations_text_true(4)
+					equations_text_true(5)
 				Case 9
 					.Lab_equs1.Text = "Q (Latent Heat, J) ="
 					.Lab_equs2.Text = "m (mass of material, kg) ="

@@ -2,8 +2,9 @@ Partial Module mod_common
     ''' <summary>
     ''' Solves formula ft for the unknown chosen by the first true flag among b_ans_1..b_ans_5 and
     ''' writes the answer as text to sum1. If several flags are true, the earliest wins. If ft
-    ''' matches no case, or no flag matches a branch, nothing is written. str_msg is set only by
-    ''' branches that give no answer and is never cleared here. Omitted values default to 1.
+    ''' matches no case, or no flag matches a branch, nothing is written. str_msg is set by
+    ''' branches that give no answer, and by those whose answer is text (a "+ -" root or two roots
+    ''' joined by " or "); it is never cleared here. Omitted values default to 1.
     ''' </summary>
     Public Sub phyans(ByRef str_msg As String, ByVal ft As Integer, Optional ByVal val0 As Double = 1, Optional ByVal val1 As Double = 1, Optional ByVal val2 As Double = 1, Optional ByVal val3 As Double = 1, Optional ByVal val4 As Double = 1, Optional ByVal val5 As Double = 1)
         ' Double arithmetic does not raise here. Division by zero gives infinity. Math.Sqrt,
@@ -152,7 +153,7 @@ Partial Module mod_common
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
                     ' +-sqrt(-2*val0/val1)
-                    sum1 = "+ - " & Math.Sqrt(-2 * val0 / val1)
+                    str_msg = "+ - " & Math.Sqrt(-2 * val0 / val1)
 
                 End If
             ' The Math.Sqrt in b_ans_1 and b_ans_2 gives NaN when 2 * val2 / val3 is negative.
@@ -246,7 +247,7 @@ Partial Module mod_common
                 ElseIf b_ans_2 = True Then
                     'Eq 2
                     ' 2*sin(val2)*val3/val0=val1
-                    sum1 = ("+ - " & Math.Sqrt(val0 * val3 / Math.Sin(2 * val2)))
+                    str_msg = ("+ - " & Math.Sqrt(val0 * val3 / Math.Sin(2 * val2)))
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
@@ -293,12 +294,12 @@ Partial Module mod_common
                     'Eq 1 
                     ' +-sqrt(2*val2*val3+val1^2)/2 val1/val2*val3=val0
 
-                    sum1 = ("+ -" & Math.Sqrt(Math.Pow(val1, 2) - 2 * val2 * val3))
+                    str_msg = ("+ -" & Math.Sqrt(Math.Pow(val1, 2) - 2 * val2 * val3))
 
                 ElseIf b_ans_2 = True Then
                     'Eq 2
                     '+- sqrt(2*val2*val3+val1^2)/2*val0/val2*val3=val1
-                    sum1 = ("+ -" & Math.Sqrt(Math.Pow(val0, 2) + 2 * val2 * val3))
+                    str_msg = ("+ -" & Math.Sqrt(Math.Pow(val0, 2) + 2 * val2 * val3))
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
@@ -333,7 +334,7 @@ Partial Module mod_common
                     tstr2 = (-val1 * Math.Sin(val3) - tval1) / (2 * (-val4 / 2))
 
                     ' Both roots are reported, joined by " or ". No single root is chosen here.
-                    sum1 = (tstr1 & " or " & tstr2)
+                    str_msg = (tstr1 & " or " & tstr2)
 
                 ElseIf b_ans_4 = True Then
                     'Eq 4  
@@ -463,7 +464,7 @@ Partial Module mod_common
                         tstr2 = (-val1 + Math.Sqrt(tval1)) / (1 * val2)
                         ' The two Doubles become text through &, using the current culture's
                         ' number format.
-                        sum1 = (tstr1 & " or " & tstr2)
+                        str_msg = (tstr1 & " or " & tstr2)
 
                     End If
 

@@ -675,16 +675,16 @@ Partial Module mod_common
 
             Case 98
                 If b_ans_1 Then
-                    sum1 = CStr(h_2 * h_3 / h_4)
+                    sum1 = CStr(h_3 * h_4 / h_2)
 
                 ElseIf b_ans_2 Then
-                    sum1 = CStr(h_1 * h_4 / h_3)
+                    sum1 = CStr(h_3 * h_4 / h_1)
 
                 ElseIf b_ans_3 Then
-                    sum1 = CStr(h_1 * h_4 / h_2)
+                    sum1 = CStr(h_1 * h_2 / h_4)
 
                 ElseIf b_ans_4 Then
-                    sum1 = CStr(h_2 * h_3 / h_1)
+                    sum1 = CStr(h_1 * h_2 / h_3)
 
                 Else
                     Exit Sub

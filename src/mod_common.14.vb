@@ -41,9 +41,9 @@ Partial Module mod_common
 					.Lab_equs3.Text = "I (current, A (amp)) ="
 					.Lab_equs4.Text = "@ (phase of current, radians) ="
 					
-				' Cases 52 and 53 set the same four labels, as do 48 and 50, 49 and 51, and 19 and
-				' 20. The numbers must stay distinct even though the text matches, because each
-				' number selects its own case.
+				' Cases 52 and 53 set the same four labels, as do 48 and 50, and 49 and 51. The
+				' numbers must stay distinct even though the text matches, because each number
+				' selects its own case.
 				Case 52
 					Call equations_text_true(4)
 					.Lab_equs1.Text = "P (power, watts) ="
@@ -252,7 +252,7 @@ Partial Module mod_common
 				Case 19
 					Call equations_text_true(4)
 					.Lab_equs1.Text = "W (electrical work, J) ="
-					.Lab_equs2.Text = "I (current, amp) ="
+					.Lab_equs2.Text = "V (voltage, V volts) ="
 					.Lab_equs3.Text = "R (resistance, ohm) ="
 					.Lab_equs4.Text = "t (time, s) ="
 					

@@ -371,16 +371,15 @@ Partial Module mod_common
                         sum1 = CStr(q1 / q0)
                     End If
 
-                ' Cases 1, 2, 3 and 5 pass all five arguments as 1, and this procedure assigns no
-                ' sum1 for them.
+                ' Cases 1, 2, 3 and 5 pass the inputs on to bu and bv, which assign sum1.
                 Case 1
-                    bu(1, 1, 1, 1, 1)
+                    bu(h_1, h_2, h_3, h_4, h_5)
 
                 Case 2
-                    bv(1, 1, 1, 1, 1)
+                    bv(h_1, h_2, h_3, h_4, h_5)
 
                 Case 3
-                    bu(1, 1, 1, 1, 1)
+                    bu(h_1, h_2, h_3, h_4, h_5)
 
                 ' equ1 = 2·√(equ2·equ3). For example, 3 and 12 give 12, and b_ans_2 gives
                 ' 144/(4·12) = 3.
@@ -394,7 +393,7 @@ Partial Module mod_common
                     End If
 
                 Case 5
-                    bv(1, 1, 1, 1, 1)
+                    bv(h_1, h_2, h_3, h_4, h_5)
 
                 Case 6
                     If b_ans_1 = True Then

@@ -248,7 +248,7 @@ Partial Module mod_common
                         sum1 = 0
                     End If
 
-                Case 1000           'Y1=(X1-X2)/(X4-X3)
+                Case 401            'Y1=(X1-X2)/(X4-X3)
                     If b_ans_1 Then
                         sum1 = (q1 - q2) / (q4 - q3)
                     Else

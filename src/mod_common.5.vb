@@ -501,8 +501,10 @@ End Sub
 
 Public Sub image_load(ByVal file_name As String)
 
-    MainForm.DefInstance.picbox_equations.Image = Image.FromFile(System.Windows.Forms.Application.StartupPath & "\image" & filename)
-    MainForm.DefInstance.picbox_equations.Image = Image.FromFile(System.Windows.Forms.Application.StartupPath & "\image" & filename)
+    ' Read through a stream, so that the Windows path goes through the file system the program
+    ' runs on (MONO_IOMAP) rather than straight to the image library.
+    MainForm.DefInstance.picbox_equations.Image = Image.FromStream(IO.File.OpenRead(System.Windows.Forms.Application.StartupPath & "\image" & filename))
+    MainForm.DefInstance.picbox_equations.Image = Image.FromStream(IO.File.OpenRead(System.Windows.Forms.Application.StartupPath & "\image" & filename))
 End Sub
 
 ''' <summary>

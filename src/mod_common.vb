@@ -8,9 +8,9 @@ Partial Module mod_common
     Private root21, root22, root23, root24, root25, root26, root27, root28, root29, root30 As TreeNode
     Private root31, contextmenunode As TreeNode
     Private root32, root33, root34, root35, root36, root37 As TreeNode
-    Private filename As String
-    Private q0, q1, q2, q3, q4, q5, q6, q7, q8, q9, q10 As Double
-    Private sum1, sum2, sum3, sum4, sum5, sum6, sum7 As Double
+    Friend filename As String
+    Friend q0, q1, q2, q3, q4, q5, q6, q7, q8, q9, q10 As Double
+    Friend sum1, sum2, sum3, sum4, sum5, sum6, sum7 As Double
     Public gas_con As Boolean
     Public t_rows_mol, t_cols_mol, d_rows_mol, d_cols_mol As Short
     Public heat_total_columns, heat_total_rows, ghcols, prow, t_rows, coltotal, comp_count As Short

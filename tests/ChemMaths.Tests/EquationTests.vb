@@ -1,0 +1,140 @@
+Public Class EquationTests
+    ''' <summary>Opens the Equations tab and chooses the leaf at (category, position).</summary>
+    Private Shared Function Choose(ByVal category As Integer, ByVal leaf As Integer) As MainForm
+        Dim main As MainForm = Program.Start()
+        strunit_set = "0.0000"
+        main.tabmain.SelectedTab = main.Tabequations
+        main.treeView1.SelectedNode = main.treeView1.Nodes(category).Nodes(leaf)
+        Return main
+    End Function
+
+    ''' <summary>Types the values into the boxes from the first on, as a user does.</summary>
+    Private Shared Sub Type(ByVal main As MainForm, ParamArray values() As String)
+        Dim boxes() As TextBox = {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6}
+        For i As Integer = 0 To values.Length - 1
+            boxes(i).Text = values(i)
+        Next
+    End Sub
+
+    ''' <summary>The text of result row k on the main window.</summary>
+    Private Shared Function Row(ByVal main As MainForm, ByVal k As Integer) As String
+        Return New Label() {main.lab_ans_11, main.lab_ans_21, main.lab_ans_31, main.lab_ans_41, main.lab_ans_51}(k - 1).Text
+    End Function
+
+    <Fact>
+    Public Sub PhysicsLeafShowsItsBoxesAndSolvesEachOne()
+        Dim main As MainForm = Choose(14, 0)
+        Assert.Equal("Linear Motion, v = u + at", main.lab_equname.Text)
+        Assert.Equal("t (time, s) =", main.Lab_equs4.Text)
+        Assert.True(main.TextBox_equ4.Visible)
+        Assert.False(main.TextBox_equ5.Visible)
+        Assert.NotNull(main.picbox_equations.Image)
+        ' v = u + at with u = 2, a = 3, t = 4; each row solves its box from the others.
+        Type(main, "14", "2", "3", "4")
+        Assert.Equal("v (velocity, m/s) =  14.0000", Row(main, 1))
+        Assert.Equal("u (initial velocity, m/s) =  2.0000", Row(main, 2))
+        Assert.Equal("a (acceleration, m/s^2) =  3.0000", Row(main, 3))
+        Assert.Equal("t (time, s) =  4.0000", Row(main, 4))
+        Assert.Equal("Linear Motion, v = u + at", main.lab_solution1.Text)
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
+    Public Sub HeatLeafSolvesConductionThroughAPlate()
+        Dim main As MainForm = Choose(13, 11)
+        ' q = UA(T2 - T1): U = 10, A = 2, T1 = 300, T2 = 350 give 1000.
+        Type(main, "1000", "10", "2", "300", "350")
+        Assert.EndsWith("=  1000.0000", Row(main, 1))
+        Assert.EndsWith("=  300.0000", Row(main, 4))
+        Assert.EndsWith("=  350.0000", Row(main, 5))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
+    Public Sub ReactorLeafSolvesCstrVolume()
+        Dim main As MainForm = Choose(15, 7)
+        Assert.StartsWith("-ra (rate of disappearance", main.Lab_equs4.Text)
+        ' V = Fao Xa/(-ra): 2 * 0.5 / 0.25 = 4.
+        Type(main, "4", "2", "0.5", "0.25")
+        Assert.StartsWith("Vcstr (Volume of reactor, m^3) =  4.0000", Row(main, 1))
+        Assert.EndsWith("=  0.2500", Row(main, 4))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
+    Public Sub SituationProblemGivesItsResults()
+        Dim main As MainForm = Choose(32, 11)
+        Assert.Equal("Enter Length at temperature t1, l(mm)", main.Lab_equs1.Text)
+        Assert.False(main.TextBox_equ5.Visible)
+        ' 1000 mm at 0.000012 per degree, from 20 to 70 degrees C.
+        Type(main, "1000", "0.000012", "20", "70")
+        Assert.Equal("Temperature difference, Degrees C   50.0000", Row(main, 1))
+        Assert.Equal("Final Length, MM  1000.6000", Row(main, 2))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
+    Public Sub BoxThatIsNotANumberGivesTheErrorMessage()
+        Dim main As MainForm = Choose(14, 4)
+        Type(main, "6", "2", "3")
+        Assert.EndsWith("=  6.0000", Row(main, 1))
+        main.TextBox_equ2.Text = "two"
+        Assert.Equal("Error! Check Data entry and try again", Row(main, 1))
+        Assert.Equal("Error! Check Data entry and try again", Row(main, 3))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
+    Public Sub LeafWithoutAnEngineIsNotAvailable()
+        Dim main As MainForm = Choose(16, 0)
+        Assert.StartsWith("This function is not available", main.toolerror.Text)
+        Assert.False(main.TextBox_equ1.Visible)
+        ' The second "Vi = N(d@/dt)" has a solve case but no labels.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(12).Nodes(34)
+        Assert.False(main.TextBox_equ1.Visible)
+        main.TextBox_equ1.Text = "5"
+        Assert.Equal("", Row(main, 1))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    ''' <summary>
+    ''' Each row is a rule of the leaf-to-engine lists: the setup code labels the boxes, the solve
+    ''' code gives row 1 from the other boxes.
+    ''' </summary>
+    <Theory>
+    <InlineData(12, 4, "P (power, watts) =", "0,6,4", "9.0000")>
+    <InlineData(12, 17, "W (electrical work, J) =", "0,2,3,4", "24.0000")>
+    <InlineData(12, 18, "W (electrical work, J) =", "0,6,4,2", "18.0000")>
+    <InlineData(12, 22, "@ (magnetic flux, webers) =", "0,12,4", "3.0000")>
+    <InlineData(12, 54, "C (capacitance, farad) =", "0,1,1,1,2.718281828459045,1", "6.2832")>
+    <InlineData(13, 7, "Q (quantity of heat transferred, J) =", "0,2,10,300,310", "200.0000")>
+    <InlineData(13, 22, "P1 (absolute pressure initially, point 1, Pa) =", "0,2,4,3", "6.0000")>
+    <InlineData(13, 25, "Mv (mass velocity, kg/(s.m^2) )=", "0,12,4", "3.0000")>
+    <InlineData(13, 46, "COPc (Coefficient of performance Carnot cycle) =", "0,1,4", "1.3333")>
+    <InlineData(14, 18, "f (focal length, m) =", "0,2,2", "1.0000")>
+    <InlineData(14, 45, "s (displacement, m) =", "0,5,2,0", "10.0000")>
+    <InlineData(14, 55, "Yv (Luminous flux) =", "0,3,4", "12.0000")>
+    <InlineData(15, 6, "Fa (outlet molar flow of material A from the reactor, mol/s) =", "0,4,0.25", "3.0000")>
+    Public Sub EachCategoryReachesItsEngineCase(ByVal category As Integer, ByVal leaf As Integer, ByVal label As String, ByVal values As String, ByVal first As String)
+        Dim main As MainForm = Choose(category, leaf)
+        Assert.Equal(label, main.Lab_equs1.Text)
+        Dim typed() As String = values.Split(","c)
+        Assert.True(New TextBox() {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6, main.TextBox_equ7}(typed.Length - 1).Visible)
+        Assert.False(New TextBox() {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6, main.TextBox_equ7}(typed.Length).Visible)
+        Type(main, typed)
+        Assert.Equal(label & "  " & first, Row(main, 1))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
+    Public Sub TextAnswersOfPhysicsShowAsText()
+        ' h = -gt^2/2 solved for t gives a +/- root; s = ut + 0.5at^2 solved for t gives two roots.
+        Dim main As MainForm = Choose(14, 53)
+        Type(main, "-19.62", "9.81", "2")
+        Assert.EndsWith("=  + - 2", Row(main, 3))
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(2)
+        Type(main, "10", "0", "5", "2")
+        Assert.Equal("t (time, s) =  -2 or 2", Row(main, 4))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+End Class
