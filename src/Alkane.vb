@@ -33,13 +33,13 @@ Friend Class Alkane
         total = 0
         '* Add All Components
         '* Data Validation
-        If IsNumeric(_comp_con_0.Text) Then total = total + _comp_con_0.Text * (-36.84)
-        If IsNumeric(_comp_con_1.Text) Then total = total + _comp_con_1.Text * (-30.4)
-        If IsNumeric(_comp_con_2.Text) Then total = total + _comp_con_2.Text * (-20.93)
+        If IsNumeric(_comp_con_0.Text) Then total = total + _comp_con_0.Text * (36.84)
+        If IsNumeric(_comp_con_1.Text) Then total = total + _comp_con_1.Text * (30.4)
+        If IsNumeric(_comp_con_2.Text) Then total = total + _comp_con_2.Text * (20.93)
         If IsNumeric(_comp_con_3.Text) Then total = total + _comp_con_3.Text * (7.37)
-        If IsNumeric(_comp_con_4.Text) Then total = total + _comp_con_4.Text * (-21.77)
-        If IsNumeric(_comp_con_5.Text) Then total = total + _comp_con_5.Text * (-21.35)
-        If IsNumeric(_comp_con_6.Text) Then total = total + _comp_con_6.Text * (-15.91)
+        If IsNumeric(_comp_con_4.Text) Then total = total + _comp_con_4.Text * (21.77)
+        If IsNumeric(_comp_con_5.Text) Then total = total + _comp_con_5.Text * (21.35)
+        If IsNumeric(_comp_con_6.Text) Then total = total + _comp_con_6.Text * (15.91)
         If IsNumeric(_comp_con_7.Text) Then total = total + _comp_con_7.Text * (24.7)
         If IsNumeric(_comp_con_8.Text) Then total = total + _comp_con_8.Text * (24.7)
         '* Assign total to Main Text

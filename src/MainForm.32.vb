@@ -165,6 +165,54 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Shows the picked compound from the file pro_fill_dat loaded.
+    ''' </summary>
+    Private Sub Combox_dataload_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combox_dataload.SelectedIndexChanged
+        search_chemdat(chem_datafile, Combox_dataload.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The structure buttons open the form that adds up the groups for the chosen property and
+    ''' button; the form writes its sums into lab_chem_ans_* and closes itself through its
+    ''' DefInstance. A button with no form asks for its contribution, written to the answer label
+    ''' of its own number.
+    ''' </summary>
+    Private Sub btn_chem_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_chem_1.Click, btn_chem_2.Click, btn_chem_3.Click, btn_chem_4.Click, btn_chem_5.Click, btn_chem_6.Click, btn_chem_7.Click
+        Dim ibtn As Integer = CInt(Mid(sender.Name, 10))
+        Dim frm As Form = Nothing
+        Select Case tree_node_selected.ToUpper
+            Case "CRITICAL CONSTANTS PROPERTIES"
+                Select Case ibtn
+                    Case 1 : frm = non_ring.DefInstance
+                    Case 2 : frm = ring.DefInstance
+                    Case 3 : frm = Halo.DefInstance
+                    Case 4 : frm = oxy.DefInstance
+                    Case 5 : frm = nitro.DefInstance
+                    Case 6 : frm = sul.DefInstance
+                    Case 7 : frm = mis.DefInstance
+                End Select
+            Case "PRED. LIQUID HEAT CAP. CALCULATIONS"
+                Select Case ibtn
+                    Case 1 : frm = Alkane.DefInstance
+                    Case 2 : frm = in_a_ring.DefInstance
+                    Case 3 : frm = oxy_gen.DefInstance
+                    Case 4 : frm = hal_gen.DefInstance
+                    Case 5 : frm = nit_gen.DefInstance
+                End Select
+            Case "LIQUID DIFFUSIVITIES CALCULATIONS"
+                If ibtn = 2 Then frm = diff_liq_2.DefInstance
+            Case "VISCOSITY CALCULATIONS"
+                If ibtn = 1 Then frm = viscal.DefInstance Else frm = bvisc.DefInstance
+        End Select
+        If frm Is Nothing Then
+            Dim lab As Label = GroupBox2.Controls.Find("lab_chem_ans_" & ibtn, True)(0)
+            lab.Text = InputBox(sender.Text & " contribution =", GroupBox2.Text, lab.Text)
+        Else
+            frm.ShowDialog()
+        End If
+    End Sub
+
     Private Sub tbox_1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbox_1.TextChanged, tbox_2.TextChanged, tbox_3.TextChanged, TBox_4.TextChanged, Tbox_5.TextChanged, tbox_6.TextChanged, tbox_7.TextChanged, tbox_8.TextChanged, tbox_9.TextChanged, tbox_10.TextChanged, tbox_11.TextChanged, tbox_12.TextChanged, tbox_13.TextChanged, tbox_14.TextChanged, tbox_15.TextChanged, tbox_16.TextChanged, tbox_17.TextChanged, tbox_18.TextChanged, tbox_19.TextChanged, tbox_20.TextChanged, tbox_21.TextChanged, tbox_22.TextChanged, tbox_23.TextChanged, tbox_24.TextChanged
         ' All 24 boxes share one recalculation, run on every keystroke.
         chem_prop_calculations("SUR_TEN")
@@ -512,10 +560,13 @@ Partial Public Class MainForm
 
     ' Surface tension from tbox_id, tbox_sd and tbox_molw.
     Public Sub sur_ten()
+        chem_prop_calculations("SUR_TEN")
     End Sub
 
-    ' Vapour pressure at the temperature in ptemp / vptemp.
+    ' Vapour pressure at the temperature in ptemp / vptemp: the compound's record is read again and
+    ' its values worked out at the two temperatures.
     Public Sub chem_p_calc()
+        search_chemdat("\hbaldta.dat", Combox_dataload.Text)
     End Sub
 
     ' Sets up the panel of the chosen equation (TreeView sender) or solves it (Button sender).

@@ -22,7 +22,7 @@ Partial Friend Class mis
 		End If
 		If Val(_m_m_1.Text) > 0 Then
 			bsi = CDbl(_m_m_1.Text) * 0.03 + bsi
-			bsac = 0
+			bsac = CDbl(_m_m_1.Text) * 0 + bsac
 			bur = 0
 		End If
 		MainForm.DefInstance.lab_chem_ans_7.Text = CStr(bsi)

@@ -155,11 +155,12 @@ Partial Module mod_common
                     .lab_ans_1.Visible = True
                     .lab_ans_prs_7.Visible = True
                     .lab_ans_1.Text = "Liquid diffusivity,m^2/s = "
-                    ' This uses the square root of the product txt_chem_1 times txt_chem_2,
-                    ' multiplied by txt_chem_3.
-                    c = 1.1730000000000002E-13 * ((CDbl(MainForm.DefInstance.txt_chem_1.Text) * CDbl(MainForm.DefInstance.txt_chem_2.Text)) ^ 0.5) * CDbl(MainForm.DefInstance.txt_chem_3.Text)
-                    ' The two lab_chem_ans values are added before the 0.6 power is taken.
-                    B = CDbl(MainForm.DefInstance.txt_chem_4.Text) * ((CDbl(MainForm.DefInstance.lab_chem_ans_1.Text) + CDbl(MainForm.DefInstance.lab_chem_ans_2.Text)) ^ 0.6)
+                    ' This uses the square root of the association factor (txt_chem_4) times the
+                    ' molecular weight (txt_chem_2), multiplied by the temperature (txt_chem_3).
+                    c = 1.1730000000000002E-13 * ((CDbl(MainForm.DefInstance.txt_chem_4.Text) * CDbl(MainForm.DefInstance.txt_chem_2.Text)) ^ 0.5) * CDbl(MainForm.DefInstance.txt_chem_3.Text)
+                    ' The viscosity (txt_chem_1) goes below; the two lab_chem_ans values are added
+                    ' before the 0.6 power is taken.
+                    B = CDbl(MainForm.DefInstance.txt_chem_1.Text) * ((CDbl(MainForm.DefInstance.lab_chem_ans_1.Text) + CDbl(MainForm.DefInstance.lab_chem_ans_2.Text)) ^ 0.6)
                     .lab_ans_prs_7.Text = Format(c / B, strunit_set)
                     .lab_solution.Text = "Liquid diffusivity"
                 End With

@@ -7,6 +7,8 @@ Module mod_dataload
     ' *********************************************************************
     Dim hfound As String
     Dim y As Integer, x As Integer
+    ' The file pro_fill_dat last loaded, searched again when another compound is picked.
+    Public chem_datafile As String
 
     ''' <summary>
     ''' Fills the picker with the first field of each record in the given data file. It shows and
@@ -16,6 +18,7 @@ Module mod_dataload
     Sub pro_fill_dat(ByVal datafile As String)
         System.Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
         On Error GoTo errhandler
+        chem_datafile = datafile
         With MainForm.DefInstance
             .grpbox_chemical.Visible = True
             .Combox_dataload.Items.Clear()
@@ -892,10 +895,9 @@ errhandler:
                             End If
 
 
-                            ' vptemp is always reset to the lower limit (Label23), so any
-                            ' temperature typed there is replaced. The range check below therefore
-                            ' fails only when the upper limit is below the lower one.
-                            .vptemp.Text = .Label23.Text
+                            ' Default VP temperature, the lower limit (Label23), used when vptemp is
+                            ' empty. A temperature typed there is kept and checked against the range.
+                            If .vptemp.Text = "" Then .vptemp.Text = .Label23.Text
 
                             'checks the temperature range for vapour pressure 
 
@@ -911,8 +913,8 @@ errhandler:
                                 ' temperature. This overwrites the value from the first pass,
                                 ' which left out st. Example: scht = 18, sfa = 3000, st = -50, T =
                                 ' 350 gives 3000 / 300 = 10 and exp(8) = 2981. If the limits were
-                                ' "?", all three are 0, the check passes, CDbl("?") raises error
-                                ' 13, and "No Data" stays.
+                                ' "?", both are 0, so only a vptemp of 0 passes the check; CDbl("?")
+                                ' then raises error 13, and "No Data" stays.
                                 .Label24.Text = CDbl(CStr(Math.Exp(CDbl(scht) - CDbl(sfa) / (CDbl(.vptemp.Text) + CDbl(st)))))
 
                             End If
