@@ -605,7 +605,7 @@ Partial Class MainForm
         Me.btnimportexport.Name = "btnimportexport"
         Me.btnimportexport.Size = New System.Drawing.Size(163, 80)
         Me.btnimportexport.TabIndex = 32
-        Me.btnimportexport.Text = "&Backup database"
+        Me.btnimportexport.Text = "&Backup system"
         Me.btnimportexport.UseVisualStyleBackColor = true
         Me.btnimportexport.Visible = false
         '

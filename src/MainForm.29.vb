@@ -311,6 +311,11 @@ Partial Public Class MainForm
                 Case "CMBUNITLIST"
                     Dim strvalue = cmb_unitslist1.Text
                     Call invisiable_control(7)
+                    ' Mode 7 blanks the unit box too; the chosen unit is put back, with cmbloading
+                    ' held so that this does not start another reload.
+                    cmbloading = True
+                    cmb_unitslist1.Text = strvalue
+                    cmbloading = False
                     ' Unlike the group branch, this lookup is limited to the current group and to
                     ' visible rows.
                     sqlStr = "SELECT intconvert FROM tbl_unitnames where fld_txtunitname1 = ? AND intgroup = " & intgroupnum & " and intdisplay <> 0"

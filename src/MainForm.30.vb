@@ -548,9 +548,9 @@ Partial Public Class MainForm
         ' matching.
         Select Case Me.btnimportexport.Text.ToUpper
             Case "&BACKUP SYSTEM"
-                savedata(Me.btnimportexport.Text.ToUpper)
+                savedata("BACKUP SYSTEM")
             Case "&RESTORE SYSTEM"
-                savedata(Me.btnimportexport.Text.ToUpper)
+                savedata("RESTORE SYSTEM")
         End Select
     End Sub
 End Class

@@ -329,6 +329,10 @@ Partial Module mod_common
                     .txtconvert.Text = ""
                     .Lab_add_unit.Visible = False
                     .Lab_add_unit.Text = ""
+                    .btnrefresh_unitg.Visible = False
+                    .btnrefresh_unitc.Visible = False
+                    .btnbackuppath.Visible = False
+                    .btnimportexport.Visible = False
                 Case 2
                     .panel_unit.Visible = True
                     .lab_title.Text = ""
@@ -394,6 +398,10 @@ Partial Module mod_common
                     End With
                     .btndelete1.Visible = True
                     .Lab_add_unit.Visible = True
+                    .btnrefresh_unitg.Visible = True
+                    .btnrefresh_unitc.Visible = True
+                    .btnbackuppath.Visible = True
+                    .btnimportexport.Visible = True
                     With toolprint
                         .ShowAlways = True
                         .ToolTipTitle = "Delete Unit Conversion"

@@ -58,11 +58,11 @@ Public Sub cmdpopulate(ByVal selmenu As String)
 
             rowcount = view.Count
             groupname = ""
-			' Only the first row is read, because Exit For leaves after it. The inner loop assigns
-			' the same value on every pass. If no group is visible, groupname stays "".
+			' One pass only, because Exit For leaves after it: the units loaded are those of the
+			' group the combo shows. If no group is visible, groupname stays "".
 			For Each rw In view
 				For i = 0 To view.Table.Columns.Count - 1
-					groupname = rw.Item(1).ToString
+					groupname = basecombo.Text
 				Next 
 				Exit For
 			Next 
@@ -157,6 +157,7 @@ End Sub
                     Case "ADD/EDIT"
                         strmenu_select = "addunit"
                         invisiable_control(3)
+                        invisiable_control(6)
                         bolconvertfill = True
                         cmdpopulate((strmenu_select))
                         bolconvertfill = False
