@@ -721,7 +721,7 @@ Partial Public Class MainForm
 #Region "buttonsforcalculator"
 
     ''----------------- Scientific-------------
-    Private Sub Button23_Click(sender As Object, e As EventArgs)
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         ' Exactly one of ldeg and lrad is visible after each click.
         If ldeg.Visible = True Then
             ldeg.Visible = False
@@ -733,11 +733,11 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub Button19_Click(sender As Object, e As EventArgs)
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         OperatorM_Click(5)
     End Sub
 
-    Private Sub Button18_Click(sender As Object, e As EventArgs)
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         OperatorM_Click(6)
     End Sub
 
@@ -749,41 +749,41 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Button14_Click(sender As Object, e As EventArgs)
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         ' Raising to 0.5 gives the square root.
         AddExpM("^0.5")
     End Sub
 
-    Private Sub Button15_Click(sender As Object, e As EventArgs)
+    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
         AddExpM("^2")
     End Sub
 
-    Private Sub Button16_Click(sender As Object, e As EventArgs)
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click, YxToolStripMenuItem.Click
         AddExpM("^")
     End Sub
 
 
-    Private Sub Button13_Click(sender As Object, e As EventArgs)
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         AddExpM("*10^")
     End Sub
 
-    Private Sub facon_Click(sender As Object, e As EventArgs)
+    Private Sub facon_Click(sender As Object, e As EventArgs) Handles facon.Click
         Label108.Text = "Faraday constant (C/mol)"
         ' Label108 names the constant and the value is inserted as an expression string.
         AddExpM("9.6485309 * 10 ^ 4")
     End Sub
-    Private Sub btnce_Click(sender As Object, e As EventArgs)
+    Private Sub btnce_Click(sender As Object, e As EventArgs) Handles btnce.Click
         Label108.Text = "Elementary charge (C)"
         AddExpM("1.60217738 * 10 ^ -19")
     End Sub
 
 
-    Private Sub cme_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub cme_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cme.Click
         Label108.Text = "Electron mass (kg)"
         AddExpM("9.1093897 * 10 ^ -31")
     End Sub
 
-    Private Sub btnratio_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub btnratio_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnratio.Click
         Label108.Text = "Ratio proton mass to electron mass"
         AddExpM("1836.152701")
     End Sub

@@ -107,15 +107,15 @@ Partial Public Class MainForm
         OperatorM_Click(4)
     End Sub
 
-    Private Sub _Number_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _Number_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_7.Click
         NumberM_Click(7)
     End Sub
 
-    Private Sub _Number_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _Number_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_8.Click
         NumberM_Click(8)
     End Sub
 
-    Private Sub _Number_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _Number_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _Number_9.Click
         NumberM_Click(9)
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class MainForm
     End Sub
 
     ' constants selected from physics menu
-    Private Sub bohrcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub bohrcon_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles bohrcon.Click
         ' we could write text on label to display text eg bohr radius
         Me.Label108.Text = "Bohr radius (m)"
         ' Spacing in constant strings does not matter, because prom_solve removes all spaces
@@ -178,109 +178,109 @@ Partial Public Class MainForm
     End Sub
 
     ' constants selected from physics menu
-    Private Sub pmeacon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub pmeacon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pmeacon.Click
         Me.Label108.Text = "Permeability constant (H/m)"
         AddExpM("1.25663706143 * 10 ^ -6")
     End Sub
     ' constants selected from physics menu
-    Private Sub boltcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub boltcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boltcon.Click
         Me.Label108.Text = "Boltzmann constant (J/k)"
         AddExpM("1.380657 * 10 ^ -23")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub volmcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub volmcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles volmcon.Click
         Me.Label108.Text = "Molar volume of ideal gas at STP (m^3/mol)"
         AddExpM("2.24 * 10 ^ -2")
     End Sub
     ' constants selected from physics menu
-    Private Sub rybergcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rybergcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rybergcon.Click
         Me.Label108.Text = "Rydberg constant (m^-1)"
-        AddExpM("1.0973731534 * 10 ^ -1")
+        AddExpM("1.0973731534 * 10 ^ 7")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub dalton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dalton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dalton.Click
         Me.Label108.Text = "Atomic mass unit constant g"
         AddExpM("1.661 * 10 ^ -24")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub lght_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lght_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lght.Click
         Me.Label108.Text = "Speed of light,vacuum (m/s)"
         AddExpM("299792458")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub cav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cav.Click
         Me.Label108.Text = "Avogadros Number"
         AddExpM("6.0221367 * 10 ^ 23")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub epson_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub epson_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles epson.Click
         Me.Label108.Text = "Permittivity constant (F/m)"
         AddExpM("8.85418781762 * 10 ^ -12")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub gav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub gav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gav.Click
         Me.Label108.Text = "Gravitational constant (m^3/s^2.kg)"
         AddExpM("6.6726 * 10 ^ -11")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub rgas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rgas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rgas.Click
         Me.Label108.Text = "Universal gas constant (J/mol.k)"
         AddExpM("8.31451")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub kn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub kn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kn.Click
         Me.Label108.Text = "Stefan-Bottzman constant (W/m^2.K^4)"
         AddExpM("5.6705 * 10 ^ -8")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub curie_const_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub curie_const_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles curie_const.Click
         Me.Label108.Text = "Curie constant disintegrations s^-1"
         AddExpM("3.7 * 10 ^ 10")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub mve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mve.Click
         Me.Label108.Text = "Neutron mass (kg)"
         AddExpM("1.6749 * 10 ^ -27")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub grav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub grav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grav.Click
         Me.Label108.Text = "Gravitational constant (m/s^2)"
         AddExpM("9.81")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub planke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub planke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles planke.Click
         Me.Label108.Text = "Planck constant (J.s)"
         AddExpM("6.6260754 * 10 ^ -34")
     End Sub
 
     ' constants selected from physics menu
-    Private Sub remecon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub remecon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles remecon.Click
         Me.Label108.Text = "Electron charge to mass ratio (C/kg)"
         AddExpM("1.75881961 * 10 ^ 11")
     End Sub
 
-    Private Sub ccpi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ccpi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccpi.Click
         ' Pi is inserted as a literal to 11 decimal places, not as a symbol.
         AddExpM("3.14159265359")
     End Sub
 
-    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         OperatorM_Click(1)
     End Sub
 
-    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
         OperatorM_Click(3)
     End Sub
 
@@ -294,7 +294,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Clears the display, both operands, the constant label and all calculator state.
     ''' </summary>
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         richcalcdisplay.Text = ""
         op1 = 0
         op2 = 0
@@ -345,7 +345,7 @@ Partial Public Class MainForm
         SendKeys.Send("{BS}")
     End Sub
 
-    Private Sub ToolStripBtncopycalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripBtncopycalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtncopycalc.Click
         ' The text is wrapped in a DataObject as plain Text format.
         Dim CopyObj As New DataObject
         Try
@@ -357,7 +357,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripBtnpastecalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripBtnpastecalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnpastecalc.Click
         ' Only checks that text is present; the content is not checked for being numeric.
         If Not Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             errordisplay("Clipboard contains invalid data. i.e. Non-Numeric. " & _
@@ -374,7 +374,7 @@ Partial Public Class MainForm
     ''' Hyperbolic mode toggle; identical to HypToolStripMenuItem1_Click, so button and menu stay in
     ''' step.
     ''' </summary>
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         If hyp.Visible = True Then
             trig = "normal"
             hyp.Visible = False
@@ -387,7 +387,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Exactly one of ldeg and lrad is visible. This item swaps them rather than selecting degrees.
     ''' </summary>
-    Private Sub DegToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DegToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DegToolStripMenuItem1.Click
         If ldeg.Visible = True Then
             ldeg.Visible = False
             lrad.Visible = True
@@ -397,7 +397,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HypToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HypToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HypToolStripMenuItem1.Click
         If hyp.Visible = True Then
             trig = "normal"
             hyp.Visible = False
@@ -410,7 +410,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Same swap as the Deg item. Clicking it while radians are shown switches back to degrees.
     ''' </summary>
-    Private Sub RadToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadToolStripMenuItem1.Click
         If ldeg.Visible = True Then
             ldeg.Visible = False
             lrad.Visible = True
@@ -420,53 +420,53 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SqrtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SqrtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SqrtToolStripMenuItem.Click
         ' Appended at the caret, so it raises whatever precedes it: "9^0.5" evaluates as the
         ' square root of 9.
         AddExpM("^0.5")
     End Sub
 
-    Private Sub SqrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SqrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SqrToolStripMenuItem.Click
         AddExpM("^2")
     End Sub
 
-    Private Sub ToolStripMenuItem14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem14_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
         NumberM_Click(0)
     End Sub
 
-    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem23.Click
         NumberM_Click(1)
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         NumberM_Click(2)
     End Sub
 
-    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         NumberM_Click(3)
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         NumberM_Click(4)
     End Sub
 
-    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
         NumberM_Click(5)
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         NumberM_Click(6)
     End Sub
 
-    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem35.Click
         NumberM_Click(7)
     End Sub
 
-    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem36.Click
         NumberM_Click(8)
     End Sub
 
-    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
         NumberM_Click(9)
     End Sub
 
@@ -478,177 +478,177 @@ Partial Public Class MainForm
         AddExpM(num_option.ToString.Substring(0, 1))
     End Sub
 
-    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem38.Click
         OperatorM_Click(1)
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
         OperatorM_Click(3)
     End Sub
 
-    Private Sub XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        OperatorM_Click(3)
+    Private Sub XToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XToolStripMenuItem.Click
+        OperatorM_Click(2)
     End Sub
 
-    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem41.Click
         OperatorM_Click(0)
     End Sub
 
-    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
         OperatorM_Click(4)
     End Sub
 
-    Private Sub AtomicMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AtomicMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtomicMassToolStripMenuItem.Click
         Me.Label108.Text = "Atomic mass unit constant g"
         AddExpM("1.661 * 10 ^ -24")
     End Sub
 
-    Private Sub AVogadrosNumberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AVogadrosNumberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AVogadrosNumberToolStripMenuItem.Click
         Me.Label108.Text = "Avogadros Number"
         AddExpM("6.0221367 * 10 ^ 23")
     End Sub
 
-    Private Sub BoHrRadiusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BoHrRadiusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoHrRadiusToolStripMenuItem.Click
         Me.Label108.Text = "Bohr radius (m)"
         AddExpM("5.29177249 * 10 ^ -11")
     End Sub
 
-    Private Sub BohrMagnetonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BohrMagnetonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BohrMagnetonToolStripMenuItem.Click
         Me.Label108.Text = "Bohr magneton (J/T)"
         AddExpM("9.2740154 * 10 ^ -24")
     End Sub
 
-    Private Sub BoltzmannConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BoltzmannConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoltzmannConstantToolStripMenuItem.Click
         Me.Label108.Text = "Boltzmann constant (J/k)"
         AddExpM("1.380657 * 10 ^ -23")
     End Sub
 
-    Private Sub CurieConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CurieConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurieConstantToolStripMenuItem.Click
         Me.Label108.Text = "Curie constant disintegrations s^-1"
         AddExpM("3.7 * 10 ^ 10")
     End Sub
 
-    Private Sub ElectronComptonWavelengthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ElectronComptonWavelengthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElectronComptonWavelengthToolStripMenuItem.Click
         Me.Label108.Text = "Electron Compton wavelength (m)"
         AddExpM("2.42631058 * 10 ^ -12")
     End Sub
 
-    Private Sub EleCtronMagneticMomentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EleCtronMagneticMomentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EleCtronMagneticMomentToolStripMenuItem.Click
         Me.Label108.Text = "Electron magnetic moment (J/T)"
         AddExpM("9.28477 * 10 ^ -24")
     End Sub
 
-    Private Sub ElementaryChargeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ElementaryChargeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElementaryChargeToolStripMenuItem.Click
         Me.Label108.Text = "Elementary charge (C)"
         AddExpM("1.60217738 * 10 ^ -19")
     End Sub
 
-    Private Sub ELectronMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ELectronMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ELectronMassToolStripMenuItem.Click
         Me.Label108.Text = "Electron mass (kg)"
         AddExpM("9.1093897 * 10 ^ -31")
     End Sub
 
-    Private Sub ElecTronToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ElecTronToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElecTronToolStripMenuItem.Click
         Me.Label108.Text = "Electron charge to mass ratio (C/kg)"
         AddExpM("1.75881961 * 10 ^ 11")
     End Sub
 
-    Private Sub DeuteriumAtomMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeuteriumAtomMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeuteriumAtomMassToolStripMenuItem.Click
         Me.Label108.Text = "Deuterium atom mass (u)"
         AddExpM("2.0141019")
     End Sub
 
-    Private Sub FaradayConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FaradayConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaradayConstantToolStripMenuItem.Click
         Me.Label108.Text = "Faraday constant (C/mol)"
         AddExpM("9.6485309 * 10 ^ 4")
     End Sub
 
-    Private Sub HEliumAtomMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HEliumAtomMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HEliumAtomMassToolStripMenuItem.Click
         Me.Label108.Text = "Helium atom mass (u)"
         AddExpM("4.0026032")
     End Sub
 
-    Private Sub HydrogenAtomMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HydrogenAtomMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HydrogenAtomMassToolStripMenuItem.Click
         Me.Label108.Text = "Hydrogen atom mass (u)"
         AddExpM("1.007825035")
     End Sub
 
-    Private Sub GravitationalConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GravitationalConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GravitationalConstantToolStripMenuItem.Click
         Me.Label108.Text = "Gravitational constant (m^3/s^2.kg)"
         AddExpM("6.6726 * 10 ^ -11")
     End Sub
 
-    Private Sub GraVitationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GraVitationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GraVitationToolStripMenuItem.Click
         Me.Label108.Text = "Gravitational constant (m/s^2)"
         AddExpM("9.81")
     End Sub
 
-    Private Sub MUronToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MUronToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MUronToolStripMenuItem.Click
         Me.Label108.Text = "Muon mass (kg)"
         AddExpM("1.8835326 * 10 ^ -28")
     End Sub
 
-    Private Sub MolarVolumeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MolarVolumeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MolarVolumeToolStripMenuItem.Click
         Me.Label108.Text = "Molar volume of ideal gas at STP (m^3/mol)"
         AddExpM("2.24 * 10 ^ -2")
     End Sub
 
-    Private Sub NuclearMagnetonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NuclearMagnetonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NuclearMagnetonToolStripMenuItem.Click
         Me.Label108.Text = "Nuclear magnetron (J/T)"
         AddExpM("5.0507865 * 10 ^ -27")
     End Sub
 
-    Private Sub NeutronMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NeutronMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeutronMassToolStripMenuItem.Click
         Me.Label108.Text = "Neutron mass (kg)"
         AddExpM("1.6749 * 10 ^ -27")
     End Sub
 
-    Private Sub ProtonMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProtonMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProtonMassToolStripMenuItem.Click
         Me.Label108.Text = "Proton mass (kg)"
         AddExpM("1.672623 * 10 ^ -27")
     End Sub
 
-    Private Sub PeRmeabilityConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PeRmeabilityConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeRmeabilityConstantToolStripMenuItem.Click
         Me.Label108.Text = "Permeability constant (H/m)"
         AddExpM("1.25663706143 * 10 ^ -6")
     End Sub
 
-    Private Sub RydbergConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RydbergConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RydbergConstantToolStripMenuItem.Click
         Me.Label108.Text = "Rydberg constant (m^-1)"
-        AddExpM("1.0973731534 * 10 ^ -1")
+        AddExpM("1.0973731534 * 10 ^ 7")
     End Sub
 
-    Private Sub SpeedOfLightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpeedOfLightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedOfLightToolStripMenuItem.Click
         Me.Label108.Text = "Speed of light,vacuum (m/s)"
         AddExpM("299792458")
     End Sub
 
-    Private Sub PermIttivityConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PermIttivityConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PermIttivityConstantToolStripMenuItem.Click
         Me.Label108.Text = "Permittivity constant (F/m)"
         AddExpM("8.85418781762 * 10 ^ -12")
     End Sub
 
-    Private Sub UNiversalGasConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UNiversalGasConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UNiversalGasConstantToolStripMenuItem.Click
         Me.Label108.Text = "Universal gas constant (J/mol.k)"
         AddExpM("8.31451")
     End Sub
 
-    Private Sub StefanbotlzmanConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StefanbotlzmanConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StefanbotlzmanConstantToolStripMenuItem.Click
         Me.Label108.Text = "Stefan-Bottzman constant (W/m^2.K^4)"
         AddExpM("5.6705 * 10 ^ -8")
     End Sub
 
-    Private Sub ProtonMagneticMomentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProtonMagneticMomentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProtonMagneticMomentToolStripMenuItem.Click
         Me.Label108.Text = "Proton magnetic moment (J/T)"
         AddExpM("1.41060761 * 10 ^ -26")
     End Sub
 
-    Private Sub RatiOProtonToElectronMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RatiOProtonToElectronMassToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RatiOProtonToElectronMassToolStripMenuItem.Click
         Me.Label108.Text = "Ratio proton mass to electron mass"
         AddExpM("1836.152701")
     End Sub
 
-    Private Sub PlancKConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PlancKConstantToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlancKConstantToolStripMenuItem.Click
         Me.Label108.Text = "Planck constant (J.s)"
         AddExpM("6.6260754 * 10 ^ -34")
     End Sub

@@ -662,7 +662,7 @@ ErrHandl:
                 Call AddExpM(")")
         End Select
     End Sub
-    Private Sub mprocon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mprocon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mprocon.Click
         Label108.Text = "Proton mass (kg)"
         ' The constant is inserted as expression text, and Label108 names it.
         Call AddExpM("1.672623 * 10 ^ -27")

@@ -140,20 +140,20 @@ Partial Public Class MainForm
 #End Region
 #Region "SCIENTIFIC CALC"
 
-    Private Sub btnsinx_Click(sender As Object, e As EventArgs)
+    Private Sub btnsinx_Click(sender As Object, e As EventArgs) Handles btnsinx.Click
         AddExpM("Sin(")
     End Sub
-    Private Sub btncosx_Click(sender As Object, e As EventArgs)
+    Private Sub btncosx_Click(sender As Object, e As EventArgs) Handles btncosx.Click
         AddExpM("Cos(")
     End Sub
 
-    Private Sub btntanx_Click(sender As Object, e As EventArgs)
+    Private Sub btntanx_Click(sender As Object, e As EventArgs) Handles btntanx.Click
         AddExpM("Tan(")
     End Sub
     ''' <summary>
     ''' Each press flips the inv control's visibility; no other state is kept.
     ''' </summary>
-    Private Sub btninv_Click(sender As Object, e As EventArgs)
+    Private Sub btninv_Click(sender As Object, e As EventArgs) Handles btninv.Click
         If inv.Visible = True Then
             inv.Visible = False
         Else

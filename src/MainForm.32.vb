@@ -520,6 +520,7 @@ Partial Public Class MainForm
 
     ' Sets up the panel of the chosen equation (TreeView sender) or solves it (Button sender).
     Public Sub setup_equations(ByVal stext As String, ByVal iparent As Integer, ByVal iindex As Integer, ByVal sender As Object)
+        If stext = "Matrics" Then matform.DefInstance.Show() : Exit Sub
     End Sub
 
     Public Sub calc_value()

@@ -184,6 +184,7 @@ ErrHandler:
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.explorer, "")
                     Case "tabcalc"
                         mnuselect_previous = "C&ALCULATOR"
+                        Call resetcalc()
                         Call setup_sidetree(2)
                         treww = treeView1
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.solving_equations, "")

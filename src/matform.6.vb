@@ -221,6 +221,7 @@ Partial Friend Class matform
                             La9(j).Text = y6
                             Lal5(j).Text = y7
                             Lal6(j).Text = y8
+                            Lal7(j).Text = y9
 
                             j = j + 1
                         End If
@@ -251,6 +252,7 @@ Partial Friend Class matform
                             La9(j).Text = y6
                             Lal5(j).Text = y7
                             Lal6(j).Text = y8
+                            Lal7(j).Text = y9
                             Lal8(j).Text = y10
                             j = j + 1
                         End If

@@ -132,7 +132,7 @@ errhead:
 	Private Sub rflex_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rflex.Click
 		On Error GoTo errhead
 
-        Select Case matsq.Text
+        Select Case CDbl(matsq.Text)
             Case 2
                 ' Writes [[cos 2a, sin 2a], [sin 2a, -cos 2a]]. For a = 0 that is [[1, 0], [0,
                 ' -1]].
@@ -150,7 +150,7 @@ errhead:
                 m1(120).Text = CStr(0)
                 m1(121).Text = CStr(0)
                 m1(122).Text = CStr(1)
-            Case "4" To "10"
+            Case 4 To 10
                 errordisplay("Matrix 1 must be of 2 or 3 Dimension for this function to work, Please re-dimension your Matrix 1")
                 Exit Sub
         End Select

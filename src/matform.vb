@@ -35,12 +35,6 @@ Partial Friend Class matform
 	''' is rounded, so 0.4 becomes 0 and 1.6 becomes 2.
 	''' </summary>
 	Dim td, scal As Short
-	''' <summary>
-	''' Short holds whole numbers from -32,768 to 32,767. With Option Strict Off, a Double assigned
-	''' here is rounded to the nearest integer, and halves go to the even neighbour, so 2.5 stores 2
-	''' and 3.5 stores 4. A value above 32,767 or below -32,768 throws OverflowException rather than
-	''' wrapping.
-	''' </summary>
-	Dim det1, det, det2 As Short
+	Dim det1, det, det2 As Double
 
 End Class

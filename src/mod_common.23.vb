@@ -379,8 +379,9 @@ Partial Module mod_common
         With MainForm.DefInstance
             Select Case soption
                 Case "Copy to Clipboard"
-
+                    .ToolStripBtncopycalc_Click(sender, e)
                 Case "Paste from Clipboard"
+                    .ToolStripBtnpastecalc_Click(sender, e)
 
 
                 Case "0"
