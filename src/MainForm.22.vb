@@ -429,9 +429,8 @@ Partial Public Class MainForm
 
 #End Region
 
-    Sub ToolStripButton2chemnew_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        chemsavefile()
-        clearchemdesign()
+    Sub ToolStripButton2chemnew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton2chemnew.Click
+        filesavechem()
 
     End Sub
     Private Sub clear_draw_command()

@@ -17,7 +17,7 @@ Partial Public Class MainForm
     '*************************************************
     '*****************Chem designer******************
     '*************************************************
-    Sub ToolStripButton3chemopen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ToolStripButton3chemopen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3chemopen.Click
         Dim srlheight, srlwidth As Int32
         Dim myStream As Stream = Nothing
         Dim sRead As StreamReader
@@ -128,8 +128,8 @@ Partial Public Class MainForm
         End If
         ' If the file cannot be read, FromFile throws after the control is already on the tab but
         ' before its name reaches arrchemdesitem. That control then has no handlers and is not
-        ' saved. Image.FromFile keeps the file open while the image is in use.
-        Piccontrol.Image = System.Drawing.Image.FromFile(stemp)
+        ' saved. The file is read through File, which takes the program's Windows paths here.
+        Piccontrol.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(stemp)))
         Piccontrol.ImageLocation = stemp
         Piccontrol.SizeMode = PictureBoxSizeMode.StretchImage
 
@@ -250,7 +250,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Each line of chestrucs.txt is "display name^image path". Lines without "^" are ignored.
     ''' </summary>
-    Private Sub StructuresToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StructuresToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StructuresToolStripMenuItem.Click, StructuresToolStripMenuItem.MouseHover
         Dim item As New ToolStripMenuItem
         Dim myStream As Stream = Nothing
         Dim sRead As StreamReader
@@ -483,7 +483,8 @@ Partial Public Class MainForm
             For Each strline In mnuchemdessturs
                 arrStr = strline.Split("^")
                 If stestr = arrStr(0) Then
-                    bprogrampic = True
+                    ' User images are stored with their full path.
+                    bprogrampic = False
                     createpiccontrolchemdes(strline, False, 0, 0, 0, 0)
                     Exit For
                 End If
@@ -596,18 +597,180 @@ Partial Public Class MainForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' As Modlabel's PictureBox1lb_MouseDown, for the designer's pictures: records the press and
+    ''' the selection handle it is on; elsewhere on the picture it prepares a drag.
+    ''' </summary>
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        mPicBoxTopWhenMouseDown = sender.Top
+        mPicBoxLeftWhenMouseDown = sender.Left
+        mPicBoxOldHeight = sender.Height
+        mPicBoxOldWidth = sender.Width
+        mPicBoxMouseDownFlag = True
+        mblnDragOKFlag = False
+        mMousePointDown = e.Location
+        mMousePointDownScrCo = sender.PointToScreen(mMousePointDown)
+        sender.BringToFront()
+        ' The first matching handle wins, in the same order as the labels.
+        If MouseIsOnRectTopLeft(sender, mMousePointDown) Then
+            mMouseIsOnRectTopLeftFlag = True
+        ElseIf MouseIsOnRectTop(sender, mMousePointDown) Then
+            mMouseIsOnRectTopFlag = True
+        ElseIf MouseIsOnRectTopRight(sender, mMousePointDown) Then
+            mMouseIsOnRectTopRightFlag = True
+        ElseIf MouseIsOnRectRight(sender, mMousePointDown) Then
+            mMouseIsOnRectRightFlag = True
+        ElseIf MouseIsOnRectBottomRight(sender, mMousePointDown) Then
+            mMouseIsOnRectBottomRightFlag = True
+        ElseIf MouseIsOnRectBottom(sender, mMousePointDown) Then
+            mMouseIsOnRectBottomFlag = True
+        ElseIf MouseIsOnRectBottomLeft(sender, mMousePointDown) Then
+            mMouseIsOnRectBottomLeftFlag = True
+        ElseIf MouseIsOnRectLeft(sender, mMousePointDown) Then
+            mMouseIsOnRectLeftFlag = True
+        Else
+            Cursor = Cursors.Hand
+            mblnCheckDragFlag = True
+        End If
     End Sub
 
+    ''' <summary>
+    ''' As Modlabel's PictureBox1lb_MouseMove: with no button down the cursor shows the handle under
+    ''' the pointer; a pressed handle of a selected picture resizes it (at least 10 pixels, inside
+    ''' the tab); a press elsewhere drags it once the pointer has moved more than 3 pixels.
+    ''' </summary>
     Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim pic As Control = sender
+        Dim area As Size = pic.Parent.ClientSize
+        Dim scr As Point = pic.PointToScreen(e.Location)
+        Dim dx As Integer = scr.X - mMousePointDownScrCo.X
+        Dim dy As Integer = scr.Y - mMousePointDownScrCo.Y
+        Dim onleft, ontop, onright, onbottom As Boolean
+        mMousePointMove = e.Location
+        If mPicBoxMouseDownFlag And (Math.Abs(e.X - mMousePointDown.X) > 3 Or Math.Abs(e.Y - mMousePointDown.Y) > 3) Then mblnDragOKFlag = True
+        If Not mPicBoxMouseDownFlag Then
+            onleft = MouseIsOnRectTopLeft(pic, e.Location) Or MouseIsOnRectLeft(pic, e.Location) Or MouseIsOnRectBottomLeft(pic, e.Location)
+            onright = MouseIsOnRectTopRight(pic, e.Location) Or MouseIsOnRectRight(pic, e.Location) Or MouseIsOnRectBottomRight(pic, e.Location)
+            ontop = MouseIsOnRectTopLeft(pic, e.Location) Or MouseIsOnRectTop(pic, e.Location) Or MouseIsOnRectTopRight(pic, e.Location)
+            onbottom = MouseIsOnRectBottomLeft(pic, e.Location) Or MouseIsOnRectBottom(pic, e.Location) Or MouseIsOnRectBottomRight(pic, e.Location)
+        ElseIf mDrawRect And Not mblnCheckDragFlag Then
+            onleft = mMouseIsOnRectTopLeftFlag Or mMouseIsOnRectLeftFlag Or mMouseIsOnRectBottomLeftFlag
+            onright = mMouseIsOnRectTopRightFlag Or mMouseIsOnRectRightFlag Or mMouseIsOnRectBottomRightFlag
+            ontop = mMouseIsOnRectTopLeftFlag Or mMouseIsOnRectTopFlag Or mMouseIsOnRectTopRightFlag
+            onbottom = mMouseIsOnRectBottomLeftFlag Or mMouseIsOnRectBottomFlag Or mMouseIsOnRectBottomRightFlag
+        End If
+        If onleft Or onright Or ontop Or onbottom Then
+            If (onleft And ontop) Or (onright And onbottom) Then
+                Cursor = Cursors.SizeNWSE
+            ElseIf (onright And ontop) Or (onleft And onbottom) Then
+                Cursor = Cursors.SizeNESW
+            ElseIf ontop Or onbottom Then
+                Cursor = Cursors.SizeNS
+            Else
+                Cursor = Cursors.SizeWE
+            End If
+            If Not mPicBoxMouseDownFlag Then Exit Sub
+            UndrawSelRectAndSetFlags(pic)
+            If ontop Then
+                If mPicBoxOldHeight - dy < 10 Then
+                    pic.Height = 10
+                    pic.Top = mPicBoxTopWhenMouseDown + mPicBoxOldHeight - 10
+                    mDrawRect = True
+                ElseIf mPicBoxTopWhenMouseDown + dy < 0 Then
+                    pic.Top = 0
+                    pic.Height = mPicBoxTopWhenMouseDown + mPicBoxOldHeight
+                Else
+                    pic.Height = mPicBoxOldHeight - dy
+                    pic.Top = mPicBoxTopWhenMouseDown + dy
+                End If
+            ElseIf onbottom Then
+                If mPicBoxOldHeight + dy < 10 Then
+                    pic.Height = 10
+                    mDrawRect = True
+                ElseIf mPicBoxTopWhenMouseDown + mPicBoxOldHeight + dy > area.Height Then
+                    pic.Height = area.Height - mPicBoxTopWhenMouseDown
+                Else
+                    pic.Height = mPicBoxOldHeight + dy
+                End If
+            End If
+            If onleft Then
+                If mPicBoxOldWidth - dx < 10 Then
+                    pic.Width = 10
+                    mDrawRect = True
+                ElseIf mPicBoxLeftWhenMouseDown + dx < 0 Then
+                    pic.Left = 0
+                    pic.Width = mPicBoxLeftWhenMouseDown + mPicBoxOldWidth
+                Else
+                    pic.Width = mPicBoxOldWidth - dx
+                    pic.Left = mPicBoxLeftWhenMouseDown + dx
+                End If
+            ElseIf onright Then
+                If mPicBoxOldWidth + dx < 10 Then
+                    pic.Width = 10
+                    mDrawRect = True
+                ElseIf mPicBoxLeftWhenMouseDown + mPicBoxOldWidth + dx > area.Width Then
+                    pic.Width = area.Width - mPicBoxLeftWhenMouseDown
+                Else
+                    pic.Width = mPicBoxOldWidth + dx
+                End If
+            End If
+        ElseIf Not mPicBoxMouseDownFlag Then
+            Cursor = Cursors.Arrow
+        ElseIf mblnDragOKFlag Then
+            ' The picture follows the pointer from the point where it was grabbed, inside the tab.
+            mPicBoxMouseMovedFlag = True
+            pic.Left = Math.Max(0, Math.Min(pic.Left + e.X - mMousePointDown.X, area.Width - pic.Width))
+            pic.Top = Math.Max(0, Math.Min(pic.Top + e.Y - mMousePointDown.Y, area.Height - pic.Height))
+        End If
     End Sub
 
+    ''' <summary>
+    ''' As Modlabel's PictureBox1lb_MouseUp: ends the press; after a resize or drag the picture
+    ''' stays selected and is repainted with its frame.
+    ''' </summary>
     Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+        mMouseIsOnRectTopLeftFlag = False
+        mMouseIsOnRectTopFlag = False
+        mMouseIsOnRectTopRightFlag = False
+        mMouseIsOnRectRightFlag = False
+        mMouseIsOnRectBottomRightFlag = False
+        mMouseIsOnRectBottomFlag = False
+        mMouseIsOnRectBottomLeftFlag = False
+        mMouseIsOnRectLeftFlag = False
+        If mblnResizingPicBoxFlag Or mblnDragOKFlag Then mDrawRect = True
+        mblnResizingPicBoxFlag = False
+        mblnCheckDragFlag = False
+        mblnDragOKFlag = False
+        Cursor = Cursors.Arrow
+        mMousePointUp = e.Location
+        If mPicBoxMouseMovedFlag Then
+            mDrawRect = True
+            sender.Invalidate()
+        End If
+        mPicBoxMouseMovedFlag = False
+        mPicBoxMouseDownFlag = False
     End Sub
 
+    ''' <summary>
+    ''' As Modlabel's PictureBox2lb_DragEnter: a bitmap may be dropped, copied with Ctrl held.
+    ''' </summary>
     Private Sub PictureBox2_DragEnter(ByVal sender As Object, ByVal e As DragEventArgs)
+        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.KeyState = 9 Then
+                e.Effect = DragDropEffects.Copy
+            Else
+                e.Effect = DragDropEffects.Move
+            End If
+        Else
+            e.Effect = DragDropEffects.None
+        End If
     End Sub
 
+    ''' <summary>
+    ''' As Modlabel's PictureBox2lb_DragDrop: a drop without Ctrl moves the image, so the source
+    ''' picture is cleared.
+    ''' </summary>
     Private Sub PictureBox2_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs)
+        If e.KeyState <> 8 Then sender.Image = Nothing
     End Sub
 End Class

@@ -131,7 +131,7 @@ Partial Public Class MainForm
         createchemdeslabel(False, strstringsdrawing)
 
     End Sub
-    Private Sub tabchemdesigner_Click(sender As Object, e As EventArgs)
+    Private Sub tabchemdesigner_Click(sender As Object, e As EventArgs) Handles tabchemdesigner.Click
         Dim identcontrol() As Control
         Dim strkeychild As String = ""
 
@@ -162,7 +162,7 @@ Partial Public Class MainForm
         End If
 
     End Sub
-    Private Sub tabchemdesigner_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub tabchemdesigner_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tabchemdesigner.DragDrop
         Try
 
             ' Refresh, then clear, then redraw, so the dropped content is painted over a blank
@@ -175,7 +175,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub tabchemdesigner_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tabchemdesigner_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tabchemdesigner.MouseDown
         Try
             Dim width = "1"
 
@@ -275,7 +275,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub tabchemdesigner_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tabchemdesigner_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tabchemdesigner.MouseMove
         Try
             ' The rubber-band preview is drawn only after the first click. Refresh first erases
             ' the previous preview. CreateGraphics output is temporary, so the next repaint
@@ -333,7 +333,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub tabchemdesigner_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tabchemdesigner_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tabchemdesigner.MouseUp
         Try
 
 
@@ -345,7 +345,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub tabchemdesigner_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs)
+    Private Sub tabchemdesigner_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles tabchemdesigner.Paint
         Try
 
             ' A repaint clears the tab to white and redraws every stored record. Anything not in

@@ -320,7 +320,7 @@ Partial Module mod_common
                     MainForm.DefInstance.ToolStripButton3chemopen_Click(sender, e)
                 Case "Save File"
                     MainForm.DefInstance.SaveToolStripMenuItem_Click(sender, e)
-                Case "Print Design"
+                Case "Print"
                     MainForm.DefInstance.Printchemdes_Click(sender, e)
                 Case "Print Preview"
                     MainForm.DefInstance.Printpreviewchemdes_Click(sender, e)

@@ -14,13 +14,13 @@ Public Module modulechemdesigner
         iretval = MsgBox("Save current file ? ", _
                     MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, _
                     "Save Dialog")
-        ' MsgBox returns MsgBoxResult codes: 2 is Cancel, 6 is Yes, 7 is No. Yes only saves and No
-        ' only clears, so the design is never both saved and cleared here, and Cancel leaves
-        ' everything untouched.
+        ' MsgBox returns MsgBoxResult codes: 2 is Cancel, 6 is Yes, 7 is No. Yes saves and then
+        ' clears, No only clears, and Cancel leaves everything untouched.
         Select Case iretval
             Case 2  'cancel 
             Case 6 'yes
                 chemsavefile()
+                clearchemdesign()
             Case 7
                 clearchemdesign()
         End Select
@@ -50,7 +50,7 @@ Public Module modulechemdesigner
         bredraw = False
     End Sub
     Public Sub chemsavefile()
-
+        MainForm.DefInstance.SaveToolStripMenuItem_Click(Nothing, EventArgs.Empty)
     End Sub
     Public proddlinechem As Boolean
     Public ifirstpointxchem As Single
@@ -255,7 +255,7 @@ Public Module modulechemdesigner
                     ' Names are removed from the list after the loop, because changing an
                     ' ArrayList during For Each throws.
                     arrchemdesdeleteitems.Add(lstcntlname)
-                    MainForm.DefInstance.TabControl1.TabPages.Item("tabchemdesigner").Controls.RemoveByKey(lstcntlname)
+                    MainForm.DefInstance.tabmain.TabPages.Item("tabchemdesigner").Controls.RemoveByKey(lstcntlname)
                 End If
             Next
             For Each lstcntlname In arrchemdesdeleteitems
@@ -268,7 +268,7 @@ Public Module modulechemdesigner
                 x = ctrls(0).Left
                 If x >= shapex1 And x <= shapex1 + shapeX2 And y >= shapeY1 And y <= shapeY1 + shapeY2 Then
                     arrdelitems.Add(lstcntlname)
-                    MainForm.DefInstance.TabControl1.TabPages.Item("tabchemdesigner").Controls.RemoveByKey(lstcntlname)
+                    MainForm.DefInstance.tabmain.TabPages.Item("tabchemdesigner").Controls.RemoveByKey(lstcntlname)
                 End If
             Next
             For Each lstcntlname In arrdelitems

@@ -25,9 +25,22 @@ Public Module Program
         Return main
     End Function
 
-    ''' <summary>What to do with a modal form of this type name when it opens.</summary>
-    Public Sub Answer(ByVal formType As String, ByVal action As Action(Of Form))
+    Private ReadOnly answerOnce As New HashSet(Of String)
+
+    ''' <summary>What to do with a modal form of this type name when it opens (once: only the next).</summary>
+    Public Sub Answer(ByVal formType As String, ByVal action As Action(Of Form), Optional ByVal once As Boolean = False)
         answers(formType) = action
+        If once Then answerOnce.Add(formType) Else answerOnce.Remove(formType)
+    End Sub
+
+    ''' <summary>Answers the next open or save file dialog with this file.</summary>
+    Public Sub AnswerFile(ByVal path As String)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Answer("DialogForm", Sub(f)
+                                 Dim dialog As Object = f.GetType().GetField("owner", flags).GetValue(f)
+                                 CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
+                                 CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                             End Sub, True)
     End Sub
 
     Private Sub ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ticker.Tick
@@ -37,10 +50,11 @@ Public Module Program
             If answers.ContainsKey(name) Then
                 ' Run after this tick returns, so that a window the action opens is answered too.
                 Dim act As Action(Of Form) = answers(name)
+                Dim again As Boolean = Not answerOnce.Remove(name)
                 answers.Remove(name)
                 f.BeginInvoke(Sub()
                                   act(f)
-                                  answers(name) = act
+                                  If again AndAlso Not answers.ContainsKey(name) Then answers(name) = act
                               End Sub)
             ElseIf name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
