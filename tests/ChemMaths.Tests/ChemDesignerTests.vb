@@ -46,4 +46,31 @@ Public Class ChemDesignerTests
         clearchemdesign()
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
+    <Fact>
+    Public Sub OpenReadsItemsGraphicsAndTextAndSkipsTheRest()
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.tabchemdesigner
+        clearchemdesign()
+        Dim pic As String = IO.Path.Combine(Application.StartupPath, "image", "benzene.gif")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "chemdes" & Guid.NewGuid().ToString("N") & ".des")
+        IO.File.WriteAllLines(file, {
+            "Item:|^|a_1^" & pic & "|^|a_1|^|" & pic & "|^|10|^|20|^|30|^|40",
+            "abc",
+            "Item:|^|b_2^" & pic & "|^|b_2|^|" & pic & "|^|50|^|60",
+            "Graphics:|^|line|^|Black|^|0|^|1|^|1|^|2|^|3|^|4",
+            "Other:|^|ignored",
+            "Text:|^|label_0|^|hello|^|Arial, 9pt|^|70|^|80|^|-16777216|^|20|^|60"})
+        Program.AnswerFile(file)
+        main.ToolStripButton3chemopen.PerformClick()
+        Dim first As Control = main.tabchemdesigner.Controls("a_1"), second As Control = main.tabchemdesigner.Controls("b_2")
+        Assert.Equal(New Rectangle(20, 10, 40, 30), first.Bounds)
+        ' A line without size fields keeps the size read before it.
+        Assert.Equal(New Rectangle(60, 50, 40, 30), second.Bounds)
+        Assert.Equal({"line|^|Black|^|0|^|1|^|1|^|2|^|3|^|4"}, arrchemdesgcitem.Cast(Of String).ToArray())
+        Dim text As Control = main.tabchemdesigner.Controls("label_0")
+        Assert.Equal("hello", text.Text)
+        Assert.Equal(New Point(80, 70), text.Location)
+        clearchemdesign()
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
 End Class
