@@ -140,20 +140,20 @@ Partial Public Class MainForm
 #End Region
 #Region "SCIENTIFIC CALC"
 
-    Private Sub btnsinx_Click(sender As Object, e As EventArgs)
+    Private Sub btnsinx_Click(sender As Object, e As EventArgs) Handles btnsinx.Click
         AddExpM("Sin(")
     End Sub
-    Private Sub btncosx_Click(sender As Object, e As EventArgs)
+    Private Sub btncosx_Click(sender As Object, e As EventArgs) Handles btncosx.Click
         AddExpM("Cos(")
     End Sub
 
-    Private Sub btntanx_Click(sender As Object, e As EventArgs)
+    Private Sub btntanx_Click(sender As Object, e As EventArgs) Handles btntanx.Click
         AddExpM("Tan(")
     End Sub
     ''' <summary>
     ''' Each press flips the inv control's visibility; no other state is kept.
     ''' </summary>
-    Private Sub btninv_Click(sender As Object, e As EventArgs)
+    Private Sub btninv_Click(sender As Object, e As EventArgs) Handles btninv.Click
         If inv.Visible = True Then
             inv.Visible = False
         Else
@@ -311,6 +311,11 @@ Partial Public Class MainForm
                 Case "CMBUNITLIST"
                     Dim strvalue = cmb_unitslist1.Text
                     Call invisiable_control(7)
+                    ' Mode 7 blanks the unit box too; the chosen unit is put back, with cmbloading
+                    ' held so that this does not start another reload.
+                    cmbloading = True
+                    cmb_unitslist1.Text = strvalue
+                    cmbloading = False
                     ' Unlike the group branch, this lookup is limited to the current group and to
                     ' visible rows.
                     sqlStr = "SELECT intconvert FROM tbl_unitnames where fld_txtunitname1 = ? AND intgroup = " & intgroupnum & " and intdisplay <> 0"

@@ -320,7 +320,7 @@ Partial Module mod_common
                     MainForm.DefInstance.ToolStripButton3chemopen_Click(sender, e)
                 Case "Save File"
                     MainForm.DefInstance.SaveToolStripMenuItem_Click(sender, e)
-                Case "Print Design"
+                Case "Print"
                     MainForm.DefInstance.Printchemdes_Click(sender, e)
                 Case "Print Preview"
                     MainForm.DefInstance.Printpreviewchemdes_Click(sender, e)
@@ -379,8 +379,9 @@ Partial Module mod_common
         With MainForm.DefInstance
             Select Case soption
                 Case "Copy to Clipboard"
-
+                    .ToolStripBtncopycalc_Click(sender, e)
                 Case "Paste from Clipboard"
+                    .ToolStripBtnpastecalc_Click(sender, e)
 
 
                 Case "0"
