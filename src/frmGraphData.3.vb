@@ -78,6 +78,91 @@ Partial Public Class frmGraphData
         MainForm.DefInstance.paste_data(0, "")
     End Sub
 
+    ' The selected cells go to the clipboard as text, which Insert Row(s) or Paste reads back;
+    ' without header text, which would read back as an extra first field.
+    Private Sub CopyToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToClipboardToolStripMenuItem.Click
+        Try
+            graphdataview.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+            Clipboard.SetDataObject(graphdataview.GetClipboardContent())
+        Catch ex As Exception
+            programissue(ex.Message.ToString, "CopyToClipboardToolStripMenuItem_Click")
+        End Try
+    End Sub
+
+    ' The clipboard text is added to the grid as rows (mode 1 of paste_data, as a drop is).
+    Private Sub PasteRowsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteRowsToolStripMenuItem.Click
+        MainForm.DefInstance.paste_data(1, Clipboard.GetText())
+    End Sub
+
+    ''' <summary>
+    ''' The predefined graphs in boxGraphOptions order (0 is "&lt;Select Graph&gt;"); A to F are nNum1 to nNum6.
+    ''' </summary>
+    Private ReadOnly graphequations() As String = {"", "y = A|Bx + C| + D", "y = Ax + B", "y = Ax^3 + Bx^2 + Cx + D",
+        "y = A cos(Bx + C) + D", "y = A sin(Bx + C) + D", "y = Ax^2 + Bx + C", "y = A e^(Bx) + C", "y = A sqrt(Bx + C) + D",
+        "y = -A sqrt(Bx + C) + D", "y = A ln(Bx + C) + D", "y = A log10(Bx + C) + D", "y = Ax^B + C",
+        "y = A sqrt(Bx^2 + Cx + D) + E", "y = A sinh(Bx + C) + D", "y = A cosh(Bx + C) + D"}
+
+    Private Sub boxGraphOptions_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles boxGraphOptions.SelectedIndexChanged
+        lbgrapheq.Text = graphequations(boxGraphOptions.SelectedIndex)
+    End Sub
+
+    ''' <summary>y of predefined graph igraph at x, with A to E from nNum1 to nNum5 (NaN where it is not defined).</summary>
+    Function graphvalue(ByVal igraph As Integer, ByVal x As Double) As Double
+        Dim a As Double = nNum1.Value, b As Double = nNum2.Value, c As Double = nNum3.Value
+        Dim d As Double = nNum4.Value, f As Double = nNum5.Value
+        Select Case igraph
+            Case 1 : Return a * Math.Abs(b * x + c) + d
+            Case 2 : Return a * x + b
+            Case 3 : Return a * x ^ 3 + b * x ^ 2 + c * x + d
+            Case 4 : Return a * Math.Cos(b * x + c) + d
+            Case 5 : Return a * Math.Sin(b * x + c) + d
+            Case 6 : Return a * x ^ 2 + b * x + c
+            Case 7 : Return a * Math.Exp(b * x) + c
+            Case 8 : Return a * Math.Sqrt(b * x + c) + d
+            Case 9 : Return -a * Math.Sqrt(b * x + c) + d
+            Case 10 : Return a * Math.Log(b * x + c) + d
+            Case 11 : Return a * Math.Log10(b * x + c) + d
+            Case 12 : Return a * x ^ b + c
+            Case 13 : Return a * Math.Sqrt(b * x ^ 2 + c * x + d) + f
+            Case 14 : Return a * Math.Sinh(b * x + c) + d
+            Case 15 : Return a * Math.Cosh(b * x + c) + d
+        End Select
+        Return Double.NaN
+    End Function
+
+    ''' <summary>
+    ''' Adds the chosen graph to the grid, x from minxaxis to maxxaxis by numstep in column 0 and y in a new
+    ''' column named after the graph (x left empty where y is not defined), then plots the grid with x values.
+    ''' </summary>
+    Private Sub btnaddgraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaddgraph.Click
+        Dim icol As Integer, irow As Integer = 0, y As Double
+        Try
+            If boxGraphOptions.SelectedIndex < 1 Or numstep.Value <= 0 Then Exit Sub
+            If chkcleargraphdata.Checked Then ToolStripcleardata_Click(sender, e)
+            If graphdataview.Columns.Count = 0 Then graphdataview.Columns.Add("x", "x")
+            icol = graphdataview.Columns.Add(boxGraphOptions.Text, boxGraphOptions.Text)
+            ' With legend data on, row 0 holds the series names.
+            If CheckBoxlegenddata.Checked Then
+                If graphdataview.Rows(0).IsNewRow Then graphdataview.Rows.Add("x")
+                graphdataview.Item(icol, 0).Value = boxGraphOptions.Text
+                irow = 1
+            End If
+            For x As Decimal = minxaxis.Value To maxxaxis.Value Step numstep.Value
+                y = graphvalue(boxGraphOptions.SelectedIndex, x)
+                If graphdataview.Rows(irow).IsNewRow Then graphdataview.Rows.Add()
+                If Not (Double.IsNaN(y) Or Double.IsInfinity(y)) Then
+                    graphdataview.Item(0, irow).Value = x
+                    graphdataview.Item(icol, irow).Value = y
+                End If
+                irow += 1
+            Next
+            CheckBox1graphxvalues.Checked = True
+            DrawPlotGraph()
+        Catch ex As Exception
+            programissue(ex.Message.ToString, "btnaddgraph_Click")
+        End Try
+    End Sub
+
     Private Sub frmGraphData_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim j As Integer, k As Integer = 0

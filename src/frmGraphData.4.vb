@@ -99,7 +99,7 @@ Partial Public Class frmGraphData
     ''' <summary>
     ''' Rebuilds all four titles from scratch. If anything throws part way, the chart keeps only the
     ''' titles added before the failure. Each title is renamed right after Add so the lines below
-    ''' can look it up by its side. Colours come from the colour labels' ForeColor, and fonts come
+    ''' can look it up by its side. Colours come from the colour labels' LinkColor, and fonts come
     ''' from the font labels' Font.
     ''' </summary>
     Sub setgraphtitles()
@@ -110,26 +110,26 @@ Partial Public Class frmGraphData
             pchart4.Titles.Add(0).Name = "top"
             pchart4.Titles("top").Text = txtboxgraphtitle.Text.ToString
             pchart4.Titles("top").Docking = DataVisualization.Charting.Docking.Top
-            pchart4.Titles("top").ForeColor = LinkLabel4topcolour.ForeColor
+            pchart4.Titles("top").ForeColor = LinkLabel4topcolour.LinkColor
             pchart4.Titles("top").Font = LinkLabel8topfont.Font
 
             pchart4.Titles.Add(1).Name = "left"
             pchart4.Titles("left").Text = txtboxgraphtitleleft.Text.ToString
             pchart4.Titles("left").Docking = DataVisualization.Charting.Docking.Left
-            pchart4.Titles("left").ForeColor = LinkLabel3leftcolor.ForeColor
+            pchart4.Titles("left").ForeColor = LinkLabel3leftcolor.LinkColor
             pchart4.Titles("left").Font = LinkLabel7leftfont.Font
 
 
             pchart4.Titles.Add(2).Name = "right"
             pchart4.Titles("right").Text = txtboxgraphtitleright.Text.ToString
             pchart4.Titles("right").Docking = DataVisualization.Charting.Docking.Right
-            pchart4.Titles("right").ForeColor = LinkLabel2rightcolour.ForeColor
+            pchart4.Titles("right").ForeColor = LinkLabel2rightcolour.LinkColor
             pchart4.Titles("right").Font = LinkLabel6rightfont.Font
 
             pchart4.Titles.Add(3).Name = "bottom"
             pchart4.Titles("bottom").Text = txtboxgraphtitlebottom.Text.ToString
             pchart4.Titles("bottom").Docking = DataVisualization.Charting.Docking.Bottom
-            pchart4.Titles("bottom").ForeColor = LinkLabel1bottomcolour.ForeColor
+            pchart4.Titles("bottom").ForeColor = LinkLabel1bottomcolour.LinkColor
             pchart4.Titles("bottom").Font = LinkLabel5bottomfont.Font
         Catch ex As Exception
 
@@ -500,6 +500,27 @@ Partial Public Class frmGraphData
 
         End Try
     End Sub
+    ' Stored as chkgraph3d stores 3D; DrawPlotGraph gives such a series a chart area of its own.
+    Private Sub chknewchartarea_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chknewchartarea.CheckedChanged
+        Dim i As Integer = 0
+        Dim bf As Boolean = False
+        Try
+            If ComboBox1series.Text <> "" Then
+                For i = 0 To arrseriesextra.Count - 1
+                    If arrseriesextra(i).contains(ComboBox1series.Text & "newchartarea") = True Then
+                        arrseriesextra(i) = ComboBox1series.Text & "newchartarea" & chknewchartarea.Checked.ToString
+                        bf = True
+                    End If
+                Next
+                If bf = False Then
+                    arrseriesextra.Add(ComboBox1series.Text & "newchartarea" & chknewchartarea.Checked.ToString)
+                End If
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
     ''' <summary>
     ''' Only the setting changes here, and nothing is redrawn now. DrawPlotGraph reads the setting
     ''' at its next run.
@@ -513,8 +534,9 @@ Partial Public Class frmGraphData
     End Sub
 
 
-    ' True when the series has extra data of the flag's kind (1: a new chart area).
+    ' True when the series has extra data of the flag's kind (0: 3D, 1: a new chart area) set on,
+    ' as the check boxes store it in arrseriesextra: "Sales3dTrue", "SalesnewchartareaTrue".
     Public Function checkextradata(ByVal sseries As String, ByVal iflag As Integer) As Boolean
-        Return False
+        Return arrseriesextra.Contains(sseries & If(iflag = 1, "newchartarea", "3d") & "True")
     End Function
 End Class
