@@ -157,6 +157,7 @@ Public Class GraphTests
         main.ToolStripButton3savegraph.PerformClick()
         main.ToolStripButton2newgraph.PerformClick()
         Assert.Equal(0, main.PChart1.Series.Count)
+        Program.AnswerFile(file)
         main.ToolStripButton2opengraph.PerformClick()
 
         Dim chart As Chart = main.PChart1

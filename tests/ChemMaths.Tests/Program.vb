@@ -43,16 +43,6 @@ Public Module Program
                              End Sub, True)
     End Sub
 
-    ''' <summary>Answers the open and save file dialogs by typing this file name (a full path) and pressing Open/Save.</summary>
-    Public Sub AnswerFile(ByVal fileName As String)
-        Answer("DialogForm", Sub(f)
-                                 Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                                 Dim dialog As Object = f.GetType().GetField("owner", flags).GetValue(f)
-                                 CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = fileName
-                                 CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-                             End Sub)
-    End Sub
-
     Private Sub ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ticker.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
