@@ -76,7 +76,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Public Sub txtconvert_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtconvert.KeyPress
+    Public Sub txtconvert_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtconvert.KeyPress, R_flux.KeyPress, Rel_vol.KeyPress, rel_strip.KeyPress, tops_text.KeyPress, bots_text.KeyPress, f_text.KeyPress, tbox_1.KeyPress, tbox_2.KeyPress, tbox_3.KeyPress, TBox_4.KeyPress, Tbox_5.KeyPress, tbox_6.KeyPress, tbox_7.KeyPress, tbox_8.KeyPress, tbox_9.KeyPress, tbox_10.KeyPress, tbox_11.KeyPress, tbox_12.KeyPress, tbox_13.KeyPress, tbox_14.KeyPress, tbox_15.KeyPress, tbox_16.KeyPress, tbox_17.KeyPress, tbox_18.KeyPress, tbox_19.KeyPress, tbox_20.KeyPress, tbox_21.KeyPress, tbox_22.KeyPress, tbox_23.KeyPress, tbox_24.KeyPress, Text4.KeyPress, _Text5_1.KeyPress, _Text5_2.KeyPress, fstreams.KeyPress, ncomp.KeyPress, pchange.KeyPress, _data_1_0.KeyPress, _data_1_1.KeyPress, _data_1_2.KeyPress, _data_1_3.KeyPress, acon.KeyPress, bcon.KeyPress, ccon.KeyPress, amol.KeyPress, bmol.KeyPress, cmol.KeyPress, ch1mw.KeyPress, ch2mw.KeyPress, ch3mw.KeyPress, txt_f1.KeyPress, txt_f2.KeyPress, txt_f3.KeyPress, txt_f4.KeyPress, txt_f5.KeyPress, txt_f6.KeyPress, txt_a1.KeyPress, txt_a2.KeyPress, txt_a3.KeyPress, txt_a4.KeyPress, txt_a5.KeyPress, txt_a6.KeyPress, txt_x1.KeyPress, txt_x2.KeyPress, txt_x3.KeyPress
         '//use this block to restrict manual inputs in textbox
         Dim myInt As Integer
         myInt = AscW(e.KeyChar)

@@ -579,6 +579,7 @@ Partial Public Class MainForm
         If TypeOf sender Is TreeView Then
             panel_equations.Visible = True
             Frame2_truss.Visible = False
+            pan_heat.Visible = False
             heat_options_false()
             clear_equas_res()
             cleardisplayres()
@@ -599,6 +600,33 @@ Partial Public Class MainForm
                 Case 15 ' Batch Reaction Equations
                     icode = New Integer() {1, 2, 3, 4, 5, 6, 8, 9, 10, 11, 12, 13, 14}(iindex)
                     reactorcstr(icode)
+                Case 29 ' Force/Structual Diagrams: the force, angle and distance boxes; maths_forces solves by the leaf's position
+                    icode = iindex + 1
+                    Frame2_truss.Visible = True
+                    For i As Integer = 0 To 5
+                        Frame2_truss.Controls("_L7_" & i & "_").Text = "F " & (i + 1) & " ="
+                        Frame2_truss.Controls("_Lab_an_" & i & "_").Text = "A " & (i + 1) & " ="
+                        If i < 3 Then Frame2_truss.Controls("_dis_x_" & i & "_").Text = "x " & (i + 1) & " ="
+                    Next
+                    ' No solution reads x4 to x6; shown blank, they would stop maths_forces.
+                    For Each c As Control In New Control() {txt_x4, txt_x5, txt_x6, _dis_x_3, _dis_x_4, _dis_x_5}
+                        c.Visible = False
+                    Next
+                    displayinstructions(10)
+                Case 30 ' Chemical Equations: each leaf is a worked calculator in its own frame of pan_heat
+                    icode = iindex + 1
+                    pan_heat.Visible = True
+                    Dim frames() As GroupBox = {Frame1, Frame2, Frame3, Frame8, Frame9}
+                    For Each fr As GroupBox In frames
+                        fr.Visible = fr Is frames(iindex)
+                    Next
+                    displayinstructions(11 + iindex)
+                    Select Case iindex
+                        Case 0 : Command1_Click_1(Command1, EventArgs.Empty) ' the heat balance starts from its reset
+                        Case 1 : molgrid.AllowUserToAddRows = False ' the Totals row, at compn + 2, is the grid's last
+                        Case 2 : setup_grid() ' the stream rows the case_ routines fill
+                        Case 4 : mmswap.Visible = True ' calch's mass mode
+                    End Select
                 Case 31 To 36 ' situation problems, known by their text
                     setup_heat_options(stext, sender)
                     Exit Sub
@@ -632,6 +660,7 @@ Partial Public Class MainForm
                     275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 285, 286, 287}(treeView1.SelectedNode.Index)
             Case 15
                 icode = 160 + treeView1.SelectedNode.Index
+            Case 29 ' force diagrams, solved below
             Case 31 To 36 ' situation problems, solved by setup_heat_options below
             Case Else
                 Exit Sub
@@ -665,6 +694,14 @@ Partial Public Class MainForm
                     phyans(str_msg, icode, q0, q1, q2, q3, q4, q5)
                 Case 15
                     reactans(str_msg, icode, q0, q1, q2, q3, q4)
+                Case 29 ' each pass of calc_forces flags one box (b_f1 first); a box solved takes the next free row
+                    If b_f1 Then cleardisplayres()
+                    strans1 = ""
+                    maths_forces(treeView1.SelectedNode.Index)
+                    k = Array.FindIndex(rows, Function(r) r.Text.Length <= 1) + 1
+                    If strans1 = "" OrElse k = 0 OrElse Array.Exists(rows, Function(r) r.Text = strans1) Then Exit Sub
+                    rows(k - 1).Text = strans1
+                    .lab_solution.Text = treeView1.SelectedNode.Text
                 Case Else
                     setup_heat_options(treeView1.SelectedNode.Text, tcal)
                     Exit Sub

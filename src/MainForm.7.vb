@@ -15,49 +15,6 @@ Partial Public Class MainForm
         NewDataGrid()
     End Sub
 
-    Private Sub Command5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command5.Click
-        On Error GoTo ErrHandler
-        strip = False
-        rect = True
-        ' Rectifying operating line y = s·x + b with s = R/(R+1) and b = xD/(R+1), where R is
-        ' reflux ratio and xD is the tops composition. Example: R = 2, xD = 0.95 gives s ≈ 0.667
-        ' and b ≈ 0.317. The text boxes convert to numbers implicitly, so non-numeric input raises
-        ' an error and jumps to ErrHandler.
-        s = R_flux.Text / (R_flux.Text + 1)
-        b = tops_text.Text / (R_flux.Text + 1)
-        ' Substituting the operating line into y = αx/(1+(α-1)x) gives A1·x² + B1·x + C1 = 0.
-        ' Example: α = 2.5, s = 0.667, b = 0.317 gives A1 = 1.0, B1 ≈ -1.358, C1 ≈ 0.317.
-        A1 = s * (Rel_vol.Text - 1)
-        B1 = s + b * (Rel_vol.Text - 1) - Rel_vol.Text
-        C1 = b
-        fact_ass = Rel_vol.Text
-        wrong_text = "Rectifying section"
-        ' solve_quad takes its inputs only from the shared fields A1, B1, C1, fact_ass, strip and
-        ' wrong_text, and returns its result in num_stages. All of them must be set before each
-        ' call.
-        solve_quad()
-        ' Read num_stages now, because the stripping call below overwrites it.
-        Rect_num.Text = Format$(num_stages, strunit_set)
-        ' Stripping-line slope and intercept come from reflux (R_flux), feed (f_text), tops
-        ' (tops_text) and bottoms (bots_text). When feed equals bottoms, the (f - bottoms)
-        ' denominator is zero.
-        s = (R_flux.Text * f_text.Text + tops_text.Text - (R_flux.Text + 1) * bots_text.Text) / ((R_flux.Text + 1) * (f_text.Text - bots_text.Text))
-        b = (f_text.Text - tops_text.Text) * bots_text.Text / ((R_flux.Text + 1) * (f_text.Text - bots_text.Text))
-        A1 = s * (rel_strip.Text - 1)
-        B1 = s + b * (rel_strip.Text - 1) - Rel_vol.Text
-        C1 = b
-        strip = True
-        fact_ass = rel_strip.Text
-        wrong_text = "Stripping section"
-        solve_quad()
-        strip_num.Text = Format$(num_stages, strunit_set)
-' Success also falls through to this label. Err.Number is 0 then, so the stage counts stay
-' visible.
-ErrHandler:
-        ' Every error shows on the stripping result, even one raised in the rectifying step.
-        If Err.Number > 0 Then strip_num.Text = "Error!check data,try again."
-    End Sub
-
     ''' <summary>
     ''' Chooses a setup according to the lower-cased tab name. Gated tabs accept only the
     ''' program_val editions listed in each Case. Any other edition gets a message and is sent back
@@ -365,7 +322,7 @@ ErrHandler:
             programissue(ex.Message.ToString, "getperiodic_data")
         End Try
     End Sub
-    Private Sub en_okay_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub en_okay_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles en_okay.Click
 
         ' Val returns 0 for blank or non-numeric text, so an empty box fails this check instead of
         ' raising an error.
@@ -403,7 +360,7 @@ ErrHandler:
         End If
     End Sub
 
-    Private Sub next_comp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub next_comp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles next_comp.Click
         On Error GoTo 100
         If Val(ncomp.Text) = 0 Then
             errordisplay("Number of components for a stream must be greater then 0. Enter a value, greater then 0, for the number of components for this stream, both proceeding.")
@@ -453,7 +410,7 @@ ErrHandler:
         error_pro(99)
     End Sub
 
-    Private Sub prod_comp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub prod_comp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prod_comp.Click
         On Error GoTo 100
         If Val(ncomp.Text) = 0 Then
             errordisplay("Number of components for a stream must be greater then 0. Enter a value, greater then 0, for the number of components for this stream, both proceeding.")
@@ -506,7 +463,7 @@ ErrHandler:
         error_pro(99)
     End Sub
 
-    Private Sub h_change_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub h_change_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h_change.Click
         On Error GoTo 100
 
         ' Adds the product of the two entry fields to the running total. Example: 50 and 2 add
@@ -528,7 +485,7 @@ ErrHandler:
         error_pro(99)
     End Sub
 
-    Private Sub Command2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Command2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command2.Click
         heat_total_rows = t_rows + 8
         general_print = 1
         gensave()

@@ -21,7 +21,7 @@ Partial Public Class MainForm
     Public WithEvents nstream As System.Windows.Forms.Label
     Friend WithEvents DataGridHeat As System.Windows.Forms.DataGridView
 
-    Private Sub Command1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Command1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
         ' Codes 1 to 1000 show a message and the three listed codes are skipped silently. Either
         ' way Resume Next carries on with the next reset step, so one failing line does not stop
         ' the rest of the reset.

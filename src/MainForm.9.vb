@@ -26,7 +26,7 @@ Partial Public Class MainForm
         Dim reacta As Double
         Dim reactb As Double
         Dim massa As Double
-        Dim check1 As Boolean
+        Dim check1 As Boolean = mmswap.Checked
         ' At most one quantity may be unknown. The product mass may not be unknown at the same
         ' time as either reactant mass.
         If ch1m.Text = "?" And ch3m.Text = "?" Then errordisplay("Error, Too many unknowns(?)") : Exit Sub
@@ -99,10 +99,10 @@ Partial Public Class MainForm
         ElseIf ch1m.Text = "?" Or ch2m.Text = "?" And ch3m.Text <> "?" Then
             ' Moles of product C from its mass, molecular weight and purity.
             _Label9_3.Text = Format(ch3m.Text / (1 * ch3mw.Text) * (ccon.Text / 100), strunit_set)
-            ' Dividing by the purity fraction raises the required amount for impure stock. For
-            ' example, 1 mol at 50% becomes 2 mol.
-            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text * 1 * cmol.Text) / (bcon.Text / 100), strunit_set)
-            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text * 1 * cmol.Text) / (acon.Text / 100), strunit_set)
+            ' b/c and a/c moles of B and A per mole of C. Dividing by the purity fraction raises the
+            ' required amount for impure stock. For example, 1 mol at 50% becomes 2 mol.
+            _Label8_5.Text = Format(_Label9_3.Text * (bmol.Text / (1 * cmol.Text)) / (bcon.Text / 100), strunit_set)
+            _Label7_2.Text = Format(_Label9_3.Text * (amol.Text / (1 * cmol.Text)) / (acon.Text / 100), strunit_set)
         End If
 
 
@@ -141,6 +141,14 @@ error_handle:
         ' Every runtime error in this handler ends here with code 99, including non-numeric input
         ' and division by zero.
         error_pro((99))
+    End Sub
+
+    ''' <summary>
+    ''' The boxes that take "?" for an unknown (dresults, calch) let it through; other keys are
+    ''' filtered as the numeric boxes are.
+    ''' </summary>
+    Private Sub ch1m_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ch1m.KeyPress, ch2m.KeyPress, ch3m.KeyPress, _stream_info_0.KeyPress, _stream_info_1.KeyPress, _stream_info_2.KeyPress, _stream_info_3.KeyPress, _stream_info_4.KeyPress, _stream_info_5.KeyPress
+        If e.KeyChar <> "?"c Then txtconvert_KeyPress(sender, e)
     End Sub
 
     Private Sub mol_save_Click_1(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mol_save.Click

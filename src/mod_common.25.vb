@@ -11,10 +11,10 @@ Partial Module mod_common
         T = New TextBox
         Try
             With MainForm.DefInstance
-                ' Nodes 20, 22, 27, 28 and 31 to 36 call calc_value once and leave the b_ans flags
+                ' Nodes 20, 22, 27, 28, 29 and 31 to 36 call calc_value once and leave the b_ans flags
                 ' as they were, while every other node runs the per-equation loop below.
                 Select Case i_parent_node
-                    Case 20, 22, 27, 28, 31, 32, 33, 34, 35, 36
+                    Case 20, 22, 27, 28, 29, 31, 32, 33, 34, 35, 36
                         MainForm.DefInstance.calc_value()
                     Case Else
                         For i = 1 To 11 '10 equ in 2 trapezoidal,9 in 1 trapezoidal
