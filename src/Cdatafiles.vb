@@ -280,7 +280,7 @@ Module Cdatafiles
                                         & "\DataGridFiles\Standard_Heats_Free_Energies_Formation.csv"
 
                         Case 15
-                            .lbFileDescription.Text = "Standard Heats,Free Energies of Formation,Absolute Entropies of Organic Compounds"
+                            .lbFileDescription.Text = "Standard Heats,Free Energies of Formation,Absolute Entropies of Elements and Inorganic Compounds"
 
                             sDataFilename = System.Windows.Forms.Application.StartupPath _
                                         & "\DataGridFiles\Standard_Heats_Free_Energies_Formation_Absolute_Entropies.csv"

@@ -224,6 +224,23 @@ Partial Public Class MainForm
 
     End Sub
 
+    ''' <summary>
+    ''' The chart in pb1 is moved by holding the left mouse button on it and moving the mouse
+    ''' (displayinstructions 4); pb1_down is where the button went down, in pb1's own coordinates.
+    ''' </summary>
+    Private pb1_down As Point
+
+    Private Sub pb1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles pb1.MouseDown
+        pb1_down = e.Location
+    End Sub
+
+    Private Sub pb1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles pb1.MouseMove
+        If e.Button = MouseButtons.Left Then
+            pb1.Left = pb1.Left + e.X - pb1_down.X
+            pb1.Top = pb1.Top + e.Y - pb1_down.Y
+        End If
+    End Sub
+
     Private Sub ChemicalDesignerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         mnuselect = "CHEMICAL &DESIGNER"
         mnuselect_previous = "CHEMICAL &DESIGNER"

@@ -957,8 +957,9 @@ errhandler:
                 Case 1 'loading images from ./image directory as mentioned in imfile
                     Try
                         ' imfile must start with a backslash. A failed load only writes the stack
-                        ' trace to the console and keeps the previous image.
-                        .pb1.Image = Image.FromFile(Application.StartupPath + "\image" + imfile)
+                        ' trace to the console and keeps the previous image. GDI+ opens the file
+                        ' itself, so the separators are made the system's own.
+                        .pb1.Image = Image.FromFile((Application.StartupPath + "\image" + imfile).Replace("\"c, IO.Path.DirectorySeparatorChar))
                     Catch err As Exception
                         Console.WriteLine(err.StackTrace)
                     End Try
