@@ -688,7 +688,7 @@ ErrHandl:
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         grddata.Rows.Add()
     End Sub
-    Private Sub tabprosim_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tabprosim_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tabprosim.Click
         If mDrawRect Then
             mDrawRect = False
         End If

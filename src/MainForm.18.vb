@@ -15,7 +15,7 @@ Partial Public Class MainForm
     Friend WithEvents colpervolume As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ToolStripTextBox1processtime As System.Windows.Forms.ToolStripTextBox
 
-    Private Sub grddata_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub grddata_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grddata.CellEndEdit
         Dim sDgv As String = sender.name
         Dim str_item_selected As String = ""
         Dim str_item_select As String = ""
@@ -281,7 +281,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Sub btnstartgo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Sub btnstartgo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnstartgo.Click
         Dim i As Integer = 0
         Dim str_msg As String = ""
         Dim b As New Integer

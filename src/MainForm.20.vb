@@ -441,25 +441,25 @@ NextSingleLine1:
         End Try
     End Sub
 
-    Public Sub btnsettingsgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnsettingsgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsettingsgo.Click
         processsettings.ShowDialog()
     End Sub
 
-    Private Sub LineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LineToolStripMenuItem.Click
         ' The cross cursor and the flag mark the drawing mode chosen from the menu.
         Me.Cursor = Cursors.Cross
         proddline = True
     End Sub
-    Private Sub SquareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SquareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SquareToolStripMenuItem.Click
         Me.Cursor = Cursors.Cross
         proddsquare = True
     End Sub
-    Private Sub CircleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CircleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CircleToolStripMenuItem.Click
         Me.Cursor = Cursors.Cross
         proddcircle = True
 
     End Sub
-    Public Sub ToolStripButton1printpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1printpreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1printpreview.Click
         ' The preview is landscape and captures the whole window, not only the client area.
         PrintForm1.PrinterSettings.DefaultPageSettings.Landscape = True
         PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPreview

@@ -135,7 +135,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub grddata_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+    Private Sub grddata_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles grddata.DataError
         Try
         Catch ex As Exception
             errordisplay("sender : " + sender.name.ToString() + "  error : " + ex.Message.ToString())
@@ -162,7 +162,7 @@ Partial Public Class MainForm
     ''' fields, then top, left, height and width. Graphics lines hold the stored entry. Text lines
     ''' hold name, text, font, top, left, ARGB colour, height and width.
     ''' </summary>
-    Public Sub ToolStripButton1savedesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1savedesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1savedesign.Click
         Dim objwriter As System.IO.StreamWriter
         Dim srtdatafiles As System.Windows.Forms.SaveFileDialog = New System.Windows.Forms.SaveFileDialog
         Dim arrgridsave As ArrayList
@@ -260,7 +260,7 @@ Partial Public Class MainForm
             errordisplay("Error in saving file : " + Ex.Message.ToString())
         End Try
     End Sub 'save a design
-    Public Sub ToolStripButton2OpenDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton2OpenDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2OpenDesign.Click
         Dim seldiag As System.Windows.Forms.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
         Dim streaminput As System.IO.Stream = Nothing
         Dim srtdata As System.IO.StreamReader
@@ -287,12 +287,15 @@ Partial Public Class MainForm
                             Select Case itemdata(0)
                                 Case "Item:"
                                     ' The row index is taken before Rows.Add. With only one row
-                                    ' present it is 0; otherwise it is the last displayed row.
+                                    ' present it is 0; otherwise it is the last visible row, the
+                                    ' new-row line that Rows.Add puts the row in place of. (The last
+                                    ' displayed row is another one once the grid has scrolled, and
+                                    ' Mono marks none displayed.)
                                     If grddata.Rows.Count = 1 Then
                                         rowindex = 0
                                         grddata.Rows.Add()
                                     Else
-                                        rowindex = grddata.Rows.GetLastRow(DataGridViewElementStates.Displayed)
+                                        rowindex = grddata.Rows.GetLastRow(DataGridViewElementStates.Visible)
                                         grddata.Rows.Add()
                                     End If
 
@@ -492,7 +495,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub grddata_UserDeletedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs)
+    Private Sub grddata_UserDeletedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles grddata.UserDeletedRow
 
         Dim sctlcoll As String = ""
         Dim icrtlvlcount As Integer = 0
@@ -587,7 +590,7 @@ Partial Public Class MainForm
             errordisplay("Error in deleting display : " + ex.Message.ToString())
         End Try
     End Sub
-    Public Sub ToolStripButton2cleareverything_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton2cleareverything_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2cleareverything.Click
         deletedisplay(True)
     End Sub
 
@@ -599,6 +602,61 @@ Partial Public Class MainForm
     Private m_highcombo2 As Integer
     Private m_lowcombo2 As Integer
 
+    ''' <summary>
+    ''' Puts one item on the Prosim canvas as a picture named name_number, the key the grid, the
+    ''' combo lists, the run and the design file use. A new item of kind sselected takes the next
+    ''' number of its kind. A loaded item comes as its saved name_number and keeps that number; its
+    ''' kind's counter moves past it, so later items do not take the same name.
+    ''' </summary>
     Public Sub createpiccontrol(ByRef picids As String, ByRef sitemnumber As String, ByVal sselected As String, ByVal bload As Boolean)
+        Dim Piccontrol As New PictureBox
+        Dim stemp() As String
+        Dim icounter As Integer
+        If bload Then
+            stemp = sselected.Split("_")
+            sselected = stemp(0)
+            sitemnumber = stemp(1)
+        End If
+        ' Val("") is 0, so a new item takes the counter plus one.
+        Select Case sselected.ToLower
+            Case "pump"
+                cltrpumpcounter = Math.Max(cltrpumpcounter + 1, Val(sitemnumber))
+                icounter = cltrpumpcounter
+            Case "vessel"
+                cltrvesselcounter = Math.Max(cltrvesselcounter + 1, Val(sitemnumber))
+                icounter = cltrvesselcounter
+            Case "flowmeter"
+                cltrflowmetercounter = Math.Max(cltrflowmetercounter + 1, Val(sitemnumber))
+                icounter = cltrflowmetercounter
+            Case "two way valve"
+                clt2waycounter = Math.Max(clt2waycounter + 1, Val(sitemnumber))
+                icounter = clt2waycounter
+            Case "three way valve"
+                cltr3waycounter = Math.Max(cltr3waycounter + 1, Val(sitemnumber))
+                icounter = cltr3waycounter
+        End Select
+        If Not bload Then sitemnumber = icounter.ToString
+        picids = sselected & "_" & sitemnumber
+
+        ' New items are set side by side; a loaded one is moved to its saved place by the caller.
+        Piccontrol.Name = picids
+        Piccontrol.Location = New System.Drawing.Point(100 * (arritems.Count + 1), 100)
+        ' Read through File, which takes the program's Windows paths here, as the designer does.
+        Piccontrol.Image = System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(Application.StartupPath & "\image\" & sselected.ToLower & ".gif")))
+        Piccontrol.SizeMode = PictureBoxSizeMode.StretchImage
+        Splitprosim.Panel2.Controls.Add(Piccontrol)
+
+        AddHandler Piccontrol.MouseDoubleClick, AddressOf showdatacrlt
+        AddHandler Piccontrol.MouseDown, AddressOf PictureBox1_MouseDown
+        AddHandler Piccontrol.DragEnter, AddressOf PictureBox2_DragEnter
+        AddHandler Piccontrol.DragDrop, AddressOf PictureBox2_DragDrop
+        AddHandler Piccontrol.MouseMove, AddressOf PictureBox1_MouseMove
+        AddHandler Piccontrol.MouseUp, AddressOf PictureBox1_MouseUp
+        AddHandler Piccontrol.MouseHover, AddressOf PictureBox1_Showtext
+        AddHandler Piccontrol.Paint, AddressOf Piccontrol_Paint
+        AddHandler Piccontrol.MouseLeave, AddressOf PicBox_MouseLeave
+        Piccontrol.AllowDrop = True
+        ' The combo lists of the grid offer the names in arritems.
+        arritems.Add(picids)
     End Sub
 End Class 'main form

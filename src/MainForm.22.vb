@@ -11,7 +11,7 @@ Partial Public Class MainForm
     Private icount As Byte
 
 
-    Private Sub DeleteToolStripMenuItemprosim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteToolStripMenuItemprosim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItemprosim.Click
         Dim arrdelete As New ArrayList
         Dim ctrlarr() As Control
         Dim objPaint As System.Windows.Forms.PaintEventArgs

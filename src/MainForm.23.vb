@@ -548,7 +548,7 @@ Partial Public Class MainForm
     '*****************End of chemical designer******
     '*************************************************
 #End Region
-    Private Sub Splitprosim_Panel2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Splitprosim_Panel2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Splitprosim.Panel2.Click
         Dim sItem, strctname As String
         Dim arrcntl() As Control
         Dim picControl As PictureBox
@@ -581,7 +581,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub Splitprosim_Panel2_DragDrop(ByVal sender As Object, _
-       ByVal e As System.Windows.Forms.DragEventArgs)
+       ByVal e As System.Windows.Forms.DragEventArgs) Handles Splitprosim.Panel2.DragDrop
         Dim paintEvent As PaintEventArgs
         Dim e1 As Object = Nothing
         Try

@@ -7,7 +7,7 @@ Partial Public Class MainForm
 
     Friend WithEvents ColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub Splitprosim_Panel2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Splitprosim_Panel2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Splitprosim.Panel2.MouseDown
         Dim paintargs As System.Windows.Forms.PaintEventArgs = Nothing
         Try
             Dim sdata As String = "1"
@@ -125,7 +125,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub Splitprosim_Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Splitprosim_Panel2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Splitprosim.Panel2.MouseMove
         Dim paintargs As System.Windows.Forms.PaintEventArgs = Nothing
         Try
             If proddline And profirstpoint = 1 Then
@@ -176,7 +176,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub Splitprosim_Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Splitprosim_Panel2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Splitprosim.Panel2.MouseUp
         Dim paintargs As System.Windows.Forms.PaintEventArgs = Nothing
         Try
             drawlines(sender, paintargs)
@@ -190,7 +190,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub Splitprosim_Panel2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Splitprosim_Panel2_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Splitprosim.Panel2.Paint
         Try
 
             ' Clears to white before stored shapes are redrawn over it.
@@ -204,7 +204,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Sub ToolStripButton1NewDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Sub ToolStripButton1NewDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1NewDesign.Click
         grddata.Rows.Add()
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class MainForm
         deletedisplay(False)
     End Sub
 
-    Private Sub SelectToolToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectToolToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectToolToolStripMenuItem.Click
         ' Toggles selection mode on each click of the menu item.
         If bselect = True Then
             bselect = False
@@ -221,7 +221,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ColorToolStripMenuItem_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) ' display available colours of the menu items
+    Private Sub ColorToolStripMenuItem_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ColorToolStripMenuItem.MouseHover ' display available colours of the menu items
         Dim myfile As System.IO.Stream = Nothing
         Dim rd As System.IO.StreamReader
         Dim sline As String = ""

@@ -78,7 +78,7 @@ Partial Public Class MainForm
         If strmenuname = "add new item" Then
             ToolStripButton1NewDesign_Click(sender, e)
         ElseIf strmenuname = "select tool" Then
-            SelectToolToolStripMenuItem1_Click(sender, e)
+            SelectToolToolStripMenuItem_Click_1(sender, e)
         ElseIf strmenuname = "delete" Then
             DeleteToolStripMenuItemprosim_Click(sender, e)
         ElseIf strmenuname = "line" Then

@@ -186,7 +186,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Public Sub ToolStripButton1print_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1print_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1print.Click
 
         ' Landscape is set on the default page settings before each print, so it applies to this
         ' job.
@@ -225,7 +225,7 @@ Partial Public Class MainForm
         PrintForm1.Print(Me, PrintForm.PrintOption.ClientAreaOnly)
 
     End Sub
-    Public Sub ToolStripButton1stop_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1stop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1stop.Click
         ' Only Tprosim is stopped here. No other state is reset by this handler.
         Tprosim.Stop()
     End Sub

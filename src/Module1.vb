@@ -22,7 +22,7 @@ Module Module1
     Public bstart As Boolean = False
     Public err_string_1 As String = ""
     Public elasped_time As Integer
-    Public setdivide As Integer
+    Public setdivide As Double
     Public start_time_minute As Integer
     Public setminute As Double
     Public sethour As Double

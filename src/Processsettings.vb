@@ -39,8 +39,10 @@ Public Class processsettings
 
  
     Private Sub processsettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Replaces the designer's default path with the one last stored.
+        ' Replaces the designer's default path with the one last stored, and ticks the box when
+        ' saving is on, so Apply keeps it on.
         lbdatafilesaveprosim.Text = My.Settings.prosimdatfilename.ToString
+        chksaveprosimdata.Checked = My.Settings.saveprosimfile
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnapplysetpro.Click

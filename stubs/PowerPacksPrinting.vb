@@ -39,7 +39,12 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             Dim area As System.Drawing.Rectangle = If(options = PrintOption.ClientAreaOnly OrElse options = PrintOption.CompatibleModeClientAreaOnly,
                 frm.ClientRectangle, New System.Drawing.Rectangle(0, 0, frm.Width, frm.Height))
             Dim whole As New System.Drawing.Bitmap(frm.Width, frm.Height)
-            frm.DrawToBitmap(whole, New System.Drawing.Rectangle(0, 0, frm.Width, frm.Height))
+            ' The window is copied from the screen, as the compatible modes do: Mono's DrawToBitmap
+            ' draws the form alone, without its controls. Only the part on the screen is copied.
+            Dim shown As System.Drawing.Rectangle = System.Drawing.Rectangle.Intersect(frm.Bounds, System.Windows.Forms.Screen.FromControl(frm).Bounds)
+            Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(whole)
+                g.CopyFromScreen(shown.Location, New System.Drawing.Point(shown.X - frm.Left, shown.Y - frm.Top), shown.Size)
+            End Using
             If area.Size = frm.ClientSize Then
                 Dim offset As System.Drawing.Point = frm.PointToScreen(System.Drawing.Point.Empty)
                 area.Offset(offset.X - frm.Left, offset.Y - frm.Top)
@@ -48,7 +53,9 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             Using doc As New System.Drawing.Printing.PrintDocument
                 doc.DocumentName = DocumentName
                 doc.PrinterSettings = m_settings
-                doc.DefaultPageSettings.Landscape = m_settings.DefaultPageSettings.Landscape
+                ' The page settings are handed over whole: Mono reads no page setting back while no
+                ' printer is installed, but still opens the preview.
+                doc.DefaultPageSettings = m_settings.DefaultPageSettings
                 AddHandler doc.PrintPage, AddressOf PrintPage
                 If PrintAction = System.Drawing.Printing.PrintAction.PrintToPreview Then
                     Using preview As New System.Windows.Forms.PrintPreviewDialog
