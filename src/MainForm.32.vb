@@ -447,7 +447,7 @@ Partial Public Class MainForm
             Clipboard.SetDataObject(clipdata)
             errordisplay("Data copied to clipboard")
         Catch ex As Exception
-            errordisplay("Data copied to clipboard")
+            errordisplay("Failed ! copy to clipboard")
         End Try
     End Sub
 

@@ -284,7 +284,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub aI_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles aI.MouseClick, aI.MouseHover
-        getperiodic_data(1, "aI", sender)
+        getperiodic_data(1, "al", sender)
     End Sub
 
     Private Sub am_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles am.MouseClick, am.MouseHover
@@ -463,8 +463,8 @@ Partial Public Class MainForm
         getperiodic_data(1, "lu", sender)
     End Sub
 
-    Private Sub li_Renamed_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles li.MouseClick, li.MouseHover
-        getperiodic_data(1, "li", sender)
+    Private Sub ca_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ca.MouseClick, ca.MouseHover
+        getperiodic_data(1, "ca", sender)
     End Sub
 
     Private Sub md_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles md.MouseClick, md.MouseHover
@@ -628,7 +628,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub tI_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles tI.MouseClick, tI.MouseHover
-        getperiodic_data(1, "te", sender)
+        getperiodic_data(1, "tl", sender)
     End Sub
 
     Private Sub ti1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ti1.MouseClick, ti1.MouseHover
