@@ -1,4 +1,13 @@
 Public Class NutritionTests
+    Implements IDisposable
+
+    ''' <summary>Each test ends back on the start tab, as the program starts.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.Tabunits
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Opens the Nutrition tab and picks a data set, switching away first if it is already picked.</summary>
     Private Shared Function OpenDataSet(ByVal index As Integer) As MainForm
         Dim main As MainForm = Program.Start()

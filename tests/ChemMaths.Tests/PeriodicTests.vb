@@ -1,6 +1,15 @@
 Imports System.Reflection
 
 Public Class PeriodicTests
+    Implements IDisposable
+
+    ''' <summary>Each test ends back on the start tab, as the program starts.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.Tabunits
+        Application.DoEvents()
+    End Sub
+
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     ''' <summary>Rests the pointer on an element label, as a user does, and returns its balloon text.</summary>
