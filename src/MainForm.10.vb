@@ -290,7 +290,7 @@ Partial Public Class MainForm
         displayinstructions(6, "")
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
 
         Dim strmainprog As String
         mnuselect = UCase("&help")
@@ -301,7 +301,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         mnuselect = UCase("o&Line help")
         Dim link As String
         link = "https://www.engsoft.example/helponline.aspx"
@@ -322,14 +322,14 @@ Partial Public Class MainForm
         unitsset_setup()
         displayinstructions(21, "")
     End Sub
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         mnuselect = "&HOME"
         Dim link As String
         link = "https://www.engsoft.example"
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         mnuselect = "&PRODUCTS"
 
         Dim link As String
@@ -337,14 +337,14 @@ Partial Public Class MainForm
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         mnuselect = "&SUPPORT"
         Dim link As String
         link = "https://www.engsoft.example/helponline.aspx"
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         mnuselect = "P&URCHASE"
         Dim link As String
         link = "https://www.engsoft.example/purpage.aspx"
@@ -553,7 +553,7 @@ Partial Public Class MainForm
         ' offered as a move.
         lstmusicplay.DoDragDrop(e.Item, DragDropEffects.Move)
     End Sub
-    Private Sub Treewebview_AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs)
+    Private Sub Treewebview_AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs) Handles Treewebview.AfterLabelEdit
         Try
             ' e.Label is Nothing when the edit is cancelled or the text is left unchanged. Or
             ' evaluates both sides, so Trim then throws, and the NullReferenceException catch
@@ -581,11 +581,11 @@ Partial Public Class MainForm
     Private Sub Treewebview_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
 
     End Sub
-    Public Sub Treewebview_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs)
+    Public Sub Treewebview_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles Treewebview.ItemDrag
         ' The drag is started through menuwebsearch, but the payload is the dragged web tree node.
         menuwebsearch.DoDragDrop(e.Item, DragDropEffects.Move)
     End Sub
-    Public Sub Treewebview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragEnter
         Try
             ' Dragged text is copied. Every other payload, including nodes from this tree, is
             ' offered as a move.
@@ -609,7 +609,7 @@ Partial Public Class MainForm
     ''' cursor. A text drop adds the text there, or as a new root when the cursor is over empty
     ''' space.
     ''' </summary>
-    Public Sub Treewebview_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragDrop
 
         Dim myFiles As ArrayList
         Dim myarray As New ArrayList

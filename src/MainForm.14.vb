@@ -13,7 +13,7 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
     Implements IWMPCdrom
 
-    Private Sub menuwebsearch_Keypress(sender As Object, e As KeyEventArgs)
+    Private Sub menuwebsearch_Keypress(sender As Object, e As KeyEventArgs) Handles menuwebsearch.KeyDown
         If ((e.KeyCode = Keys.Enter)) Then
             webfunctions(0)
         End If
@@ -49,7 +49,8 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "setwebvalues")
         End Try
     End Sub
-    Public Sub SaveIEFavourite(sdisplayname As String)
+    ' Writes the selected favourite as Internet shortcuts in sfolder, the folder frmiedialogfavs gives.
+    Public Sub SaveIEFavourite(sdisplayname As String, sfolder As String)
         Dim selectedNode As TreeNode = Treewebview.SelectedNode
         Dim suri As Uri = Nothing
         Dim sfilename As String = ""
@@ -66,7 +67,7 @@ Partial Public Class MainForm
                             ' Writes one .url file per child, named with the display name plus a
                             ' counter, such as name_0.url and name_1.url. An existing file of the
                             ' same name has its URL entry replaced.
-                            sfilename = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Favorites), sdisplayname & "_" & icounter.ToString() + ".url")
+                            sfilename = Path.Combine(sfolder, sdisplayname & "_" & icounter.ToString() + ".url")
                             Dim success As Int64 = WritePrivateProfileString("InternetShortcut", "URL", suri.ToString(), sfilename)
                             icounter = icounter + 1
                         Else
@@ -78,7 +79,7 @@ Partial Public Class MainForm
                 Else
                     If Uri.TryCreate(selectedNode.Text, UriKind.RelativeOrAbsolute, suri) Then
                         ' A leaf node gets a single file named only after the display name.
-                        sfilename = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Favorites), sdisplayname & ".url")
+                        sfilename = Path.Combine(sfolder, sdisplayname & ".url")
                         Dim success As Int64 = WritePrivateProfileString("InternetShortcut", "URL", suri.ToString(), sfilename)
                     Else
                         Throw New System.ArgumentException("Please provide a valid url")
@@ -89,7 +90,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "SaveIEFavourite")
         End Try
     End Sub
-    Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
         Dim selectedNode As TreeNode = Treewebview.SelectedNode
         Try
             ' Protects any node named Disk Drives, ignoring case, and any node whose full path
@@ -112,7 +113,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "DeleteToolStripMenuItem_Click")
         End Try
     End Sub
-    Private Sub ToolStripMenuItemWritetoiefavs_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItemWritetoiefavs_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemWritetoiefavs.Click
         frmiedialogfavs.ShowDialog()
     End Sub
     Public Sub ToolStripBtnswitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnswitch.Click, ToolStripMenuItemswwebmedia.Click
@@ -177,13 +178,13 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "ToolStripButton1_Click_1")
         End Try
     End Sub
-    Private Sub RefreshToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RefreshToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RefreshToolStripMenuItem.Click
         webfunctions(4)
     End Sub
-    Private Sub ForwardToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ForwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForwardToolStripMenuItem.Click
         webfunctions(1)
     End Sub
-    Private Sub BackToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackToolStripMenuItem.Click
         webfunctions(2)
     End Sub
     Private Sub LaunchInWebrowserToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaunchInWebrowserToolStripMenuItem.Click
@@ -490,7 +491,7 @@ Partial Public Class MainForm
             ToolStripPBvolume.Value = result
         End If
     End Sub
-    Private Sub WebBrowser1_StatusTextChanged(sender As Object, e As EventArgs)
+    Private Sub WebBrowser1_StatusTextChanged(sender As Object, e As EventArgs) Handles WebBrowser1.StatusTextChanged
         mnuencrptstatus.Text = WebBrowser1.StatusText
     End Sub
     Private Sub WebBrowser2_EncryptionLevelChanged(sender As Object, e As EventArgs) Handles WebBrowser2.EncryptionLevelChanged
@@ -628,28 +629,200 @@ Partial Public Class MainForm
     End Sub
 
 
-    ' Web commands: 0 loads the address box's URL, 1 forward, 2 back, 4 refresh, 19 media tab.
+    ' Web commands: 0 loads the address box's URL, 1 forward, 2 back, 3 stop, 4 refresh, 19 media tab.
     Public Sub webfunctions(ByVal icode As Integer)
+        Try
+            Select Case icode
+                Case 0
+                    currentbrowser().Navigate(menuwebsearch.Text)
+                Case 1
+                    currentbrowser().GoForward()
+                Case 2
+                    currentbrowser().GoBack()
+                Case 3
+                    currentbrowser().Stop()
+                Case 4
+                    currentbrowser().Refresh()
+                Case 19
+                    ' The media tab's browser takes the web options.
+                    setwebvalues(WebBrowser2)
+            End Select
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "webfunctions")
+        End Try
     End Sub
 
+    ''' <summary>
+    ''' The browser the web commands act on: the media pane's on the Media tab, the one of a tab
+    ''' opened by optennewtab (named "WebBrowser1" plus the tab's TabIndex), else the Web tab's.
+    ''' </summary>
+    Private Function currentbrowser() As WebBrowser
+        If tabmain.SelectedTab Is tabmediaweb Then Return WebBrowser2
+        Dim found() As Control = tabmain.SelectedTab.Controls.Find("WebBrowser1" & tabmain.SelectedTab.TabIndex.ToString, False)
+        If found.Length = 1 Then Return CType(found(0), WebBrowser)
+        Return WebBrowser1
+    End Function
+
+    ''' <summary>
+    ''' Opens surl in a new tab at the end of tabmain, whose text ends with " x" so that a click
+    ''' there closes it (tabmain_MouseUp), and selects it.
+    ''' </summary>
     Public Sub optennewtab(ByVal surl As String)
+        Try
+            Dim newtab As New TabPage("Web Page x")
+            Dim browser As New WebBrowser
+            newtab.TabIndex = tabmain.TabPages.Count
+            browser.Name = "WebBrowser1" & newtab.TabIndex.ToString
+            browser.Dock = DockStyle.Fill
+            setwebvalues(browser)
+            AddHandler browser.ProgressChanged, AddressOf Webbrowser_Progchages
+            AddHandler browser.StatusTextChanged, AddressOf Webbrowser_Statchanges
+            AddHandler browser.EncryptionLevelChanged, AddressOf Webbrowser_Encrchanges
+            newtab.Controls.Add(browser)
+            tabmain.TabPages.Add(newtab)
+            tabmain.SelectedTab = newtab
+            browser.Navigate(surl)
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "optennewtab")
+        End Try
     End Sub
 
-    Public Sub ToolStripMenuItem10_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub ToolStripMenuItem10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem10.Click
+        webfunctions(2)
     End Sub
 
-    Public Sub webmenugoforward_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub webmenugoforward_Click(ByVal sender As Object, ByVal e As EventArgs) Handles webmenugoforward.Click
+        webfunctions(1)
     End Sub
 
-    Public Sub menuwebrefresh_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub menuwebrefresh_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuwebrefresh.Click
+        webfunctions(4)
     End Sub
 
-    Public Sub menuwebstop_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub menuwebstop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuwebstop.Click
+        webfunctions(3)
     End Sub
 
-    Public Sub menuwebgo_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub menuwebgo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles menuwebgo.Click
+        webfunctions(0)
     End Sub
 
-    Public Sub WebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Public Sub WebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WebPageToolStripMenuItem.Click
+        optennewtab(genfunctions.strhome)
+    End Sub
+
+    Private Sub OpenInNewTabToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenInNewTabToolStripMenuItem.Click
+        Try
+            optennewtab(currentbrowser().Url.ToString())
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "OpenInNewTabToolStripMenuItem_Click")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds the current page's address to the web favourites and saves the tree.
+    ''' </summary>
+    Private Sub AddCurrentWebPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddCurrentWebPageToolStripMenuItem.Click, AddToFavsToolStripMenuItem.Click
+        Try
+            Dim surl As String = currentbrowser().Url.ToString()
+            webfavsroot().Nodes.Add(surl, surl)
+            genfunctions.GetAllNodes_savefile(Treewebview)
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "AddCurrentWebPageToolStripMenuItem_Click")
+        End Try
+    End Sub
+
+    ' New favourites go under the selected root, the root of the selected node, or the first root;
+    ' the tree is read first if the Web tab was not visited yet.
+    Private Function webfavsroot() As TreeNode
+        If Treewebview.Nodes.Count = 0 Then genfunctions.Webfilltreenetwork()
+        Dim root As TreeNode = Treewebview.SelectedNode
+        If root Is Nothing Then root = Treewebview.Nodes(0)
+        If root.Level > 0 Then root = root.Parent
+        Return root
+    End Function
+
+    Private Sub CreateNewMainEntryToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CreateNewMainEntryToolStripMenuItem.Click
+        Treewebview.Nodes.Add("Web", "NewUserSection")
+        genfunctions.GetAllNodes_savefile(Treewebview)
+    End Sub
+
+    Private Sub ToolStripMenuItemopenctab_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemopenctab.Click
+        If IsNothing(Treewebview.SelectedNode) Then Exit Sub
+        menuwebsearch.Text = Treewebview.SelectedNode.Text
+        webfunctions(0)
+    End Sub
+
+    Private Sub ToolStripMenuItemOpenNewtab_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemOpenNewtab.Click
+        If IsNothing(Treewebview.SelectedNode) Then Exit Sub
+        optennewtab(Treewebview.SelectedNode.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the addresses of the Internet shortcuts (.url files) the user picks to the web
+    ''' favourites and saves the tree.
+    ''' </summary>
+    Private Sub ToolStripMenuItemiefavs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItemiefavs.Click
+        Try
+            Using dialog As New OpenFileDialog With {.Title = "Select Internet shortcuts to add", .Filter = "Internet shortcuts (*.url)|*.url", .Multiselect = True, .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Favorites)}
+                If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Dim root As TreeNode = webfavsroot()
+                    For Each sfile As String In dialog.FileNames
+                        For Each sline As String In File.ReadAllLines(sfile)
+                            If sline.StartsWith("URL=") Then root.Nodes.Add(sline.Substring(4), sline.Substring(4))
+                        Next
+                    Next
+                    genfunctions.GetAllNodes_savefile(Treewebview)
+                End If
+            End Using
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "ToolStripMenuItemiefavs_Click")
+        End Try
+    End Sub
+
+    ' The page menu's print, save and edit items act on the current browser's page.
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintToolStripMenuItem.Click, PrintPreviewToolStripMenuItem.Click, mnuprintdialog.Click, SaveAsToolStripMenuItem.Click, mnucopyweb.Click, mnucutweb.Click, mnupasteweb.Click
+        Try
+            With currentbrowser()
+                If sender Is PrintToolStripMenuItem Then
+                    .Print()
+                ElseIf sender Is PrintPreviewToolStripMenuItem Then
+                    .ShowPrintPreviewDialog()
+                ElseIf sender Is mnuprintdialog Then
+                    .ShowPrintDialog()
+                ElseIf sender Is SaveAsToolStripMenuItem Then
+                    .ShowSaveAsDialog()
+                Else
+                    ' The Edit item's text is the command: Copy, Paste or Cut.
+                    .Document.ExecCommand(CType(sender, ToolStripItem).Text, False, Nothing)
+                End If
+            End With
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "PrintToolStripMenuItem_Click")
+        End Try
+    End Sub
+
+    ' CachePage: use the cached page, get the page again, or get it again only if it expired.
+    Private Sub mnuUseCachePage_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuUseCachePage.Click, mnuRegainPageAgain.Click, mnuRegainIfExpired.Click
+        Try
+            If sender Is mnuUseCachePage Then
+                currentbrowser().Refresh(WebBrowserRefreshOption.Normal)
+            ElseIf sender Is mnuRegainPageAgain Then
+                currentbrowser().Refresh(WebBrowserRefreshOption.Completely)
+            Else
+                currentbrowser().Refresh(WebBrowserRefreshOption.IfExpired)
+            End If
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "mnuUseCachePage_Click")
+        End Try
+    End Sub
+
+    Private Sub ViewSourceToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ViewSourceToolStripMenuItem.Click
+        Try
+            frmviewsource.txtrichbox.Text = currentbrowser().DocumentText
+            frmviewsource.Show()
+        Catch ex As Exception
+            genfunctions.programissue(ex.Message.ToString(), "ViewSourceToolStripMenuItem_Click")
+        End Try
     End Sub
 End Class

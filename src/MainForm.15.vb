@@ -339,7 +339,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub HelpFilesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub HelpFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpFilesToolStripMenuItem.Click
         optennewtab("https://helpdesk.example/helponline.aspx")
     End Sub
     'move list of files to burnview list
@@ -522,7 +522,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString, "AddSubItemToolStripMenuItem_Click")
         End Try
     End Sub
-    Private Sub AddSubNodeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AddSubNodeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddSubNodeToolStripMenuItem.Click
         Try
             If Not IsNothing(Treewebview.SelectedNode) Then
 
@@ -541,7 +541,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Sub ToolStripMenuhome_Click(sender As Object, e As EventArgs)
+    Sub ToolStripMenuhome_Click(sender As Object, e As EventArgs) Handles ToolStripMenuhome.Click
 
         Try
             menuwebsearch.Text = genfunctions.strhome
@@ -690,10 +690,10 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub SymbolsUsedToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SymbolsUsedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SymbolsUsedToolStripMenuItem.Click
         frmDisplayhelp.Show()
     End Sub
-    Private Sub Treewebview_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Treewebview_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Treewebview.DoubleClick
         Dim str1 As String
         Dim strdir As String
         Dim url As Uri
