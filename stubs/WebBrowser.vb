@@ -107,8 +107,9 @@ Namespace Global.System.Windows.Forms
             SetStatus("")
         End Sub
 
-        ''' <summary>Reloads the page shown, reading a local page from disk again.</summary>
-        Public Overrides Sub Refresh()
+        ''' <summary>Reloads the page shown, reading a local page from disk again. (It shadows
+        ''' Control.Refresh, which the framework itself calls to repaint.)</summary>
+        Public Shadows Sub Refresh()
             If current Is Nothing Then Return
             pageText = ReadPage(current)
             OnProgressChanged(New WebBrowserProgressChangedEventArgs(100, 100))
@@ -117,8 +118,13 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         ''' <summary>There is no cache here, so each option reloads alike.</summary>
-        Public Overloads Sub Refresh(ByVal opt As WebBrowserRefreshOption)
+        Public Shadows Sub Refresh(ByVal opt As WebBrowserRefreshOption)
             Refresh()
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then loader.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         Private Sub StartLoad(ByVal url As Uri, ByVal index As Integer)

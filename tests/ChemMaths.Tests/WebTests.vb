@@ -92,6 +92,10 @@ Public Class WebTests
         Program.AnswerFile(saved)
         main.SaveAsToolStripMenuItem.PerformClick()
         Assert.Equal(New Uri(one).ToString(), File.ReadAllText(saved))
+        ' Getting the page again reads it anew.
+        File.WriteAllText(one, "<p>Toluene</p>")
+        main.mnuRegainPageAgain.PerformClick()
+        Assert.Equal("<p>Toluene</p>", main.WebBrowser1.DocumentText)
         main.OpenInNewTabToolStripMenuItem.PerformClick()
         Settle()
         Dim tab As TabPage = main.tabmain.SelectedTab
@@ -144,6 +148,54 @@ Public Class WebTests
             main.ToolStripMenuItemWritetoiefavs.PerformClick()
             Assert.Equal({"[InternetShortcut]", "URL=" & url}, File.ReadAllLines(Path.Combine(folder, "one.url")))
         Finally
+            File.WriteAllText(treefile, kept)
+            main.Treewebview.Nodes.Clear()
+            main.tabmain.SelectedTab = main.Tabunits
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FavouritesTreeAddsSubNodesOpensAndDeletes()
+        Dim main As MainForm = Program.Start()
+        Dim treefile As String = Path.Combine(Application.StartupPath, "avfiles", "webtreeuser.txt")
+        Dim kept As String = File.ReadAllText(treefile)
+        Dim webclick As Integer = iwebdbclk
+        Try
+            main.tabmain.SelectedTab = main.TabWebPage
+            Dim tree As TreeView = main.Treewebview
+            Dim root As TreeNode = tree.Nodes(0)
+            tree.SelectedNode = root
+            main.AddSubNodeToolStripMenuItem.PerformClick()
+            Dim child As TreeNode = root.LastNode
+            Assert.Equal("New Sub Node", child.Text)
+            Assert.Contains("ctextnode:New Sub Node", File.ReadAllText(treefile))
+            ' Only one level of sub nodes.
+            tree.SelectedNode = child
+            main.AddSubNodeToolStripMenuItem.PerformClick()
+            Assert.Equal(0, child.Nodes.Count)
+            Assert.Equal("Only 1 Sub level can exist !", main.toolerror.Text)
+            ' A double-click opens the favourite only when the option is set.
+            Dim one As String = Page("<p>one</p>")
+            child.Text = one
+            iwebdbclk = 0
+            GetType(Control).GetMethod("OnDoubleClick", flags).Invoke(tree, {EventArgs.Empty})
+            Settle()
+            Assert.NotEqual(New Uri(one), main.WebBrowser1.Url)
+            iwebdbclk = 1
+            GetType(Control).GetMethod("OnDoubleClick", flags).Invoke(tree, {EventArgs.Empty})
+            Settle()
+            Assert.Equal(New Uri(one), main.WebBrowser1.Url)
+            ' Delete asks first: No keeps the node, Yes removes it from the tree and the file.
+            Program.MessageAnswer = DialogResult.No
+            main.DeleteToolStripMenuItem.PerformClick()
+            Assert.Same(root, child.Parent)
+            Program.MessageAnswer = DialogResult.Yes
+            main.DeleteToolStripMenuItem.PerformClick()
+            Assert.Null(child.Parent)
+            Assert.DoesNotContain("ctextnode:New Sub Node", File.ReadAllText(treefile))
+        Finally
+            Program.MessageAnswer = DialogResult.OK
+            iwebdbclk = webclick
             File.WriteAllText(treefile, kept)
             main.Treewebview.Nodes.Clear()
             main.tabmain.SelectedTab = main.Tabunits
