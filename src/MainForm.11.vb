@@ -70,7 +70,7 @@ Partial Public Class MainForm
                             If tnodes.Length = 0 Then
                                 ' The last path segment becomes the display text and the full path
                                 ' the key. For example, "C:\Music\Rock" shows as "Rock".
-                                Dim allfolders() As String = tpath.Split("\")
+                                Dim allfolders() As String = tpath.Split("\/".ToCharArray)
                                 If allfolders.Length > 0 Then
                                     name = allfolders(allfolders.Length - 1)
                                     surname = tpath
@@ -99,7 +99,7 @@ Partial Public Class MainForm
                         End If
                         itemreplaced = itemreplaced.Replace("MYPC", "")
                         For Each tpath As String In System.IO.Directory.GetFiles(itemreplaced)
-                            Dim allfiles() As String = tpath.Split("\")
+                            Dim allfiles() As String = tpath.Split("\/".ToCharArray)
                             If allfiles.Length > 0 Then
                                 surname = allfiles(allfiles.Length - 1)
                                 result = tpath
@@ -218,7 +218,7 @@ Partial Public Class MainForm
                         For Each tpath As String In System.IO.Directory.GetDirectories(itemreplaced)
                             tnodes = e.Node.Nodes.Find(tpath, False)
                             If tnodes.Length = 0 Then
-                                Dim allfolders() As String = tpath.Split("\")
+                                Dim allfolders() As String = tpath.Split("\/".ToCharArray)
                                 If allfolders.Length > 0 Then
                                     name = allfolders(allfolders.Length - 1)
                                     surname = tpath
@@ -250,7 +250,7 @@ Partial Public Class MainForm
                         End If
                         itemreplaced = itemreplaced.Replace("MYPC", "")
                         For Each tpath As String In System.IO.Directory.GetFiles(itemreplaced)
-                            allfiles = tpath.Split("\")
+                            allfiles = tpath.Split("\/".ToCharArray)
                             If allfiles.Length > 0 Then
                                 surname = allfiles(allfiles.Length - 1)
                                 result = tpath
@@ -261,11 +261,11 @@ Partial Public Class MainForm
 
                             filename = surname.LastIndexOf(".")
                             ext = surname.Substring(filename + 1, surname.Length - (filename + 1))
-                            ' A file is listed only if its extension matches an entry in
-                            ' arrextensions. Exit For keeps a file from being added once for each
-                            ' match.
+                            ' A file is listed only if its extension with the enabled flag "1"
+                            ' matches an entry in arrextensions ("mp3" matches "mp31"). Exit For
+                            ' keeps a file from being added once for each match.
                             For j = 0 To arrextensions.Length - 1
-                                If ext = arrextensions(j) Then
+                                If ext & "1" = arrextensions(j) Then
                                     tnode1 = e.Node.Nodes.Add(result, surname)
                                     tnode1.Tag = tnode1.Checked
                                     tnode1.ImageIndex = 1
@@ -481,7 +481,7 @@ Partial Public Class MainForm
             programissue(ex.Message.ToString, "lstmusicplay_DoubleClick")
         End Try
     End Sub
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim playarray As New ArrayList
         Dim lwitem As ListViewItem
         Dim file As String = ""
@@ -503,7 +503,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub PlaySelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PlaySelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlaySelectedToolStripMenuItem.Click
         Dim j As Integer
         Dim file As String = ""
         Dim fold As String = ""
@@ -539,7 +539,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub cmdmlists_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdmlists_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdmlists.SelectedIndexChanged
 
         Try
             With cmdmlists
@@ -556,7 +556,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToolStripMenuItem6_Hoover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem6_Hoover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.MouseHover
         Dim menulist As New ToolStripMenuItem
         Dim tlistmuslist As String
         Dim j As Integer
@@ -601,7 +601,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Hoover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Hoover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.MouseHover
         Dim menulist As New ToolStripMenuItem
         Dim tlistmuslist As String
         Dim j As Integer
@@ -645,7 +645,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         Try
             frmplaylistname.ShowDialog()
         Catch ex As Exception
@@ -656,7 +656,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Music listview play"
-    Private Sub FromPlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FromPlayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromPlayToolStripMenuItem.Click
         Dim j As Integer
         Dim file As String = ""
         Dim fold As String = ""
@@ -680,7 +680,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub FromMusicListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FromMusicListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FromMusicListToolStripMenuItem.Click
         Dim j As Integer
         Dim file As String = ""
         Dim fold As String = ""

@@ -117,7 +117,7 @@ Partial Public Class MainForm
     ''' Runs only while started from the play-state handler, which is in states 1 to 5. States 8 and
     ''' 9 stop it.
     ''' </summary>
-    Private Sub timmusic_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub timmusic_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timmusic.Tick
         '* This timer is used to refresh the label status and info
         '*  Then when play status is 3 (playing pause if 2) then Constantlt refresh info 
         '* Then record what is playing
@@ -128,7 +128,7 @@ Partial Public Class MainForm
     ''' Zoom is offered only while state 3, playing, is current. The click handler checks the same
     ''' state again.
     ''' </summary>
-    Private Sub mnumediaplayer_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub mnumediaplayer_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mnumediaplayer.Opening
         Dim pstate As Integer
         pstate = AxWindowsMediaPlayer1.playState
 
@@ -236,7 +236,7 @@ Partial Public Class MainForm
 
 #Region "Music list"
 
-    Private Sub YesClearToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripbtnclearmusiclist.Click
+    Private Sub YesClearToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripbtnclearmusiclist.Click, YesClearToolStripMenuItem.Click
         Dim reply As Integer = Nothing
 
         Try
@@ -266,7 +266,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub statsStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub statsStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statsStripMenuItem11.Click, ToolStripMenuItem8.Click
         frminfo.ShowDialog()
     End Sub
 
@@ -335,7 +335,7 @@ Partial Public Class MainForm
 #Region "Network treeview"
 
 
-    Private Sub RefreshViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshViewToolStripMenuItem.Click
+    Private Sub RefreshViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshViewToolStripMenuItem.Click, ToolStripBtnrefreshview.Click
 
         Try
 
@@ -470,13 +470,13 @@ Partial Public Class MainForm
 
 #End Region
 
-    Public Sub ToolStripMenuItem9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripmnusettings.Click
+    Public Sub ToolStripMenuItem9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripmnusettings.Click, ToolStripMenuItem9.Click
 
         frmsettings.ShowDialog()
 
     End Sub
 
-    Private Sub timermenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub timermenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timermenu.Tick
         panvidcontrols.Hide()
 
     End Sub
@@ -518,7 +518,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ZoomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZoomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZoomToolStripMenuItem.Click
 
         Try
 

@@ -225,11 +225,12 @@ Partial Public Class MainForm
                             Dim dotpos As Integer = filename.LastIndexOf(".")
                             fileext = filename.Substring(dotpos + 1, filename.Length - (dotpos + 1))
 
-                            ' The extension must equal an arrextensions entry exactly, and the
-                            ' comparison is case-sensitive. Exit For stops after the first match,
-                            ' so each file gets one node.
+                            ' The extension with the enabled flag "1" must equal an arrextensions
+                            ' entry exactly ("mp3" matches "mp31"), and the comparison is
+                            ' case-sensitive. Exit For stops after the first match, so each file
+                            ' gets one node.
                             For nx = 0 To arrextensions.Length - 1
-                                If fileext = arrextensions(nx) Then
+                                If fileext & "1" = arrextensions(nx) Then
                                     _nodeel = e.Node.Nodes.Add(filenamewithpath, filename)
 
                                     _nodeel.Tag = _nodeel.Checked

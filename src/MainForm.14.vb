@@ -115,7 +115,7 @@ Partial Public Class MainForm
     Private Sub ToolStripMenuItemWritetoiefavs_Click(sender As Object, e As EventArgs)
         frmiedialogfavs.ShowDialog()
     End Sub
-    Public Sub ToolStripBtnswitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnswitch.Click, ToolStripMenuItemswwebmedia.Click
+    Public Sub ToolStripBtnswitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripBtnswitch.Click, ToolStripMenuItemswwebmedia.Click, ToolStripMnuItemswitchwebmedia.Click
         Try
             ' Keeps exactly one of the browser and the player visible.
             If (WebBrowser2.Visible) Then
@@ -208,7 +208,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "LaunchInWebrowserToolStripMenuItem_Click")
         End Try
     End Sub
-    Public Sub ToolStripavstop_Click(sender As Object, e As EventArgs) Handles ToolStripavstop.Click
+    Public Sub ToolStripavstop_Click(sender As Object, e As EventArgs) Handles ToolStripavstop.Click, StopToolStripMenuItem.Click
         Try
             Select Case AxWindowsMediaPlayer1.playState
                 ' Stop acts only on active states. The play button is reset to image 86 and green,
@@ -221,7 +221,7 @@ Partial Public Class MainForm
         Catch ex As Exception
         End Try
     End Sub
-    Public Sub ToolStripavplay_Click(sender As Object, e As EventArgs) Handles ToolStripavplay.Click
+    Public Sub ToolStripavplay_Click(sender As Object, e As EventArgs) Handles ToolStripavplay.Click, PlayToolStripMenuItem1.Click
         Dim ww As IWMPControls3 = AxWindowsMediaPlayer1.Ctlcontrols
         Try
             With AxWindowsMediaPlayer1
@@ -266,7 +266,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "ToolStripavplay_Click")
         End Try
     End Sub
-    Private Sub ToolStripavrr_Click(sender As Object, e As EventArgs) Handles ToolStripavrr.Click
+    Private Sub ToolStripavrr_Click(sender As Object, e As EventArgs) Handles ToolStripavrr.Click, frevStripMenuItem7.Click
         Dim ww As IWMPControls3 = AxWindowsMediaPlayer1.Ctlcontrols
         Try
             With AxWindowsMediaPlayer1
@@ -308,7 +308,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavr_Click(sender As Object, e As EventArgs) Handles ToolStripavr.Click
+    Private Sub ToolStripavr_Click(sender As Object, e As EventArgs) Handles ToolStripavr.Click, prevStripMenuItem7.Click
         Dim ww As IWMPControls3 = AxWindowsMediaPlayer1.Ctlcontrols
         Try
             With AxWindowsMediaPlayer1
@@ -325,7 +325,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavf_Click(sender As Object, e As EventArgs) Handles ToolStripavf.Click
+    Private Sub ToolStripavf_Click(sender As Object, e As EventArgs) Handles ToolStripavf.Click, nextStripMenuItem7.Click
         Dim ww As IWMPControls3 = AxWindowsMediaPlayer1.Ctlcontrols
         Try
             With AxWindowsMediaPlayer1
@@ -341,7 +341,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavff_Click(sender As Object, e As EventArgs) Handles ToolStripavff.Click
+    Private Sub ToolStripavff_Click(sender As Object, e As EventArgs) Handles ToolStripavff.Click, forwStripMenuItem7.Click
         Dim ww As IWMPControls3 = AxWindowsMediaPlayer1.Ctlcontrols
         Try
             With AxWindowsMediaPlayer1
@@ -375,7 +375,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString(), "ToolStripavff_Click")
         End Try
     End Sub
-    Private Sub ToolStripavrandom_Click(sender As Object, e As EventArgs) Handles ToolStripavrandom.Click
+    Private Sub ToolStripavrandom_Click(sender As Object, e As EventArgs) Handles ToolStripavrandom.Click, randStripMenuItem7.Click
         Dim settings As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' The button colour is the only record of the shuffle mode here. Any other code that
@@ -392,7 +392,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavcplay_Click(sender As Object, e As EventArgs) Handles ToolStripavcplay.Click
+    Private Sub ToolStripavcplay_Click(sender As Object, e As EventArgs) Handles ToolStripavcplay.Click, cplayStripMenuItem7.Click
         Dim settings As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' The loop mode is tracked the same way, by the Cyan back colour.
@@ -408,7 +408,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStriparwind_Click(sender As Object, e As EventArgs) Handles ToolStriparwind.Click
+    Private Sub ToolStriparwind_Click(sender As Object, e As EventArgs) Handles ToolStriparwind.Click, rwindStripMenuItem7.Click
         Dim settings As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
 
@@ -425,7 +425,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ToolStripavmute_Click(sender As Object, e As EventArgs) Handles ToolStripavmute.Click
+    Private Sub ToolStripavmute_Click(sender As Object, e As EventArgs) Handles ToolStripavmute.Click, ToolStripMenuItem7.Click
         Dim settings As IWMPSettings = AxWindowsMediaPlayer1.settings
         Try
             ' Image index 11 is the muted marker. The toggle reads the button image, not

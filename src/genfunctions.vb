@@ -109,6 +109,8 @@ Module genfunctions
             With MainForm.DefInstance
                 .menupbar.Value = 5
                 numDrives = .AxWindowsMediaPlayer1.cdromCollection.count  ' Gets the number of CD/DVD drives in the system.
+                ' The player answered, so it is installed.
+                bmediaplayer = True
                 .toolstripav.ImageList = .ImageList2
 
                 .WebBrowser2.Dock = System.Windows.Forms.DockStyle.Fill
@@ -140,7 +142,9 @@ Module genfunctions
                 arrcddrives = getdrives(True)
                 cbmburn = .ToolStripcmdburncd
                 ' Index 0 of the burn combo is "[Select]", so drive names start at index 1. The
-                ' CD-ROM combo has no such entry, and its index 0 is the first drive.
+                ' CD-ROM combo has no such entry, and its index 0 is the first drive. Both are
+                ' filled afresh on each visit.
+                cbmburn.Items.Clear()
                 cbmburn.Items.Add("[Select]")
                 For Each smstr As String In arrcddrives
                     cbmburn.Items.Add(smstr)
@@ -148,10 +152,12 @@ Module genfunctions
                 .menupbar.Value = 40
                 cbmburn.SelectedIndex = 0
                 cmbcdrom = .ToolStripcmdcdrom
+                cmbcdrom.Items.Clear()
                 For Each smstr As String In arrcddrives
                     cmbcdrom.Items.Add(smstr)
                 Next
-                cmbcdrom.SelectedIndex = 0
+                ' With no CD drive the combo stays empty and unselected.
+                If cmbcdrom.Items.Count > 0 Then cmbcdrom.SelectedIndex = 0
 
 
                 .menupbar.Value = 60
@@ -194,6 +200,7 @@ Module genfunctions
 
                 'always get all playlist names
                 cmbsbasewebpages = .cmdmlists
+                cmbsbasewebpages.Items.Clear()
                 If bmediaplayer Then
                     arrmuslist = Getplaymusiclist()
 
@@ -616,10 +623,10 @@ Module genfunctions
                         arrret.Add(arrreturn.Item(0))
                     End If
                 Else
-                    ' Plain paths split at the last backslash, so "C:\Music\a.mp3" gives ("a.mp3",
-                    ' "C:\Music").
-                    arrret.Add(filenameandpath.Substring(filenameandpath.LastIndexOf("\") + 1))
-                    arrret.Add(filenameandpath.Substring(0, filenameandpath.LastIndexOf("\")))
+                    ' Plain paths split at the last backslash (or slash, as this system writes them),
+                    ' so "C:\Music\a.mp3" gives ("a.mp3", "C:\Music").
+                    arrret.Add(filenameandpath.Substring(filenameandpath.LastIndexOfAny("\/".ToCharArray) + 1))
+                    arrret.Add(filenameandpath.Substring(0, filenameandpath.LastIndexOfAny("\/".ToCharArray)))
                 End If
 
             End If
@@ -649,8 +656,7 @@ Module genfunctions
 
         ' Shell.Application is created late-bound from its ProgID. NameSpace(0) is replaced by
         ' each file's folder before use.
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1359,7 +1365,7 @@ Module genfunctions
                     sfile = arrquery.Item(1)
                 End If
             Else
-                sfile = filenameandpath.Substring(filenameandpath.LastIndexOf("\") + 1)
+                sfile = filenameandpath.Substring(filenameandpath.LastIndexOfAny("\/".ToCharArray) + 1)
 
             End If
             sreturn = sfile
@@ -1430,8 +1436,8 @@ Module genfunctions
         Dim dnewval As Double = 0
 
         Try
-            ' Input runs 0 to 20 and maps to player volume 0 to 100, so 10 gives 50.
-            MainForm.DefInstance.AxWindowsMediaPlayer1.settings.volume = CInt((dprogbarper / 20) * 100)
+            ' Input is the volume bar's 0 to 100 and maps to player volume 0 to 100, so 50 gives 50.
+            MainForm.DefInstance.AxWindowsMediaPlayer1.settings.volume = CInt((dprogbarper / 100) * 100)
         Catch ex As Exception
             programissue(ex.Message.ToString, "Set_play_volume")
         End Try
@@ -1511,8 +1517,7 @@ Module genfunctions
         Dim tspan As TimeSpan
         Dim svalue As String
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1571,8 +1576,7 @@ Module genfunctions
         Dim tspan As TimeSpan
         Dim svalue As String
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1647,8 +1651,7 @@ Module genfunctions
         Dim stotaltime As String = "00:00:00"
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1845,8 +1848,7 @@ Module genfunctions
         Dim gpaths As New ArrayList
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1910,8 +1912,7 @@ Module genfunctions
         Dim gpaths As New ArrayList
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try

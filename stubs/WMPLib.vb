@@ -1,6 +1,8 @@
 ' Stand-in for the Windows Media Player control (COM WMPLib and its ActiveX wrapper AxWMPLib), which
 ' this machine does not have. It plays nothing aloud but keeps a player's state: the open media and
-' playlist, the play state (raising PlayStateChange), position, settings and modes. Named playlists
+' playlist, the play state (raising PlayStateChange), the position running with the clock up to the
+' item's length (read from WAVE files; other media have no known length and never end), settings
+' and modes. Named playlists
 ' last between runs in a text file under the user's application-data folder. A CD drive exists only
 ' when CHEMMATHS_CD_FOLDER names a folder standing for its disc; ripping and burning only change state.
 Imports System.Collections.Generic
@@ -166,13 +168,14 @@ Namespace Global.WMPLib
         End Sub
     End Class
 
-    ''' <summary>One media item: its source, a name, a duration (0 unless known) and attributes.</summary>
+    ''' <summary>One media item: its source, a name, a duration (read from a WAVE file, else 0 until set) and attributes.</summary>
     Public Class WMPMedia
         Inherits WMPAttributes
         Implements IWMPMedia
 
         Private Shared ReadOnly fixedNames() As String = {"SourceURL", "Title", "Duration"}
-        Private length As Double
+        ' Seconds; below 0 until read from LocalFile on first use.
+        Private length As Double = -1
         ' The file holding the media's data: for a CD track, the file in the disc folder.
         Friend LocalFile As String
 
@@ -190,6 +193,45 @@ Namespace Global.WMPLib
             Return If(dot > 0, s.Substring(0, dot), s)
         End Function
 
+        ' A RIFF WAVE file's length in seconds and bit rate in bits per second, from its "fmt " and
+        ' "data" chunks; False for any other or unreadable file.
+        Friend Shared Function ReadWave(ByVal file As String, ByRef seconds As Double, ByRef bitRate As Integer) As Boolean
+            Try
+                Using r As New BinaryReader(IO.File.OpenRead(file))
+                    Dim ascii As Func(Of String) = Function() Text.Encoding.ASCII.GetString(r.ReadBytes(4))
+                    If ascii() <> "RIFF" OrElse r.ReadInt32() < 0 OrElse ascii() <> "WAVE" Then Return False
+                    Dim byteRate As Integer = 0
+                    Do While r.BaseStream.Position + 8 <= r.BaseStream.Length
+                        Dim id As String = ascii()
+                        Dim size As Integer = r.ReadInt32()
+                        Dim nextChunk As Long = r.BaseStream.Position + size + (size And 1)
+                        If id = "fmt " Then
+                            r.ReadBytes(8)
+                            byteRate = r.ReadInt32()
+                        ElseIf id = "data" AndAlso byteRate > 0 Then
+                            seconds = size / byteRate
+                            bitRate = byteRate * 8
+                            Return True
+                        End If
+                        r.BaseStream.Position = nextChunk
+                    Loop
+                End Using
+            Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException OrElse
+                                       TypeOf ex Is ArgumentException OrElse TypeOf ex Is NotSupportedException
+            End Try
+            Return False
+        End Function
+
+        Private ReadOnly Property Seconds As Double
+            Get
+                If length < 0 Then
+                    length = 0
+                    ReadWave(LocalFile, length, 0)
+                End If
+                Return length
+            End Get
+        End Property
+
         ' Seconds as "mm:ss"; the minutes may pass 59.
         Friend Shared Function FormatTime(ByVal seconds As Double) As String
             Dim whole As Long = CLng(Math.Floor(Math.Max(0, seconds)))
@@ -200,12 +242,12 @@ Namespace Global.WMPLib
         Public Property name As String Implements IWMPMedia.name
         Public ReadOnly Property duration As Double Implements IWMPMedia.duration
             Get
-                Return length
+                Return Seconds
             End Get
         End Property
         Public ReadOnly Property durationString As String Implements IWMPMedia.durationString
             Get
-                Return FormatTime(length)
+                Return FormatTime(Seconds)
             End Get
         End Property
         Public ReadOnly Property attributeCount As Integer Implements IWMPMedia.attributeCount
@@ -222,7 +264,7 @@ Namespace Global.WMPLib
             Select Case If(attribute, "").ToLowerInvariant()
                 Case "sourceurl" : Return sourceURL
                 Case "title", "name" : Return name
-                Case "duration" : Return length.ToString(CultureInfo.InvariantCulture)
+                Case "duration" : Return Seconds.ToString(CultureInfo.InvariantCulture)
                 Case "durationstring" : Return durationString
                 Case Else : Return ReadInfo(attribute)
             End Select
@@ -443,8 +485,9 @@ Namespace Global.WMPLib
     End Class
 
     ''' <summary>
-    ''' The transport: the open playlist, its current item and position, and the play state. Nothing
-    ''' advances by itself: the position moves only when set, and media never ends on its own.
+    ''' The transport: the open playlist, its current item and position, and the play state. The
+    ''' position runs with the clock while playing (five times as fast scanning forward or back);
+    ''' an item whose duration is known ends there and the next one plays (CheckEnd).
     ''' </summary>
     Public Class WMPControls
         Implements IWMPControls3
@@ -456,6 +499,8 @@ Namespace Global.WMPLib
         Private media As IWMPMedia
         Private index As Integer = -1
         Private position As Double
+        ' Time since position was last set.
+        Private ReadOnly clock As Stopwatch = Stopwatch.StartNew()
         Friend Event StateChanged(ByVal newState As WMPPlayState)
 
         Friend Sub New(ByVal settings As WMPSettings)
@@ -470,6 +515,17 @@ Namespace Global.WMPLib
         Private ReadOnly Property Active As Boolean
             Get
                 Return state = WMPPlayState.wmppsPlaying OrElse state = WMPPlayState.wmppsScanForward OrElse state = WMPPlayState.wmppsScanReverse
+            End Get
+        End Property
+        ' Seconds of media per second of time in the current state.
+        Private ReadOnly Property Rate As Double
+            Get
+                Select Case state
+                    Case WMPPlayState.wmppsPlaying : Return 1
+                    Case WMPPlayState.wmppsScanForward : Return 5
+                    Case WMPPlayState.wmppsScanReverse : Return -5
+                    Case Else : Return 0
+                End Select
             End Get
         End Property
         ' Opening a playlist makes its first item current: ready, or playing when autoStart is on.
@@ -494,12 +550,14 @@ Namespace Global.WMPLib
             list = Nothing
             media = Nothing
             index = -1
-            position = 0
+            currentPosition = 0
             SetState(WMPPlayState.wmppsUndefined)
         End Sub
 
+        ' The position reached so far is kept before the rate changes with the state.
         Private Sub SetState(ByVal newState As WMPPlayState)
             If state = newState Then Return
+            currentPosition = currentPosition
             state = newState
             RaiseEvent StateChanged(newState)
         End Sub
@@ -507,7 +565,27 @@ Namespace Global.WMPLib
         Private Sub OpenItem(ByVal i As Integer)
             index = i
             media = list.Item(i)
-            position = 0
+            currentPosition = 0
+        End Sub
+
+        ' At the end of an item whose duration is known, the media ends and the next item plays, or
+        ' the player stops at the start; scanning back to the start plays on from there.
+        Friend Sub CheckEnd()
+            If media Is Nothing OrElse media.duration <= 0 Then Return
+            If state = WMPPlayState.wmppsScanReverse AndAlso currentPosition <= 0 Then
+                SetState(WMPPlayState.wmppsPlaying)
+            ElseIf Active AndAlso currentPosition >= media.duration Then
+                SetState(WMPPlayState.wmppsMediaEnded)
+                Dim target As Integer = Neighbour(1)
+                If target >= 0 Then
+                    OpenItem(target)
+                    SetState(WMPPlayState.wmppsTransitioning)
+                    SetState(WMPPlayState.wmppsPlaying)
+                Else
+                    currentPosition = 0
+                    SetState(WMPPlayState.wmppsStopped)
+                End If
+            End If
         End Sub
 
         ' The index next (+1) or previous (-1) goes to, after the loop and shuffle modes; -1 for none.
@@ -547,7 +625,7 @@ Namespace Global.WMPLib
 
         Public Sub [stop]() Implements IWMPControls.[stop]
             If media Is Nothing Then Return
-            position = 0
+            currentPosition = 0
             SetState(WMPPlayState.wmppsStopped)
         End Sub
 
@@ -590,18 +668,20 @@ Namespace Global.WMPLib
         ' Seconds from the start of the current item, kept within its duration when that is known.
         Public Property currentPosition As Double Implements IWMPControls.currentPosition
             Get
-                Return position
+                If media Is Nothing Then Return position
+                Dim p As Double = Math.Max(0, position + clock.Elapsed.TotalSeconds * Rate)
+                Return If(media.duration > 0, Math.Min(p, media.duration), p)
             End Get
             Set(ByVal value As Double)
-                If media Is Nothing Then Return
                 position = Math.Max(0, value)
-                If media.duration > 0 Then position = Math.Min(position, media.duration)
+                If media IsNot Nothing AndAlso media.duration > 0 Then position = Math.Min(position, media.duration)
+                clock.Restart()
             End Set
         End Property
         ' "" when nothing is open, else the position as "mm:ss".
         Public ReadOnly Property currentPositionString As String Implements IWMPControls.currentPositionString
             Get
-                Return If(media Is Nothing, "", WMPMedia.FormatTime(position))
+                Return If(media Is Nothing, "", WMPMedia.FormatTime(currentPosition))
             End Get
         End Property
 
@@ -914,6 +994,8 @@ Namespace Global.AxWMPLib
         Private ReadOnly playerSettings As New WMPLib.WMPSettings()
         Private ReadOnly transport As WMPLib.WMPControls
         Private ReadOnly drives As New WMPLib.WMPCdromCollection()
+        ' While media plays: shows the position and ends the item at its duration.
+        Private WithEvents playing As New Timer With {.Interval = 250}
 
         Public Event PlayStateChange As _WMPOCXEvents_PlayStateChangeEventHandler
         Public Event ClickEvent As _WMPOCXEvents_ClickEventHandler
@@ -929,6 +1011,7 @@ Namespace Global.AxWMPLib
             transport = New WMPLib.WMPControls(playerSettings)
             AddHandler transport.StateChanged, Sub(s)
                                                    Invalidate()
+                                                   playing.Enabled = (s = WMPLib.WMPPlayState.wmppsPlaying OrElse s = WMPLib.WMPPlayState.wmppsScanForward OrElse s = WMPLib.WMPPlayState.wmppsScanReverse)
                                                    RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent With {.newState = CInt(s)})
                                                End Sub
             AddHandler playerSettings.ModeChanged, Sub(n, v) RaiseEvent ModeChange(Me, New _WMPOCXEvents_ModeChangeEvent With {.ModeName = n, .NewValue = v})
@@ -940,6 +1023,16 @@ Namespace Global.AxWMPLib
             BackColor = Color.Black
             ForeColor = Color.White
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+        End Sub
+
+        Private Sub playing_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles playing.Tick
+            Invalidate()
+            transport.CheckEnd()
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then playing.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
