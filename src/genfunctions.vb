@@ -1001,21 +1001,25 @@ Module genfunctions
                     tracks(0) = .playlistCollection.getByName(sdefplaylist)
                     tracks1(0) = .playlistCollection.getByName(splayinglist)
                     currentPlaylist = tracks(0).Item(0)
-                    For i = 0 To currentPlaylist.count - 1
+                    ' From the end, so a removal leaves the items still to be read where they are;
+                    ' an item is removed once however often its source is listed.
+                    For i = currentPlaylist.count - 1 To 0 Step -1
                         icurrent = currentPlaylist.Item(i).sourceURL.ToString
                         For ix = 0 To arrmlist.Count - 1
                             If icurrent = arrmlist(ix) Then
                                 currentPlaylist.removeItem(currentPlaylist.Item(i))
+                                Exit For
                             End If
                         Next
                     Next
                     If tracks1(0).count > 0 Then
                         currentActivePlaylist = tracks1(0).Item(0)
-                        For i = 0 To currentActivePlaylist.count - 1
+                        For i = currentActivePlaylist.count - 1 To 0 Step -1
                             icurrent = currentActivePlaylist.Item(i).sourceURL.ToString
                             For ix = 0 To arrmlist.Count - 1
                                 If icurrent = arrmlist(ix) Then
                                     currentActivePlaylist.removeItem(currentActivePlaylist.Item(i))
+                                    Exit For
                                 End If
                             Next
                         Next

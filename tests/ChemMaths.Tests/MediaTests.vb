@@ -50,6 +50,8 @@ Public Class MediaTests
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.Tabunits
         main.tabmain.SelectedTab = main.tabmediaweb
+        ' The set-up ran to its end, with or without a CD drive.
+        Assert.Equal(100, main.menupbar.Value)
         Program.MessageAnswer = DialogResult.Yes
         main.YesClearToolStripMenuItem.PerformClick()
         Program.MessageAnswer = DialogResult.OK
@@ -240,6 +242,12 @@ Public Class MediaTests
         main.ToolStripMenuItem1.PerformClick()
         Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, main.AxWindowsMediaPlayer1.playState)
         Assert.Equal(Path.GetFileNameWithoutExtension(main.lstmusicplay.Items(0).Text), main.labtrack.Text)
+        ' Removed from the music list, a row leaves the list being played as well.
         main.ToolStripavstop.PerformClick()
+        SelectRows(main, main.lstmusicplay.Items(0).Text)
+        main.FromMusicListToolStripMenuItem.PerformClick()
+        Assert.Equal(1, main.lstmusicplay.Items.Count)
+        Assert.Equal(1, main.AxWindowsMediaPlayer1.playlistCollection.getByName(genfunctions.sdefplaylist).Item(0).count)
+        Assert.DoesNotContain("removeplaymusiclist", main.toolerror.Text)
     End Sub
 End Class
