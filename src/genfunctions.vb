@@ -109,6 +109,8 @@ Module genfunctions
             With MainForm.DefInstance
                 .menupbar.Value = 5
                 numDrives = .AxWindowsMediaPlayer1.cdromCollection.count  ' Gets the number of CD/DVD drives in the system.
+                ' The player answered, so it is installed.
+                bmediaplayer = True
                 .toolstripav.ImageList = .ImageList2
 
                 .WebBrowser2.Dock = System.Windows.Forms.DockStyle.Fill
@@ -140,7 +142,9 @@ Module genfunctions
                 arrcddrives = getdrives(True)
                 cbmburn = .ToolStripcmdburncd
                 ' Index 0 of the burn combo is "[Select]", so drive names start at index 1. The
-                ' CD-ROM combo has no such entry, and its index 0 is the first drive.
+                ' CD-ROM combo has no such entry, and its index 0 is the first drive. Both are
+                ' filled afresh on each visit.
+                cbmburn.Items.Clear()
                 cbmburn.Items.Add("[Select]")
                 For Each smstr As String In arrcddrives
                     cbmburn.Items.Add(smstr)
@@ -148,10 +152,12 @@ Module genfunctions
                 .menupbar.Value = 40
                 cbmburn.SelectedIndex = 0
                 cmbcdrom = .ToolStripcmdcdrom
+                cmbcdrom.Items.Clear()
                 For Each smstr As String In arrcddrives
                     cmbcdrom.Items.Add(smstr)
                 Next
-                cmbcdrom.SelectedIndex = 0
+                ' With no CD drive the combo stays empty and unselected.
+                If cmbcdrom.Items.Count > 0 Then cmbcdrom.SelectedIndex = 0
 
 
                 .menupbar.Value = 60
@@ -194,6 +200,7 @@ Module genfunctions
 
                 'always get all playlist names
                 cmbsbasewebpages = .cmdmlists
+                cmbsbasewebpages.Items.Clear()
                 If bmediaplayer Then
                     arrmuslist = Getplaymusiclist()
 
@@ -616,10 +623,10 @@ Module genfunctions
                         arrret.Add(arrreturn.Item(0))
                     End If
                 Else
-                    ' Plain paths split at the last backslash, so "C:\Music\a.mp3" gives ("a.mp3",
-                    ' "C:\Music").
-                    arrret.Add(filenameandpath.Substring(filenameandpath.LastIndexOf("\") + 1))
-                    arrret.Add(filenameandpath.Substring(0, filenameandpath.LastIndexOf("\")))
+                    ' Plain paths split at the last backslash (or slash, as this system writes them),
+                    ' so "C:\Music\a.mp3" gives ("a.mp3", "C:\Music").
+                    arrret.Add(filenameandpath.Substring(filenameandpath.LastIndexOfAny("\/".ToCharArray) + 1))
+                    arrret.Add(filenameandpath.Substring(0, filenameandpath.LastIndexOfAny("\/".ToCharArray)))
                 End If
 
             End If
@@ -649,8 +656,7 @@ Module genfunctions
 
         ' Shell.Application is created late-bound from its ProgID. NameSpace(0) is replaced by
         ' each file's folder before use.
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -995,21 +1001,25 @@ Module genfunctions
                     tracks(0) = .playlistCollection.getByName(sdefplaylist)
                     tracks1(0) = .playlistCollection.getByName(splayinglist)
                     currentPlaylist = tracks(0).Item(0)
-                    For i = 0 To currentPlaylist.count - 1
+                    ' From the end, so a removal leaves the items still to be read where they are;
+                    ' an item is removed once however often its source is listed.
+                    For i = currentPlaylist.count - 1 To 0 Step -1
                         icurrent = currentPlaylist.Item(i).sourceURL.ToString
                         For ix = 0 To arrmlist.Count - 1
                             If icurrent = arrmlist(ix) Then
                                 currentPlaylist.removeItem(currentPlaylist.Item(i))
+                                Exit For
                             End If
                         Next
                     Next
                     If tracks1(0).count > 0 Then
                         currentActivePlaylist = tracks1(0).Item(0)
-                        For i = 0 To currentActivePlaylist.count - 1
+                        For i = currentActivePlaylist.count - 1 To 0 Step -1
                             icurrent = currentActivePlaylist.Item(i).sourceURL.ToString
                             For ix = 0 To arrmlist.Count - 1
                                 If icurrent = arrmlist(ix) Then
                                     currentActivePlaylist.removeItem(currentActivePlaylist.Item(i))
+                                    Exit For
                                 End If
                             Next
                         Next
@@ -1359,7 +1369,7 @@ Module genfunctions
                     sfile = arrquery.Item(1)
                 End If
             Else
-                sfile = filenameandpath.Substring(filenameandpath.LastIndexOf("\") + 1)
+                sfile = filenameandpath.Substring(filenameandpath.LastIndexOfAny("\/".ToCharArray) + 1)
 
             End If
             sreturn = sfile
@@ -1430,8 +1440,8 @@ Module genfunctions
         Dim dnewval As Double = 0
 
         Try
-            ' Input runs 0 to 20 and maps to player volume 0 to 100, so 10 gives 50.
-            MainForm.DefInstance.AxWindowsMediaPlayer1.settings.volume = CInt((dprogbarper / 20) * 100)
+            ' Input is the volume bar's 0 to 100 and maps to player volume 0 to 100, so 50 gives 50.
+            MainForm.DefInstance.AxWindowsMediaPlayer1.settings.volume = CInt((dprogbarper / 100) * 100)
         Catch ex As Exception
             programissue(ex.Message.ToString, "Set_play_volume")
         End Try
@@ -1511,8 +1521,7 @@ Module genfunctions
         Dim tspan As TimeSpan
         Dim svalue As String
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1571,8 +1580,7 @@ Module genfunctions
         Dim tspan As TimeSpan
         Dim svalue As String
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1647,8 +1655,7 @@ Module genfunctions
         Dim stotaltime As String = "00:00:00"
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1845,8 +1852,7 @@ Module genfunctions
         Dim gpaths As New ArrayList
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
@@ -1910,8 +1916,7 @@ Module genfunctions
         Dim gpaths As New ArrayList
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = CreateObject("Shell.Application") 'create ahell view object
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try
