@@ -10,6 +10,10 @@ Public Module Program
     ''' <summary>The button pressed on the message boxes.</summary>
     Public MessageAnswer As DialogResult = DialogResult.OK
 
+    ''' <summary>What the main window showed when the program started: title, tab, first tree root,
+    ''' selected node, unit groups listed, instructions.</summary>
+    Public FirstScreen() As String
+
     ''' <summary>Starts the program once; later calls return the same main window.</summary>
     Public Function Start() As MainForm
         If ticker Is Nothing Then
@@ -20,7 +24,11 @@ Public Module Program
             Answer("frmaboutregversion", Sub(f) CType(f, frmaboutregversion).Button1.PerformClick())
         End If
         Dim main As MainForm = MainForm.DefInstance
-        If Not main.Visible Then main.Show()
+        If Not main.Visible Then
+            main.Show()
+            FirstScreen = {main.Text, main.tabmain.SelectedTab.Name, main.treeView1.Nodes(0).Text, main.treeView1.SelectedNode.Text,
+                           main.cmd_unitsgroupadd.Items.Count.ToString, main.rtxt_instr.Text}
+        End If
         Application.DoEvents()
         Return main
     End Function

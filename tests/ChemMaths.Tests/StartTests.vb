@@ -1,13 +1,11 @@
 Public Class StartTests
     <Fact>
     Public Sub StartShowsMainWindowWithUnitConversions()
-        Dim main As MainForm = Program.Start()
-        Assert.Equal("ChemMaths V11.0 - Unregistered", main.Text)
-        Assert.Equal("Tabunits", main.tabmain.SelectedTab.Name)
-        Assert.Equal("Unit Conversions", main.treeView1.Nodes(0).Text)
-        Assert.Equal("Convert Unit", main.treeView1.SelectedNode.Text)
-        Assert.True(main.cmd_unitsgroupadd.Items.Count >= 2)
-        Assert.StartsWith("METHOD of USE", main.rtxt_instr.Text)
+        Program.Start()
+        Dim first() As String = Program.FirstScreen
+        Assert.Equal({"ChemMaths V11.0 - Unregistered", "Tabunits", "Unit Conversions", "Convert Unit"}, first.Take(4).ToArray())
+        Assert.True(CInt(first(4)) >= 2)
+        Assert.StartsWith("METHOD of USE", first(5))
     End Sub
 
     <Fact>
