@@ -586,6 +586,15 @@ Partial Public Class MainForm
             displayinstructions(Enum_INSTRUC.hess_equation)
             filename = "\picclear.wmf"
             Select Case iparent
+                Case 0 To 10 ' design equations, numbered on through their categories in tree order (0: no solve case)
+                    icode = New Integer()() {New Integer() {1, 2, 3, 4}, New Integer() {5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 0, 17, 18, 19},
+                        New Integer() {20, 21, 22, 23}, New Integer() {0, 0, 26, 27}, New Integer() {28, 29, 30, 31, 0, 0, 34, 35, 36, 37, 38, 0, 40, 0, 0},
+                        New Integer() {43, 44, 45, 46, 47, 48, 49}, New Integer() {50, 0, 0, 0, 0, 55, 56}, New Integer() {57, 58},
+                        New Integer() {59, 60, 61, 0, 63, 64, 65, 66}, New Integer() {67, 68, 69, 70}, New Integer() {71, 72}}(iparent)(iindex)
+                    design_eqs(icode)
+                Case 11 ' Distillation, by distans case
+                    icode = New Integer() {180, 181, 179, 178, 177, 176, 175}(iindex)
+                    dist_eqs(icode)
                 Case 12 ' Electrical Equations; elect_eqs has no Case 35 for the second "Vi = N(d@/dt)"
                     If iindex <> 34 Then icode = iindex + 1
                     elect_eqs(icode)
@@ -599,6 +608,24 @@ Partial Public Class MainForm
                 Case 15 ' Batch Reaction Equations
                     icode = New Integer() {1, 2, 3, 4, 5, 6, 8, 9, 10, 11, 12, 13, 14}(iindex)
                     reactorcstr(icode)
+                Case 18 ' Vessels/Tanks/Pumps/Compressor, by elect_equs_solutions case (none for the Hydrostatics leaves, 27 on)
+                    If iindex < 27 Then icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 10, 11, 9, 8, 12, 14, 30, 13, 15, 31, 16, 17, 18, 19, 22, 21, 20, 25, 26, 27}(iindex)
+                    vessel_eqs(icode)
+                Case 19 ' Maths General: the maths engines number their cases from 0, their setup codes from 1
+                    icode = iindex + 1
+                    fraction_eqs(icode)
+                Case 24 ' Maths proportional lengths
+                    icode = iindex + 1
+                    ratio_eqs(icode)
+                Case 26 ' Maths Triangles
+                    icode = iindex + 1
+                    tri_eqs(icode)
+                Case 27 ' Maths Statics
+                    icode = iindex + 1
+                    stat_eqs(icode)
+                Case 28 ' Maths Areas/Volumes
+                    icode = iindex + 1
+                    areavol_eqs(icode)
                 Case 31 To 36 ' situation problems, known by their text
                     setup_heat_options(stext, sender)
                     Exit Sub
@@ -620,6 +647,13 @@ Partial Public Class MainForm
         ' A category chosen after a leaf leaves that leaf's boxes shown; nothing is solved for it.
         If treeView1.SelectedNode.Parent Is Nothing Then Exit Sub
         Select Case i_parent_node
+            Case 0 To 10 ' design_equ cases, category by category in tree order (0: no case)
+                icode = New Integer()() {New Integer() {378, 378, 378, 378}, New Integer() {368, 377, 368, 377, 375, 374, 373, 368, 372, 368, 371, 0, 370, 368, 368},
+                    New Integer() {367, 366, 365, 364}, New Integer() {0, 0, 362, 361}, New Integer() {368, 377, 358, 356, 0, 0, 355, 354, 353, 352, 351, 0, 350, 0, 0},
+                    New Integer() {399, 398, 397, 1000, 396, 401, 395}, New Integer() {394, 0, 0, 0, 0, 393, 400}, New Integer() {392, 391},
+                    New Integer() {390, 389, 388, 0, 387, 386, 385, 384}, New Integer() {383, 382, 381, 1000}, New Integer() {380, 379}}(i_parent_node)(treeView1.SelectedNode.Index)
+            Case 11
+                icode = New Integer() {180, 181, 179, 178, 177, 176, 175}(treeView1.SelectedNode.Index)
             Case 12
                 icode = New Integer() {37, 38, 39, 40, 42, 41, 43, 44, 45, 46, 47, 48, 49, 50, 51, 52, 53, 36, 35, 34, 33, 32, 242, 243, 244, 245, 246, 247, 248, 249, 250,
                     251, 252, 253, 254, 255, 256, 257, 258, 259, 260, 261, 262, 263, 264, 265, 266, 267, 268, 269, 270, 271, 272, 273, 274}(treeView1.SelectedNode.Index)
@@ -632,6 +666,13 @@ Partial Public Class MainForm
                     275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 285, 286, 287}(treeView1.SelectedNode.Index)
             Case 15
                 icode = 160 + treeView1.SelectedNode.Index
+            Case 18
+                If treeView1.SelectedNode.Index < 27 Then icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 10, 11, 9, 8, 12, 14, 30, 13, 15, 31, 16, 17, 18, 19, 22, 21, 20, 25, 26, 27}(treeView1.SelectedNode.Index)
+            Case 19, 24 ' one more than the maths engine's case, as in setup_equations
+                icode = treeView1.SelectedNode.Index + 1
+            Case 26 ' the cosine rule solves each box; the two areas have only inputs, as have Statics and Areas/Volumes
+                If treeView1.SelectedNode.Index = 0 Then icode = 1
+            Case 27, 28
             Case 31 To 36 ' situation problems, solved by setup_heat_options below
             Case Else
                 Exit Sub
@@ -657,6 +698,10 @@ Partial Public Class MainForm
             If TextBox_equ9.Visible Then q8 = CDbl(TextBox_equ9.Text)
             If TextBox_equ10.Visible Then q9 = CDbl(TextBox_equ10.Text)
             Select Case i_parent_node
+                Case 0 To 10
+                    design_equ(icode, str_msg)
+                Case 11
+                    distans(str_msg, icode, q0, q1, q2, q3, q4, q5, q6)
                 Case 12
                     elect_equs_solutions(str_msg, icode, q0, q1, q2, q3, q4, q5)
                 Case 13
@@ -665,12 +710,37 @@ Partial Public Class MainForm
                     phyans(str_msg, icode, q0, q1, q2, q3, q4, q5)
                 Case 15
                     reactans(str_msg, icode, q0, q1, q2, q3, q4)
+                Case 18
+                    elect_equs_solutions(str_msg, icode, q0, q1, q2, q3, q4, q5)
+                Case 19
+                    maths_fractions(icode - 1)
+                Case 24
+                    maths_ratios(icode - 1)
+                Case 26
+                    maths_tri(str_msg, New Integer() {0, 2, 3}(treeView1.SelectedNode.Index))
+                Case 27
+                    maths_stat(treeView1.SelectedNode.Index)
+                Case 28
+                    maths_areavol(str_msg, treeView1.SelectedNode.Index)
                 Case Else
                     setup_heat_options(treeView1.SelectedNode.Text, tcal)
                     Exit Sub
             End Select
-            ' A message from the engine (no solution for this box) shows in place of the number.
-            values(k - 1).Text = If(str_msg = "", Format(sum1, strunit_set), str_msg)
+            If icode > 0 Then
+                ' A message from the engine (no solution for this box) shows in place of the number.
+                values(k - 1).Text = If(str_msg = "", Format(sum1, strunit_set), str_msg)
+            Else
+                ' Every box is an input: up to three results show under their captions, strans1 to
+                ' strans3 (Areas/Volumes gives strsum1 to strsum3, the others sum1 and sum2).
+                If i_parent_node <> 28 Then strsum1 = sum1 : strsum2 = sum2
+                .lab_solution.Text = treeView1.SelectedNode.Text
+                For k = 1 To 3
+                    rows(k - 1).Text = New String() {strans1, strans2, strans3}(k - 1)
+                    values(k - 1).Text = Format(New Double() {strsum1, strsum2, strsum3}(k - 1), strunit_set)
+                Next
+                If str_msg <> "" Then .lab_ans_1.Text = str_msg : .lab_ans_prs_7.Text = ""
+                k = 3
+            End If
         End With
         anssol_true(k)
         displayres("")

@@ -557,11 +557,10 @@ Partial Module mod_common
                         sum1 = CStr(CDbl(.TextBox_equ2.Text) ^ 2 / (2 * CDbl(.TextBox_equ1.Text)))
                     End If
 
-                ' This evaluates left to right as (equ2·equ3/3.599)·1000000. For example, 3.599
-                ' and 1 give 1000000.
+                ' equ1 = equ2·equ3/(3.599·1000000). For example, 3.599 and 1000000 give 1.
                 Case 20
                     If b_ans_1 = True Then
-                        sum1 = CStr(CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) / 3.599 * 1000000)
+                        sum1 = CStr(CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) / (3.599 * 1000000))
                     ElseIf b_ans_2 = True Then
                         sum1 = CStr(CDbl(.TextBox_equ1.Text) * 3.599 * 1000000 / CDbl(.TextBox_equ3.Text))
                     ElseIf b_ans_3 = True Then
@@ -634,7 +633,7 @@ Partial Module mod_common
                     ElseIf b_ans_3 = True Then
                         sum1 = CStr((CDbl(.TextBox_equ1.Text) * CDbl(.TextBox_equ4.Text) ^ 0.75 / CDbl(.TextBox_equ2.Text)) ^ 2)
                     ElseIf b_ans_4 = True Then
-                        sum1 = CStr((CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) ^ 0.5 / CDbl(.TextBox_equ1.Text)) ^ 1 / 0.75)
+                        sum1 = CStr((CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) ^ 0.5 / CDbl(.TextBox_equ1.Text)) ^ (1 / 0.75))
                     End If
 
                 ' equ1 = equ2·equ3^0.25/√equ4. For example, 3, 16 and 4 give 3, and b_ans_4 gives
@@ -736,5 +735,149 @@ L0:
         If Err.Number > 0 Then
             Call error_pro(0)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Labels the boxes of the vessel, tank, pump and compressor equation veq, numbered as
+    ''' elect_equs_solutions numbers it: box 1 is the left side, boxes 2 on the right-hand terms.
+    ''' </summary>
+    Public Sub vessel_eqs(ByVal veq As Integer)
+        Select Case veq
+            Case 12, 14, 30
+                filename = "\venturi.wmf"
+            Case 13, 15, 31
+                filename = "\orifice.wmf"
+            Case 16 To 22
+                filename = "\pump.wmf"
+            Case 25 To 27
+                filename = "\compressor.gif"
+            Case Else
+                filename = "\vopening.wmf"
+        End Select
+        With MainForm.DefInstance
+            Select Case veq
+                Case 1, 3, 8, 10
+                    equations_text_true(If(veq = 8, 6, 4))
+                    .Lab_equs1.Text = "u (outlet velocity, m/s) ="
+                    .Lab_equs2.Text = "Cv (coefficient of velocity) ="
+                    .Lab_equs3.Text = If(veq = 10, "Pex (excess pressure, Pa) =", "g (gravitational acceleration, m/s^2) =")
+                    .Lab_equs4.Text = If(veq = 10, "d (density of the liquid, kg/m^3) =", "H (head of liquid above the opening, m) =")
+                    .Lab_equs5.Text = "Pex (excess pressure on the surface, Pa) ="
+                    .Lab_equs6.Text = "d (density of the liquid, kg/m^3) ="
+                Case 2, 5, 9, 11
+                    equations_text_true(If(veq = 9, 7, 5))
+                    .Lab_equs1.Text = "V (outlet volume flow, m^3/s) ="
+                    .Lab_equs2.Text = "Cd (coefficient of discharge) ="
+                    .Lab_equs3.Text = "A (area of the opening, m^2) ="
+                    .Lab_equs4.Text = If(veq = 11, "Pex (excess pressure, Pa) =", "g (gravitational acceleration, m/s^2) =")
+                    .Lab_equs5.Text = If(veq = 11, "d (density of the liquid, kg/m^3) =", "H (head of liquid above the opening, m) =")
+                    .Lab_equs6.Text = "Pex (excess pressure on the surface, Pa) ="
+                    .Lab_equs7.Text = "d (density of the liquid, kg/m^3) ="
+                Case 4
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "s (shoot distance, m) ="
+                    .Lab_equs2.Text = "H (head of liquid above the opening, m) ="
+                    .Lab_equs3.Text = "h (height of the opening above the ground, m) ="
+                Case 6
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "F (reaction force, N) ="
+                    .Lab_equs2.Text = "d (density of the liquid, kg/m^3) ="
+                    .Lab_equs3.Text = "V (outlet volume flow, m^3/s) ="
+                    .Lab_equs4.Text = "u (outlet velocity, m/s) ="
+                Case 7
+                    equations_text_true(6)
+                    .Lab_equs1.Text = "V (outlet volume flow, m^3/s) ="
+                    .Lab_equs2.Text = "Cd (coefficient of discharge) ="
+                    .Lab_equs3.Text = "b (width of the opening, m) ="
+                    .Lab_equs4.Text = "g (gravitational acceleration, m/s^2) ="
+                    .Lab_equs5.Text = "H1 (head at the top of the opening, m) ="
+                    .Lab_equs6.Text = "H2 (head at the bottom of the opening, m) ="
+                Case 12, 13
+                    equations_text_true(7)
+                    .Lab_equs1.Text = If(veq = 12, "Vb (velocity at the throat, m/s) =", "Uo (velocity at the orifice, m/s) =")
+                    .Lab_equs2.Text = "Cv (coefficient of velocity) ="
+                    .Lab_equs3.Text = If(veq = 12, "Db (throat diameter, m) =", "Db (orifice diameter, m) =")
+                    .Lab_equs4.Text = "Da (pipe diameter, m) ="
+                    .Lab_equs5.Text = "P2 (upstream pressure, Pa) ="
+                    .Lab_equs6.Text = If(veq = 12, "P1 (pressure at the throat, Pa) =", "P1 (pressure at the orifice, Pa) =")
+                    .Lab_equs7.Text = "d (density of the liquid, kg/m^3) ="
+                Case 14, 15
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Q (volume flow, m^3/s) ="
+                    .Lab_equs2.Text = If(veq = 14, "Do (throat diameter, m) =", "Do (orifice diameter, m) =")
+                    .Lab_equs3.Text = If(veq = 14, "Vb (velocity at the throat, m/s) =", "Uo (velocity at the orifice, m/s) =")
+                Case 30
+                    equations_text_true(7)
+                    .Lab_equs1.Text = "Qm (flow, from the manometer reading) ="
+                    .Lab_equs2.Text = "A (area at the inlet, m^2) ="
+                    .Lab_equs3.Text = "a (area at the throat, m^2) ="
+                    .Lab_equs4.Text = "dm (density of the manometer liquid, kg/m^3) ="
+                    .Lab_equs5.Text = "d (density of the flowing liquid, kg/m^3) ="
+                    .Lab_equs6.Text = "g (gravitational acceleration, m/s^2) ="
+                    .Lab_equs7.Text = "z (manometer reading, m) ="
+                Case 31
+                    equations_text_true(7)
+                    .Lab_equs1.Text = "Qa (volume flow, m^3/s) ="
+                    .Lab_equs2.Text = "Cd (coefficient of discharge) ="
+                    .Lab_equs3.Text = "A1 (area of the pipe, m^2) ="
+                    .Lab_equs4.Text = "A2 (area of the orifice, m^2) ="
+                    .Lab_equs5.Text = "P1 (pressure at the orifice, Pa) ="
+                    .Lab_equs6.Text = "P2 (upstream pressure, Pa) ="
+                    .Lab_equs7.Text = "d (density of the liquid, kg/m^3) ="
+                Case 16
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "H (total dynamic head, m) ="
+                    .Lab_equs2.Text = "hd (total discharge head, m) ="
+                    .Lab_equs3.Text = "hs (total suction head, m) ="
+                Case 17, 18
+                    equations_text_true(4)
+                    .Lab_equs1.Text = If(veq = 17, "hs (total suction head, m) =", "hd (total discharge head, m) =")
+                    .Lab_equs2.Text = If(veq = 17, "hgs (static suction head, m) =", "hgd (static discharge head, m) =")
+                    .Lab_equs3.Text = "atm (atmospheric pressure head, m) ="
+                    .Lab_equs4.Text = If(veq = 17, "hvs (velocity head at the suction, m) =", "hvd (velocity head at the discharge, m) =")
+                Case 19
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "hv (velocity head, m) ="
+                    .Lab_equs2.Text = "v (velocity, m/s) ="
+                    .Lab_equs3.Text = "g (gravitational acceleration, m/s^2) ="
+                Case 20
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "P (power output, kW) ="
+                    .Lab_equs2.Text = "H (total head, m) ="
+                    .Lab_equs3.Text = "Q (weight flow, N/h) ="
+                Case 21
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "NPSH (net positive suction head, new, m) ="
+                    .Lab_equs2.Text = "hss (suction head at the pump, m) ="
+                    .Lab_equs3.Text = "hfs (friction head in the suction line, m) ="
+                    .Lab_equs4.Text = "Pv (vapour pressure head of the liquid, m) ="
+                Case 22
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "NPSH (net positive suction head, existing, m) ="
+                    .Lab_equs2.Text = "atm (atmospheric pressure head, m) ="
+                    .Lab_equs3.Text = "hgs (static suction head, m) ="
+                    .Lab_equs4.Text = "Pv (vapour pressure head of the liquid, m) ="
+                    .Lab_equs5.Text = "hvs (velocity head at the suction, m) ="
+                Case 25
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "Nre (Reynolds number) ="
+                    .Lab_equs2.Text = "d (density of the gas, kg/m^3) ="
+                    .Lab_equs3.Text = "V (velocity, m/s) ="
+                    .Lab_equs4.Text = "D (impeller diameter, m) ="
+                    .Lab_equs5.Text = "u (viscosity of the gas, Ns/m^2) ="
+                Case 26
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "Ns (specific speed) ="
+                    .Lab_equs2.Text = "N (rotational speed, rpm) ="
+                    .Lab_equs3.Text = "Q (volume flow, m^3/s) ="
+                    .Lab_equs4.Text = "Had (adiabatic head, m) ="
+                Case 27
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "Ds (specific diameter) ="
+                    .Lab_equs2.Text = "Dp (impeller diameter, m) ="
+                    .Lab_equs3.Text = "H (adiabatic head, m) ="
+                    .Lab_equs4.Text = "Q (volume flow, m^3/s) ="
+            End Select
+        End With
     End Sub
 End Module

@@ -279,4 +279,55 @@ error_:
         End If
     End Sub
 
+    ''' <summary>
+    ''' Labels the boxes of distillation equation deq, numbered as distans numbers it: box 1 is dis0,
+    ''' the left side, and boxes 2 on are dis1 on.
+    ''' </summary>
+    Public Sub dist_eqs(ByVal deq As Integer)
+        filename = "\ddistil.wmf"
+        With MainForm.DefInstance
+            Select Case deq
+                Case 180
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Vn+1 (vapour flow from plate n+1, kmol/h) ="
+                    .Lab_equs2.Text = "Ln (liquid flow from plate n, kmol/h) ="
+                    .Lab_equs3.Text = "D (top product flow, kmol/h) ="
+                Case 181, 179
+                    equations_text_true(If(deq = 181, 6, 7))
+                    .Lab_equs1.Text = If(deq = 181, "yn+1 (mol fraction in the vapour from plate n+1) =", "Hn+1 (enthalpy of the vapour from plate n+1, kJ/kmol) =")
+                    .Lab_equs2.Text = "Vn+1 (vapour flow from plate n+1, kmol/h) ="
+                    .Lab_equs3.Text = "Ln (liquid flow from plate n, kmol/h) ="
+                    .Lab_equs4.Text = If(deq = 181, "xn (mol fraction in the liquid from plate n) =", "hn (enthalpy of the liquid from plate n, kJ/kmol) =")
+                    .Lab_equs5.Text = "D (top product flow, kmol/h) ="
+                    .Lab_equs6.Text = If(deq = 181, "xd (mol fraction in the top product) =", "hd (enthalpy of the top product, kJ/kmol) =")
+                    .Lab_equs7.Text = "qc (heat removed in the condenser, kJ/h) ="
+                Case 178
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "yn+1 (mol fraction in the vapour from plate n+1) ="
+                    .Lab_equs2.Text = "Ln (liquid flow from plate n, kmol/h) ="
+                    .Lab_equs3.Text = "xn (mol fraction in the liquid from plate n) ="
+                    .Lab_equs4.Text = "D (top product flow, kmol/h) ="
+                    .Lab_equs5.Text = "xd (mol fraction in the top product) ="
+                Case 177
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "xn+1 (mol fraction in the liquid from plate n+1) ="
+                    .Lab_equs2.Text = "V'n (vapour flow from plate n, kmol/h) ="
+                    .Lab_equs3.Text = "yn (mol fraction in the vapour from plate n) ="
+                    .Lab_equs4.Text = "B (bottom product flow, kmol/h) ="
+                    .Lab_equs5.Text = "xb (mol fraction in the bottom product) ="
+                Case 176
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "yi (mol fraction of component i in the vapour) ="
+                    .Lab_equs2.Text = "P' (vapour pressure of component i, kPa) ="
+                    .Lab_equs3.Text = "xi (mol fraction of component i in the liquid) ="
+                    .Lab_equs4.Text = "P (total pressure, kPa) ="
+                Case 175
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Ki (equilibrium constant of component i) ="
+                    .Lab_equs2.Text = "yi (mol fraction of component i in the vapour) ="
+                    .Lab_equs3.Text = "xi (mol fraction of component i in the liquid) ="
+            End Select
+        End With
+    End Sub
+
 End Module

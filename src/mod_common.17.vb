@@ -58,9 +58,9 @@ Partial Module mod_common
                     End If
 
                 Case 380
-                    'Y1=X1/(20*X2+X3)
+                    'Y1=X1*X2/(20*X3+X1)
                     If b_ans_1 Then
-                        sum1 = q1 / (20 * q2 + q3)
+                        sum1 = q1 * q2 / (20 * q3 + q1)
                     Else
                         str_msg = "Only t is solved for in this equation"
                         sum1 = 0
@@ -98,9 +98,9 @@ Partial Module mod_common
 
 
                 Case 384
-                    'Y1=1/X1+X2/(X3*X4)
+                    '1/Y1=1/X1+X2/(X3*X4)
                     If b_ans_1 Then
-                        sum1 = 1 / q1 + q2 / (q3 * q4)
+                        sum1 = 1 / (1 / q1 + q2 / (q3 * q4))
                     Else
                         str_msg = "Only hcg is solved for in this equation"
                         sum1 = 0
@@ -121,11 +121,11 @@ Partial Module mod_common
 
 
                 Case 386
-                    'Y1=0.76*X1*(X2*(X2-X3)*X4/(X5/X6))^(1/3)
+                    'Y1=0.76*X1*(X2*(X2-X3)*X4/(X5*X6))^(1/3)
                     If b_ans_1 Then
                         ' In VB "/" is always floating division, so (1 / 3) is 0.333 and this is a
                         ' true cube root. A negative base gives NaN, not an error.
-                        sum1 = 0.76 * q1 * (q2 * (q2 - q3) * q4 / (q5 / q6)) ^ (1 / 3)
+                        sum1 = 0.76 * q1 * (q2 * (q2 - q3) * q4 / (q5 * q6)) ^ (1 / 3)
                     Else
                         str_msg = "Only (hc)s is solved for in this equation"
                         sum1 = 0
@@ -134,9 +134,9 @@ Partial Module mod_common
 
 
                 Case 387
-                    'Y1=0.95*X1*(X2*(X2-X3)*X4/(X5/X6))^(1/3)
+                    'Y1=0.95*X1*(X2*(X2-X3)*X4/(X5*X6))^(1/3)
                     If b_ans_1 Then
-                        sum1 = 0.95 * q1 * (q2 * (q2 - q3) * q4 / (q5 / q6)) ^ (1 / 3)
+                        sum1 = 0.95 * q1 * (q2 * (q2 - q3) * q4 / (q5 * q6)) ^ (1 / 3)
                     Else
                         str_msg = "Only (hc)l is solved for in this equation"
                         sum1 = 0
@@ -165,11 +165,11 @@ Partial Module mod_common
                     End If
 
                 Case 390
-                    'Y1=0.0926*X1*(X2*(X2-X3)*X4/(X5/X6))^(1/3)
+                    'Y1=0.926*X1*(X2*(X2-X3)*X4/(X5*X6))^(1/3)
                     If b_ans_1 Then
-                        sum1 = 0.0926 * q1 * (q2 * (q2 - q3) * q4 / (q5 / q6)) ^ (1 / 3)
+                        sum1 = 0.926 * q1 * (q2 * (q2 - q3) * q4 / (q5 * q6)) ^ (1 / 3)
                     Else
-                        str_msg = "Only (hc)s is solved for in this equation"
+                        str_msg = "Only (hc)v is solved for in this equation"
                         sum1 = 0
                     End If
 
@@ -227,13 +227,11 @@ Partial Module mod_common
                     End If
 
                 Case 395
-                    'Y1=(X1^2+1)*Math.Log((1-X2)/(1-X1*X2))/((X1-1)*Math.Log(2-X2*(X1+1-SQRT(X1^2+1))/(2-X2*(X1+1+SQRT(X1^2+1))))
-                    'Y1=(X1^2+1)*Math.Log((1-X2)/(1-X1*X2))/((X1-1)*Math.Log(2-X2*(X1+1-SQRT(X1^2+1))/(2-X2*(X1+1+SQRT(X1^2+1))))
+                    'Y1=SQRT(X1^2+1)*Math.Log((1-X2)/(1-X1*X2))/((X1-1)*Math.Log((2-X2*(X1+1-SQRT(X1^2+1)))/(2-X2*(X1+1+SQRT(X1^2+1)))))
                     If b_ans_1 Then
-                        tempvar1 = (q1 ^ 2 + 1) * Math.Log((1 - q2) / (1 - q1 * q2))
-                        tempvar2 = (q1 - 1) * Math.Log(2 - q2 * (q1 + 1 - Math.Sqrt(q1 ^ 2 + 1)))
-                        tempvar3 = (q1 - 1) * Math.Log(2 - q2 * (q1 + 1 + Math.Sqrt(q1 ^ 2 + 1)))
-                        sum1 = tempvar1 / (tempvar2 / tempvar3)
+                        tempvar1 = Math.Sqrt(q1 ^ 2 + 1) * Math.Log((1 - q2) / (1 - q1 * q2))
+                        tempvar2 = (q1 - 1) * Math.Log((2 - q2 * (q1 + 1 - Math.Sqrt(q1 ^ 2 + 1))) / (2 - q2 * (q1 + 1 + Math.Sqrt(q1 ^ 2 + 1))))
+                        sum1 = tempvar1 / tempvar2
                     Else
                         str_msg = "Only Ft is solved for in this equation"
                         sum1 = 0
@@ -248,18 +246,18 @@ Partial Module mod_common
                         sum1 = 0
                     End If
 
-                Case 401            'Y1=(X1-X2)/(X4-X3)
+                Case 401            'Y1=(X1-X2)/(X3-X2)
                     If b_ans_1 Then
-                        sum1 = (q1 - q2) / (q4 - q3)
+                        sum1 = (q1 - q2) / (q3 - q2)
                     Else
                         str_msg = "Only S is solved for in this equation"
                         sum1 = 0
                     End If
 
                 Case 397
-                    'Y1=(X1-X2-(X3-X4))/Math.Log(X1-X2-(X3-X4))
+                    'Y1=(X1-X2-(X3-X4))/Math.Log((X1-X2)/(X3-X4))
                     If b_ans_1 Then
-                        sum1 = (q1 - q2 - (q3 - q4)) / (Math.Log(q1 - q2 - (q3 - q4)))
+                        sum1 = (q1 - q2 - (q3 - q4)) / (Math.Log((q1 - q2) / (q3 - q4)))
                     Else
                         str_msg = "Only dTlm is solved for in this equation"
                         sum1 = 0
@@ -348,7 +346,7 @@ Partial Module mod_common
                     End If
                 Case 356
                     If b_ans_1 Then
-                        sum1 = q1 / (q2 * (q3 / 2 + q4))
+                        sum1 = q1 / q2 * (q3 / 2 + q4)
                     Else
                         str_msg = "Only Sb is solved for in this equation"
                         sum1 = 0
@@ -460,7 +458,7 @@ Partial Module mod_common
 
                 Case 370
                     If b_ans_1 Then
-                        sum1 = q1 * q2 / (2 * q3) * ((2 * q4 + q5) / (q4 + q5))
+                        sum1 = q1 * q2 / (2 * q3) * ((2 * q4 + q2) / (q4 + q2))
                     Else
                         str_msg = "Only S2 is solved for in this equation"
                         sum1 = 0
@@ -477,7 +475,7 @@ Partial Module mod_common
 
                 Case 372
                     If b_ans_1 Then
-                        sum1 = q1 * q2 / q3 * (1 - 0.5 * (q2 / q4))
+                        sum1 = q1 * q2 / q3 * (1 - 0.5 * (q2 / q4) ^ 2)
                     Else
                         str_msg = "Only S2 is solved for in this equation"
                         sum1 = 0
@@ -511,7 +509,7 @@ Partial Module mod_common
                     ElseIf b_ans_4 Then
                         sum1 = q1 * q2 / (q0 * Math.Cos(q4))
                     ElseIf b_ans_5 Then
-                        sum1 = q1 * q2 / (q0 * q3)
+                        sum1 = Math.Acos(q1 * q2 / (q0 * q3))
                     End If
 
                 Case 375
@@ -526,7 +524,7 @@ Partial Module mod_common
                     ElseIf b_ans_4 Then
                         sum1 = q1 * q2 / (2 * q0 * Math.Cos(q4))
                     ElseIf b_ans_5 Then
-                        sum1 = q1 * q2 / (2 * q0 * q3)
+                        sum1 = Math.Acos(q1 * q2 / (2 * q0 * q3))
                     End If
 
                 Case 378
@@ -575,5 +573,329 @@ err_:
 
     End Sub
 
+
+    ''' <summary>
+    ''' Labels the boxes of design equation deq for design_equ: the leaves of the design categories
+    ''' are numbered on through the categories in tree order (setup_equations gives the number), box
+    ''' 1 is the left side and boxes 2 on are q1 on. A deq with no Case leaves every box as it was.
+    ''' </summary>
+    Public Sub design_eqs(ByVal deq As Integer)
+
+        Select Case deq
+            Case 1 To 4
+                filename = "\dstress.wmf"
+            Case 5 To 19
+                filename = "\dmembrane.wmf"
+            Case 20 To 23
+                filename = "\dvessel.wmf"
+            Case 24 To 27
+                filename = "\dvesselext.wmf"
+            Case 28 To 42
+                filename = "\dvesselload.wmf"
+            Case 43 To 49
+                filename = "\dexchanger.wmf"
+            Case 59 To 66
+                filename = "\dcondenser.wmf"
+            Case 67 To 70
+                filename = "\ddecanter.wmf"
+            Case 71, 72
+                filename = "\dpipe.wmf"
+            Case Else
+                filename = "\picclear.wmf"
+        End Select
+
+        With MainForm.DefInstance
+            Select Case deq
+                ' Mechanical Design, Stress: T = (Sa - Sb)/2
+                Case 1
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Tmax (maximum shear stress, N/mm^2) ="
+                    .Lab_equs2.Text = "S1 (largest principal stress, N/mm^2) ="
+                    .Lab_equs3.Text = "S3 (smallest principal stress, N/mm^2) ="
+                Case 2
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "T1 (shear stress 1, N/mm^2) ="
+                    .Lab_equs2.Text = "S2 (principal stress 2, N/mm^2) ="
+                    .Lab_equs3.Text = "S3 (principal stress 3, N/mm^2) ="
+                Case 3
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "T2 (shear stress 2, N/mm^2) ="
+                    .Lab_equs2.Text = "S1 (principal stress 1, N/mm^2) ="
+                    .Lab_equs3.Text = "S3 (principal stress 3, N/mm^2) ="
+                Case 4
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "T3 (shear stress 3, N/mm^2) ="
+                    .Lab_equs2.Text = "S1 (principal stress 1, N/mm^2) ="
+                    .Lab_equs3.Text = "S2 (principal stress 2, N/mm^2) ="
+
+                ' Membrane Stresses
+                Case 5, 14
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "S1 (meridional stress, N/mm^2) ="
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = If(deq = 5, "r2 (second principal radius of curvature, mm) =", "r2 (radius of the torus section, mm) =")
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                Case 6, 7, 8
+                    equations_text_true(4)
+                    .Lab_equs1.Text = If(deq = 6, "S1 (longitudinal stress, N/mm^2) =", If(deq = 7, "S2 (circumferential (hoop) stress, N/mm^2) =", "S1 = S2 (stress in the sphere wall, N/mm^2) ="))
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "D (diameter, mm) ="
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                Case 12
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "S1 (meridional stress at the equator, N/mm^2) ="
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "a (major semi-axis, mm) ="
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                Case 18, 19
+                    equations_text_true(4)
+                    .Lab_equs1.Text = If(deq = 18, "S1 = S2 (stress in the crown, N/mm^2) =", "S1 (stress in the knuckle, N/mm^2) =")
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = If(deq = 18, "Rc (crown radius, mm) =", "Rk (knuckle radius, mm) =")
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                Case 9, 10
+                    equations_text_true(5)
+                    .Lab_equs1.Text = If(deq = 9, "S1 (meridional stress, N/mm^2) =", "S2 (circumferential stress, N/mm^2) =")
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "r (radius of the cone at the point, mm) ="
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                    .Lab_equs5.Text = "@ (half angle of the cone apex, radians) ="
+                Case 11, 13
+                    equations_text_true(5)
+                    .Lab_equs1.Text = If(deq = 11, "S1 = S2 (stress at the crown, N/mm^2) =", "S2 (circumferential stress at the equator, N/mm^2) =")
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "a (major semi-axis, mm) ="
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                    .Lab_equs5.Text = "b (minor semi-axis, mm) ="
+                Case 15, 17
+                    equations_text_true(If(deq = 15, 6, 5))
+                    .Lab_equs1.Text = "S2 (circumferential stress, N/mm^2) ="
+                    .Lab_equs2.Text = "P (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "r2 (radius of the torus section, mm) ="
+                    .Lab_equs4.Text = "t (wall thickness, mm) ="
+                    .Lab_equs5.Text = If(deq = 15, "sin@ (sine of the angle @ of the point from the crown) =", "Ro (radius of the torus centre line, mm) =")
+                    .Lab_equs6.Text = "Ro (radius of the torus centre line, mm) ="
+
+                ' Design of thin-walled vessels under internal pressure
+                Case 20, 21, 22
+                    equations_text_true(If(deq = 22, 5, 4))
+                    .Lab_equs1.Text = "e (minimum thickness, mm) ="
+                    .Lab_equs2.Text = "Pi (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "Di (internal diameter, mm) ="
+                    .Lab_equs4.Text = If(deq = 22, "J (joint factor) =", "f (design stress, N/mm^2) =")
+                    .Lab_equs5.Text = "f (design stress, N/mm^2) ="
+                Case 23
+                    equations_text_true(6)
+                    .Lab_equs1.Text = "e (minimum thickness, mm) ="
+                    .Lab_equs2.Text = "Pi (internal pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "Rc (crown radius, mm) ="
+                    .Lab_equs4.Text = "Cs (stress concentration factor) ="
+                    .Lab_equs5.Text = "f (design stress, N/mm^2) ="
+                    .Lab_equs6.Text = "J (joint factor) ="
+
+                ' Design of Vessels subjected to External Pressure
+                Case 26
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "Lc (critical load to cause buckling, N/mm) ="
+                    .Lab_equs2.Text = "E (Young's modulus, N/mm^2) ="
+                    .Lab_equs3.Text = "Ir (second moment of area of the ring, mm^4) ="
+                    .Lab_equs4.Text = "Dr (diameter of the ring, mm) ="
+                Case 27
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "Pc (critical buckling pressure, N/mm^2) ="
+                    .Lab_equs2.Text = "E (Young's modulus, N/mm^2) ="
+                    .Lab_equs3.Text = "e (shell thickness, mm) ="
+                    .Lab_equs4.Text = "Rs (outside radius of the sphere, mm) ="
+                    .Lab_equs5.Text = "v (Poisson's ratio) ="
+
+                ' Vessels Design subjected to Combined Loading
+                Case 28, 29, 30, 31
+                    equations_text_true(If(deq = 31, 5, 4))
+                    .Lab_equs1.Text = New String() {"Sh (circumferential (hoop) stress, N/mm^2) =", "SL (longitudinal stress, N/mm^2) =",
+                        "Sw (direct stress from the weight, N/mm^2) =", "Sb (bending stress, N/mm^2) ="}(deq - 28)
+                    .Lab_equs2.Text = New String() {"P (design pressure, N/mm^2) =", "P (design pressure, N/mm^2) =", "W (total weight of the vessel, N) =", "M (bending moment, Nmm) ="}(deq - 28)
+                    .Lab_equs3.Text = If(deq = 31, "Iv (second moment of area of the vessel, mm^4) =", "Di (internal diameter, mm) =")
+                    .Lab_equs4.Text = If(deq = 31, "Di (internal diameter, mm) =", "e (wall thickness, mm) =")
+                    .Lab_equs5.Text = "e (wall thickness, mm) ="
+                Case 34, 35
+                    equations_text_true(5)
+                    .Lab_equs1.Text = If(deq = 34, "S1 (principal stress 1, N/mm^2) =", "S2 (principal stress 2, N/mm^2) =")
+                    .Lab_equs2.Text = "Sh (circumferential stress, N/mm^2) ="
+                    .Lab_equs3.Text = "Sz (total longitudinal stress, N/mm^2) ="
+                    .Lab_equs4.Text = "c (factor on the root term, 1) ="
+                    .Lab_equs5.Text = "T (torsional shear stress, N/mm^2) ="
+                Case 36
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "S3 (principal stress 3, radial, N/mm^2) ="
+                    .Lab_equs2.Text = "P (design pressure, N/mm^2) ="
+                Case 37
+                    equations_text_true(7)
+                    .Lab_equs1.Text = "Wv (total weight of the vessel, N) ="
+                    .Lab_equs2.Text = "Cv (factor for nozzles, manways, internal supports) ="
+                    .Lab_equs3.Text = "Dm (mean diameter of the vessel, m) ="
+                    .Lab_equs4.Text = "pm (density of the vessel material, kg/m^3) ="
+                    .Lab_equs5.Text = "g (gravitational acceleration, m/s^2) ="
+                    .Lab_equs6.Text = "Hv (height between the tangent lines, m) ="
+                    .Lab_equs7.Text = "t (wall thickness, mm) ="
+                Case 38
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "Wv (total weight of the vessel, N) ="
+                    .Lab_equs2.Text = "Cv (factor for nozzles, manways, internal supports) ="
+                    .Lab_equs3.Text = "Dm (mean diameter of the vessel, m) ="
+                    .Lab_equs4.Text = "Hv (height between the tangent lines, m) ="
+                    .Lab_equs5.Text = "t (wall thickness, mm) ="
+                Case 40
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "Pw (dynamic wind pressure, N/m^2) ="
+                    .Lab_equs2.Text = "Cd (drag coefficient) ="
+                    .Lab_equs3.Text = "pa (density of air, kg/m^3) ="
+                    .Lab_equs4.Text = "uw (wind velocity, m/s) ="
+
+                ' Heat Transfer, Exchangers
+                Case 43, 44
+                    equations_text_true(5)
+                    .Lab_equs1.Text = If(deq = 43, "Nt (number of tubes) =", "Db (bundle diameter, mm) =")
+                    .Lab_equs2.Text = If(deq = 43, "K1 (constant of the tube pattern) =", "do (tube outside diameter, mm) =")
+                    .Lab_equs3.Text = If(deq = 43, "Db (bundle diameter, mm) =", "Nt (number of tubes) =")
+                    .Lab_equs4.Text = If(deq = 43, "do (tube outside diameter, mm) =", "K1 (constant of the tube pattern) =")
+                    .Lab_equs5.Text = "n1 (index of the tube pattern) ="
+                Case 45, 47
+                    equations_text_true(5)
+                    .Lab_equs1.Text = If(deq = 45, "dTlm (log mean temperature difference, C) =", "R (R value) =")
+                    .Lab_equs2.Text = "T1 (hot fluid inlet temperature, C) ="
+                    .Lab_equs3.Text = If(deq = 45, "t2 (cold fluid outlet temperature, C) =", "T2 (hot fluid outlet temperature, C) =")
+                    .Lab_equs4.Text = If(deq = 45, "T2 (hot fluid outlet temperature, C) =", "t2 (cold fluid outlet temperature, C) =")
+                    .Lab_equs5.Text = "t1 (cold fluid inlet temperature, C) ="
+                Case 46
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "dTm (true temperature difference, C) ="
+                    .Lab_equs2.Text = "Ft (temperature correction factor) ="
+                    .Lab_equs3.Text = "dTlm (log mean temperature difference, C) ="
+                Case 48
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "S (S value) ="
+                    .Lab_equs2.Text = "t2 (cold fluid outlet temperature, C) ="
+                    .Lab_equs3.Text = "t1 (cold fluid inlet temperature, C) ="
+                    .Lab_equs4.Text = "T1 (hot fluid inlet temperature, C) ="
+                Case 49
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Ft (temperature correction factor) ="
+                    .Lab_equs2.Text = "R (R value) ="
+                    .Lab_equs3.Text = "S (S value) ="
+
+                ' Heat Transfer Data, Turbulent and Laminar Flow
+                Case 50
+                    equations_text_true(6)
+                    .Lab_equs1.Text = "Nu (Nusselt number) ="
+                    .Lab_equs2.Text = "C (constant of the correlation) ="
+                    .Lab_equs3.Text = "Re (Reynolds number) ="
+                    .Lab_equs4.Text = "Pr (Prandtl number) ="
+                    .Lab_equs5.Text = "u (fluid viscosity at the bulk temperature, Ns/m^2) ="
+                    .Lab_equs6.Text = "uw (fluid viscosity at the wall, Ns/m^2) ="
+                Case 55
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "St (Stanton number) ="
+                    .Lab_equs2.Text = "E (E value) ="
+                    .Lab_equs3.Text = "Re (Reynolds number) ="
+                    .Lab_equs4.Text = "Pr (Prandtl number) ="
+                Case 56
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "E (E value) ="
+                    .Lab_equs2.Text = "Pr (Prandtl number) ="
+                Case 57
+                    equations_text_true(7)
+                    .Lab_equs1.Text = "Nu (Nusselt number) ="
+                    .Lab_equs2.Text = "Re (Reynolds number) ="
+                    .Lab_equs3.Text = "Pr (Prandtl number) ="
+                    .Lab_equs4.Text = "de (equivalent diameter, m) ="
+                    .Lab_equs5.Text = "L (tube length, m) ="
+                    .Lab_equs6.Text = "u (fluid viscosity at the bulk temperature, Ns/m^2) ="
+                    .Lab_equs7.Text = "uw (fluid viscosity at the wall, Ns/m^2) ="
+                Case 58
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "jh (heat-transfer factor) ="
+                    .Lab_equs2.Text = "St (Stanton number) ="
+                    .Lab_equs3.Text = "Pr (Prandtl number) ="
+                    .Lab_equs4.Text = "u (fluid viscosity at the bulk temperature, Ns/m^2) ="
+                    .Lab_equs5.Text = "uw (fluid viscosity at the wall, Ns/m^2) ="
+
+                ' Condensers: (hc) = C kL (pL(pL - pv)g/(uL Z))^(1/3)
+                Case 59, 63, 64
+                    equations_text_true(7)
+                    .Lab_equs1.Text = If(deq = 59, "(hc)v (mean condensate film coefficient, vertical tubes, W/m^2 C) =", If(deq = 63,
+                        "(hc)l (mean condensate film coefficient, outside horizontal tubes, W/m^2 C) =", "(hc)s (mean condensate film coefficient, inside horizontal tubes, W/m^2 C) ="))
+                    .Lab_equs2.Text = "kL (condensate thermal conductivity, W/m C) ="
+                    .Lab_equs3.Text = "pL (condensate density, kg/m^3) ="
+                    .Lab_equs4.Text = "pv (vapour density, kg/m^3) ="
+                    .Lab_equs5.Text = "g (gravitational acceleration, m/s^2) ="
+                    .Lab_equs6.Text = "uL (condensate viscosity, Ns/m^2) ="
+                    .Lab_equs7.Text = If(deq = 59, "Zv (vertical tube loading, kg/m s) =", "Zh (horizontal tube loading, kg/m s) =")
+                Case 60
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "Zv (vertical tube loading, kg/m s) ="
+                    .Lab_equs2.Text = "Wc (total condensate flow, kg/s) ="
+                    .Lab_equs3.Text = "Nt (number of tubes) ="
+                    .Lab_equs4.Text = "do (tube outside diameter, m) ="
+                Case 61
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Rec (Reynolds number of the condensate film) ="
+                    .Lab_equs2.Text = "Zv (tube loading, kg/m s) ="
+                    .Lab_equs3.Text = "uL (condensate viscosity, Ns/m^2) ="
+                Case 65
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "dTlm (mean temperature difference, C) ="
+                    .Lab_equs2.Text = "t2 (coolant outlet temperature, C) ="
+                    .Lab_equs3.Text = "t1 (coolant inlet temperature, C) ="
+                    .Lab_equs4.Text = "Tsat (saturation temperature of the vapour, C) ="
+                Case 66
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "hcg (condensing coefficient corrected for the gas, W/m^2 C) ="
+                    .Lab_equs2.Text = "hc (local condensing coefficient, W/m^2 C) ="
+                    .Lab_equs3.Text = "Qg (sensible heat transfer from the gas, W) ="
+                    .Lab_equs4.Text = "Qt (total heat transfer, W) ="
+                    .Lab_equs5.Text = "hg (gas film coefficient, W/m^2 C) ="
+
+                ' Decanters
+                Case 67
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "z2 (height of the heavy liquid overflow, m) ="
+                    .Lab_equs2.Text = "z1 (height of the light liquid overflow, m) ="
+                    .Lab_equs3.Text = "z3 (height of the interface, m) ="
+                    .Lab_equs4.Text = "p1 (density of the light liquid, kg/m^3) ="
+                    .Lab_equs5.Text = "p2 (density of the heavy liquid, kg/m^3) ="
+                Case 68
+                    equations_text_true(6)
+                    .Lab_equs1.Text = "ud (settling velocity of the droplets, m/s) ="
+                    .Lab_equs2.Text = "dd (droplet diameter, m) ="
+                    .Lab_equs3.Text = "g (gravitational acceleration, m/s^2) ="
+                    .Lab_equs4.Text = "pd (density of the droplets, kg/m^3) ="
+                    .Lab_equs5.Text = "pc (density of the continuous phase, kg/m^3) ="
+                    .Lab_equs6.Text = "uc (viscosity of the continuous phase, Ns/m^2) ="
+                Case 69
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "w (width of the interface, m) ="
+                    .Lab_equs2.Text = "r (radius of the decanter, m) ="
+                    .Lab_equs3.Text = "z (height of the interface from the base, m) ="
+                Case 70
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Ai (interfacial area, m^2) ="
+                    .Lab_equs2.Text = "w (width of the interface, m) ="
+                    .Lab_equs3.Text = "l (length of the decanter, m) ="
+
+                ' Pipes
+                Case 71
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "t (pipe wall thickness, mm) ="
+                    .Lab_equs2.Text = "P (internal pressure, bar) ="
+                    .Lab_equs3.Text = "d (pipe outside diameter, mm) ="
+                    .Lab_equs4.Text = "Sd (design stress at the working temperature, N/mm^2) ="
+                Case 72
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "Sno (schedule number) ="
+                    .Lab_equs2.Text = "Ps (safe working pressure, N/mm^2) ="
+                    .Lab_equs3.Text = "Ss (safe working stress, N/mm^2) ="
+            End Select
+        End With
+    End Sub
 
 End Module

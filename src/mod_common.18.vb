@@ -208,12 +208,11 @@ Partial Module mod_common
                     If b_ans_1 = True Then
                         sum1 = ((q4 * q3 * q1) - (q1 * q2)) / q3
                     ElseIf b_ans_2 = True Then
-                        ' 1 / q4 * q0 * q2 evaluates left to right as ((1 / q4) * q0) * q2.
-                        sum1 = ((1 / q4 * q0 * q2) - (q0 * q3)) / q2
+                        sum1 = (q0 * q3) / ((q4 * q3) - q2)
                     ElseIf b_ans_3 = True Then
                         sum1 = ((q4 * q3 * q1) - (q0 * q3)) / q1
                     ElseIf b_ans_4 = True Then
-                        sum1 = ((1 / q4 * q0 * q2) - (q2 * q1)) / q0
+                        sum1 = (q2 * q1) / ((q4 * q1) - q0)
                     ElseIf b_ans_5 = True Then
                         sum1 = (q0 / q1) + (q2 / q3)
                     End If
@@ -237,11 +236,11 @@ Partial Module mod_common
                     If b_ans_1 = True Then
                         sum1 = ((q4 * q3 * q1) + (q1 * q2)) / q3
                     ElseIf b_ans_2 = True Then
-                        sum1 = ((1 / q4 * q0 * q2) + (q0 * q3)) / q2
+                        sum1 = (q0 * q3) / ((q4 * q3) + q2)
                     ElseIf b_ans_3 = True Then
-                        sum1 = ((q4 * q3 * q1) + (q0 * q3)) / q1
+                        sum1 = ((q0 * q3) - (q4 * q3 * q1)) / q1
                     ElseIf b_ans_4 = True Then
-                        sum1 = ((1 / q4 * q0 * q2) + (q2 * q1)) / q0
+                        sum1 = (q2 * q1) / (q0 - (q4 * q1))
                     ElseIf b_ans_5 = True Then
                         sum1 = (q0 / q1) - (q2 / q3)
                     End If
@@ -255,7 +254,7 @@ Partial Module mod_common
                     ElseIf b_ans_3 = True Then
                         sum1 = (q3 * q0) / (q1 * q4)
                     ElseIf b_ans_4 = True Then
-                        sum1 = (q1 * q2) / (q0 * q4)
+                        sum1 = (q4 * q1 * q2) / q0
                     ElseIf b_ans_5 = True Then
                         sum1 = (q0 * q3) / (q2 * q1)
                     End If
@@ -338,11 +337,11 @@ L0:
                         sum1 = Math.Sqrt((q0 ^ 2) + (q1 ^ 2))
                     End If
                 ' The two flags are inverses. b_ans_2 turns q0 = 10 into 10 × √3 / 2 ≈ 8.660, and
-                ' b_ans_1 turns q2 = 8.660 back into 10.
+                ' b_ans_1 turns q1 = 8.660 back into 10.
                 Case 4 '3'0'4'5 rule
                     'all special right angle triangles
                     If b_ans_1 = True Then
-                        sum1 = q2 * 2 / Math.Sqrt(3)
+                        sum1 = q1 * 2 / Math.Sqrt(3)
                     ElseIf b_ans_2 = True Then
                         sum1 = (q0 * Math.Sqrt(3)) / 2
                     Else
@@ -398,6 +397,73 @@ L0:
             'clear no error to show
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Labels the five boxes of the fraction equations (meq 1 to 4, maths_fractions cases 0 to 3):
+    ''' the two fractions a/b and c/d, and X, the result.
+    ''' </summary>
+    Public Sub fraction_eqs(ByVal meq As Integer)
+        filename = "\picclear.wmf"
+        With MainForm.DefInstance
+            Select Case meq
+                Case 1 To 4
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "a (numerator of the first fraction) ="
+                    .Lab_equs2.Text = "b (denominator of the first fraction) ="
+                    .Lab_equs3.Text = "c (numerator of the second fraction) ="
+                    .Lab_equs4.Text = "d (denominator of the second fraction) ="
+                    .Lab_equs5.Text = "X (result) ="
+            End Select
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Labels the boxes of proportional length meq (maths_ratios case meq - 1): box k is q(k-1).
+    ''' </summary>
+    Public Sub ratio_eqs(ByVal meq As Integer)
+        filename = If(meq <= 3, "\mprop.wmf", "\mtriangle.wmf")
+        With MainForm.DefInstance
+            Select Case meq
+                Case 1
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "a (first length, a : b = c : d) ="
+                    .Lab_equs2.Text = "b (second length) ="
+                    .Lab_equs3.Text = "c (third length) ="
+                    .Lab_equs4.Text = "d (fourth length) ="
+                Case 2
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (first length, a : b = b : c) ="
+                    .Lab_equs2.Text = "b (second length) ="
+                    .Lab_equs3.Text = "c (third length) ="
+                Case 3
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (first length) ="
+                    .Lab_equs2.Text = "b (second length) ="
+                    .Lab_equs3.Text = "m (mean proportional of a and b, m^2 = ab) ="
+                Case 4
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (side a) ="
+                    .Lab_equs2.Text = "b (side b) ="
+                    .Lab_equs3.Text = "c (hypotenuse) ="
+                Case 5
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "a (side of the equilateral triangle) ="
+                    .Lab_equs2.Text = "h (height) ="
+                Case 6
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "a (side of triangle 1) ="
+                    .Lab_equs2.Text = "a' (matching side of triangle 2) ="
+                    .Lab_equs3.Text = "b (another side of triangle 1) ="
+                    .Lab_equs4.Text = "b' (matching side of triangle 2) ="
+                Case 7
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "AD (side AB up to the parallel line) ="
+                    .Lab_equs2.Text = "DB (rest of side AB) ="
+                    .Lab_equs3.Text = "AE (side AC up to the parallel line) ="
+                    .Lab_equs4.Text = "AC (whole side AC) ="
+            End Select
+        End With
     End Sub
 
 End Module

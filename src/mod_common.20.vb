@@ -252,7 +252,7 @@ Err_SaveAs:
                 Case 9
 
                     sum1 = (0.5 * (q1 ^ 2) * q0)
-                    sum2 = (q0 * (3 * (q1 ^ 2) + (q1 ^ 2))) / 12
+                    sum2 = (q0 * (3 * (q1 ^ 2) + (q2 ^ 2))) / 12
 
                 Case 10
 
@@ -404,8 +404,8 @@ Err_SaveAs:
                 Case 8
                     strans1 = "Volume, m^3 ="
                     strans2 = "Surface Area, m^2 ="
-                    strsum1 = (pi / 4) * (q4 ^ 2) * q1
-                    strsum2 = (pi * q0 * (q2 + q3 + q0 + Math.Sqrt((q0 ^ 2) + (((q2 - q3) ^ 2) / 4))))
+                    strsum1 = pi * (q0 ^ 2) * (q1 + q2) / 2
+                    strsum2 = (pi * q0 * (q1 + q2 + q0 + Math.Sqrt((q0 ^ 2) + (((q1 - q2) ^ 2) / 4))))
                 Case 9
                     strans1 = "Area, Hexagon, m^2 ="
                     strans2 = "R, Circum. Circle, m ="
@@ -590,6 +590,204 @@ Err_SaveAs:
             Exit Sub
         End If
     End Sub
+    ''' <summary>
+    ''' Labels the boxes of triangle equation meq, leaf meq - 1 (maths_tri cases 0, 2 and 3). The two
+    ''' areas have no unknown among their boxes: their one result shows under the caption in strans1.
+    ''' </summary>
+    Public Sub tri_eqs(ByVal meq As Integer)
+        filename = "\mtriangle.wmf"
+        strans1 = "Area ="
+        strans2 = " "
+        strans3 = " "
+        With MainForm.DefInstance
+            Select Case meq
+                Case 1
+                    equations_text_true(6)
+                    .Lab_equs1.Text = "A (angle A, radians) ="
+                    .Lab_equs2.Text = "B (angle B, radians) ="
+                    .Lab_equs3.Text = "C (angle C, radians) ="
+                    .Lab_equs4.Text = "a (side a, facing angle A) ="
+                    .Lab_equs5.Text = "b (side b, facing angle B) ="
+                    .Lab_equs6.Text = "c (side c, facing angle C) ="
+                Case 2
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "b (side B, the base) ="
+                    .Lab_equs2.Text = "H (height to side B) ="
+                Case 3
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "b (side B) ="
+                    .Lab_equs2.Text = "c (side C) ="
+                    .Lab_equs3.Text = "A (angle A between sides B and C, radians) ="
+            End Select
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Labels the boxes of statics leaf meq - 1 (maths_stat case meq - 1), all inputs, and puts the
+    ''' captions of its results, sum1 and sum2, in strans1 and strans2 (a single space: no result).
+    ''' </summary>
+    Public Sub stat_eqs(ByVal meq As Integer)
+        filename = "\mstatics.wmf"
+        strans2 = " "
+        strans3 = " "
+        With MainForm.DefInstance
+            Select Case meq
+                Case 1, 4
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "r (radius, m) ="
+                    .Lab_equs2.Text = "c (chord length, m) ="
+                    .Lab_equs3.Text = "s (arc length, m) ="
+                    strans1 = "x (centre of gravity from the centre, m) ="
+                Case 2, 3, 7, 9
+                    equations_text_true(1)
+                    .Lab_equs1.Text = If(meq = 2 Or meq = 7, "h (height, m) =", "r (radius, m) =")
+                    strans1 = If(meq = 3, "y (centre of gravity from the diameter, m) =", If(meq = 9, "x = y (centre of gravity from each straight edge, m) =",
+                        "y (centre of gravity from the base, m) ="))
+                Case 5
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "c (chord length, m) ="
+                    .Lab_equs2.Text = "A (area of the segment, m^2) ="
+                    strans1 = "x (centre of gravity from the centre, m) ="
+                Case 6
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "c (chord length, at a radius) ="
+                    .Lab_equs2.Text = "s (arc length, at the same radius) ="
+                    .Lab_equs3.Text = "R (outer radius, m) ="
+                    .Lab_equs4.Text = "r (inner radius, m) ="
+                    strans1 = "x (centre of gravity from the centre, m) ="
+                Case 8
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "h (height, m) ="
+                    .Lab_equs2.Text = "a (parallel side a, m) ="
+                    .Lab_equs3.Text = "b (parallel side b, m) ="
+                    strans1 = "y (centre of gravity from side a, m) ="
+                Case 10, 11, 13, 14
+                    equations_text_true(If(meq = 11 Or meq = 14, 2, 3))
+                    .Lab_equs1.Text = "m (mass, kg) ="
+                    .Lab_equs2.Text = If(meq = 13, "r (base radius, m) =", "r (radius, m) =")
+                    .Lab_equs3.Text = "h (height, m) ="
+                    strans1 = If(meq = 14, "I (about a diameter, kg m^2) =", "Iz (about the axis, kg m^2) =")
+                    If meq <> 14 Then strans2 = "Ix (about a diameter through the centre of gravity, kg m^2) ="
+                Case 12, 15
+                    equations_text_true(If(meq = 12, 4, 3))
+                    .Lab_equs1.Text = "m (mass, kg) ="
+                    .Lab_equs2.Text = If(meq = 12, "r1 (outer radius, m) =", "R (radius of the centre line, m) =")
+                    .Lab_equs3.Text = If(meq = 12, "r2 (inner radius, m) =", "a (radius of the section, m) =")
+                    .Lab_equs4.Text = "h (height, m) ="
+                    strans1 = "Iz (about the axis, kg m^2) ="
+                    strans2 = "Ix (about a diameter through the centre of gravity, kg m^2) ="
+                Case 16, 19, 21
+                    equations_text_true(2)
+                    .Lab_equs1.Text = If(meq = 19, "a (semi-axis along x, m) =", If(meq = 21, "b (base, m) =", "b (breadth, m) ="))
+                    .Lab_equs2.Text = If(meq = 19, "b (semi-axis along y, m) =", "h (height, m) =")
+                    strans1 = "Ixx (about the centroid axis along x, m^4) ="
+                    strans2 = "Iyy (about the centroid axis along y, m^4) ="
+                Case 17, 18, 20
+                    equations_text_true(If(meq = 18, 2, 1))
+                    .Lab_equs1.Text = If(meq = 20, "a (side, m) =", If(meq = 18, "D (outer diameter, m) =", "d (diameter, m) ="))
+                    .Lab_equs2.Text = "d (inner diameter, m) ="
+                    strans1 = If(meq = 20, "I (about a centroid axis, m^4) =", "I (about a diameter, m^4) =")
+            End Select
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Labels the boxes of area or volume leaf meq - 1 (maths_areavol case meq - 1), all inputs;
+    ''' maths_areavol gives its results their captions.
+    ''' </summary>
+    Public Sub areavol_eqs(ByVal meq As Integer)
+        filename = "\mareavol.wmf"
+        With MainForm.DefInstance
+            Select Case meq
+                Case 10, 12, 14, 19, 22, 26, 31
+                    equations_text_true(1)
+                    .Lab_equs1.Text = "a (side, m) ="
+                Case 13, 16, 20, 21, 39
+                    equations_text_true(1)
+                    .Lab_equs1.Text = "a (edge, m) ="
+                Case 3, 32
+                    equations_text_true(1)
+                    .Lab_equs1.Text = "r (radius, m) ="
+                Case 1
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "r1 (outer radius, m) ="
+                    .Lab_equs2.Text = "r (inner radius, m) ="
+                Case 2, 6
+                    equations_text_true(3)
+                    .Lab_equs1.Text = If(meq = 2, "d (diameter at the ends, m) =", "d (top diameter, m) =")
+                    .Lab_equs2.Text = If(meq = 2, "D (diameter at the middle, m) =", "D (base diameter, m) =")
+                    .Lab_equs3.Text = "h (height, m) ="
+                Case 4
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "@ (angle, radians) ="
+                    .Lab_equs2.Text = "r (radius, m) ="
+                Case 5, 8, 40
+                    equations_text_true(2)
+                    .Lab_equs1.Text = If(meq = 5, "r (base radius, m) =", "r (radius, m) =")
+                    .Lab_equs2.Text = "h (height, m) ="
+                Case 7, 23, 27
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (length, m) ="
+                    .Lab_equs2.Text = "b (breadth, m) ="
+                    .Lab_equs3.Text = "h (height, m) ="
+                Case 9
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "r (radius, m) ="
+                    .Lab_equs2.Text = "h1 (shortest height, m) ="
+                    .Lab_equs3.Text = "h2 (longest height, m) ="
+                Case 11
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "D (outer diameter, m) ="
+                    .Lab_equs2.Text = "d (inner diameter, m) ="
+                    .Lab_equs3.Text = "h (height, m) ="
+                Case 15, 17, 18
+                    equations_text_true(If(meq = 18, 3, 2))
+                    .Lab_equs1.Text = If(meq = 15, "a (semi-major axis, m) =", If(meq = 17, "a (polar semi-axis, m) =", "a (equatorial semi-axis, m) ="))
+                    .Lab_equs2.Text = If(meq = 15, "b (semi-minor axis, m) =", If(meq = 17, "b (equatorial semi-axis, m) =", "b (polar semi-axis, m) ="))
+                    .Lab_equs3.Text = "e (eccentricity, 0 to 1) ="
+                Case 24, 25
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "b (base, m) ="
+                    .Lab_equs2.Text = If(meq = 24, "h (perpendicular height, m) =", "h (height, m) =")
+                Case 29, 30
+                    equations_text_true(2)
+                    .Lab_equs1.Text = If(meq = 29, "a (length, m) =", "d1 (first diagonal, m) =")
+                    .Lab_equs2.Text = If(meq = 29, "b (breadth, m) =", "d2 (second diagonal, m) =")
+                Case 28
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "a1 (base length, m) ="
+                    .Lab_equs2.Text = "b1 (base breadth, m) ="
+                    .Lab_equs3.Text = "h (height, m) ="
+                    .Lab_equs4.Text = "a2 (top length, m) ="
+                    .Lab_equs5.Text = "b2 (top breadth, m) ="
+                Case 33
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "a (radius of the top circle, m) ="
+                    .Lab_equs2.Text = "b (radius of the base circle, m) ="
+                    .Lab_equs3.Text = "h (height, m) ="
+                    .Lab_equs4.Text = "r (radius of the sphere, m) ="
+                Case 34
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "d (diameter of the bore, m) ="
+                    .Lab_equs2.Text = "D (diameter of the sphere, m) ="
+                    .Lab_equs3.Text = "h (height of the bore, m) ="
+                Case 35
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "r (radius of the sphere, m) ="
+                    .Lab_equs2.Text = "h (height of the cone bore, m) ="
+                Case 36
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "d (diameter of the section, m) ="
+                    .Lab_equs2.Text = "D (mean diameter of the ring, m) ="
+                Case 37, 38
+                    equations_text_true(3)
+                    .Lab_equs1.Text = If(meq = 37, "a (parallel side a, m) =", "b (base of the triangle, m) =")
+                    .Lab_equs2.Text = If(meq = 37, "b (parallel side b, m) =", "h (height of the triangle, m) =")
+                    .Lab_equs3.Text = If(meq = 37, "h (height, m) =", "l (length of the prism, m) =")
+            End Select
+        End With
+    End Sub
+
     ''' <summary>
     ''' Column 0 holds row labels, feed streams use columns 1 to fstreams, and product streams
     ''' follow. There is no error handler here, so a blank or non-numeric box raises to the caller.

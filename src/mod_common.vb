@@ -54,8 +54,8 @@ Partial Module mod_common
     Public str_s1 As String
     Public chemchkjk As String   ' 0 disabled/enabled (off/on)
     Public chemchkjkold As String
-    Dim strans1, strans2, strans3 As String
-    Dim strsum1, strsum2, strsum3 As Double
+    Public strans1, strans2, strans3 As String
+    Public strsum1, strsum2, strsum3 As Double
     ''' <summary>
     ''' These values equal the WinHelp command codes of the same names, so renumbering them changes
     ''' which help action each one stands for.
