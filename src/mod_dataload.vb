@@ -959,9 +959,10 @@ errhandler:
                 Case 1 'loading images from ./image directory as mentioned in imfile
                     Try
                         ' imfile must start with a backslash. A failed load only writes the stack
-                        ' trace to the console and keeps the previous image. GDI+ opens the file
-                        ' itself, so the separators are made the system's own.
-                        .pb1.Image = Image.FromFile((Application.StartupPath + "\image" + imfile).Replace("\"c, IO.Path.DirectorySeparatorChar))
+                        ' trace to the console and keeps the previous image. Read through a stream,
+                        ' so that the Windows path goes through the file system the program runs on
+                        ' (MONO_IOMAP) rather than straight to the image library.
+                        .pb1.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\image" + imfile))
                     Catch err As Exception
                         Console.WriteLine(err.StackTrace)
                     End Try
