@@ -599,6 +599,29 @@ Partial Public Class MainForm
                 Case 15 ' Batch Reaction Equations
                     icode = New Integer() {1, 2, 3, 4, 5, 6, 8, 9, 10, 11, 12, 13, 14}(iindex)
                     reactorcstr(icode)
+                Case 16 ' Dimensionless Number Equations
+                    icode = iindex + 1
+                    dimless_eqs(icode)
+                Case 17 ' Manufacturing Equations
+                    icode = iindex + 1
+                    manufact_eqs(icode)
+                Case 18 ' Vessels/Tanks/Pumps: the Hydrostatics leaves, 27 to 32
+                    If iindex >= 27 Then icode = iindex - 26 : hydro_eqs(icode)
+                Case 20 ' Maths Derivatives
+                    icode = iindex + 1
+                    maths_derivatives_eqs(icode)
+                Case 21 ' Maths Series
+                    icode = iindex + 1
+                    maths_series_eqs(icode)
+                Case 22 ' Maths Laplace-Trans
+                    icode = iindex + 1
+                    maths_laplace_eqs(icode)
+                Case 23 ' Maths Interest Calcs
+                    icode = iindex + 1
+                    maths_interest_eqs(icode)
+                Case 25 ' Maths Geometry
+                    icode = iindex + 1
+                    maths_geometry_eqs(icode)
                 Case 31 To 36 ' situation problems, known by their text
                     setup_heat_options(stext, sender)
                     Exit Sub
@@ -632,6 +655,11 @@ Partial Public Class MainForm
                     275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 285, 286, 287}(treeView1.SelectedNode.Index)
             Case 15
                 icode = 160 + treeView1.SelectedNode.Index
+            Case 16, 17, 20 To 23, 25 ' one engine case a leaf, the leaf's position + 1
+                icode = treeView1.SelectedNode.Index + 1
+            Case 18 ' the Hydrostatics leaves, 27 to 32
+                If treeView1.SelectedNode.Index < 27 Then Exit Sub
+                icode = treeView1.SelectedNode.Index - 26
             Case 31 To 36 ' situation problems, solved by setup_heat_options below
             Case Else
                 Exit Sub
@@ -665,6 +693,22 @@ Partial Public Class MainForm
                     phyans(str_msg, icode, q0, q1, q2, q3, q4, q5)
                 Case 15
                     reactans(str_msg, icode, q0, q1, q2, q3, q4)
+                Case 16
+                    dimless_ans(str_msg, icode)
+                Case 17
+                    manufact_ans(str_msg, icode)
+                Case 18
+                    hydro_ans(str_msg, icode)
+                Case 20 ' dy/dx, in row 1
+                    maths_derivatives(icode)
+                Case 21
+                    maths_series(str_msg, icode)
+                Case 22 ' f(t), in row 1
+                    maths_laplace(icode)
+                Case 23
+                    maths_interest(str_msg, icode)
+                Case 25
+                    maths_geometry(str_msg, icode)
                 Case Else
                     setup_heat_options(treeView1.SelectedNode.Text, tcal)
                     Exit Sub

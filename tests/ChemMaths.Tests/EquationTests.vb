@@ -86,11 +86,9 @@ Public Class EquationTests
 
     <Fact>
     Public Sub LeafWithoutAnEngineIsNotAvailable()
-        Dim main As MainForm = Choose(16, 0)
-        Assert.StartsWith("This function is not available", main.toolerror.Text)
-        Assert.False(main.TextBox_equ1.Visible)
         ' The second "Vi = N(d@/dt)" has a solve case but no labels.
-        main.treeView1.SelectedNode = main.treeView1.Nodes(12).Nodes(34)
+        Dim main As MainForm = Choose(12, 34)
+        Assert.StartsWith("This function is not available", main.toolerror.Text)
         Assert.False(main.TextBox_equ1.Visible)
         main.TextBox_equ1.Text = "5"
         Assert.Equal("", Row(main, 1))
