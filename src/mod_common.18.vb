@@ -208,12 +208,11 @@ Partial Module mod_common
                     If b_ans_1 = True Then
                         sum1 = ((q4 * q3 * q1) - (q1 * q2)) / q3
                     ElseIf b_ans_2 = True Then
-                        ' 1 / q4 * q0 * q2 evaluates left to right as ((1 / q4) * q0) * q2.
-                        sum1 = ((1 / q4 * q0 * q2) - (q0 * q3)) / q2
+                        sum1 = (q0 * q3) / ((q4 * q3) - q2)
                     ElseIf b_ans_3 = True Then
                         sum1 = ((q4 * q3 * q1) - (q0 * q3)) / q1
                     ElseIf b_ans_4 = True Then
-                        sum1 = ((1 / q4 * q0 * q2) - (q2 * q1)) / q0
+                        sum1 = (q2 * q1) / ((q4 * q1) - q0)
                     ElseIf b_ans_5 = True Then
                         sum1 = (q0 / q1) + (q2 / q3)
                     End If
@@ -237,11 +236,11 @@ Partial Module mod_common
                     If b_ans_1 = True Then
                         sum1 = ((q4 * q3 * q1) + (q1 * q2)) / q3
                     ElseIf b_ans_2 = True Then
-                        sum1 = ((1 / q4 * q0 * q2) + (q0 * q3)) / q2
+                        sum1 = (q0 * q3) / ((q4 * q3) + q2)
                     ElseIf b_ans_3 = True Then
-                        sum1 = ((q4 * q3 * q1) + (q0 * q3)) / q1
+                        sum1 = ((q0 * q3) - (q4 * q3 * q1)) / q1
                     ElseIf b_ans_4 = True Then
-                        sum1 = ((1 / q4 * q0 * q2) + (q2 * q1)) / q0
+                        sum1 = (q2 * q1) / (q0 - (q4 * q1))
                     ElseIf b_ans_5 = True Then
                         sum1 = (q0 / q1) - (q2 / q3)
                     End If
@@ -255,7 +254,7 @@ Partial Module mod_common
                     ElseIf b_ans_3 = True Then
                         sum1 = (q3 * q0) / (q1 * q4)
                     ElseIf b_ans_4 = True Then
-                        sum1 = (q1 * q2) / (q0 * q4)
+                        sum1 = (q4 * q1 * q2) / q0
                     ElseIf b_ans_5 = True Then
                         sum1 = (q0 * q3) / (q2 * q1)
                     End If
@@ -274,7 +273,7 @@ L0:
     ''' Row 1 gives dy/dx at x and has no box of its own; calc_values works these leaves once, with
     ''' the flag of row 1 set here.
     ''' </summary>
-    Public Sub maths_derivatives_eqs(ByVal intmathder As Integer)
+    Public Sub derivative_eqs(ByVal intmathder As Integer)
         Const dydx As String = "dy/dx (derivative at x) ="
         Select Case intmathder
             Case 1
@@ -300,7 +299,7 @@ L0:
 
     ''' <summary>
     ''' The derivative of leaf intmathder (1 to 39, in tree order) at x, into sum1, from the inputs
-    ''' in the order maths_derivatives_eqs labels them (q1 on). Angles are in radians.
+    ''' in the order derivative_eqs labels them (q1 on). Angles are in radians.
     ''' </summary>
     Public Sub maths_derivatives(ByVal intmathder As Integer)
         Select Case intmathder
@@ -435,11 +434,11 @@ L0:
                         sum1 = Math.Sqrt((q0 ^ 2) + (q1 ^ 2))
                     End If
                 ' The two flags are inverses. b_ans_2 turns q0 = 10 into 10 × √3 / 2 ≈ 8.660, and
-                ' b_ans_1 turns q2 = 8.660 back into 10.
+                ' b_ans_1 turns q1 = 8.660 back into 10.
                 Case 4 '3'0'4'5 rule
                     'all special right angle triangles
                     If b_ans_1 = True Then
-                        sum1 = q2 * 2 / Math.Sqrt(3)
+                        sum1 = q1 * 2 / Math.Sqrt(3)
                     ElseIf b_ans_2 = True Then
                         sum1 = (q0 * Math.Sqrt(3)) / 2
                     Else
@@ -497,13 +496,79 @@ L0:
 
     End Sub
 
+    ''' <summary>
+    ''' Labels the five boxes of the fraction equations (meq 1 to 4, maths_fractions cases 0 to 3):
+    ''' the two fractions a/b and c/d, and X, the result.
+    ''' </summary>
+    Public Sub fraction_eqs(ByVal meq As Integer)
+        filename = "\picclear.wmf"
+        With MainForm.DefInstance
+            Select Case meq
+                Case 1 To 4
+                    equations_text_true(5)
+                    .Lab_equs1.Text = "a (numerator of the first fraction) ="
+                    .Lab_equs2.Text = "b (denominator of the first fraction) ="
+                    .Lab_equs3.Text = "c (numerator of the second fraction) ="
+                    .Lab_equs4.Text = "d (denominator of the second fraction) ="
+                    .Lab_equs5.Text = "X (result) ="
+            End Select
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Labels the boxes of proportional length meq (maths_ratios case meq - 1): box k is q(k-1).
+    ''' </summary>
+    Public Sub ratio_eqs(ByVal meq As Integer)
+        filename = If(meq <= 3, "\mprop.wmf", "\mtriangle.wmf")
+        With MainForm.DefInstance
+            Select Case meq
+                Case 1
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "a (first length, a : b = c : d) ="
+                    .Lab_equs2.Text = "b (second length) ="
+                    .Lab_equs3.Text = "c (third length) ="
+                    .Lab_equs4.Text = "d (fourth length) ="
+                Case 2
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (first length, a : b = b : c) ="
+                    .Lab_equs2.Text = "b (second length) ="
+                    .Lab_equs3.Text = "c (third length) ="
+                Case 3
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (first length) ="
+                    .Lab_equs2.Text = "b (second length) ="
+                    .Lab_equs3.Text = "m (mean proportional of a and b, m^2 = ab) ="
+                Case 4
+                    equations_text_true(3)
+                    .Lab_equs1.Text = "a (side a) ="
+                    .Lab_equs2.Text = "b (side b) ="
+                    .Lab_equs3.Text = "c (hypotenuse) ="
+                Case 5
+                    equations_text_true(2)
+                    .Lab_equs1.Text = "a (side of the equilateral triangle) ="
+                    .Lab_equs2.Text = "h (height) ="
+                Case 6
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "a (side of triangle 1) ="
+                    .Lab_equs2.Text = "a' (matching side of triangle 2) ="
+                    .Lab_equs3.Text = "b (another side of triangle 1) ="
+                    .Lab_equs4.Text = "b' (matching side of triangle 2) ="
+                Case 7
+                    equations_text_true(4)
+                    .Lab_equs1.Text = "AD (side AB up to the parallel line) ="
+                    .Lab_equs2.Text = "DB (rest of side AB) ="
+                    .Lab_equs3.Text = "AE (side AC up to the parallel line) ="
+                    .Lab_equs4.Text = "AC (whole side AC) ="
+            End Select
+        End With
+    End Sub
 
     ''' <summary>
     ''' Setup half of the Maths Laplace-Trans leaves: the leaf's inputs from box 2 on. Row 1 gives
     ''' f(t), the function of time whose transform the leaf shows, and has no box of its own;
     ''' calc_values works these leaves once, with the flag of row 1 set here.
     ''' </summary>
-    Public Sub maths_laplace_eqs(ByVal intmathder As Integer)
+    Public Sub laplace_eqs(ByVal intmathder As Integer)
         Const ft As String = "f(t) (inverse transform at time t) ="
         Select Case intmathder
             Case 3
@@ -523,7 +588,7 @@ L0:
 
     ''' <summary>
     ''' f(t) for the transform of leaf intmathder (1 to 23, in tree order) at time t, into sum1,
-    ''' from the inputs in the order maths_laplace_eqs labels them (q1 on).
+    ''' from the inputs in the order laplace_eqs labels them (q1 on).
     ''' </summary>
     Public Sub maths_laplace(ByVal intmathder As Integer)
         Select Case intmathder
@@ -580,7 +645,7 @@ L0:
     End Sub
 
     ''' <summary>Setup half of the Maths Series leaves: the left side in box 1, then its terms.</summary>
-    Public Sub maths_series_eqs(ByVal intmathder As Integer)
+    Public Sub series_eqs(ByVal intmathder As Integer)
         Select Case intmathder
             Case 1
                 equations_labels("Tn (nth term) =", "a (first term) =", "n (number of the term) =", "d (common difference) =")
@@ -647,7 +712,7 @@ L0:
     End Sub
 
     ''' <summary>Setup half of the Maths Interest Calcs leaves.</summary>
-    Public Sub maths_interest_eqs(ByVal intmathder As Integer)
+    Public Sub interest_eqs(ByVal intmathder As Integer)
         Select Case intmathder
             Case 1
                 equations_labels("F (future amount) =", "P (principal) =", "i (interest rate per period, e.g. 0.05) =", "n (number of periods) =")
@@ -688,7 +753,7 @@ L0:
     End Sub
 
     ''' <summary>Setup half of the Maths Geometry leaves. Angles are in radians.</summary>
-    Public Sub maths_geometry_eqs(ByVal intmathder As Integer)
+    Public Sub geometry_eqs(ByVal intmathder As Integer)
         Select Case intmathder
             Case 1 'y = mx + c
                 equations_labels("y =", "m (gradient) =", "x =", "c (intercept on the y axis) =")
@@ -735,7 +800,7 @@ L0:
 
     ''' <summary>
     ''' Solves geometry leaf intmathder (1 to 20) for the box whose b_ans flag is set, in the
-    ''' order maths_geometry_eqs labels the boxes. A square root takes its positive value.
+    ''' order geometry_eqs labels the boxes. A square root takes its positive value.
     ''' </summary>
     Public Sub maths_geometry(ByRef str_msg As String, ByVal intmathder As Integer)
         Select Case intmathder

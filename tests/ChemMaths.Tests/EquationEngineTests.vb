@@ -25,6 +25,10 @@ Public Class EquationEngineTests
     End Function
 
     <Theory>
+    <InlineData(1, 11, "50,2,100,4", 1, "S2 (circumferential stress at the centre line, N/mm^2) =  50.0000")>
+    <InlineData(4, 5, "5.1,1000000,100000000,1000,10", 5, "e (wall thickness, mm) =  10.0000")>
+    <InlineData(6, 2, "7,4180,0.001,0.6", 1, "Pr (Prandtl number) =  6.9667")>
+    <InlineData(6, 4, "4221.4665,20,1,16", 1, "hi (inside coefficient for water, W/m^2 C) =  4221.4665")>
     <InlineData(16, 14, "2,3,9,0.5", 1, "Fr (Froude number) =  2.0000")>
     <InlineData(16, 14, "2,3,9,0.5", 2, "V (velocity, m/s) =  3.0000")>
     <InlineData(16, 0, "20000000000,10,0.1,3000,1000,0.001", 1, "Ar (Archimedes number) =  20000000000.0000")>
