@@ -586,11 +586,8 @@ Partial Public Class MainForm
             displayinstructions(Enum_INSTRUC.hess_equation)
             filename = "\picclear.wmf"
             Select Case iparent
-                Case 0 To 10 ' design equations, numbered on through their categories in tree order (0: no solve case)
-                    icode = New Integer()() {New Integer() {1, 2, 3, 4}, New Integer() {5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 0, 17, 18, 19},
-                        New Integer() {20, 21, 22, 23}, New Integer() {0, 0, 26, 27}, New Integer() {28, 29, 30, 31, 0, 0, 34, 35, 36, 37, 38, 0, 40, 0, 0},
-                        New Integer() {43, 44, 45, 46, 47, 48, 49}, New Integer() {50, 0, 0, 0, 0, 55, 56}, New Integer() {57, 58},
-                        New Integer() {59, 60, 61, 0, 63, 64, 65, 66}, New Integer() {67, 68, 69, 70}, New Integer() {71, 72}}(iparent)(iindex)
+                Case 0 To 10 ' design equations, numbered on through their categories in tree order
+                    icode = New Integer() {0, 4, 19, 23, 27, 42, 49, 56, 58, 66, 70}(iparent) + iindex + 1
                     design_eqs(icode)
                 Case 11 ' Distillation, by distans case
                     icode = New Integer() {180, 181, 179, 178, 177, 176, 175}(iindex)
@@ -608,15 +605,41 @@ Partial Public Class MainForm
                 Case 15 ' Batch Reaction Equations
                     icode = New Integer() {1, 2, 3, 4, 5, 6, 8, 9, 10, 11, 12, 13, 14}(iindex)
                     reactorcstr(icode)
-                Case 18 ' Vessels/Tanks/Pumps/Compressor, by elect_equs_solutions case (none for the Hydrostatics leaves, 27 on)
-                    If iindex < 27 Then icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 10, 11, 9, 8, 12, 14, 30, 13, 15, 31, 16, 17, 18, 19, 22, 21, 20, 25, 26, 27}(iindex)
-                    vessel_eqs(icode)
+                Case 16 ' Dimensionless Number Equations
+                    icode = iindex + 1
+                    dimless_eqs(icode)
+                Case 17 ' Manufacturing Equations
+                    icode = iindex + 1
+                    manufact_eqs(icode)
+                Case 18 ' Vessels/Tanks/Pumps/Compressor, by elect_equs_solutions case; the Hydrostatics leaves, 27 on, by hydro_eqs
+                    If iindex < 27 Then
+                        icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 10, 11, 9, 8, 12, 14, 30, 13, 15, 31, 16, 17, 18, 19, 22, 21, 20, 25, 26, 27}(iindex)
+                        vessel_eqs(icode)
+                    Else
+                        icode = iindex - 26
+                        hydro_eqs(icode)
+                    End If
                 Case 19 ' Maths General: the maths engines number their cases from 0, their setup codes from 1
                     icode = iindex + 1
                     fraction_eqs(icode)
+                Case 20 ' Maths Derivatives
+                    icode = iindex + 1
+                    derivative_eqs(icode)
+                Case 21 ' Maths Series
+                    icode = iindex + 1
+                    series_eqs(icode)
+                Case 22 ' Maths Laplace-Trans
+                    icode = iindex + 1
+                    laplace_eqs(icode)
+                Case 23 ' Maths Interest Calcs
+                    icode = iindex + 1
+                    interest_eqs(icode)
                 Case 24 ' Maths proportional lengths
                     icode = iindex + 1
                     ratio_eqs(icode)
+                Case 25 ' Maths Geometry
+                    icode = iindex + 1
+                    geometry_eqs(icode)
                 Case 26 ' Maths Triangles
                     icode = iindex + 1
                     tri_eqs(icode)
@@ -647,11 +670,11 @@ Partial Public Class MainForm
         ' A category chosen after a leaf leaves that leaf's boxes shown; nothing is solved for it.
         If treeView1.SelectedNode.Parent Is Nothing Then Exit Sub
         Select Case i_parent_node
-            Case 0 To 10 ' design_equ cases, category by category in tree order (0: no case)
-                icode = New Integer()() {New Integer() {378, 378, 378, 378}, New Integer() {368, 377, 368, 377, 375, 374, 373, 368, 372, 368, 371, 0, 370, 368, 368},
-                    New Integer() {367, 366, 365, 364}, New Integer() {0, 0, 362, 361}, New Integer() {368, 377, 358, 356, 0, 0, 355, 354, 353, 352, 351, 0, 350, 0, 0},
-                    New Integer() {399, 398, 397, 1000, 396, 401, 395}, New Integer() {394, 0, 0, 0, 0, 393, 400}, New Integer() {392, 391},
-                    New Integer() {390, 389, 388, 0, 387, 386, 385, 384}, New Integer() {383, 382, 381, 1000}, New Integer() {380, 379}}(i_parent_node)(treeView1.SelectedNode.Index)
+            Case 0 To 10 ' design_equ cases, category by category in tree order
+                icode = New Integer()() {New Integer() {378, 378, 378, 378}, New Integer() {368, 377, 368, 377, 375, 374, 373, 368, 372, 368, 371, 402, 370, 368, 368},
+                    New Integer() {367, 366, 365, 364}, New Integer() {403, 404, 362, 361}, New Integer() {368, 377, 358, 356, 405, 406, 355, 354, 353, 352, 351, 404, 350, 404, 404},
+                    New Integer() {399, 398, 397, 1000, 396, 401, 395}, New Integer() {394, 407, 408, 409, 410, 393, 400}, New Integer() {392, 391},
+                    New Integer() {390, 389, 388, 408, 387, 386, 385, 384}, New Integer() {383, 382, 381, 1000}, New Integer() {380, 379}}(i_parent_node)(treeView1.SelectedNode.Index)
             Case 11
                 icode = New Integer() {180, 181, 179, 178, 177, 176, 175}(treeView1.SelectedNode.Index)
             Case 12
@@ -666,8 +689,10 @@ Partial Public Class MainForm
                     275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 285, 286, 287}(treeView1.SelectedNode.Index)
             Case 15
                 icode = 160 + treeView1.SelectedNode.Index
-            Case 18
-                If treeView1.SelectedNode.Index < 27 Then icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 10, 11, 9, 8, 12, 14, 30, 13, 15, 31, 16, 17, 18, 19, 22, 21, 20, 25, 26, 27}(treeView1.SelectedNode.Index)
+            Case 16, 17, 20 To 23, 25 ' one engine case a leaf, the leaf's position + 1
+                icode = treeView1.SelectedNode.Index + 1
+            Case 18 ' by elect_equs_solutions case; the Hydrostatics leaves, 27 on, by hydro_ans case
+                If treeView1.SelectedNode.Index < 27 Then icode = New Integer() {1, 2, 3, 4, 5, 6, 7, 10, 11, 9, 8, 12, 14, 30, 13, 15, 31, 16, 17, 18, 19, 22, 21, 20, 25, 26, 27}(treeView1.SelectedNode.Index) Else icode = treeView1.SelectedNode.Index - 26
             Case 19, 24 ' one more than the maths engine's case, as in setup_equations
                 icode = treeView1.SelectedNode.Index + 1
             Case 26 ' the cosine rule solves each box; the two areas have only inputs, as have Statics and Areas/Volumes
@@ -710,12 +735,26 @@ Partial Public Class MainForm
                     phyans(str_msg, icode, q0, q1, q2, q3, q4, q5)
                 Case 15
                     reactans(str_msg, icode, q0, q1, q2, q3, q4)
+                Case 16
+                    dimless_ans(str_msg, icode)
+                Case 17
+                    manufact_ans(str_msg, icode)
                 Case 18
-                    elect_equs_solutions(str_msg, icode, q0, q1, q2, q3, q4, q5)
+                    If treeView1.SelectedNode.Index < 27 Then elect_equs_solutions(str_msg, icode, q0, q1, q2, q3, q4, q5) Else hydro_ans(str_msg, icode)
                 Case 19
                     maths_fractions(icode - 1)
+                Case 20 ' dy/dx, in row 1
+                    maths_derivatives(icode)
+                Case 21
+                    maths_series(str_msg, icode)
+                Case 22 ' f(t), in row 1
+                    maths_laplace(icode)
+                Case 23
+                    maths_interest(str_msg, icode)
                 Case 24
                     maths_ratios(icode - 1)
+                Case 25
+                    maths_geometry(str_msg, icode)
                 Case 26
                     maths_tri(str_msg, New Integer() {0, 2, 3}(treeView1.SelectedNode.Index))
                 Case 27

@@ -562,6 +562,55 @@ Partial Module mod_common
                         sum1 = q1 * q2 / (4 * q0)
                     End If
 
+                ' Cases 402 to 410 are the design leaves that had no case (setup codes 16, 24, 25, 32,
+                ' 33, 39, 41, 42, 51 to 54 and 62 of design_eqs); each box is solved from the others.
+                Case 402 'S2 = Pr2/t
+                    If b_ans_1 Then sum1 = q1 * q2 / q3
+                    If b_ans_2 Then sum1 = q0 * q3 / q2
+                    If b_ans_3 Then sum1 = q0 * q3 / q1
+                    If b_ans_4 Then sum1 = q1 * q2 / q0
+                Case 403 'Pc = 2.2E(t/Do)^3
+                    If b_ans_1 Then sum1 = 2.2 * q1 * (q2 / q3) ^ 3
+                    If b_ans_2 Then sum1 = q0 / (2.2 * (q2 / q3) ^ 3)
+                    If b_ans_3 Then sum1 = q3 * (q0 / (2.2 * q1)) ^ (1 / 3)
+                    If b_ans_4 Then sum1 = q2 / (q0 / (2.2 * q1)) ^ (1 / 3)
+                Case 404 'Y1=X1*X2: w = PeLs, Fw = PwDeff, Fs = aeW, Me = WL
+                    If b_ans_1 Then sum1 = q1 * q2
+                    If b_ans_2 Then sum1 = q0 / q2
+                    If b_ans_3 Then sum1 = q0 / q1
+                Case 405 'Mx = wx^2/2
+                    If b_ans_1 Then sum1 = q1 * q2 ^ 2 / 2
+                    If b_ans_2 Then sum1 = 2 * q0 / q2 ^ 2
+                    If b_ans_3 Then sum1 = (2 * q0 / q1) ^ 0.5
+                Case 406 'T' = T(Di + 2e)/(2Ip)
+                    If b_ans_1 Then sum1 = q1 * (q3 + 2 * q4) / (2 * q2)
+                    If b_ans_2 Then sum1 = 2 * q0 * q2 / (q3 + 2 * q4)
+                    If b_ans_3 Then sum1 = q1 * (q3 + 2 * q4) / (2 * q0)
+                    If b_ans_4 Then sum1 = 2 * q0 * q2 / q1 - 2 * q4
+                    If b_ans_5 Then sum1 = (2 * q0 * q2 / q1 - q3) / 2
+                Case 407 'Re = pud/u
+                    If b_ans_1 Then sum1 = q1 * q2 * q3 / q4
+                    If b_ans_2 Then sum1 = q0 * q4 / (q2 * q3)
+                    If b_ans_3 Then sum1 = q0 * q4 / (q1 * q3)
+                    If b_ans_4 Then sum1 = q0 * q4 / (q1 * q2)
+                    If b_ans_5 Then sum1 = q1 * q2 * q3 / q0
+                Case 408 'Pr = Cpu/k
+                    If b_ans_1 Then sum1 = q1 * q2 / q3
+                    If b_ans_2 Then sum1 = q0 * q3 / q2
+                    If b_ans_3 Then sum1 = q0 * q3 / q1
+                    If b_ans_4 Then sum1 = q1 * q2 / q0
+                Case 409 'Nu = jhRePr^0.33(u/uw)^0.14
+                    tempvar1 = (q4 / q5) ^ 0.14
+                    If b_ans_1 Then sum1 = q1 * q2 * q3 ^ 0.33 * tempvar1
+                    If b_ans_2 Then sum1 = q0 / (q2 * q3 ^ 0.33 * tempvar1)
+                    If b_ans_3 Then sum1 = q0 / (q1 * q3 ^ 0.33 * tempvar1)
+                    If b_ans_4 Then sum1 = (q0 / (q1 * q2 * tempvar1)) ^ (1 / 0.33)
+                    If b_ans_5 Or b_ans_6 Then str_msg = "Only Nu, jh, Re and Pr are solved for in this equation"
+                Case 410 'hi = 4200(1.35 + 0.02t)ut^0.8/di^0.2
+                    If b_ans_1 Then sum1 = 4200 * (1.35 + 0.02 * q1) * q2 ^ 0.8 / q3 ^ 0.2
+                    If b_ans_2 Then sum1 = (q0 * q3 ^ 0.2 / (4200 * q2 ^ 0.8) - 1.35) / 0.02
+                    If b_ans_3 Then sum1 = (q0 * q3 ^ 0.2 / (4200 * (1.35 + 0.02 * q1))) ^ (1 / 0.8)
+                    If b_ans_4 Then sum1 = (4200 * (1.35 + 0.02 * q1) * q2 ^ 0.8 / q0) ^ 5
             End Select
         End With
 ' Normal completion also falls through to this label. Err.Number is 0 then, so error_pro runs only
@@ -881,6 +930,32 @@ err_:
                     .Lab_equs1.Text = "Ai (interfacial area, m^2) ="
                     .Lab_equs2.Text = "w (width of the interface, m) ="
                     .Lab_equs3.Text = "l (length of the decanter, m) ="
+
+                ' The leaves that had no case, solved by design_equ 402 to 410
+                Case 16
+                    equations_labels("S2 (circumferential stress at the centre line, N/mm^2) =", "P (internal pressure, N/mm^2) =", "r2 (radius of the torus section, mm) =", "t (wall thickness, mm) =")
+                Case 24
+                    equations_labels("Pc (critical buckling pressure, N/mm^2) =", "E (Young's modulus, N/mm^2) =", "t (wall thickness, mm) =", "Do (outside diameter, mm) =")
+                Case 25
+                    equations_labels("w (load per unit length on the ring, N/mm) =", "Pe (external pressure, N/mm^2) =", "Ls (spacing of the rings, mm) =")
+                Case 32
+                    equations_labels("Mx (bending moment at x, Nm) =", "w (wind load per unit length, N/m) =", "x (distance from the free end, m) =")
+                Case 33
+                    equations_labels("T' (torsional shear stress, N/mm^2) =", "T (torque, Nmm) =", "Ip (polar second moment of area, mm^4) =", "Di (internal diameter, mm) =", "e (wall thickness, mm) =")
+                Case 39
+                    equations_labels("Fw (wind load per unit length, N/m) =", "Pw (dynamic wind pressure, N/m^2) =", "Deff (effective diameter, m) =")
+                Case 41
+                    equations_labels("Fs (horizontal seismic force, N) =", "ae (seismic constant) =", "W (weight of the vessel, N) =")
+                Case 42
+                    equations_labels("Me (bending moment from the eccentric load, Nm) =", "W (eccentric load, N) =", "L (distance of the load from the vessel axis, m) =")
+                Case 51
+                    equations_labels("Re (Reynolds number) =", "p (fluid density, kg/m^3) =", "u (fluid velocity, m/s) =", "d (tube inside diameter, m) =", "u' (fluid viscosity, Ns/m^2) =")
+                Case 52, 62
+                    equations_labels(If(deq = 52, "Pr (Prandtl number) =", "Prc (Prandtl number of the condensate film) ="), "Cp (specific heat, J/kg C) =", "u (viscosity, Ns/m^2) =", "k (thermal conductivity, W/m C) =")
+                Case 53
+                    equations_labels("Nu (Nusselt number) =", "jh (heat-transfer factor) =", "Re (Reynolds number) =", "Pr (Prandtl number) =", "u (fluid viscosity at the bulk temperature, Ns/m^2) =", "uw (fluid viscosity at the wall, Ns/m^2) =")
+                Case 54
+                    equations_labels("hi (inside coefficient for water, W/m^2 C) =", "t (water temperature, C) =", "ut (water velocity, m/s) =", "di (tube inside diameter, mm) =")
 
                 ' Pipes
                 Case 71

@@ -67,8 +67,8 @@ Public Class EquationLabelTests
     End Sub
 
     ''' <summary>
-    ''' Every leaf of these categories that has a solve case shows its diagram and labelled boxes;
-    ''' the rest (no case yet) give the "not available" message and show no box.
+    ''' Every leaf of these categories shows its diagram and labelled boxes; one with no case would
+    ''' give the "not available" message and show no box.
     ''' </summary>
     <Fact>
     Public Sub EveryLeafWithACaseLabelsItsBoxes()
@@ -76,7 +76,7 @@ Public Class EquationLabelTests
         main.tabmain.SelectedTab = main.Tabequations
         Dim labels() As Label = {main.Lab_equs1, main.Lab_equs2, main.Lab_equs3, main.Lab_equs4, main.Lab_equs5, main.Lab_equs6, main.Lab_equs7, main.Lab_equs8}
         Dim available As Integer = 0
-        For Each category As Integer In New Integer() {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 18, 19, 24, 26, 27, 28}
+        For Each category As Integer In New Integer() {0, 1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28}
             For Each leaf As TreeNode In main.treeView1.Nodes(category).Nodes
                 If leaf.Text = "Matrics" Then Continue For
                 main.toolerror.Text = ""
@@ -88,14 +88,15 @@ Public Class EquationLabelTests
                     Assert.False(main.TextBox_equ1.Visible, leaf.Text)
                 Else
                     available += 1
-                    Assert.True(main.TextBox_equ1.Visible, leaf.Text)
+                    ' Row 1 of a derivative or a transform is a result with no box.
+                    Assert.True(main.TextBox_equ1.Visible OrElse main.TextBox_equ2.Visible, leaf.Text)
                     For i As Integer = 0 To 7
                         If Boxes(main)(i).Visible Then Assert.EndsWith("=", labels(i).Text)
                     Next
                 End If
             Next
         Next
-        Assert.True(available >= 168, available.ToString)
+        Assert.Equal(331, available)
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 End Class
