@@ -224,6 +224,23 @@ Partial Public Class MainForm
 
     End Sub
 
+    ''' <summary>
+    ''' The chart in pb1 is moved by holding the left mouse button on it and moving the mouse
+    ''' (displayinstructions 4); pb1_down is where the button went down, in pb1's own coordinates.
+    ''' </summary>
+    Private pb1_down As Point
+
+    Private Sub pb1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles pb1.MouseDown
+        pb1_down = e.Location
+    End Sub
+
+    Private Sub pb1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles pb1.MouseMove
+        If e.Button = MouseButtons.Left Then
+            pb1.Left = pb1.Left + e.X - pb1_down.X
+            pb1.Top = pb1.Top + e.Y - pb1_down.Y
+        End If
+    End Sub
+
     Private Sub ChemicalDesignerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         mnuselect = "CHEMICAL &DESIGNER"
         mnuselect_previous = "CHEMICAL &DESIGNER"
@@ -290,7 +307,7 @@ Partial Public Class MainForm
         displayinstructions(6, "")
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
 
         Dim strmainprog As String
         mnuselect = UCase("&help")
@@ -301,7 +318,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         mnuselect = UCase("o&Line help")
         Dim link As String
         link = "https://www.engsoft.example/helponline.aspx"
@@ -322,14 +339,14 @@ Partial Public Class MainForm
         unitsset_setup()
         displayinstructions(21, "")
     End Sub
-    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         mnuselect = "&HOME"
         Dim link As String
         link = "https://www.engsoft.example"
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         mnuselect = "&PRODUCTS"
 
         Dim link As String
@@ -337,14 +354,14 @@ Partial Public Class MainForm
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         mnuselect = "&SUPPORT"
         Dim link As String
         link = "https://www.engsoft.example/helponline.aspx"
         launchie(link)
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         mnuselect = "P&URCHASE"
         Dim link As String
         link = "https://www.engsoft.example/purpage.aspx"
@@ -553,7 +570,7 @@ Partial Public Class MainForm
         ' offered as a move.
         lstmusicplay.DoDragDrop(e.Item, DragDropEffects.Move)
     End Sub
-    Private Sub Treewebview_AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs)
+    Private Sub Treewebview_AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.NodeLabelEditEventArgs) Handles Treewebview.AfterLabelEdit
         Try
             ' e.Label is Nothing when the edit is cancelled or the text is left unchanged. Or
             ' evaluates both sides, so Trim then throws, and the NullReferenceException catch
@@ -581,11 +598,11 @@ Partial Public Class MainForm
     Private Sub Treewebview_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
 
     End Sub
-    Public Sub Treewebview_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs)
+    Public Sub Treewebview_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles Treewebview.ItemDrag
         ' The drag is started through menuwebsearch, but the payload is the dragged web tree node.
         menuwebsearch.DoDragDrop(e.Item, DragDropEffects.Move)
     End Sub
-    Public Sub Treewebview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragEnter
         Try
             ' Dragged text is copied. Every other payload, including nodes from this tree, is
             ' offered as a move.
@@ -609,7 +626,7 @@ Partial Public Class MainForm
     ''' cursor. A text drop adds the text there, or as a new root when the cursor is over empty
     ''' space.
     ''' </summary>
-    Public Sub Treewebview_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Public Sub Treewebview_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Treewebview.DragDrop
 
         Dim myFiles As ArrayList
         Dim myarray As New ArrayList
