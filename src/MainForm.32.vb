@@ -593,8 +593,8 @@ Partial Public Class MainForm
                 Case 11 ' Distillation, by distans case
                     icode = New Integer() {180, 181, 179, 178, 177, 176, 175}(iindex)
                     dist_eqs(icode)
-                Case 12 ' Electrical Equations; elect_eqs has no Case 35 for the second "Vi = N(d@/dt)"
-                    If iindex <> 34 Then icode = iindex + 1
+                Case 12 ' Electrical Equations; the second "Vi = N(d@/dt)" takes the labels of the first
+                    icode = If(iindex = 34, 34, iindex + 1)
                     elect_eqs(icode)
                 Case 13 ' Heat Equations
                     icode = iindex + 1

@@ -85,13 +85,14 @@ Public Class EquationTests
     End Sub
 
     <Fact>
-    Public Sub LeafWithoutAnEngineIsNotAvailable()
-        ' The second "Vi = N(d@/dt)" has a solve case but no labels.
+    Public Sub RepeatedLeafTakesTheLabelsOfTheFirst()
+        ' The second "Vi = N(d@/dt)" has a solve case and the labels of the first.
         Dim main As MainForm = Choose(12, 34)
-        Assert.StartsWith("This function is not available", main.toolerror.Text)
-        Assert.False(main.TextBox_equ1.Visible)
-        main.TextBox_equ1.Text = "5"
-        Assert.Equal("", Row(main, 1))
+        Assert.Equal("N (number of turns of coil) =", main.Lab_equs2.Text)
+        main.TextBox_equ2.Text = "4"
+        main.TextBox_equ3.Text = "2.5"
+        main.TextBox_equ1.Text = "7"
+        Assert.EndsWith("=  " & Format(10, strunit_set), Row(main, 1))
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
