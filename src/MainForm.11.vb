@@ -322,7 +322,7 @@ Partial Public Class MainForm
             If Not IsNothing(cmwmp) Then
                 ' Closing is held up only while a rip is busy. Answering Yes stops the rip and
                 ' lets the form close.
-                If cmwmpripburn.ripState = WMPLib.WMPRipState.wmprsBusy Then
+                If cmwmpripburn.ripState = WMPLib.WMPRipState.wmprsRipping Then
                     msgresult = MsgBox("You are currently Ripping/Burning a CDRom are you sure you want to exit ?", vbYesNo)
                     If msgresult = vbYes Then
                         cmwmpripburn.stopRip()

@@ -642,7 +642,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub timeripping_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub timeripping_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timeripping.Tick
 
         Dim cdromlist As WMPLib.IWMPCdrom
         Dim mdummy As WMPLib.IWMPMedia
@@ -653,14 +653,14 @@ Partial Public Class MainForm
         Dim sgetcurrenttime As String = ""
 
 
-        ' The drive is looked up again from the combo text on every tick. The combo is disabled
-        ' while ripping, so the text stays the same for the whole rip.
-        cdrompromptlist = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1)).Playlist
-        cdromlist = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
-        IRTnPtr = CType(cdromlist, WMPLib.IWMPCdromRip)
-        mdummy = AxWindowsMediaPlayer1.currentMedia
-
         Try
+            ' The drive is looked up again from the combo text on every tick. The combo is disabled
+            ' while ripping, so the text stays the same for the whole rip.
+            cdrompromptlist = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1)).Playlist
+            cdromlist = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
+            IRTnPtr = CType(cdromlist, WMPLib.IWMPCdromRip)
+            mdummy = AxWindowsMediaPlayer1.currentMedia
+
             Select Case IRTnPtr.ripState
 
                 Case WMPLib.WMPRipState.wmprsRipping
@@ -764,9 +764,21 @@ Partial Public Class MainForm
 
 
 
+    ' Puts the rip progress bars and their figures back to 0.
     Public Sub resetripvalues()
+        progriping.Value = 0
+        pbtrackrip.Value = 0
+        lboverallprog.Text = "0"
+        txtripprogress.Text = "0"
     End Sub
 
+    ' The chosen save folder, made when missing, becomes the player's rip folder; left empty, the
+    ' player keeps its own.
     Public Sub Chk_save_file_content()
+        If txtsavelocation.Text.Trim = "" Then Exit Sub
+        Directory.CreateDirectory(txtsavelocation.Text)
+        Using rkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\MediaPlayer\Preferences")
+            rkey.SetValue("RipFolder", txtsavelocation.Text)
+        End Using
     End Sub
 End Class

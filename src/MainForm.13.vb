@@ -388,7 +388,7 @@ Partial Public Class MainForm
     ''' Tabs 1 and 2 are the rip and burn tabs. Both toolstrips are enabled or disabled again on
     ''' every visit, according to bmediaplayer.
     ''' </summary>
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
 
         Select Case TabControl1.SelectedIndex()
 

@@ -38,12 +38,9 @@ Partial Public Class MainForm
         Dim strtrackdetails As New ArrayList
 
 
-        ' This runs before the Try. An empty drive text makes Remove(-1, 1) throw out of the
-        ' handler instead of being reported through programissue.
-        objCdRom = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
-
         'get all files to rip
         Try
+            objCdRom = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
             iCounter = 0
             objPlaylist = objCdRom.Playlist
 
@@ -79,10 +76,9 @@ Partial Public Class MainForm
         Dim strtrackdetails As New ArrayList
 
 
-        objCdRom = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
-
         'get all files to rip
         Try
+            objCdRom = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
             iCounter = 0
             objPlaylist = objCdRom.Playlist
 
@@ -151,15 +147,14 @@ Partial Public Class MainForm
         Dim objctls2 As WMPLib.IWMPControls3 = objctls
         Dim blCdrom As WMPLib.IWMPCdrom
 
-
-        blCdrom = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
         Dim iReply As Integer
-        ' The same drive object is used through its rip interface to read ripState and call
-        ' stopRip.
-        Dim objDiscRipper As WMPLib.IWMPCdromRip = blCdrom
+        Dim objDiscRipper As WMPLib.IWMPCdromRip
 
         Try
-
+            blCdrom = AxWindowsMediaPlayer1.cdromCollection.getByDriveSpecifier(ToolStripcmdcdrom.Text.Remove(ToolStripcmdcdrom.Text.Length - 1, 1))
+            ' The same drive object is used through its rip interface to read ripState and call
+            ' stopRip.
+            objDiscRipper = blCdrom
 
             ' The prompt and stopRip only happen while a rip is in progress. Otherwise the click
             ' does nothing.
@@ -343,7 +338,7 @@ Partial Public Class MainForm
         optennewtab("https://helpdesk.example/helponline.aspx")
     End Sub
     'move list of files to burnview list
-    Private Sub MoveToBurnViewToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MoveToBurnViewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MoveToBurnViewToolStripMenuItem.Click
         Dim sDirectory1 As String
         Dim nod1 As TreeNode
         Dim nod2 As TreeNode
@@ -394,7 +389,7 @@ Partial Public Class MainForm
             genfunctions.programissue(ex.Message.ToString, "movesburntoviewlist")
         End Try
     End Sub
-    Private Sub FilesizeToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FilesizeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FilesizeToolStripMenuItem.Click
 
 
         Dim strtext As String = ""
@@ -796,7 +791,13 @@ Partial Public Class MainForm
 #End Region
 
 
-    ' Totals the checked burn items against the disc's free space.
+    ' Totals the checked burn items against the disc's free space; they become the burn list.
     Public Sub burnfilesamountdisplay()
+        Dim arrfiles As New ArrayList
+        For Each li As ListViewItem In lstvwburn.CheckedItems
+            arrfiles.Add(li.SubItems(1).Text & "\" & li.Text)
+        Next
+        genfunctions.burnlist(arrfiles)
+        genfunctions.rtnplaylistdata(genfunctions.sdefburnlist)
     End Sub
 End Class

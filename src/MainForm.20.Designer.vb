@@ -46,7 +46,6 @@ Partial Public Class MainForm
         '
         'btnselfolder
         '
-        Me.btnselfolder.Enabled = False
         Me.btnselfolder.Location = New System.Drawing.Point(2314, 765)
         Me.btnselfolder.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.btnselfolder.Name = "btnselfolder"
@@ -54,28 +53,23 @@ Partial Public Class MainForm
         Me.btnselfolder.TabIndex = 8
         Me.btnselfolder.Text = "...."
         Me.btnselfolder.UseVisualStyleBackColor = True
-        Me.btnselfolder.Visible = False
         '
         'txtsavelocation
         '
-        Me.txtsavelocation.Enabled = False
         Me.txtsavelocation.Location = New System.Drawing.Point(2141, 765)
         Me.txtsavelocation.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.txtsavelocation.Name = "txtsavelocation"
         Me.txtsavelocation.Size = New System.Drawing.Size(150, 44)
         Me.txtsavelocation.TabIndex = 7
-        Me.txtsavelocation.Visible = False
         '
         'labriplocation
         '
         Me.labriplocation.AutoSize = True
-        Me.labriplocation.Enabled = False
         Me.labriplocation.Location = New System.Drawing.Point(1854, 771)
         Me.labriplocation.Name = "labriplocation"
         Me.labriplocation.Size = New System.Drawing.Size(219, 37)
         Me.labriplocation.TabIndex = 6
         Me.labriplocation.Text = "Save Location"
-        Me.labriplocation.Visible = False
         '
         'vwriptrackslist
         '

@@ -109,6 +109,7 @@ Module genfunctions
             With MainForm.DefInstance
                 .menupbar.Value = 5
                 numDrives = .AxWindowsMediaPlayer1.cdromCollection.count  ' Gets the number of CD/DVD drives in the system.
+                bmediaplayer = True ' the player answered, so it is installed
                 .toolstripav.ImageList = .ImageList2
 
                 .WebBrowser2.Dock = System.Windows.Forms.DockStyle.Fill
@@ -453,6 +454,13 @@ Module genfunctions
                     arrdrives.Add(drive.Name)
                 End If
             Next
+            If bcdrom Then
+                ' The player's CD drives that the system does not list as CD-ROM drives.
+                For i As Integer = 0 To numDrives - 1
+                    Dim sdrive As String = MainForm.DefInstance.AxWindowsMediaPlayer1.cdromCollection.Item(i).driveSpecifier & "\"
+                    If Not arrdrives.Contains(sdrive) Then arrdrives.Add(sdrive)
+                Next
+            End If
             Return arrdrives
         Catch ex As Exception
             programissue(ex.Message.ToString, "getdrives")
@@ -616,10 +624,10 @@ Module genfunctions
                         arrret.Add(arrreturn.Item(0))
                     End If
                 Else
-                    ' Plain paths split at the last backslash, so "C:\Music\a.mp3" gives ("a.mp3",
-                    ' "C:\Music").
-                    arrret.Add(filenameandpath.Substring(filenameandpath.LastIndexOf("\") + 1))
-                    arrret.Add(filenameandpath.Substring(0, filenameandpath.LastIndexOf("\")))
+                    ' Plain paths split at the last backslash (or slash), so "C:\Music\a.mp3" gives
+                    ' ("a.mp3", "C:\Music").
+                    arrret.Add(filenameandpath.Substring(filenameandpath.LastIndexOfAny("\/".ToCharArray) + 1))
+                    arrret.Add(filenameandpath.Substring(0, filenameandpath.LastIndexOfAny("\/".ToCharArray)))
                 End If
 
             End If
@@ -1910,8 +1918,7 @@ Module genfunctions
         Dim gpaths As New ArrayList
 
 
-        shlideviewobj = Type.GetTypeFromProgID("Shell.Application") 'create ahell view object
-        oShellFldrv = Activator.CreateInstance(shlideviewobj) 'set new folder
+        oShellFldrv = New Shell32.Shell() 'create shell view object (Mono cannot activate by ProgID)
         oFolderv = oShellFldrv.NameSpace(0)
 
         Try

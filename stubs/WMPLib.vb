@@ -2,7 +2,7 @@
 ' this machine does not have. It plays nothing aloud but keeps a player's state: the open media and
 ' playlist, the play state (raising PlayStateChange), position, settings and modes. Named playlists
 ' last between runs in a text file under the user's application-data folder. A CD drive exists only
-' when CHEMMATHS_CD_FOLDER names a folder standing for its disc; ripping and burning only change state.
+' while CHEMMATHS_CD_FOLDER names a folder standing for its disc (ripped, burnt and erased).
 Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.IO
@@ -38,13 +38,10 @@ Namespace Global.WMPLib
         wmpbsDownloading
     End Enum
 
-    ' wmprsBusy is not one of the player's own states: the program tests it (MainForm.11.vb) and
-    ' this stand-in never reports it.
     Public Enum WMPRipState
         wmprsUnknown = 0
         wmprsRipping
         wmprsStopped
-        wmprsBusy
     End Enum
 
     Public Enum WMPBurnFormat
@@ -618,43 +615,66 @@ Namespace Global.WMPLib
     End Class
 
     ''' <summary>
-    ''' A CD drive whose disc is a folder: each file in it, by name, is a track "wmpcd://drive/n".
-    ''' Without the folder the drive is empty. Ripping, burning and erasing are only begun (state).
+    ''' A CD drive whose disc is the folder that CHEMMATHS_CD_FOLDER names when the drive is used: each
+    ''' file in it, by name, is a track "wmpcd://drive/n"; an empty folder is a blank disc and a
+    ''' missing one an empty drive. The disc holds 360,000 sectors of 2048 bytes (an 80-minute CD-R).
+    ''' Ripping copies the tracks marked "SelectedForRip" into the player's rip folder, burning copies
+    ''' the burn playlist's files onto the disc, and erasing empties it. Copies run a step a timer
+    ''' tick at the drive's speed; each step of a burn is told as a Burning state change.
     ''' </summary>
     Public Class WMPCdrom
         Implements IWMPCdrom, IWMPCdromRip, IWMPCdromBurn
 
         Private Const ErrorNotReady As Integer = &H80070015
         Private Const ErrorInvalidArg As Integer = &H80070057
+        Private Const ErrorDiskFull As Integer = &H80070070
+        Private Const DiscSectors As Long = 360000
+        Private Const SectorBytes As Long = 2048
+        ' 4x CD speed (4 x 176,400 bytes a second) in steps of 100 ms.
+        Private Const StepBytes As Integer = 70560
+        ' Where the player keeps its rip folder (value RipFolder); without it tracks go to My Music.
+        Private Const RipOptionsKey As String = "Software\Microsoft\MediaPlayer\Preferences"
         Private ReadOnly number As Integer
-        Private ReadOnly folder As String
         Private disc As WMPPlaylist
+        Private readFrom As String
         Private rip As WMPRipState = WMPRipState.wmprsUnknown
         Private burn As WMPBurnState
+        ' The copy under way: {source, target} pairs, the disc indexes of the tracks ripped (Nothing
+        ' for a burn), the pair being copied, its open files, and the bytes done of all.
+        Private WithEvents stepper As New System.Windows.Forms.Timer With {.Interval = 100}
+        Private copies As New List(Of String())
+        Private ripTracks As List(Of Integer)
+        Private current As Integer
+        Private input, output As FileStream
+        Private totalBytes, doneBytes As Long
         Friend Event MediaChanged(ByVal cdromNum As Integer)
         Friend Event BurnStateChanged(ByVal drive As WMPCdrom, ByVal state As WMPBurnState)
         Friend Event BurnError(ByVal drive As WMPCdrom, ByVal hrError As Integer)
 
-        Friend Sub New(ByVal number As Integer, ByVal driveSpecifier As String, ByVal folder As String)
+        Friend Sub New(ByVal number As Integer, ByVal driveSpecifier As String)
             Me.number = number
             Me.driveSpecifier = driveSpecifier
-            Me.folder = folder
             burn = IdleState()
         End Sub
 
+        Friend Shared ReadOnly Property DiscFolder As String
+            Get
+                Return Environment.GetEnvironmentVariable("CHEMMATHS_CD_FOLDER")
+            End Get
+        End Property
         Private ReadOnly Property HasDisc As Boolean
             Get
-                Return Directory.Exists(folder)
+                Return Directory.Exists(DiscFolder)
             End Get
         End Property
         Private ReadOnly Property Writable As Boolean
             Get
-                Return HasDisc AndAlso (New DirectoryInfo(folder).Attributes And FileAttributes.ReadOnly) = 0
+                Return HasDisc AndAlso (New DirectoryInfo(DiscFolder).Attributes And FileAttributes.ReadOnly) = 0
             End Get
         End Property
-        Private ReadOnly Property Working As Boolean
+        Private ReadOnly Property Percent As Integer
             Get
-                Return burn = WMPBurnState.wmpbsPreparingToBurn OrElse burn = WMPBurnState.wmpbsBurning OrElse burn = WMPBurnState.wmpbsErasing
+                Return If(totalBytes = 0, 0, CInt(doneBytes * 100 \ totalBytes))
             End Get
         End Property
 
@@ -668,16 +688,9 @@ Namespace Global.WMPLib
             RaiseEvent BurnStateChanged(Me, state)
         End Sub
 
-        ' The file system holding the folder: the ready drive whose root is the longest prefix of its path.
-        Private Function Volume() As DriveInfo
-            Dim full As String = Path.GetFullPath(folder)
-            Dim best As DriveInfo = Nothing
-            For Each d As DriveInfo In DriveInfo.GetDrives()
-                Dim root As String = d.RootDirectory.FullName
-                If full.StartsWith(root, StringComparison.OrdinalIgnoreCase) AndAlso d.IsReady AndAlso
-                   (best Is Nothing OrElse root.Length > best.RootDirectory.FullName.Length) Then best = d
-            Next
-            Return best
+        ' A file's size on the disc, in whole sectors.
+        Private Shared Function OnDisc(ByVal file As String) As Long
+            Return ((New FileInfo(file).Length + SectorBytes - 1) \ SectorBytes) * SectorBytes
         End Function
 
         Public ReadOnly Property driveSpecifier As String Implements IWMPCdrom.driveSpecifier
@@ -690,10 +703,11 @@ Namespace Global.WMPLib
 
         Public ReadOnly Property Playlist As IWMPPlaylist Implements IWMPCdrom.Playlist
             Get
-                If disc IsNot Nothing Then Return disc
-                disc = New WMPPlaylist(WMPMedia.NameFromUrl(folder))
+                If disc IsNot Nothing AndAlso readFrom = DiscFolder Then Return disc
+                readFrom = DiscFolder
+                disc = New WMPPlaylist(WMPMedia.NameFromUrl(readFrom))
                 If HasDisc Then
-                    Dim files() As String = Directory.GetFiles(folder)
+                    Dim files() As String = Directory.GetFiles(readFrom)
                     Array.Sort(files, StringComparer.OrdinalIgnoreCase)
                     For i As Integer = 0 To files.Length - 1
                         Dim track As New WMPMedia("wmpcd://" & number & "/" & (i + 1))
@@ -712,26 +726,109 @@ Namespace Global.WMPLib
         End Property
         Public ReadOnly Property ripProgress As Integer Implements IWMPCdromRip.ripProgress
             Get
-                Return 0
+                Return If(ripTracks Is Nothing, 0, Percent)
             End Get
         End Property
 
-        ' Marks the first track set "SelectedForRip" as the one being ripped; no file is written yet.
+        ' Copies the tracks marked "SelectedForRip" into the rip folder, under their file names.
         Public Sub startRip() Implements IWMPCdromRip.startRip
-            If Playlist.count = 0 OrElse rip = WMPRipState.wmprsRipping Then Return
-            Dim first As Integer = 0
-            For i As Integer = disc.count - 1 To 0 Step -1
-                If String.Equals(disc.Item(i).getItemInfo("SelectedForRip"), "True", StringComparison.OrdinalIgnoreCase) Then
-                    first = i
-                    disc.Item(i).setItemInfo("RipProgress", "0")
+            If Playlist.count = 0 OrElse stepper.Enabled Then Return
+            Dim target As String = Nothing
+            Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RipOptionsKey)
+                If key IsNot Nothing Then target = CStr(key.GetValue("RipFolder"))
+            End Using
+            If String.IsNullOrEmpty(target) Then target = Environment.GetFolderPath(Environment.SpecialFolder.MyMusic)
+            Dim tracks As New List(Of Integer)
+            Dim pairs As New List(Of String())
+            For i As Integer = 0 To disc.count - 1
+                Dim track As WMPMedia = CType(disc.Item(i), WMPMedia)
+                If String.Equals(track.getItemInfo("SelectedForRip"), "True", StringComparison.OrdinalIgnoreCase) Then
+                    track.setItemInfo("RipProgress", "0")
+                    tracks.Add(i)
+                    pairs.Add({track.LocalFile, Path.Combine(target, Path.GetFileName(track.LocalFile))})
                 End If
             Next
-            disc.setItemInfo("CurrentRipTrackIndex", first.ToString(CultureInfo.InvariantCulture))
+            If tracks.Count = 0 Then Return
+            Directory.CreateDirectory(target)
+            ripTracks = tracks
+            disc.setItemInfo("CurrentRipTrackIndex", tracks(0).ToString(CultureInfo.InvariantCulture))
             rip = WMPRipState.wmprsRipping
+            BeginCopies(pairs)
         End Sub
 
         Public Sub stopRip() Implements IWMPCdromRip.stopRip
-            If rip = WMPRipState.wmprsRipping Then rip = WMPRipState.wmprsStopped
+            If rip = WMPRipState.wmprsRipping Then EndCopies(False)
+        End Sub
+
+        Private Sub BeginCopies(ByVal pairs As List(Of String()))
+            copies = pairs
+            current = 0
+            doneBytes = 0
+            totalBytes = 0
+            For Each pair As String() In pairs
+                totalBytes += New FileInfo(pair(0)).Length
+            Next
+            stepper.Start()
+        End Sub
+
+        ' One step: up to StepBytes more bytes copied, file after file; a rip marks its track's progress.
+        Private Sub stepper_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles stepper.Tick
+            Dim buffer(StepBytes - 1) As Byte
+            Dim room As Integer = StepBytes
+            Try
+                While room > 0 AndAlso current < copies.Count
+                    If input Is Nothing Then
+                        input = File.OpenRead(copies(current)(0))
+                        output = File.Create(copies(current)(1))
+                    End If
+                    Dim n As Integer = input.Read(buffer, 0, room)
+                    output.Write(buffer, 0, n)
+                    room -= n
+                    doneBytes += n
+                    If ripTracks IsNot Nothing Then
+                        disc.setItemInfo("CurrentRipTrackIndex", ripTracks(current).ToString(CultureInfo.InvariantCulture))
+                        disc.Item(ripTracks(current)).setItemInfo("RipProgress", If(input.Length = 0, 100, input.Position * 100 \ input.Length).ToString(CultureInfo.InvariantCulture))
+                    End If
+                    If input.Position = input.Length Then
+                        CloseFiles()
+                        current += 1
+                    End If
+                End While
+            Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
+                If ripTracks Is Nothing Then RaiseEvent BurnError(Me, ex.HResult)
+                EndCopies(False)
+                Return
+            End Try
+            If current = copies.Count Then
+                EndCopies(True)
+            ElseIf ripTracks Is Nothing Then
+                RaiseEvent BurnStateChanged(Me, burn)
+            End If
+        End Sub
+
+        Private Sub CloseFiles()
+            If input IsNot Nothing Then input.Dispose()
+            If output IsNot Nothing Then output.Dispose()
+            input = Nothing
+            output = Nothing
+        End Sub
+
+        ' The copy ends, whole or stopped (a part-copied file is removed). A whole burn is told at
+        ' 100 % and the disc is then ejected, as the player does after burning.
+        Private Sub EndCopies(ByVal whole As Boolean)
+            stepper.Stop()
+            If output IsNot Nothing Then
+                Dim part As String = output.Name
+                CloseFiles()
+                File.Delete(part)
+            End If
+            If ripTracks IsNot Nothing Then
+                rip = WMPRipState.wmprsStopped
+                Return
+            End If
+            If whole Then RaiseEvent BurnStateChanged(Me, burn)
+            SetBurnState(WMPBurnState.wmpbsStopped)
+            If whole Then eject()
         End Sub
 
         Public Function isAvailable(ByVal item As String) As Boolean Implements IWMPCdromBurn.isAvailable
@@ -742,15 +839,21 @@ Namespace Global.WMPLib
             End Select
         End Function
 
-        ' Sizes in bytes, of the folder's file system; AvailableTime in seconds of CD audio (176,400 bytes/s).
+        ' Sizes in bytes, of whole 2048-byte sectors; AvailableTime in seconds of CD audio (75 sectors a second).
         Public Function getItemInfo(ByVal item As String) As String Implements IWMPCdromBurn.getItemInfo
-            Dim vol As DriveInfo = If(HasDisc, Volume(), Nothing)
-            Dim free As Long = If(vol Is Nothing, 0L, vol.AvailableFreeSpace)
+            Dim total As Long = If(HasDisc, DiscSectors * SectorBytes, 0L)
+            Dim free As Long = total
+            If HasDisc Then
+                For Each file As String In Directory.GetFiles(DiscFolder, "*", SearchOption.AllDirectories)
+                    free -= OnDisc(file)
+                Next
+            End If
+            free = Math.Max(0L, free)
             Select Case If(item, "").ToLowerInvariant()
-                Case "blank" : Return (HasDisc AndAlso Directory.GetFileSystemEntries(folder).Length = 0).ToString()
+                Case "blank" : Return (HasDisc AndAlso Directory.GetFileSystemEntries(DiscFolder).Length = 0).ToString()
                 Case "freespace" : Return free.ToString(CultureInfo.InvariantCulture)
-                Case "totalspace" : Return If(vol Is Nothing, 0L, vol.TotalSize).ToString(CultureInfo.InvariantCulture)
-                Case "availabletime" : Return (free \ 176400L).ToString(CultureInfo.InvariantCulture)
+                Case "totalspace" : Return total.ToString(CultureInfo.InvariantCulture)
+                Case "availabletime" : Return (free \ SectorBytes \ 75).ToString(CultureInfo.InvariantCulture)
                 Case Else : Return ""
             End Select
         End Function
@@ -765,67 +868,86 @@ Namespace Global.WMPLib
         End Property
         Public ReadOnly Property burnProgress As Integer Implements IWMPCdromBurn.burnProgress
             Get
-                Return 0
+                Return If(ripTracks Is Nothing, Percent, 0)
             End Get
         End Property
 
         Public Sub refreshStatus() Implements IWMPCdromBurn.refreshStatus
-            If Working Then Return
+            If stepper.Enabled Then Return
             disc = Nothing
             SetBurnState(IdleState())
         End Sub
 
-        ' Burning is only begun: the state moves to Burning and stays there until stopBurn.
+        ' Copies the burn playlist's files onto the disc, under their file names, if they fit.
         Public Sub startBurn() Implements IWMPCdromBurn.startBurn
             If Not Writable Then
                 RaiseEvent BurnError(Me, ErrorNotReady)
             ElseIf burnPlaylist Is Nothing OrElse burnPlaylist.count = 0 Then
                 RaiseEvent BurnError(Me, ErrorInvalidArg)
-            ElseIf Not Working Then
+            ElseIf Not stepper.Enabled Then
+                Dim pairs As New List(Of String())
+                Dim need As Long = 0
+                For i As Integer = 0 To burnPlaylist.count - 1
+                    Dim media As WMPMedia = TryCast(burnPlaylist.Item(i), WMPMedia)
+                    Dim file As String = If(media Is Nothing, burnPlaylist.Item(i).sourceURL, media.LocalFile)
+                    pairs.Add({file, Path.Combine(DiscFolder, Path.GetFileName(file))})
+                    need += OnDisc(file)
+                Next
+                If need > CLng(getItemInfo("FreeSpace")) Then
+                    RaiseEvent BurnError(Me, ErrorDiskFull)
+                    Return
+                End If
+                ripTracks = Nothing
                 SetBurnState(WMPBurnState.wmpbsPreparingToBurn)
+                BeginCopies(pairs)
                 SetBurnState(WMPBurnState.wmpbsBurning)
             End If
         End Sub
 
         Public Sub stopBurn() Implements IWMPCdromBurn.stopBurn
-            If Working Then SetBurnState(WMPBurnState.wmpbsStopped)
+            If stepper.Enabled AndAlso ripTracks Is Nothing Then EndCopies(False)
         End Sub
 
-        ' Erasing is only begun, like burning: the folder's files are left as they are.
         Public Sub [erase]() Implements IWMPCdromBurn.[erase]
             If Not Writable Then
                 RaiseEvent BurnError(Me, ErrorNotReady)
-            ElseIf Not Working Then
+            ElseIf Not stepper.Enabled Then
                 SetBurnState(WMPBurnState.wmpbsErasing)
+                For Each entry As String In Directory.GetFileSystemEntries(DiscFolder)
+                    If Directory.Exists(entry) Then Directory.Delete(entry, True) Else File.Delete(entry)
+                Next
+                disc = Nothing
+                SetBurnState(WMPBurnState.wmpbsStopped)
             End If
         End Sub
     End Class
 
-    ''' <summary>The drives: one, "E:", when CHEMMATHS_CD_FOLDER is set, else none.</summary>
+    ''' <summary>The drives: "E:", there while CHEMMATHS_CD_FOLDER is set, read at each use.</summary>
     Public Class WMPCdromCollection
         Implements IWMPCdromCollection
 
-        Friend ReadOnly Drives As New List(Of WMPCdrom)
+        Friend ReadOnly Drives As New List(Of WMPCdrom) From {New WMPCdrom(0, "E:")}
 
-        Friend Sub New()
-            Dim folder As String = Environment.GetEnvironmentVariable("CHEMMATHS_CD_FOLDER")
-            If Not String.IsNullOrEmpty(folder) Then Drives.Add(New WMPCdrom(0, "E:", folder))
-        End Sub
+        Private ReadOnly Property Present As List(Of WMPCdrom)
+            Get
+                Return If(String.IsNullOrEmpty(WMPCdrom.DiscFolder), New List(Of WMPCdrom), Drives)
+            End Get
+        End Property
 
         Public ReadOnly Property count As Integer Implements IWMPCdromCollection.count
             Get
-                Return Drives.Count
+                Return Present.Count
             End Get
         End Property
 
         Public Function Item(ByVal index As Integer) As IWMPCdrom Implements IWMPCdromCollection.Item
-            Return Drives(index)
+            Return Present(index)
         End Function
 
         ' "E:", "e" and "E:\" all name drive E:; an unknown drive gives Nothing.
         Public Function getByDriveSpecifier(ByVal driveSpecifier As String) As IWMPCdrom Implements IWMPCdromCollection.getByDriveSpecifier
             Dim wanted As String = If(driveSpecifier, "").Trim().TrimEnd("\"c, "/"c).TrimEnd(":"c) & ":"
-            Return Drives.Find(Function(d) String.Equals(d.driveSpecifier, wanted, StringComparison.OrdinalIgnoreCase))
+            Return Present.Find(Function(d) String.Equals(d.driveSpecifier, wanted, StringComparison.OrdinalIgnoreCase))
         End Function
     End Class
 
