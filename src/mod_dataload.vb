@@ -959,8 +959,10 @@ errhandler:
                 Case 1 'loading images from ./image directory as mentioned in imfile
                     Try
                         ' imfile must start with a backslash. A failed load only writes the stack
-                        ' trace to the console and keeps the previous image.
-                        .pb1.Image = Image.FromFile(Application.StartupPath + "\image" + imfile)
+                        ' trace to the console and keeps the previous image. Read through a stream,
+                        ' so that the Windows path goes through the file system the program runs on
+                        ' (MONO_IOMAP) rather than straight to the image library.
+                        .pb1.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\image" + imfile))
                     Catch err As Exception
                         Console.WriteLine(err.StackTrace)
                     End Try

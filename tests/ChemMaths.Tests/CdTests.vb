@@ -32,6 +32,8 @@ Public Class CdTests
 
     Private Shared Function OpenPage(ByVal page As Func(Of MainForm, TabPage)) As MainForm
         Dim main As MainForm = Program.Start()
+        ' A fresh visit of the Media tab lists the drives.
+        main.tabmain.SelectedTab = main.Tabunits
         main.tabmain.SelectedTab = main.tabmediaweb
         main.TabControl1.SelectedTab = page(main)
         Return main
