@@ -460,6 +460,13 @@ Module genfunctions
                     arrdrives.Add(drive.Name)
                 End If
             Next
+            If bcdrom Then
+                ' The player's CD drives that the system does not list as CD-ROM drives.
+                For i As Integer = 0 To numDrives - 1
+                    Dim sdrive As String = MainForm.DefInstance.AxWindowsMediaPlayer1.cdromCollection.Item(i).driveSpecifier & "\"
+                    If Not arrdrives.Contains(sdrive) Then arrdrives.Add(sdrive)
+                Next
+            End If
             Return arrdrives
         Catch ex As Exception
             programissue(ex.Message.ToString, "getdrives")
