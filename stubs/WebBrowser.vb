@@ -5,7 +5,7 @@
 ' Navigate and completes on the message loop, so Stop can still cancel it. DocumentText is the
 ' text of a local file:// page read from disk ("" for any other address). The control shows the
 ' address it holds as plain text; Print, the print and preview dialogs, Save As and the
-' document's Copy command act on that text.
+' document's Copy command act on the page's text (DocumentText).
 Imports System.Collections.Generic
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -199,7 +199,7 @@ Namespace Global.System.Windows.Forms
 
         Private Function PageDocument() As PrintDocument
             Dim pd As New PrintDocument With {.DocumentName = Shown}
-            AddHandler pd.PrintPage, Sub(s, e) e.Graphics.DrawString(Shown, Font, Brushes.Black, e.MarginBounds)
+            AddHandler pd.PrintPage, Sub(s, e) e.Graphics.DrawString(pageText, Font, Brushes.Black, e.MarginBounds)
             Return pd
         End Function
 
@@ -221,7 +221,7 @@ Namespace Global.System.Windows.Forms
 
         Public Sub ShowSaveAsDialog()
             Using dialog As New SaveFileDialog With {.Filter = "Text (*.txt)|*.txt|All files (*.*)|*.*", .FileName = "page.txt"}
-                If dialog.ShowDialog(FindForm()) = DialogResult.OK Then File.WriteAllText(dialog.FileName, Shown)
+                If dialog.ShowDialog(FindForm()) = DialogResult.OK Then File.WriteAllText(dialog.FileName, pageText)
             End Using
         End Sub
 
@@ -236,8 +236,8 @@ Namespace Global.System.Windows.Forms
             ''' <summary>Copy puts the page's text on the clipboard. The page is read-only, so Cut and
             ''' Paste change nothing; other commands are not supported.</summary>
             Public Function ExecCommand(ByVal command As String, ByVal showUI As Boolean, ByVal value As Object) As Boolean
-                If String.Equals(command, "Copy", StringComparison.OrdinalIgnoreCase) AndAlso browser.Shown <> "" Then
-                    Clipboard.SetText(browser.Shown)
+                If String.Equals(command, "Copy", StringComparison.OrdinalIgnoreCase) AndAlso browser.pageText <> "" Then
+                    Clipboard.SetText(browser.pageText)
                     Return True
                 End If
                 Return False
