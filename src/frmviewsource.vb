@@ -43,8 +43,9 @@ Public Class frmviewsource
             If e.KeyCode = Keys.Enter Then
 
 
-                ' Find selects the match it returns, so the two lines below style that match.
+                ' Each match found is selected, so the two lines below style that match.
                 myfind = txtrichbox.Find(ToolStripTxtfind.Text, 0, txtrichbox.Text.Length, RichTextBoxFinds.None)
+                If myfind >= 0 Then txtrichbox.Select(myfind, ToolStripTxtfind.Text.Length)
                 txtrichbox.SelectionFont = New Drawing.Font("Verdana", 12, FontStyle.Bold)
                 txtrichbox.SelectionColor = Color.Red
                 If myfind >= 0 Then
@@ -53,6 +54,7 @@ Public Class frmviewsource
                     ' are found too: "aa" in "aaa" matches at 0 and 1.
                     For y = myfind To Me.txtrichbox.Text.Length
                         myfind = txtrichbox.Find(ToolStripTxtfind.Text, y, txtrichbox.Text.Length, RichTextBoxFinds.None)
+                        If myfind >= 0 Then txtrichbox.Select(myfind, ToolStripTxtfind.Text.Length)
 
                         txtrichbox.SelectionFont = New Drawing.Font("Verdana", 12, FontStyle.Bold)
                         txtrichbox.SelectionColor = Color.Red

@@ -106,6 +106,26 @@ Public Class WebTests
     End Sub
 
     <Fact>
+    Public Sub ViewSourceFindMarksEachMatch()
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.TabWebPage
+        Enter(main, Page("<p>Benzene, toluene</p>"))
+        Settle()
+        main.ViewSourceToolStripMenuItem.PerformClick()
+        Dim source As frmviewsource = Application.OpenForms.OfType(Of frmviewsource)().Single()
+        source.ToolStripTxtfind.Text = "ene"
+        GetType(Control).GetMethod("OnKeyDown", flags).Invoke(source.ToolStripTxtfind.TextBox, {New KeyEventArgs(Keys.Enter)})
+        Dim red As New List(Of Integer)
+        For i As Integer = 0 To source.txtrichbox.TextLength - 1
+            source.txtrichbox.Select(i, 1)
+            If source.txtrichbox.SelectionColor = Color.Red Then red.Add(i)
+        Next
+        Assert.Equal({7, 8, 9, 16, 17, 18}, red)
+        source.Close()
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
     Public Sub FavouriteIsAddedRenamedSavedReadAgainAndExported()
         Dim main As MainForm = Program.Start()
         Dim treefile As String = Path.Combine(Application.StartupPath, "avfiles", "webtreeuser.txt")
