@@ -136,7 +136,7 @@ Partial Module mod_common
 					equations_text_true(4)
 					.Lab_equs1.Text = "s1 (displacement, m) ="
 					.Lab_equs2.Text = "Vo (initial velocity, m/s) ="
-					.Lab_equs3.Text = "a (acceleration, m/s^2) ="
+					.Lab_equs3.Text = "a (angle, radians) ="
 					.Lab_equs4.Text = "g (gravitational constant, 9.81 m/s^2) ="
 					filename = "\vertph.wmf"
 
@@ -144,7 +144,7 @@ Partial Module mod_common
 					equations_text_true(4)
 					.Lab_equs1.Text = "h (vertical height, m) ="
 					.Lab_equs2.Text = "Vo (initial velocity, m/s) ="
-					.Lab_equs3.Text = "a (acceleration, m/s^2) ="
+					.Lab_equs3.Text = "a (angle, radians) ="
 					.Lab_equs4.Text = "g (gravitational constant, 9.81 m/s^2) ="
 					filename = "\vertph.wmf"
 				Case Asc("7")

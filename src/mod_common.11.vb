@@ -262,28 +262,26 @@ Partial Module mod_common
                     sum1 = CStr(Math.Pow(val1, 2) * Math.Sin(2 * val2) / val0)
 
                 End If
-            ' 2 * sin(x) * cos(x) equals sin(2x), so b_ans_1 equals val1^2 * sin(2 * val2) / (2 *
-            ' val3). b_ans_3 only sets str_msg, as in case 109.
-            Case 110  'val1^2*sin(val2)*cos(val2)/val3=val0 
+            ' b_ans_3 only sets str_msg, as in case 109.
+            Case 110  'val1^2*sin(val2)^2/(2*val3)=val0 
                 If b_ans_1 = True Then
-                    'val1^2*2*sin(val2)*cos(val2)/(2*val3)=val0
-                    sum1 = CStr(Math.Pow(val1, 2) * 2 * Math.Sin(val2) * Math.Cos(val2) / (2 * val3))
+                    'val1^2*sin(val2)^2/(2*val3)=val0
+                    sum1 = CStr(Math.Pow(val1, 2) * Math.Pow(Math.Sin(val2), 2) / (2 * val3))
 
                 ElseIf b_ans_2 = True Then
                     'Eq 2
-                    '2*val1^2*sin(val3)*cos(val2)/4*val2*val3=val0
+                    'sqrt(val0*2*val3/sin(val2)^2)=val1
 
-                    sum1 = CStr(Math.Sqrt(val0 * 2 * val3 / (2 * Math.Sin(val2) * Math.Cos(val2))))
+                    sum1 = CStr(Math.Sqrt(val0 * 2 * val3 / Math.Pow(Math.Sin(val2), 2)))
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
-                    'val1^2*sin(val2)*cos(val3)/val1=val0
                     'no answer
                     str_msg = "The Angle can not be Calculated for in this equation !!"
                 ElseIf b_ans_4 = True Then
                     'Eq 4  
-                    'val1^2*2*sin(val2)*cos(val2)/(2*val0)=val3
-                    sum1 = CStr(Math.Pow(val1, 2) * 2 * Math.Sin(val2) * Math.Cos(val2) / (2 * val0))
+                    'val1^2*sin(val2)^2/(2*val0)=val3
+                    sum1 = CStr(Math.Pow(val1, 2) * Math.Pow(Math.Sin(val2), 2) / (2 * val0))
 
                 End If
             ' b_ans_1 and b_ans_2 return text led by "+ -". A negative value under the root prints
