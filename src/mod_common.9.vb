@@ -169,7 +169,7 @@ Public Sub reactorcstr(ByVal receq As Byte)
                         filename = "\vbreactb.wmf"
                     Case 5
                         equations_text_true(5)
-                        .Lab_equs1.Text = "Cao (inlet concentration flowrate of A, kmol/m^3) ="
+                        .Lab_equs1.Text = "Ca (outlet concentration flowrate of A, kmol/m^3) ="
                         .Lab_equs2.Text = "Nao (Nao refers to moles of material A present inlet, kmol) ="
                         .Lab_equs3.Text = "Xa (conversion of A) ="
                         .Lab_equs4.Text = "Vo (volumetric feed rate to the reactor, m^3/s) ="
@@ -309,33 +309,33 @@ Public Sub reactorcstr(ByVal receq As Byte)
                     Case 164
                         If b_ans_1 Then
                             sum1 = _
-                                CDbl(CStr((val1 * (1 - (val2 / (val3 * (1 - (-val4 * val2))))))))
+                                CDbl(CStr((val1 * (1 - val2) / (val3 * (1 - (-val4 * val2))))))
                         ElseIf b_ans_2 Then
                             sum1 = _
-                                CDbl(CStr((val0 * (val3 * (1 - ((-val4 * val2) / (1 - val2)))))))
+                                CDbl(CStr((val0 * val3 * (1 - (-val4 * val2)) / (1 - val2))))
                         ElseIf b_ans_3 Then
                             ' Only the message is set here; sum1 keeps its earlier value.
                             str_msg = "Xa is not solved for in this equation."
                         ElseIf b_ans_4 Then
                             sum1 = _
-                                CDbl(CStr((val1 * (1 - (val2 / (val0 * (1 - (-val4 * val2))))))))
+                                CDbl(CStr((val1 * (1 - val2) / (val0 * (1 - (-val4 * val2))))))
                         ElseIf b_ans_5 Then
                             sum1 = _
-                                CDbl(CStr((val1 * (1 - ((val2 / ((val0 * val3) - 1)) / val2)))))
+                                CDbl(CStr(((val1 * (1 - val2) / (val0 * val3) - 1) / val2)))
                         End If
                     Case 165
                         If b_ans_1 Then
                             sum1 = _
-                                CDbl(CStr((val1 * (1 - (val2 / (1 - (-val3 * val2)))))))
+                                CDbl(CStr((val1 * (1 - val2) / (1 - (-val3 * val2)))))
                         ElseIf b_ans_2 Then
                             sum1 = _
-                            CDbl(CStr((val0 / (1 - (val2 / (1 - (-val3 * val2)))))))
+                            CDbl(CStr((val0 * (1 - (-val3 * val2)) / (1 - val2))))
                         ElseIf b_ans_3 Then
                             ' Only the message is set here; sum1 keeps its earlier value.
                             str_msg = "Xa is not solved for in this equation"
                         ElseIf b_ans_4 Then
                             sum1 = _
-                                CDbl(CStr((val1 * (1 - (val2 / val0) - 1) / val2)))
+                                CDbl(CStr(((val1 * (1 - val2) / val0 - 1) / val2)))
                         End If
                     Case 166
                         If b_ans_1 Then
