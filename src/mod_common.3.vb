@@ -896,12 +896,12 @@ Partial Module mod_common
                 Case "Conduction through a Pipe"
                     If TypeOf sender_type Is TreeView Then
                         filename = "\tpipe.wmf"
-                        heat_options_true(6)
+                        heat_options_true(5)
                         .Lab_equs1.Text = "Pipe inside Radius,r (mm)"
                         .Lab_equs2.Text = "Pipe Wall Thickness,t (mm)"
                         .Lab_equs3.Text = "Surface temperature of inner wall,(Degrees C)"
-                        .Lab_equs5.Text = "Surface temperature of outer wall,(Degrees C)"
-                        .Lab_equs6.Text = "Thermal Conductivity, k, (W/mK)"
+                        .Lab_equs4.Text = "Surface temperature of outer wall,(Degrees C)"
+                        .Lab_equs5.Text = "Thermal Conductivity, k, (W/mK)"
                         inst = "Situation : Calculations of the heat flow through a pipe. Problem solved :  heat flow per metre of pipe (w/m).(Enter the required information for the calculations.)"
 
                     ElseIf TypeOf sender_type Is Button Then
@@ -1172,9 +1172,9 @@ Partial Module mod_common
                         displayinstructions(9, inst)
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = q4 * Math.Sin(q2)
+                        sum1 = q3 * Math.Sin(q1)
                         ' Math.Sqrt of a negative argument gives NaN rather than an error.
-                        sum2 = Math.Sqrt((2 * q3) / sum1)
+                        sum2 = Math.Sqrt((2 * q2) / sum1)
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Acceleration of object,(m/s^2)"
                             .lab_ans_2.Text = "Time to slide down plane,(s)"
