@@ -62,6 +62,34 @@ Public Class EquationTests
     End Sub
 
     <Fact>
+    Public Sub EngineSlipsGiveTheRightAnswers()
+        ' Hmax = Vo^2 sin^2 a / 2g, Vo 20, a 0.5236 rad, g 9.81; leaf 49 labels its angle alike.
+        Dim main As MainForm = Choose(14, 49)
+        Dim angle As String = main.Lab_equs3.Text
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(48)
+        Type(main, "5.096861577242144", "20", "0.5236", "9.81")
+        Assert.Equal({"a (angle, radians) =", "h (vertical height, m) =  5.0969", "Vo (initial velocity, m/s) =  20.0000", "a (angle, radians) =  The Angle can not be Calculated for in this equation !!", "g (gravitational constant, 9.81 m/s^2) =  9.8100"},
+                     {angle, Row(main, 1), Row(main, 2), Row(main, 3), Row(main, 4)})
+        ' Ca = Nao(1 - Xa)/(Vo(1 + Ea Xa)), Nao 10, Xa 0.5, Vo 2, Ea 0.2.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(4)
+        Type(main, "2.2727272727272725", "10", "0.5", "2", "0.2")
+        Assert.Equal({"Ca (outlet concentration flowrate of A, kmol/m^3) =  2.2727", "=  10.0000", "=  2.0000", "=  0.2000"}, {Row(main, 1), Right(Row(main, 2), 10), Right(Row(main, 4), 9), Right(Row(main, 5), 9)})
+        ' Ca = Cao(1 - Xa)/(1 + Ea Xa), Cao 10, Xa 0.5, Ea 0.2.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(5)
+        Type(main, "4.545454545454545", "10", "0.5", "0.2")
+        Assert.Equal({"=  4.5455", "=  10.0000", "=  0.2000"}, {Right(Row(main, 1), 9), Right(Row(main, 2), 10), Right(Row(main, 4), 9)})
+        ' Pipe: r 50 mm, t 10 mm, 100 to 80 degrees C, k 50.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(34).Nodes(1)
+        Type(main, "50", "10", "100", "80", "50")
+        Assert.Equal({"Surface temperature of outer wall,(Degrees C)", "Thermal Conductivity, k, (W/mK)", "Heat Flow per metre of pipe, (W/m)  -34462.1087"}, {main.Lab_equs4.Text, main.Lab_equs5.Text, Row(main, 1)})
+        ' Sliding: mass 2, 0.5236 rad, 10 m, g 9.81.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(5)
+        Type(main, "2", "0.5236", "10", "9.81")
+        Assert.Equal({"Acceleration of object,(m/s^2)  4.9050", "Time to slide down plane,(s)  2.0193"}, {Row(main, 1), Row(main, 2)})
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
     Public Sub SituationProblemGivesItsResults()
         Dim main As MainForm = Choose(32, 11)
         Assert.Equal("Enter Length at temperature t1, l(mm)", main.Lab_equs1.Text)
