@@ -71,7 +71,7 @@ Partial Public Class MainForm
                 Dim reactc As Double
                 reactc = Format(_Label7_1.Text - reacta, strunit_set)
                 _Label7_3.Text = Format(reactc, strunit_set)
-                _Label8_3.Text = Format(_Label8_6.Text - reactb, strunit_set)
+                _Label8_3.Text = 0
             ElseIf remaina >= 0 And remainb < 0 Then
                 _Label9_3.Text = Format(cmol.Text / (1 * amol.Text) * _Label7_1.Text, strunit_set)
                 Dim reactc As Double

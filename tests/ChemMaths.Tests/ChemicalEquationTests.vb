@@ -186,6 +186,23 @@ Public Class ChemicalEquationTests
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
+    ''' <summary>2 H2 + O2 = 2 H2O with O2 limiting: none of it is left, in moles or in mass.</summary>
+    <Fact>
+    Public Sub LimitingReactantBLeavesNothing()
+        Dim main As MainForm = Choose(30, 4)
+        For Each box As KeyValuePair(Of TextBox, String) In New Dictionary(Of TextBox, String) From {
+                {main.amol, "2"}, {main.bmol, "1"}, {main.cmol, "2"}, {main.ch1, "H2"}, {main.ch2, "O2"}, {main.ch3, "H2O"}, {main.ch1m, "10"}, {main.ch1mw, "2"},
+                {main.ch2m, "64"}, {main.ch2mw, "32"}, {main.ch3m, "?"}, {main.ch3mw, "18"}, {main.acon, "100"}, {main.bcon, "100"}, {main.ccon, "100"}}
+            box.Key.Text = box.Value
+        Next
+        main.calch.PerformClick()
+        Assert.Equal({"1.0000", "0", "4.0000"}, {main._Label7_3.Text, main._Label8_3.Text, main._Label9_3.Text})
+        main.mmswap.Checked = True
+        main.calch.PerformClick()
+        Assert.Equal({"2", "0", "72"}, {main._Label7_3.Text, main._Label8_3.Text, main._Label9_3.Text})
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
     <Fact>
     Public Sub ForceDiagramSolvesEachForceAndAngle()
         Dim main As MainForm = Choose(30, 0)
