@@ -125,7 +125,6 @@ Partial Public Class MainForm
 
                                 End If
 
-                                tnode1.Expand()
                             End If
                         Next
 

@@ -585,11 +585,11 @@ Partial Public Class MainForm
 
                 For itestidx = 0 To cdrompromptlist.count - 1
                     If isavedev.Text.ToUpper.Contains("TRACK") Then
-                        ' The track number is the text after the last "/" of the source URL, and
+                        ' The track number is the track's place on the disc, and
                         ' the item number is the text from index 5 on, so "Track 07" gives "07".
                         ' The item text must begin with the five letters of "Track"; any other
                         ' position of that word gives a wrong cut.
-                        savedevice = cdrompromptlist.Item(itestidx).sourceURL.Substring(cdrompromptlist.Item(itestidx).sourceURL.LastIndexOf("/") + 1, cdrompromptlist.Item(itestidx).sourceURL.Length - cdrompromptlist.Item(itestidx).sourceURL.LastIndexOf("/") - 1)
+                        savedevice = (itestidx + 1).ToString
                         savetrackno = isavedev.Text.Substring(5, isavedev.Text.Length - 5).Trim
                     Else
                         savedevice = "-99"
@@ -597,7 +597,7 @@ Partial Public Class MainForm
                     End If
 
                     ' VB "Or" evaluates both sides, so both CInt calls run even when the names
-                    ' already match. A non-numeric tail on either side throws and ends the whole
+                    ' already match. A non-numeric item tail throws and ends the whole
                     ' selection in the Catch. Items without "Track" use -99 against 99, so only
                     ' the name test can match them.
                     If isavedev.Text = cdrompromptlist.Item(itestidx).name Or CInt(savetrackno) = CInt(savedevice) Then

@@ -451,7 +451,7 @@ Partial Public Class MainForm
         Dim i As Double = sender.value
     End Sub
 
-    Private Sub ToolStripPB1_MouseDown(sender As Object, e As MouseEventArgs) Handles ToolStripPB1.MouseDown
+    Private Sub ToolStripPB1_MouseDown(sender As Object, e As MouseEventArgs)
         ' Maps the pressed x pixel onto the bar's range, with the result rounded to an Integer.
         ' With Maximum 100 and Width 200, a press at x = 50 gives 25.
         Dim result As Integer = ((ToolStripPB1.Maximum / ToolStripPB1.Width) * e.X)
@@ -477,7 +477,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ToolStripPBvolume_MouseDown(sender As Object, e As MouseEventArgs) Handles ToolStripPBvolume.MouseDown
+    Private Sub ToolStripPBvolume_MouseDown(sender As Object, e As MouseEventArgs)
         ' Uses the same pixel-to-range mapping as the position bar. The volume is sent to the
         ' player only on mouse down.
         Dim result As Integer = ((ToolStripPBvolume.Maximum / ToolStripPBvolume.Width) * e.X)

@@ -82,6 +82,7 @@ Partial Public Class MainForm
         Me.vwriptrackslist.Size = New System.Drawing.Size(1181, 941)
         Me.vwriptrackslist.TabIndex = 3
         Me.vwriptrackslist.UseCompatibleStateImageBehavior = False
+        Me.vwriptrackslist.View = System.Windows.Forms.View.Details
         '
         'colchkrip
         '
@@ -397,6 +398,7 @@ Partial Public Class MainForm
         Me.lstvwburn.Size = New System.Drawing.Size(936, 566)
         Me.lstvwburn.TabIndex = 37
         Me.lstvwburn.UseCompatibleStateImageBehavior = False
+        Me.lstvwburn.View = System.Windows.Forms.View.Details
         '
         'ColumnHeader1
         '

@@ -69,6 +69,7 @@ Partial Public Class MainForm
 		Me.lstmusicplay.Size = New System.Drawing.Size(948, 393)
 		Me.lstmusicplay.TabIndex = 1
 		Me.lstmusicplay.UseCompatibleStateImageBehavior = False
+		Me.lstmusicplay.View = System.Windows.Forms.View.Details
 		'
 		'colfileName
 		'

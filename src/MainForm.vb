@@ -35,6 +35,9 @@ Partial Public Class MainForm
             End If
         End If
         InitializeComponent()
+        ' A click on the position and volume bars reaches the hosted ProgressBars, not their items.
+        AddHandler ToolStripPB1.ProgressBar.MouseDown, AddressOf ToolStripPB1_MouseDown
+        AddHandler ToolStripPBvolume.ProgressBar.MouseDown, AddressOf ToolStripPBvolume_MouseDown
     End Sub
 
     Public Shared Property DefInstance() As MainForm

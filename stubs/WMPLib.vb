@@ -696,7 +696,7 @@ Namespace Global.WMPLib
 
     ''' <summary>
     ''' A CD drive whose disc is the folder that CHEMMATHS_CD_FOLDER names when the drive is used: each
-    ''' file in it, by name, is a track "wmpcd://drive/n"; an empty folder is a blank disc and a
+    ''' file in it, by name, is a track whose source is that file; an empty folder is a blank disc and a
     ''' missing one an empty drive. The disc holds 360,000 sectors of 2048 bytes (an 80-minute CD-R).
     ''' Ripping copies the tracks marked "SelectedForRip" into the player's rip folder, burning copies
     ''' the burn playlist's files onto the disc, and erasing empties it. Copies run a step a timer
@@ -790,10 +790,7 @@ Namespace Global.WMPLib
                     Dim files() As String = Directory.GetFiles(readFrom)
                     Array.Sort(files, StringComparer.OrdinalIgnoreCase)
                     For i As Integer = 0 To files.Length - 1
-                        Dim track As New WMPMedia("wmpcd://" & number & "/" & (i + 1))
-                        track.name = Path.GetFileNameWithoutExtension(files(i))
-                        track.LocalFile = files(i)
-                        disc.AddLoaded(track)
+                        disc.AddLoaded(New WMPMedia(files(i)))
                     Next
                 End If
                 Return disc

@@ -37,6 +37,13 @@ Public Class MediaTests
         t.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
+    ''' <summary>Clicks this mouse button (1 left, 3 right) at a point of the control on the display, as a user does.</summary>
+    Private Shared Sub ClickAt(ByVal target As Control, ByVal at As Point, ByVal button As Integer)
+        Dim p As Point = target.PointToScreen(at)
+        Diagnostics.Process.Start("xdotool", String.Format("mousemove --sync {0} {1} click {2}", p.X, p.Y, button)).WaitForExit()
+        Wait(200)
+    End Sub
+
     Private Shared Sub Wait(ByVal ms As Integer)
         Dim until As Date = Date.Now.AddMilliseconds(ms)
         While Date.Now < until
@@ -48,8 +55,11 @@ Public Class MediaTests
     ''' <summary>Opens the Media tab with an empty Play Now list.</summary>
     Private Shared Function OpenMedia() As MainForm
         Dim main As MainForm = Program.Start()
+        ' At a usable size: under Mono the window's content is shown once it has been resized.
+        main.Bounds = New Rectangle(0, 0, 1400, 900)
         main.tabmain.SelectedTab = main.Tabunits
         main.tabmain.SelectedTab = main.tabmediaweb
+        main.TabControl1.SelectedTab = main.tabmedia
         ' The set-up ran to its end, with or without a CD drive.
         Assert.Equal(100, main.menupbar.Value)
         Program.MessageAnswer = DialogResult.Yes
@@ -108,7 +118,11 @@ Public Class MediaTests
             main.treenetwork.SelectedNode = node
             main.AddFilesToPlayToolStripMenuItem.PerformClick()
             Assert.Equal({"alpha.wav", "beta.wav", "gamma.wav"}, main.lstmusicplay.Items.Cast(Of ListViewItem).Select(Function(r) r.Text).OrderBy(Function(t) t).ToArray())
+            ' Clicking a file node plays it.
+            main.treenetwork.SelectedNode = node.Nodes(Path.Combine(Folder, "beta.wav"))
+            Assert.Equal(Path.Combine(Folder, "beta.wav"), main.AxWindowsMediaPlayer1.URL)
             ' Removed, it stays removed.
+            main.treenetwork.SelectedNode = node
             Program.MessageAnswer = DialogResult.Yes
             main.ToolStripremoveitem.PerformClick()
             Program.MessageAnswer = DialogResult.OK
@@ -145,11 +159,11 @@ Public Class MediaTests
         main.statsStripMenuItem11.PerformClick()
         Assert.Equal("Total Time : 00:00:50", total)
         Assert.Equal(2, rows)
-        ' Sorting by a column turns the order round each time.
+        ' A click on a column header sorts, turning the order round each time.
         main.lstmusicplay.Sorting = SortOrder.Descending
-        Raise(main.lstmusicplay, "OnColumnClick", New ColumnClickEventArgs(0))
+        ClickAt(main.lstmusicplay, New Point(20, 8), 1)
         Assert.Equal("alpha.wav", main.lstmusicplay.Items(0).Text)
-        Raise(main.lstmusicplay, "OnColumnClick", New ColumnClickEventArgs(0))
+        ClickAt(main.lstmusicplay, New Point(20, 8), 1)
         Assert.Equal("gamma.wav", main.lstmusicplay.Items(0).Text)
         ' Removed from play, a row leaves the list; Clear empties it.
         SelectRows(main, "beta.wav")
@@ -159,6 +173,22 @@ Public Class MediaTests
         main.YesClearToolStripMenuItem.PerformClick()
         Program.MessageAnswer = DialogResult.OK
         Assert.Equal(0, main.lstmusicplay.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ImportCdRomAddsARowPerDiscTrack()
+        Dim disc As String = Path.Combine(Path.GetTempPath(), "chemmaths-cd")
+        Directory.CreateDirectory(disc)
+        WriteWave(Path.Combine(disc, "Track 01.wav"), 3)
+        WriteWave(Path.Combine(disc, "Track 02.wav"), 4)
+        Environment.SetEnvironmentVariable("CHEMMATHS_CD_FOLDER", disc)
+        Try
+            Dim main As MainForm = OpenMedia()
+            main.ToolStripBtnimportcdrom.PerformClick()
+            Assert.Equal({"Track 01.wav 00:00:03", "Track 02.wav 00:00:04"}, main.lstmusicplay.Items.Cast(Of ListViewItem).Select(Function(r) r.Text & " " & r.SubItems(1).Text).OrderBy(Function(t) t).ToArray())
+        Finally
+            Environment.SetEnvironmentVariable("CHEMMATHS_CD_FOLDER", Nothing)
+        End Try
     End Sub
 
     <Fact>
@@ -177,7 +207,7 @@ Public Class MediaTests
         Assert.NotEqual("00:00", main.labtimeprogress.Text)
         Assert.InRange(main.ToolStripPB1.Value, 1, 50)
         ' Clicking half-way along the position bar seeks to the middle.
-        Raise(main.ToolStripPB1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, main.ToolStripPB1.Width \ 2, 5, 0))
+        Raise(main.ToolStripPB1.ProgressBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, main.ToolStripPB1.Width \ 2, 5, 0))
         Assert.InRange(player.Ctlcontrols.currentPosition, 14.0, 16.5)
         ' Play All plays the list from its first row; Next goes on to the other row.
         main.ToolStripMenuItem1.PerformClick()
@@ -197,7 +227,7 @@ Public Class MediaTests
         main.ToolStripavstop.PerformClick()
         Assert.Equal("Playing Stopped ! ", main.ToolStripstatuslb.Text)
         ' The volume bar sets the player's volume on its own 0-100 scale; mute toggles.
-        Raise(main.ToolStripPBvolume, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, main.ToolStripPBvolume.Width \ 4, 5, 0))
+        Raise(main.ToolStripPBvolume.ProgressBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, main.ToolStripPBvolume.Width \ 4, 5, 0))
         Assert.InRange(player.settings.volume, 23, 27)
         Assert.Equal(main.ToolStripPBvolume.Value, player.settings.volume)
         main.ToolStripavmute.PerformClick()
