@@ -476,6 +476,17 @@ Partial Public Class MainForm
         End Try
     End Sub
 
+    Private Sub timburning_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timburning.Tick
+        ' The drive tells the burn's state only when it changes: while the burn runs, its progress
+        ' is read here and shown as the Burning state shows it.
+        Try
+            progburnbar.Value = genfunctions.cdburnfuncs(7, ToolStripcmdburncd.Text.Remove(ToolStripcmdburncd.Text.Length - 1, 1))(0)
+            lbstatusburn.Text = "Burning Disc ..... " & progburnbar.Value.ToString & " %"
+        Catch ex As Exception
+            programissue(ex.Message.ToString, "timburning_Tick")
+        End Try
+    End Sub
+
 
     Private Sub AxWindowsMediaPlayer1_Click(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_ClickEvent) Handles AxWindowsMediaPlayer1.ClickEvent
         Cursor.Show()

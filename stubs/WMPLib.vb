@@ -700,7 +700,7 @@ Namespace Global.WMPLib
     ''' missing one an empty drive. The disc holds 360,000 sectors of 2048 bytes (an 80-minute CD-R).
     ''' Ripping copies the tracks marked "SelectedForRip" into the player's rip folder, burning copies
     ''' the burn playlist's files onto the disc, and erasing empties it. Copies run a step a timer
-    ''' tick at the drive's speed; each step of a burn is told as a Burning state change.
+    ''' tick at the drive's speed, and a burn then closes the disc. Only burn state changes are told.
     ''' </summary>
     Public Class WMPCdrom
         Implements IWMPCdrom, IWMPCdromRip, IWMPCdromBurn
@@ -712,6 +712,8 @@ Namespace Global.WMPLib
         Private Const SectorBytes As Long = 2048
         ' 4x CD speed (4 x 176,400 bytes a second) in steps of 100 ms.
         Private Const StepBytes As Integer = 70560
+        ' Closing a burnt disc takes 20 steps (2 s; a real drive takes longer), at 100 %.
+        Private Const ClosingSteps As Integer = 20
         ' Where the player keeps its rip folder (value RipFolder); without it tracks go to My Music.
         Private Const RipOptionsKey As String = "Software\Microsoft\MediaPlayer\Preferences"
         Private ReadOnly number As Integer
@@ -724,7 +726,7 @@ Namespace Global.WMPLib
         Private WithEvents stepper As New System.Windows.Forms.Timer With {.Interval = 100}
         Private copies As New List(Of String())
         Private ripTracks As List(Of Integer)
-        Private current As Integer
+        Private current, closing As Integer
         Private input, output As FileStream
         Private totalBytes, doneBytes As Long
         Friend Event MediaChanged(ByVal cdromNum As Integer)
@@ -840,6 +842,7 @@ Namespace Global.WMPLib
         Private Sub BeginCopies(ByVal pairs As List(Of String()))
             copies = pairs
             current = 0
+            closing = 0
             doneBytes = 0
             totalBytes = 0
             For Each pair As String() In pairs
@@ -876,11 +879,8 @@ Namespace Global.WMPLib
                 EndCopies(False)
                 Return
             End Try
-            If current = copies.Count Then
-                EndCopies(True)
-            ElseIf ripTracks Is Nothing Then
-                RaiseEvent BurnStateChanged(Me, burn)
-            End If
+            If current < copies.Count Then Return
+            If ripTracks Is Nothing AndAlso closing < ClosingSteps Then closing += 1 Else EndCopies(True)
         End Sub
 
         Private Sub CloseFiles()
@@ -890,8 +890,8 @@ Namespace Global.WMPLib
             output = Nothing
         End Sub
 
-        ' The copy ends, whole or stopped (a part-copied file is removed). A whole burn is told at
-        ' 100 % and the disc is then ejected, as the player does after burning.
+        ' The copy ends, whole or stopped (a part-copied file is removed). After a whole burn the
+        ' disc is ejected, as the player does after burning.
         Private Sub EndCopies(ByVal whole As Boolean)
             stepper.Stop()
             If output IsNot Nothing Then
@@ -903,7 +903,6 @@ Namespace Global.WMPLib
                 rip = WMPRipState.wmprsStopped
                 Return
             End If
-            If whole Then RaiseEvent BurnStateChanged(Me, burn)
             SetBurnState(WMPBurnState.wmpbsStopped)
             If whole Then eject()
         End Sub

@@ -124,7 +124,7 @@ Public Class CdTests
         Dim files As String = Path.Combine(root, "files")
         Directory.CreateDirectory(files)
         For Each name As String In {"a.txt", "b.txt", "c.txt"}
-            File.WriteAllText(Path.Combine(files, name), New String(name(0), 5000))
+            File.WriteAllText(Path.Combine(files, name), New String(name(0), 600000))
         Next
         Dim main As MainForm = OpenPage(Function(m) m.tabburn)
         main.ToolStripcmdburncd.SelectedItem = "E:\"
@@ -134,16 +134,25 @@ Public Class CdTests
         SelectFolder(main.treeburn, files)
         main.MoveToBurnViewToolStripMenuItem.PerformClick()
         Assert.Equal({"a.txt", "b.txt", "c.txt"}, ListNames(main.lstvwburn).OrderBy(Function(n) n).ToArray())
-        Assert.Matches("^Total Size : 15\D?000 B", main.lbfilesizes.Text)
+        Assert.Matches("^Total Size : 1\D?800\D?000 B", main.lbfilesizes.Text)
         Assert.Equal("Disc space suffcient to burn files approx. 0 % used.", main.lbdiscspacewarning.Text)
         main.txtcdvolume.Text = "CHEM"
         main.ToolStripbtnburnselectedburn.PerformClick()
-        Assert.True(Until(Function() main.lbstatusburn.Text.StartsWith("Operation is now completed")), main.lbstatusburn.Text & main.toolerror.Text)
+        Dim shown As New List(Of String)
+        Assert.True(Until(Function()
+                              If Not shown.Contains(main.lbstatusburn.Text) Then shown.Add(main.lbstatusburn.Text)
+                              Return main.lbstatusburn.Text.StartsWith("Operation is now completed")
+                          End Function), main.lbstatusburn.Text & main.toolerror.Text)
+        ' The burn timer shows the progress rising in steps to 100 %.
+        Dim steps() As Integer = shown.Where(Function(t) t.StartsWith("Burning Disc")).Select(Function(t) CInt(t.Split(" "c)(3))).ToArray()
+        Assert.Equal(steps.OrderBy(Function(n) n), steps)
+        Assert.InRange(steps.Length, 3, 100)
+        Assert.Equal(100, steps.Last())
         Assert.Equal("bbbbb", File.ReadAllText(Path.Combine(disc, "b.txt")).Substring(0, 5))
         Assert.Equal(3, Directory.GetFiles(disc).Length)
         ' The disc is ejected after burning, and the page shows it afresh: no longer blank.
         Assert.Equal("Blank Disc inserted :  False", main.lbsizeblank.Text)
-        Assert.Equal("Disc Free Space (bytes): " & (737280000 - 3 * 3 * 2048), main.lbfreespace.Text)
+        Assert.Equal("Disc Free Space (bytes): " & (737280000 - 3 * 293 * 2048), main.lbfreespace.Text)
         Program.Messages.Clear()
         Program.MessageAnswer = DialogResult.Yes
         main.btnerasecd.PerformClick()
