@@ -297,6 +297,11 @@ Partial Public Class MainForm
         Next
     End Sub
 
+    Private Sub treenetwork_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles treenetwork.MouseDown
+        ' A right-click selects the node under the mouse, which the context menu then acts on.
+        If e.Button = Windows.Forms.MouseButtons.Right Then treenetwork.SelectedNode = treenetwork.GetNodeAt(e.X, e.Y)
+    End Sub
+
     Private Sub treenetwork_AfterExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treenetwork.AfterExpand
 
     End Sub

@@ -114,9 +114,13 @@ Public Class MediaTests
             main.RefreshViewToolStripMenuItem.PerformClick()
             user = main.treenetwork.Nodes(1)
             node = user.Nodes.Cast(Of TreeNode).Single(Function(n) n.Name = Folder)
-            ' Add Files to Play Now takes the media of the folder and its folders.
+            ' Add Files to Play Now takes the media of the folder and its folders: a right-click on the
+            ' folder selects it for the menu, though another node was selected.
             main.treenetwork.SelectedNode = node
-            main.AddFilesToPlayToolStripMenuItem.PerformClick()
+            main.treenetwork.SelectedNode = node.Nodes(Path.Combine(Folder, "more"))
+            ClickAt(main.treenetwork, New Point(node.Bounds.X + 5, node.Bounds.Y + 5), 3)
+            Dim item As Rectangle = main.AddFilesToPlayToolStripMenuItem.Bounds
+            ClickAt(main.mnudiskfolder, New Point(item.X + 10, item.Y + item.Height \ 2), 1)
             Assert.Equal({"alpha.wav", "beta.wav", "gamma.wav"}, main.lstmusicplay.Items.Cast(Of ListViewItem).Select(Function(r) r.Text).OrderBy(Function(t) t).ToArray())
             ' Clicking a file node plays it.
             main.treenetwork.SelectedNode = node.Nodes(Path.Combine(Folder, "beta.wav"))
