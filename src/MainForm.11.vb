@@ -125,7 +125,6 @@ Partial Public Class MainForm
 
                                 End If
 
-                                tnode1.Expand()
                             End If
                         Next
 
@@ -296,6 +295,11 @@ Partial Public Class MainForm
             ' BeforeExpand from e.Node.Checked.
             tsubitem.Checked = e.Node.Checked
         Next
+    End Sub
+
+    Private Sub treenetwork_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles treenetwork.MouseDown
+        ' A right-click selects the node under the mouse, which the context menu then acts on.
+        If e.Button = Windows.Forms.MouseButtons.Right Then treenetwork.SelectedNode = treenetwork.GetNodeAt(e.X, e.Y)
     End Sub
 
     Private Sub treenetwork_AfterExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treenetwork.AfterExpand
