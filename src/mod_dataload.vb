@@ -961,8 +961,9 @@ errhandler:
                         ' imfile must start with a backslash. A failed load only writes the stack
                         ' trace to the console and keeps the previous image. Read through a stream,
                         ' so that the Windows path goes through the file system the program runs on
-                        ' (MONO_IOMAP) rather than straight to the image library.
-                        .pb1.Image = Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\image" + imfile))
+                        ' (MONO_IOMAP) rather than straight to the image library. Kept as a 32bpp
+                        ' ARGB copy, which libgdiplus can rotate and flip after it has been drawn.
+                        .pb1.Image = New Bitmap(Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\image" + imfile)))
                     Catch err As Exception
                         Console.WriteLine(err.StackTrace)
                     End Try
@@ -974,7 +975,7 @@ errhandler:
                         .dlgfile.FilterIndex = 1
                         If .dlgfile.ShowDialog = Windows.Forms.DialogResult.OK Then
                             b = .dlgfile.FileName
-                            .pb1.Image = Image.FromFile(b)
+                            .pb1.Image = New Bitmap(Image.FromFile(b))
 
                         End If
                     Catch err As Exception
