@@ -68,6 +68,11 @@ Partial Public Class MainForm
         changecolorback()
         changefontsize()
         setlayout(ioreitmain)
+        ' Under Mono the legacy scaling leaves the anchored container the anchor distances of the
+        ' unscaled window, so it is laid out 0 high and its window unmapped. Two real size changes
+        ' map it again and make the anchors measure the client area below the menu.
+        SplitContainermain.Height = 1
+        SplitContainermain.Size = New Size(ClientSize.Width, ClientSize.Height - SplitContainermain.Top)
     End Sub
 
     ''' <summary>

@@ -22,4 +22,22 @@ Public Class StartTests
         Assert.Contains(Program.Messages, Function(m) m.Contains("Registration Number failed"))
         Assert.EndsWith("- Unregistered", main.Text)
     End Sub
+
+    <Fact>
+    Public Sub ContentFillsTheWindowBelowTheMenuAfterStartAndResize()
+        Dim main As MainForm = Program.Start()
+        Dim started As Size = main.Size
+        Dim fills = Sub()
+                        Dim split As Rectangle = main.SplitContainermain.Bounds
+                        Assert.InRange(split.Top, main.MenuStrip1.Bottom, main.MenuStrip1.Bottom + 5)
+                        Assert.Equal(New Rectangle(0, split.Top, main.ClientSize.Width, main.ClientSize.Height - split.Top), split)
+                    End Sub
+        fills()
+        main.Size = New Size(1200, 900)
+        Application.DoEvents()
+        fills()
+        main.Size = started
+        Application.DoEvents()
+    End Sub
+
 End Class
