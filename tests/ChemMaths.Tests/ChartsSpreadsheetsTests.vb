@@ -9,6 +9,9 @@ Public Class ChartsSpreadsheetsTests
     <Fact>
     Public Sub TwoChartsOpenZoomRotateAndMove()
         Dim main As MainForm = Program.Start()
+        Dim painted As Integer = 0
+        Dim onPaint As PaintEventHandler = Sub() painted += 1
+        AddHandler main.pb1.Paint, onPaint
         Assert.Equal("Astronomical Data", Pick(main, 3, 7).Text)
         Assert.True(main.impan.Visible)
         Dim first As Image = main.pb1.Image
@@ -26,8 +29,13 @@ Public Class ChartsSpreadsheetsTests
 
         Dim iw As Integer = main.pb1.Image.Width, ih As Integer = main.pb1.Image.Height
         Assert.NotEqual(iw, ih)
+        ' The BMP has been drawn on the shown window: libgdiplus failed to turn a drawn BMP.
+        RemoveHandler main.pb1.Paint, onPaint
+        Assert.True(painted > 0)
         Pick(main, 3, 3) ' Rotate Clockwise
         Assert.Equal(New Size(ih, iw), main.pb1.Image.Size)
+        Pick(main, 3, 4) ' Rotate FlipX
+        Assert.Equal(New Size(iw, ih), main.pb1.Image.Size)
 
         ' Held left button moved 30 right and 20 down moves the chart with it.
         Dim left As Integer = main.pb1.Left, top As Integer = main.pb1.Top
