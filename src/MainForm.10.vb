@@ -148,7 +148,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub QuitProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuitProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitProgramToolStripMenuItem.Click
         Me.Close()
     End Sub
 

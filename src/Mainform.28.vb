@@ -262,7 +262,7 @@ Partial Public Class MainForm
     Private Sub btnsetunits_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         setup_unitset()
     End Sub
-    Private Sub ClearScreenToolStripMenuItems1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClearScreenToolStripMenuItems1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearScreenToolStripMenuItems1.Click
         clearchemdesign()
     End Sub
 

@@ -47,6 +47,25 @@ Public Class ChemDesignerTests
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
     <Fact>
+    Public Sub ClearScreenEmptiesTheDrawing()
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.tabchemdesigner
+        Dim controls As Integer = main.tabchemdesigner.Controls.Count
+        main.StructuresToolStripMenuItem.PerformClick()
+        main.StructuresToolStripMenuItem.DropDownItems(0).PerformClick()
+        main.LineToolStripMenuItem1.PerformClick()
+        Press(main.tabchemdesigner, 20, 30)
+        Press(main.tabchemdesigner, 220, 130)
+        Assert.Equal(controls + 1, main.tabchemdesigner.Controls.Count)
+        Assert.Equal(1, arrchemdesgcitem.Count)
+        main.ClearScreenToolStripMenuItems1.PerformClick()
+        Assert.Equal(controls, main.tabchemdesigner.Controls.Count)
+        Assert.Empty(arrchemdesitem)
+        Assert.Empty(arrchemdesgcitem)
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
     Public Sub OpenReadsItemsGraphicsAndTextAndSkipsTheRest()
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.tabchemdesigner

@@ -40,4 +40,18 @@ Public Class StartTests
         Application.DoEvents()
     End Sub
 
+    <Fact>
+    Public Sub QuitProgramClosesTheWindow()
+        Dim main As MainForm = Program.Start()
+        Dim closing As Boolean = False
+        ' Once the program lets it close, the window is kept for the other tests.
+        Dim keep As FormClosingEventHandler = Sub(s, e)
+                                                  closing = Not e.Cancel
+                                                  e.Cancel = True
+                                              End Sub
+        AddHandler main.FormClosing, keep
+        main.QuitProgramToolStripMenuItem.PerformClick()
+        RemoveHandler main.FormClosing, keep
+        Assert.True(closing)
+    End Sub
 End Class
