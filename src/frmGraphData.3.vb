@@ -79,11 +79,12 @@ Partial Public Class frmGraphData
     End Sub
 
     ' The selected cells go to the clipboard as text, which Insert Row(s) or Paste reads back;
-    ' without header text, which would read back as an extra first field.
+    ' without header text, which would read back as an extra first field, and with CR-LF line
+    ' ends, since the rows are read back split on CR (Mono joins them with LF only).
     Private Sub CopyToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToClipboardToolStripMenuItem.Click
         Try
             graphdataview.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
-            Clipboard.SetDataObject(graphdataview.GetClipboardContent())
+            Clipboard.SetText(graphdataview.GetClipboardContent().GetText().Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf))
         Catch ex As Exception
             programissue(ex.Message.ToString, "CopyToClipboardToolStripMenuItem_Click")
         End Try

@@ -80,15 +80,18 @@ Public Class GraphTests
         Assert.Equal("1;10 2;20 3;15", Pts(main.PChart1.Series("Series2")))
         Assert.Equal("1;5 2;7 3;6", Pts(main.PChart1.Series("Series3")))
 
-        ' Copy a row and insert it again below (appended: No to clearing the grid).
+        ' Copy two rows and insert them again below (appended: No to clearing the grid).
         frm.graphdataview.ClearSelection()
         frm.graphdataview.Rows(2).Selected = True
+        frm.graphdataview.Rows(3).Selected = True
         frm.CopyToClipboardToolStripMenuItem.PerformClick()
         Program.MessageAnswer = DialogResult.No
         frm.PasteRowsToolStripMenuItem.PerformClick()
         Program.MessageAnswer = DialogResult.OK
         Assert.Equal(3, frm.graphdataview.Columns.Count)
         Assert.Equal({"2", "20", "7"}, frm.graphdataview.Rows(4).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray())
+        frm.ToolStripbtnplotdata.PerformClick()
+        Assert.Equal("1;10 2;20 3;15 2;20 3;15", Pts(main.PChart1.Series("Series2")))
         frm.Close()
     End Sub
 
