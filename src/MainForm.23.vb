@@ -509,10 +509,7 @@ Partial Public Class MainForm
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     Try
                         'Get the image file name from the filepath e.g. c:\image\image.jpg returns image.jpg
-                        xfilename = .FileName.Substring(.FileName.LastIndexOf("\"), .FileName.Length - .FileName.LastIndexOf("\"))
-                        ' Substring starts at the last backslash, so the name keeps a leading "\"
-                        ' until it is trimmed here.
-                        xfilename = xfilename.TrimStart("\")
+                        xfilename = IO.Path.GetFileName(.FileName)
                         sline = xfilename & "^" & .FileName
 
                         ' The chosen file has a full path, so it is used without the image folder

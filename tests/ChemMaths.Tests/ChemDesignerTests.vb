@@ -66,6 +66,28 @@ Public Class ChemDesignerTests
     End Sub
 
     <Fact>
+    Public Sub AddImagePlacesThePickedPictureAndListsIt()
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.tabchemdesigner
+        clearchemdesign()
+        Dim list As String = IO.Path.Combine(Application.StartupPath, "menu", "chemdeuserimage.txt")
+        Dim kept As String = IO.File.ReadAllText(list)
+        Dim pic As String = IO.Path.Combine(Application.StartupPath, "image", "benzene.gif")
+        Try
+            ' Insert Item > Image > Add Image
+            GraphTests.Hover(main.ImageToolStripMenuItem)
+            Program.AnswerFile(pic)
+            main.ImageToolStripMenuItem.DropDownItems(0).PerformClick()
+            Assert.Equal(pic, CType(main.tabchemdesigner.Controls("benzene.gif_1"), PictureBox).ImageLocation)
+            Assert.Equal({"Add Image", "benzene.gif"}, main.ImageToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
+        Finally
+            IO.File.WriteAllText(list, kept)
+            clearchemdesign()
+            main.tabmain.SelectedTab = main.Tabunits
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub OpenReadsItemsGraphicsAndTextAndSkipsTheRest()
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.tabchemdesigner

@@ -10,7 +10,7 @@ Public Class GraphTests
         MainForm.DefInstance.tabmain.SelectedTab = MainForm.DefInstance.Tabunits
     End Sub
 
-    Private Shared Sub Hover(ByVal item As ToolStripItem)
+    Friend Shared Sub Hover(ByVal item As ToolStripItem)
         GetType(ToolStripItem).GetMethod("OnMouseHover", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
     End Sub
 
