@@ -22,4 +22,36 @@ Public Class StartTests
         Assert.Contains(Program.Messages, Function(m) m.Contains("Registration Number failed"))
         Assert.EndsWith("- Unregistered", main.Text)
     End Sub
+
+    <Fact>
+    Public Sub ContentFillsTheWindowBelowTheMenuAfterStartAndResize()
+        Dim main As MainForm = Program.Start()
+        Dim started As Size = main.Size
+        Dim fills = Sub()
+                        Dim split As Rectangle = main.SplitContainermain.Bounds
+                        Assert.InRange(split.Top, main.MenuStrip1.Bottom, main.MenuStrip1.Bottom + 5)
+                        Assert.Equal(New Rectangle(0, split.Top, main.ClientSize.Width, main.ClientSize.Height - split.Top), split)
+                    End Sub
+        fills()
+        main.Size = New Size(1200, 900)
+        Application.DoEvents()
+        fills()
+        main.Size = started
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub QuitProgramClosesTheWindow()
+        Dim main As MainForm = Program.Start()
+        Dim closing As Boolean = False
+        ' Once the program lets it close, the window is kept for the other tests.
+        Dim keep As FormClosingEventHandler = Sub(s, e)
+                                                  closing = Not e.Cancel
+                                                  e.Cancel = True
+                                              End Sub
+        AddHandler main.FormClosing, keep
+        main.QuitProgramToolStripMenuItem.PerformClick()
+        RemoveHandler main.FormClosing, keep
+        Assert.True(closing)
+    End Sub
 End Class
