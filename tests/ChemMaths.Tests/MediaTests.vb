@@ -55,7 +55,7 @@ Public Class MediaTests
     ''' <summary>Opens the Media tab with an empty Play Now list.</summary>
     Private Shared Function OpenMedia() As MainForm
         Dim main As MainForm = Program.Start()
-        ' At a usable size: under Mono the window's content is shown once it has been resized.
+        ' At a usable size, at the screen's corner, where the real clicks of these tests are aimed.
         main.Bounds = New Rectangle(0, 0, 1400, 900)
         main.tabmain.SelectedTab = main.Tabunits
         main.tabmain.SelectedTab = main.tabmediaweb
