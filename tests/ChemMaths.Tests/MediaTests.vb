@@ -211,7 +211,7 @@ Public Class MediaTests
         Assert.NotEqual("00:00", main.labtimeprogress.Text)
         Assert.InRange(main.ToolStripPB1.Value, 1, 50)
         ' Clicking half-way along the position bar seeks to the middle.
-        Raise(main.ToolStripPB1.ProgressBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, main.ToolStripPB1.Width \ 2, 5, 0))
+        ClickAt(main.ToolStripPB1.ProgressBar, New Point(main.ToolStripPB1.Width \ 2, 5), 1)
         Assert.InRange(player.Ctlcontrols.currentPosition, 14.0, 16.5)
         ' Play All plays the list from its first row; Next goes on to the other row.
         main.ToolStripMenuItem1.PerformClick()
@@ -231,7 +231,7 @@ Public Class MediaTests
         main.ToolStripavstop.PerformClick()
         Assert.Equal("Playing Stopped ! ", main.ToolStripstatuslb.Text)
         ' The volume bar sets the player's volume on its own 0-100 scale; mute toggles.
-        Raise(main.ToolStripPBvolume.ProgressBar, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, main.ToolStripPBvolume.Width \ 4, 5, 0))
+        ClickAt(main.ToolStripPBvolume.ProgressBar, New Point(main.ToolStripPBvolume.Width \ 4, 5), 1)
         Assert.InRange(player.settings.volume, 23, 27)
         Assert.Equal(main.ToolStripPBvolume.Value, player.settings.volume)
         main.ToolStripavmute.PerformClick()
