@@ -35,9 +35,9 @@ Partial Public Class MainForm
         If IsNothing(CDbl(amol.Text)) = True Or IsNothing(CDbl(bmol.Text)) = True Or IsNothing(CDbl(cmol.Text)) = True Then errordisplay("A,B,C must be > 0") : Exit Sub
 
         If check1 = False Then
-            Label12.Text = "Mole Given"
-            Label13.Text = "Mole Required"
-            Label14.Text = "Mole remaining/Produced"
+            Label71.Text = "Mole Given"
+            Label72.Text = "Mole Required"
+            Label73.Text = "Mole remaining/Produced"
         End If
 
         _Label7_5.Text = ch1.Text
@@ -109,9 +109,9 @@ Partial Public Class MainForm
         'If given M and compoents should change to mol after using reacts sub
         ' @ end
         If check1 = True Then
-            Label12.Text = "Mass Given"
-            Label13.Text = "Mass Required"
-            Label14.Text = "Mass remaining/Produced"
+            Label71.Text = "Mass Given"
+            Label72.Text = "Mass Required"
+            Label73.Text = "Mass remaining/Produced"
             ' Mass = moles × molecular weight, applied to the given, required and remaining rows
             ' alike.
             If IsNothing(CDbl(_Label7_1.Text)) = False Then

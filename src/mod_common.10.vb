@@ -119,7 +119,7 @@ Partial Module mod_common
 					equations_text_true(4)
 					.Lab_equs1.Text = "t (time, s) ="
 					.Lab_equs2.Text = "Vo (initial velocity, m/s) ="
-					.Lab_equs3.Text = "a (acceleration, m/s^2) ="
+					.Lab_equs3.Text = "a (angle, radians) ="
 					.Lab_equs4.Text = "g (gravitational constant, 9.81 m/s^2) ="
 					filename = "\vertph.wmf"
 				' Same labels and diagram as the ";" case above. A change to one does not carry
@@ -128,7 +128,7 @@ Partial Module mod_common
 					equations_text_true(4)
 					.Lab_equs1.Text = "t (time, s) ="
 					.Lab_equs2.Text = "Vo (initial velocity, m/s) ="
-					.Lab_equs3.Text = "a (acceleration, m/s^2) ="
+					.Lab_equs3.Text = "a (angle, radians) ="
 					.Lab_equs4.Text = "g (gravitational constant, 9.81 m/s^2) ="
 					filename = "\vertph.wmf"
 
@@ -160,7 +160,7 @@ Partial Module mod_common
 					.Lab_equs1.Text = "h (vertical height, m) ="
 					.Lab_equs2.Text = "Vo (initial velocity, m/s) ="
 					.Lab_equs3.Text = "t (time, s) ="
-					.Lab_equs4.Text = "a (acceleration, m/s^2) ="
+					.Lab_equs4.Text = "a (angle, radians) ="
 					.Lab_equs5.Text = "g (gravitational constant, 9.81 m/s^2) ="
 					filename = "\vertph.wmf"
 				Case Asc("5")
@@ -168,7 +168,7 @@ Partial Module mod_common
 					.Lab_equs1.Text = "s (displacement, m) ="
 					.Lab_equs2.Text = "Vo (initial velocity, m/s) ="
 					.Lab_equs3.Text = "t (time, s) ="
-					.Lab_equs4.Text = "a (acceleration, m/s^2) ="
+					.Lab_equs4.Text = "a (angle, radians) ="
 					filename = "\vertph.wmf"
 
 

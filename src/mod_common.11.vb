@@ -204,8 +204,8 @@ Partial Module mod_common
 
                 ElseIf b_ans_4 = True Then
                     'Eq 4  
-                    '2*sin(val2*val1)/val0=val3
-                    sum1 = CStr(2 * Math.Sin(val2 * val1) / val0)
+                    '2*val1*sin(val2)/val0=val3
+                    sum1 = CStr(2 * val1 * Math.Sin(val2) / val0)
 
                 End If
             Case 108 'val0=val1/val2*sin(val3)
@@ -231,8 +231,8 @@ Partial Module mod_common
                 ElseIf b_ans_4 = True Then
                     'Eq 4  
 
-                    'sin(val2*val1)/val0=val3
-                    sum1 = CStr(Math.Sin(val2 * val1) / val0)
+                    'val1*sin(val2)/val0=val3
+                    sum1 = CStr(val1 * Math.Sin(val2) / val0)
 
                 End If
             ' b_ans_3 gives no answer. It sets str_msg and leaves sum1 as it was. b_ans_2 puts "+
@@ -323,7 +323,7 @@ Partial Module mod_common
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
                     '((val4 * val2 * val3) / val0) + 1 = val2 / val0 * (val5 * val4 * val3 / val0)
-                    tval1 = (Math.Sqrt((val1 * val3) ^ 2 - 4 * (-val4 * -val0 / 2)))
+                    tval1 = (Math.Sqrt((val1 * Math.Sin(val3)) ^ 2 - 4 * (-val4 * -val0 / 2)))
 
                     ' Quadratic roots with a = -val4 / 2, so the divisor 2a equals -val4. val4 = 0
                     ' gives infinite or NaN roots. tval1 is used without a sign check, so a

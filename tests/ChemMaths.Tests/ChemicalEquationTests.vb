@@ -162,7 +162,6 @@ Public Class ChemicalEquationTests
         main.ccon.Text = "100"
         ' 2 mol H2 with 2 mol O2: H2 limits, 1 mol O2 is left and 2 mol H2O made.
         main.calch.PerformClick()
-        Assert.Equal("Mole Given", main.Label12.Text)
         Assert.Equal("4.0000", main._Label7_2.Text)
         Assert.Equal("1.0000", main._Label8_5.Text)
         Assert.Equal("1.0000", main._Label8_3.Text)
@@ -171,7 +170,7 @@ Public Class ChemicalEquationTests
         Assert.True(main.mmswap.Visible)
         main.mmswap.Checked = True
         main.calch.PerformClick()
-        Assert.Equal("Mass Given", main.Label12.Text)
+        Assert.Equal({"Mass Given", "Mass Required", "Mass remaining/Produced"}, {main.Label71.Text, main.Label72.Text, main.Label73.Text})
         Assert.Equal("8", main._Label7_2.Text)
         Assert.Equal("32", main._Label8_3.Text)
         Assert.Equal("36", main._Label9_3.Text)
@@ -183,6 +182,7 @@ Public Class ChemicalEquationTests
         Assert.Equal("2.0000", main._Label9_3.Text)
         Assert.Equal("2.0000", main._Label7_2.Text)
         Assert.Equal("1.0000", main._Label8_5.Text)
+        Assert.Equal({"Mole Given", "Mole Required", "Mole remaining/Produced"}, {main.Label71.Text, main.Label72.Text, main.Label73.Text})
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 

@@ -70,6 +70,24 @@ Public Class EquationTests
         Type(main, "5.096861577242144", "20", "0.5236", "9.81")
         Assert.Equal({"a (angle, radians) =", "h (vertical height, m) =  5.0969", "Vo (initial velocity, m/s) =  20.0000", "a (angle, radians) =  The Angle can not be Calculated for in this equation !!", "g (gravitational constant, 9.81 m/s^2) =  9.8100"},
                      {angle, Row(main, 1), Row(main, 2), Row(main, 3), Row(main, 4)})
+        ' Leaves 45, 46, 50 and 51 label their launch angle alike.
+        Dim angles As New List(Of String)
+        For Each leaf As Integer In {45, 46, 50, 51}
+            main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(leaf)
+            angles.Add(If(leaf < 50, main.Lab_equs4.Text, main.Lab_equs3.Text))
+        Next
+        Assert.Equal({"a (angle, radians) =", "a (angle, radians) =", "a (angle, radians) =", "a (angle, radians) ="}, angles)
+        ' h = Vo t sin a - g t^2/2, Vo 20, a 0.5236, g 9.81, h 3.964: t is 0.5387 or 1.5.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(46)
+        Type(main, "3.964", "20", "1", "0.5236", "9.81")
+        Assert.Equal("t (time, s) =  0.538786585254571 or 1.49995372203433", Row(main, 3))
+        ' t = Vo sin a / g and t = 2 Vo sin a / g, Vo 20, a 0.5236: the g row gives 9.81.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(50)
+        Type(main, CStr(20 * Math.Sin(0.5236) / 9.81), "20", "0.5236", "1")
+        Assert.Equal("g (gravitational constant, 9.81 m/s^2) =  9.8100", Row(main, 4))
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(51)
+        Type(main, CStr(40 * Math.Sin(0.5236) / 9.81), "20", "0.5236", "1")
+        Assert.Equal("g (gravitational constant, 9.81 m/s^2) =  9.8100", Row(main, 4))
         ' Ca = Nao(1 - Xa)/(Vo(1 + Ea Xa)), Nao 10, Xa 0.5, Vo 2, Ea 0.2.
         main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(4)
         Type(main, "2.2727272727272725", "10", "0.5", "2", "0.2")
