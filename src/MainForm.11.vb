@@ -116,7 +116,7 @@ Partial Public Class MainForm
                             ' Index 0 of the result decides whether the file is shown at all.
                             ' Index 2 picks the browser icon (5) over the player icon (8).
                             arrext = checkext(surname)
-                            If arrext(0) Then
+                            If arrext(0) AndAlso e.Node.Nodes.Find(result, False).Length = 0 Then
                                 tnode1 = e.Node.Nodes.Add(result, surname)
                                 If arrext(2) Then
                                     tnode1.ImageIndex = 5

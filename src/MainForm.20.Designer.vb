@@ -75,7 +75,7 @@ Partial Public Class MainForm
         '
         Me.vwriptrackslist.AllowDrop = True
         Me.vwriptrackslist.CheckBoxes = True
-        Me.vwriptrackslist.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.colchkrip, Me.coltrackname, Me.coltpye, Me.colfext, Me.coltag, Me.colgood, Me.colstyle})
+        Me.vwriptrackslist.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.coltrackname, Me.coltpye, Me.colfext, Me.coltag, Me.colgood, Me.colstyle})
         Me.vwriptrackslist.Location = New System.Drawing.Point(34, 187)
         Me.vwriptrackslist.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.vwriptrackslist.Name = "vwriptrackslist"

@@ -48,9 +48,8 @@ Partial Public Class MainForm
                 Case 0 'clipboard data
 
                     If Len(Clipboard.GetText()) > 0 Then  'clipboard not empty
-                        ' Rows are split on carriage return only, so with CR-LF text each row
-                        ' after the first keeps a leading line feed.
-                        sRows = Clipboard.GetText().ToString.Split(Chr(13))
+                        ' A row ends at CR-LF, a lone CR or a lone LF.
+                        sRows = Clipboard.GetText().ToString.Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
                         din = sRows.Length
                         ' The first row alone fixes the column count, checking comma, then tab,
                         ' then space, so a comma wins when a row holds several of these.
@@ -199,7 +198,7 @@ Partial Public Class MainForm
                     End If
                 Case 1 ' text data
                     If Len(sValues) > 0 Then
-                        sList = sValues.ToString().Split(vbCr)
+                        sList = sValues.ToString().Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
                         din = sList.Length
                         If sList(0).ToString.Contains(",") = True Then
                             svalue = sList(0).Split(",")

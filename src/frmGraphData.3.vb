@@ -80,7 +80,7 @@ Partial Public Class frmGraphData
 
     ' The selected cells go to the clipboard as text, which Insert Row(s) or Paste reads back;
     ' without header text, which would read back as an extra first field, and with CR-LF line
-    ' ends, since the rows are read back split on CR (Mono joins them with LF only).
+    ' ends, as rows come from other programs (Mono joins them with LF only).
     Private Sub CopyToClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToClipboardToolStripMenuItem.Click
         Try
             graphdataview.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText

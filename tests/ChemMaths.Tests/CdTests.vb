@@ -71,6 +71,8 @@ Public Class CdTests
         main.ToolStripcmdcdrom.SelectedItem = "E:\"
         main.ToolStripBtngetfiles.PerformClick()
         Assert.Equal({"Track 01", "Track 02", "Track 03"}, ListNames(main.vwriptrackslist))
+        ' Each field stands under its own header: the name (the row's text) first, then the duration.
+        Assert.Equal({"Track Name", "Duration", "00:00"}, {main.vwriptrackslist.Columns(0).Text, main.vwriptrackslist.Columns(1).Text, main.vwriptrackslist.Items(0).SubItems(1).Text})
         main.vwriptrackslist.Items(1).Checked = False
         main.txtsavelocation.Text = Path.Combine(root, "ripped")
         main.ToolStripBtnripfiles.PerformClick()

@@ -89,7 +89,7 @@ Public Class GraphTests
         frm.PasteRowsToolStripMenuItem.PerformClick()
         Program.MessageAnswer = DialogResult.OK
         Assert.Equal(3, frm.graphdataview.Columns.Count)
-        Assert.Equal({"2", "20", "7"}, frm.graphdataview.Rows(4).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray())
+        Assert.Equal({"2", "20", "7", "3", "15", "6"}, {4, 5}.SelectMany(Function(r) frm.graphdataview.Rows(r).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value))).ToArray())
         frm.ToolStripbtnplotdata.PerformClick()
         Assert.Equal("1;10 2;20 3;15 2;20 3;15", Pts(main.PChart1.Series("Series2")))
         frm.Close()

@@ -106,6 +106,11 @@ Public Class MediaTests
             main.treenetwork.SelectedNode = user
             main.treenetwork.SelectedNode = node
             Assert.Equal({"alpha.wav", "beta.wav", "more"}, Texts(node))
+            ' Collapsed and selected again, it lists each file once.
+            node.Collapse()
+            main.treenetwork.SelectedNode = user
+            main.treenetwork.SelectedNode = node
+            Assert.Equal({"alpha.wav", "beta.wav", "more"}, Texts(node))
             ' Expanding a folder lists its media too.
             Dim more As TreeNode = node.Nodes(Path.Combine(Folder, "more"))
             more.Expand()
