@@ -133,7 +133,7 @@ Partial Class MainForm
         '
         Me.AllowDrop = True
         Me.AutoScaleBaseSize = New System.Drawing.Size(15, 37)
-        Me.AutoScroll = True
+        Me.AutoScroll = False
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.ClientSize = New System.Drawing.Size(2851, 1113)

@@ -27,8 +27,8 @@ Partial Module mod_common
 
                 .impan.Dock = DockStyle.Fill
 
-                ' pb1 is sized from impan only after impan has been docked, so it takes the filled
-                ' size of impan at this moment.
+                ' impan is hidden here and keeps its own size; load_image gives pb1 the filled size
+                ' of impan when a chart opens.
                 .pb1.Top = 0
                 .pb1.Left = 0
                 .pb1.Width = .impan.Width

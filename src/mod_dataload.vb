@@ -964,6 +964,8 @@ errhandler:
                         ' (MONO_IOMAP) rather than straight to the image library. Kept as a 32bpp
                         ' ARGB copy, which libgdiplus can rotate and flip after it has been drawn.
                         .pb1.Image = New Bitmap(Image.FromStream(IO.File.OpenRead(Application.StartupPath + "\image" + imfile)))
+                        ' A chart opens at the size of its pane, which is laid out once it is shown.
+                        .pb1.Size = .impan.Size
                     Catch err As Exception
                         Console.WriteLine(err.StackTrace)
                     End Try

@@ -16,6 +16,8 @@ Public Class ChartsSpreadsheetsTests
         Assert.True(main.impan.Visible)
         Dim first As Image = main.pb1.Image
         Assert.NotNull(first)
+        ' The chart takes the size of its pane.
+        Assert.Equal(main.impan.Size, main.pb1.Size)
         Assert.Equal("General Maths", Pick(main, 3, 8).Text)
         Assert.NotNull(main.pb1.Image)
         Assert.NotSame(first, main.pb1.Image)

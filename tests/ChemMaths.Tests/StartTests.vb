@@ -33,9 +33,11 @@ Public Class StartTests
                         Assert.Equal(New Rectangle(0, split.Top, main.ClientSize.Width, main.ClientSize.Height - split.Top), split)
                     End Sub
         fills()
-        main.Size = New Size(1200, 900)
-        Application.DoEvents()
-        fills()
+        For Each size As Size In {New Size(1200, 900), New Size(1200, 450), New Size(900, 600), New Size(1500, 1000)}
+            main.Size = size
+            Application.DoEvents()
+            fills()
+        Next
         main.Size = started
         Application.DoEvents()
     End Sub
