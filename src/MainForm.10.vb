@@ -135,10 +135,10 @@ Partial Public Class MainForm
         displayinstructions(21, "")
     End Sub
     Private Sub ncomp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ncomp.TextChanged
-        If ncomp.Text <> "" AndAlso Not (IsNothing(ncomp.Text)) Then
+        If ncomp.Text <> "" AndAlso Not (IsNothing(ncomp.Text)) AndAlso IsNumeric(ncomp.Text) Then
 
             ' Text is parsed as Double and then rounded to Short: "3.6" gives 4 and "2.5" gives 2.
-            ' Text that is not numeric, or a value above 32767, throws here.
+            ' Text that is not numeric goes to the Else branch. A value above 32767 throws here.
             comp_count = CShort(CDbl(ncomp.Text))
 
         Else
