@@ -79,6 +79,7 @@ Partial Public Class MainForm
                                     surname = tpath
                                 End If
                                 tnode1 = e.Node.Nodes.Add(surname, name)
+                                tnode1.Checked = e.Node.Checked
                                 tnode1.ImageIndex = 0
                                 ' A subfolder that cannot be listed simply gets no placeholder,
                                 ' and the rest of the folder is still listed.
@@ -118,6 +119,7 @@ Partial Public Class MainForm
                             arrext = checkext(surname)
                             If arrext(0) AndAlso e.Node.Nodes.Find(result, False).Length = 0 Then
                                 tnode1 = e.Node.Nodes.Add(result, surname)
+                                tnode1.Checked = e.Node.Checked
                                 If arrext(2) Then
                                     tnode1.ImageIndex = 5
                                 Else
@@ -266,6 +268,7 @@ Partial Public Class MainForm
                             For j = 0 To arrextensions.Length - 1
                                 If ext & "1" = arrextensions(j) Then
                                     tnode1 = e.Node.Nodes.Add(result, surname)
+                                    tnode1.Checked = e.Node.Checked
                                     tnode1.Tag = tnode1.Checked
                                     tnode1.ImageIndex = 1
                                     Exit For
@@ -689,6 +692,7 @@ Partial Public Class MainForm
         Dim file As String = ""
         Dim fold As String = ""
         Dim tposlist As ArrayList = New ArrayList
+        Dim tremovelist As ArrayList = New ArrayList
 
         Try
             If lstmusicplay.SelectedItems.Count > 0 Then
@@ -696,11 +700,12 @@ Partial Public Class MainForm
                     file = lstmusicplay.SelectedItems(j).Text
                     fold = lstmusicplay.SelectedItems(j).SubItems(3).Text
                     arrdontplay.Add(fold & "\" & file)
+                    tremovelist.Add(fold & "\" & file)
                     tposlist.Add(lstmusicplay.SelectedItems(j).Index)
                 Next
                 ' The stored playlist is updated before the rows are removed, while the selection
                 ' still holds the rows.
-                removeplaymusiclist(arrdontplay)
+                removeplaymusiclist(tremovelist)
                 ' All indexes are collected before anything is removed, then removed from highest
                 ' to lowest so earlier removals do not shift the later ones. For example, selected
                 ' indexes 2 and 5 are removed as 5, then 2.
