@@ -163,14 +163,15 @@ Partial Public Class MainForm
                                     genfunctions.addfilestolistview(sfilearropen)
                                 End If
                             ElseIf (sfilearropen.Count = 1) Then
-                                If (Uri.TryCreate(sfilearropen(0), UriKind.RelativeOrAbsolute, suri) And sfilearr(2)) Then
+                                If (Uri.TryCreate(sfilearropen(0), UriKind.RelativeOrAbsolute, suri) And genfunctions.checkext(sfilearropen(0))(2)) Then
                                     WebBrowser2.Navigate(suri)
                                 Else
-                                    AxWindowsMediaPlayer1.URL = sfile
+                                    AxWindowsMediaPlayer1.URL = sfilearropen(0)
                                 End If
                             End If
                         End If
                     Catch exopen As Exception
+                        genfunctions.programissue(exopen.Message.ToString(), "ToolStripButton1_Click_1")
                     End Try
                 End If
             End With
@@ -197,12 +198,12 @@ Partial Public Class MainForm
                 AxWindowsMediaPlayer1.Visible = False
                 WebBrowser2.Visible = True
                 sfile = treenetwork.SelectedNode.Name
-                If (sfile.StartsWith("http://") Or sfile.StartsWith("https://") Or sfile.StartsWith("wwww")) Then
+                If (sfile.StartsWith("http://") Or sfile.StartsWith("https://") Or sfile.StartsWith("www")) Then
                     WebBrowser2.Navigate(sfile)
                 Else
                     ' Any name that does not begin with one of the prefixes above is sent to the
                     ' search page as the query.
-                    WebBrowser2.Navigate("http://www.google.com/#hl=com&source=hp&q=" & sfile)
+                    WebBrowser2.Navigate("http://www.google.com/#hl=com&source=hp&q=" & Uri.EscapeDataString(sfile))
                 End If
             End If
         Catch ex As Exception
@@ -552,6 +553,7 @@ Partial Public Class MainForm
             For ii As Integer = 0 To numDrives - 1
                 Dim item As IWMPCdrom = AxWindowsMediaPlayer1.cdromCollection.Item(ii)
                 sfile = item.Playlist
+                sfilearray = New ArrayList
 
                 With sfile
                     ' A drive with an empty playlist adds nothing.
