@@ -585,7 +585,9 @@ Partial Public Class MainForm
                                 tbcurrent.Dispose()
                             End If
 
-                            .TabPages.Remove(.SelectedTab)
+                            Dim tpclosed As TabPage = .SelectedTab
+                            .TabPages.Remove(tpclosed)
+                            tpclosed.Dispose()
                             'set cuirrent active tab to one before it
 
                             .SelectedIndex = iIndex - 1
@@ -695,7 +697,8 @@ Partial Public Class MainForm
         Dim pcstance As New TreeView
 
         ' The node is read late-bound from sender, outside the Try. A double-click with no
-        ' selected node throws here.
+        ' selected node does nothing.
+        If sender.selectednode Is Nothing Then Exit Sub
         strdir = sender.selectednode.text
         str1 = pcstance.Name
         url = Nothing
