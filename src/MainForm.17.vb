@@ -253,14 +253,13 @@ Level1:
                                 AddNegativeSign = Not AddNegativeSign
                             End If
                             GoTo Level0
-                        ElseIf (ChrOp = "S") Or (ChrOp = "s") Then
+                        ElseIf (ChrOp = "S") Or (ChrOp = "s") Or (ChrOp = "C") Or (ChrOp = "T") Then
                             If ChrOp = "-" Then
                                 AddNegativeSign = Not AddNegativeSign
                             End If
-                            ' Skips the two characters after the letter, and no term is stored for
-                            ' it.
-                            j = j + 2
-                            GoTo Level0
+                            ' A placeholder term is stored before the letter; its value does not
+                            ' enter the result.
+                            ValueStr = "0"
                         ElseIf ChrOp <> "S" And ChrOp <> "T" And ChrOp <> "C" Then
                             errordisplay("A number must exist before the operation ( " & ChrOp & " ).")
                             EvalExpgr = False
@@ -290,7 +289,9 @@ AddOperation:
                         ' -9. When the previous operator is "/" or "^", the factor takes that
                         ' operator instead, so "8/-2^2" becomes 8 / -1 / 2 ^ 2 = -2. The loop runs
                         ' a second time, because the flag is now cleared, to store the real term.
-                        If AddNegativeSign And ChrOp = "^" Then 'the negative number is saved as positive and if a negative power then it should be treated this way (-3)^-2 = ((-1*3))^-2
+                        ' A sign before a sine, cosine or tangent with no number, "-S30", is kept
+                        ' the same way.
+                        If AddNegativeSign And (ChrOp = "^" Or ((ChrOp = "S" Or ChrOp = "C" Or ChrOp = "T") And ValueStr = "0")) Then 'the negative number is saved as positive and if a negative power then it should be treated this way (-3)^-2 = ((-1*3))^-2
                             ArrValuesOfTerms(NumberOfTerm) = "-1"
                             ArrOperationOfTerm(NumberOfTerm) = "*"
                             AddNegativeSign = False
@@ -411,7 +412,7 @@ Level0:
                 Case "^"
                     ArrValuesOfTerms(j + 1) = ArrValuesOfTerms(j)
                 Case "e", "E"
-                    ArrValuesOfTerms(j + 1) = ArrValuesOfTerms(j) * (10 ^ ArrValuesOfTerms(j + 1))
+                    ArrValuesOfTerms(j + 1) = ArrValuesOfTerms(j)
                 Case "*"
                     ArrValuesOfTerms(j + 1) = ArrValuesOfTerms(j) * ArrValuesOfTerms(j + 1)
                 Case "/"
@@ -497,9 +498,8 @@ Level0:
                                 If Not inv.Visible Then
                                     LastOp = Cos(ArrValuesOfTerms(j + 1))
                                 Else
-                                    ' 1.5708 is pi/2 rounded to four places, so arccosine results
-                                    ' carry that rounding.
-                                    LastOp = Atan(-1 * ArrValuesOfTerms(j + 1) / (-1 * ArrValuesOfTerms(j + 1) * ArrValuesOfTerms(j + 1) + 1) ^ 0.5) + 1.5708
+                                    ' Arccosine is pi/2 minus the arcsine.
+                                    LastOp = Atan(-1 * ArrValuesOfTerms(j + 1) / (-1 * ArrValuesOfTerms(j + 1) * ArrValuesOfTerms(j + 1) + 1) ^ 0.5) + Math.PI / 2
                                 End If
                             ElseIf ldeg.Visible = True And btncosx.Text = "cosx" Then
                                 If Not inv.Visible Then
@@ -507,7 +507,7 @@ Level0:
                                     LastOp = Cos(result1)
                                 Else
                                     result1 = ArrValuesOfTerms(j + 1) * 180 / pi
-                                    result1 = Atan(-1 * ArrValuesOfTerms(j + 1) / (-1 * ArrValuesOfTerms(j + 1) * ArrValuesOfTerms(j + 1) + 1) ^ 0.5) + 1.5708
+                                    result1 = Atan(-1 * ArrValuesOfTerms(j + 1) / (-1 * ArrValuesOfTerms(j + 1) * ArrValuesOfTerms(j + 1) + 1) ^ 0.5) + Math.PI / 2
                                     LastOp = (result1 * 180) / pi
                                 End If
                             End If
