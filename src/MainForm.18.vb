@@ -227,7 +227,7 @@ Partial Public Class MainForm
     Private Sub MainForm_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
     End Sub
     Private Sub PictureBox1_Showtext(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim toolTip1 As New ToolTip
+        Static toolTip1 As New ToolTip
         Dim str_msg As String = ""
         Dim i As Integer = 0
         Dim j As Integer = 0
@@ -315,7 +315,12 @@ Partial Public Class MainForm
                     sethour = Hour(TimeOfDay) + Int(setdivide)
 
                     setminute = Minute(TimeOfDay) + (Int((setdivide - Int(setdivide)) * 60))
+                    If setminute >= 60 Then
+                        sethour = sethour + 1
+                        setminute = setminute - 60
+                    End If
                 End If
+                sethour = sethour Mod 24
 
                 ' The end time keeps the second at which the run starts.
                 setsecond = Second(TimeOfDay)
