@@ -131,11 +131,10 @@ out1:
                         Else
                             pvessflowoutpercent = 0
                         End If
-                        If .Rows(irow).Cells("colhlevel").Value = True And IsNumeric(.Rows(m).Cells("colhighpercentage").Value) Then
-                            ' The rule fires when the vessel's outflow percentage is at least its
-                            ' fill percentage. For example, 30 against 25% full fires.
-                            ' colhighpercentage only has to be numeric.
-                            If pvessflowoutpercent >= pertotvolume Then
+                        If .Rows(irow).Cells("colhlevel").Value = True And IsNumeric(.Rows(irow).Cells("colhighpercentage").Value) Then
+                            ' The rule fires when the vessel's fill percentage is at least this
+                            ' row's colhighpercentage. For example, 30% full against 25 fires.
+                            If pertotvolume >= CDbl(.Rows(irow).Cells("colhighpercentage").Value) Then
                                 ' This replaces the linked vessel's coltotvolume outright and does
                                 ' not add to it.
                                 .Rows(m).Cells("coltotvolume").Value = total * (.Rows(m).Cells("colouthighpercent").Value / 100)
@@ -145,8 +144,8 @@ out1:
 
                         ' This runs after the high-level rule, so when both boxes are ticked and
                         ' both fire, the low-level value is the one kept.
-                        If .Rows(irow).Cells("collowlevel").Value = True And IsNumeric(.Rows(m).Cells("Collowpercentage").Value) Then
-                            If pvessflowoutpercent >= pertotvolume Then
+                        If .Rows(irow).Cells("collowlevel").Value = True And IsNumeric(.Rows(irow).Cells("Collowpercentage").Value) Then
+                            If pertotvolume <= CDbl(.Rows(irow).Cells("Collowpercentage").Value) Then
                                 .Rows(m).Cells("coltotvolume").Value = total * (.Rows(m).Cells("Coloutlowpercent").Value / 100)
                             End If
                         End If
@@ -157,23 +156,25 @@ out1:
             If .Rows(irow).Cells("colmanual").Value = True Then
                 .Rows(irow).Cells("colflowout").Value = total * (.Rows(irow).Cells("colopenpercent").Value / 100)
             End If
-            ' The valve lookup only picks up this row's own colflowin and colflowout, after the
-            ' manual rule above. If no "two way valve" row matches, both stay 0 and the ratio
-            ' below is NaN.
+            ' The valve lookup picks up the matching "two way valve" row's colflowin and
+            ' colflowout, after the manual rule above. If no row matches, the outflow is left
+            ' as it is.
             If .Rows(irow).Cells("colcrtlvalve").Value = True Then
+                Dim valvefound As Boolean = False
                 For m = 0 To .Rows.Count - 1
                     If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
                         If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr("two way valve") And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(.Rows(irow).Cells("colcrtlvalveno").Value.ToString.ToLower) Then
-                            pinflow = .Rows(irow).Cells("colflowin").Value
-                            poutflow = .Rows(irow).Cells("colflowout").Value
+                            pinflow = .Rows(m).Cells("colflowin").Value
+                            poutflow = .Rows(m).Cells("colflowout").Value
+                            valvefound = True
                         End If
                     End If
                 Next
-                If .Rows(irow).Cells("colproport").Value = True Then
+                If valvefound AndAlso .Rows(irow).Cells("colproport").Value = True Then
                     ' With proportional mode, total times inflow over outflow. For example, total
                     ' 10, inflow 10 and outflow 5 give 20. An outflow of 0 gives Infinity.
                     .Rows(irow).Cells("colflowout").Value = total * (pinflow / poutflow)
-                Else
+                ElseIf valvefound Then
                     .Rows(irow).Cells("colflowout").Value = total * (poutflow / pinflow)
                 End If
             End If
@@ -266,7 +267,11 @@ out1:
 out:
                 ' The second inflow of a vessel comes from its own manual value cell and not from
                 ' an upstream row.
-                colflowin1 = .Rows(irow).Cells("coltxtmanualvalue").Value
+                If IsNumeric(.Rows(irow).Cells("coltxtmanualvalue").Value) Then
+                    colflowin1 = .Rows(irow).Cells("coltxtmanualvalue").Value
+                Else
+                    colflowin1 = 0
+                End If
                 total = colflowin1 + colflowin
                 .Rows(irow).Cells("colflowin").Value = colflowin
                 .Rows(irow).Cells("colflowin1").Value = colflowin1
@@ -309,8 +314,8 @@ out:
             itemnameinput = avalues(2).split("|")
             If Not (itemnameinput(1).ToString.ToLower = "<select>") And Not .Rows(irow).Cells("colItemInput").ReadOnly Then
                 If itemnameinput(1).ToString.ToLower = "manual" Then
-                    If IsNumeric(avalues(19)) Then
-                        coloutflow = avalues(19)
+                    If IsNumeric(.Rows(irow).Cells("coltxtmanualvalue").Value) Then
+                        colflowin = .Rows(irow).Cells("coltxtmanualvalue").Value
                     End If
                 Else
                     values = itemnameinput(1).ToString.Split("_")
