@@ -106,12 +106,12 @@ NextSingleLine1:
                             End If
 
                             If IsNumeric(dgridtanks.Rows(rownumber).Cells("coltotvolume").Value) Then
-                                maxvolume = CType(dgridtanks.Rows(rownumber).Cells("coltotvolume").Value, Double)
+                                vessercheckvolume = CType(dgridtanks.Rows(rownumber).Cells("coltotvolume").Value, Double)
                             Else
-                                maxvolume = 0
+                                vessercheckvolume = 0
                             End If
 
-                            sv = 100 * (maxvolume / maxvolume)
+                            sv = 100 * (vessercheckvolume / maxvolume)
                             If IsNumeric(dgridtanks.Rows(rownumber).Cells("colvessflowoutpercent").Value) Then
                                 vesselpercentflowout = CType(dgridtanks.Rows(rownumber).Cells("colvessflowoutpercent").Value, Double)
                             Else
@@ -238,12 +238,12 @@ NextSingleLine1:
                             End If
 
                             If IsNumeric(dgridtanks.Rows(rownumber).Cells("coltotvolume").Value) Then
-                                maxvolume = CType(dgridtanks.Rows(rownumber).Cells("coltotvolume").Value, Double)
+                                vessercheckvolume = CType(dgridtanks.Rows(rownumber).Cells("coltotvolume").Value, Double)
                             Else
-                                maxvolume = 0
+                                vessercheckvolume = 0
                             End If
 
-                            sv = 100 * (maxvolume / maxvolume)
+                            sv = 100 * (vessercheckvolume / maxvolume)
                             If IsNumeric(dgridtanks.Rows(rownumber).Cells("colvessflowoutpercent").Value) Then
                                 vesselpercentflowout = CType(dgridtanks.Rows(rownumber).Cells("colvessflowoutpercent").Value, Double)
                             Else
@@ -427,7 +427,7 @@ NextSingleLine1:
                 End If
 
                 ' The count only advances when the whole pass finishes; an exception caught below
-                ' skips this, so the same tick is simulated again next time.
+                ' skips this and shows on the status bar, so the same tick is simulated again next time.
                 elasped_time += 1
                 lbendtime.Text = FormatNumber(elasped_time / 60, 0)
 
@@ -437,7 +437,7 @@ NextSingleLine1:
 
 
         Catch ex As Exception
-
+            programissue(ex.Message.ToString, "Tprosim_Tick")
         End Try
     End Sub
 
