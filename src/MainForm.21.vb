@@ -163,7 +163,7 @@ Partial Public Class MainForm
     ''' hold name, text, font, top, left, ARGB colour, height and width.
     ''' </summary>
     Public Sub ToolStripButton1savedesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1savedesign.Click
-        Dim objwriter As System.IO.StreamWriter
+        Dim objwriter As System.IO.StreamWriter = Nothing
         Dim srtdatafiles As System.Windows.Forms.SaveFileDialog = New System.Windows.Forms.SaveFileDialog
         Dim arrgridsave As ArrayList
         Dim arrgriddata As ArrayList
@@ -258,6 +258,8 @@ Partial Public Class MainForm
             End If
         Catch Ex As Exception
             errordisplay("Error in saving file : " + Ex.Message.ToString())
+        Finally
+            If Not IsNothing(objwriter) Then objwriter.Close()
         End Try
     End Sub 'save a design
     Public Sub ToolStripButton2OpenDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2OpenDesign.Click
@@ -275,15 +277,16 @@ Partial Public Class MainForm
 
             Try
 
-                srtdata = New System.IO.StreamReader((seldiag.OpenFile()))
+                streaminput = seldiag.OpenFile()
+                srtdata = New System.IO.StreamReader(streaminput)
                 If Not IsNothing(srtdata) Then
                     strtext = srtdata.ReadLine
                     Do While Not strtext Is Nothing
                         ' Blank or very short lines are skipped.
                         If strtext.Length > 4 Then
-                            ' RemoveEmptyEntries drops empty fields. For example, a label with
-                            ' blank text shifts every later index down by one.
-                            itemdata = strtext.Split(stringSeparators, StringSplitOptions.RemoveEmptyEntries)
+                            ' Empty fields are kept. For example, a label with blank text keeps
+                            ' every later index in place.
+                            itemdata = strtext.Split(stringSeparators, StringSplitOptions.None)
                             Select Case itemdata(0)
                                 Case "Item:"
                                     ' The row index is taken before Rows.Add. With only one row
