@@ -59,6 +59,7 @@ Partial Public Class MainForm
                         If xpt >= ix And xpt <= ix + il And ypt >= iy And ypt <= iy + ib Then
                             arrdelete.Add(strkeyremove)
                             Splitprosim.Panel2.Controls.RemoveByKey(strkeyremove)
+                            ctrlarr(0).Dispose()
 
                         End If
                     Next
@@ -72,6 +73,7 @@ Partial Public Class MainForm
                         If xpt >= ix And xpt <= ix + il And ypt >= iy And ypt <= iy + ib Then
                             arrdelete.Add(strkeyremove)
                             Splitprosim.Panel2.Controls.RemoveByKey(strkeyremove)
+                            ctrlarr(0).Dispose()
                         End If
                     Next
 
@@ -109,7 +111,9 @@ Partial Public Class MainForm
 
             ' The panel is wiped to white and the lines redrawn, so lines removed from arrgraphics
             ' no longer show.
-            Splitprosim.Panel2.CreateGraphics.Clear(Color.White)
+            Using g As Graphics = Splitprosim.Panel2.CreateGraphics
+                g.Clear(Color.White)
+            End Using
             drawlines(sender, objPaint)
 
             bredraw = False
@@ -217,7 +221,11 @@ Partial Public Class MainForm
             e.Graphics.DrawRectangle(myPen1, bottomRight)
             e.Graphics.DrawRectangle(myPen1, bottomLeft)
             e.Graphics.DrawRectangle(myPen1, left)
+            myPen1.Dispose()
+            myPen3.Dispose()
         End If
+        myPen.Dispose()
+        myPen2.Dispose()
 
 
     End Sub
@@ -338,7 +346,7 @@ Partial Public Class MainForm
 
     Public Function saveprosimfile(ByVal sfilename As String, ByVal icount As Integer) As Boolean
 
-        Dim objWriter As StreamWriter
+        Dim objWriter As StreamWriter = Nothing
         Dim dlgSaveFile As New SaveFileDialog
         Dim strValueProsim As String
         Dim strTitleProsim As String
@@ -420,6 +428,7 @@ Partial Public Class MainForm
 
             ' Any failure while writing returns False instead of raising the exception to the
             ' caller.
+            If objWriter IsNot Nothing Then objWriter.Close()
             Return False
 
         End Try
