@@ -51,20 +51,20 @@ Partial Public Class MainForm
 
                         If proddsquare Then
 
-                            ' Width and height are absolute differences, but the shape is still
-                            ' anchored at the first click. So a first click at (100,50) and a
-                            ' second at (40,80) give a box at (100,50) sized 60 by 30, not one
+                            ' Width and height are absolute differences, and the shape is
+                            ' anchored at the smaller coordinates of the two clicks. So a first click at (100,50) and a
+                            ' second at (40,80) give a box at (40,50) sized 60 by 30, one
                             ' spanning both points.
                             Dim xswitch As Single = Math.Abs(ifirstpointx - e.X)
                             Dim yswitch As Single = Math.Abs((ifirstpointy.ToString) - e.Y)
-                            Dim sdatacoord As String = "square|^|" & scolour & "|^|0|^|1|^|" & ifirstpointx.ToString & "|^|" & ifirstpointy.ToString & "|^|" & xswitch.ToString & "|^|" & yswitch.ToString & "|^|" & sline
+                            Dim sdatacoord As String = "square|^|" & scolour & "|^|0|^|1|^|" & Math.Min(ifirstpointx, e.X).ToString & "|^|" & Math.Min(ifirstpointy, e.Y).ToString & "|^|" & xswitch.ToString & "|^|" & yswitch.ToString & "|^|" & sline
                             arrgraphics.Add(sdatacoord)
                         End If
 
                         If proddcircle Then
                             Dim xswitch As Single = Math.Abs(ifirstpointx - e.X)
                             Dim yswitch As Single = Math.Abs((ifirstpointy.ToString) - e.Y)
-                            Dim sdatacoord As String = "circle|^|" & scolour & "|^|0|^|1|^|" & ifirstpointx.ToString & "|^|" & ifirstpointy.ToString & "|^|" & xswitch.ToString & "|^|" & yswitch.ToString & "|^|" & sline
+                            Dim sdatacoord As String = "circle|^|" & scolour & "|^|0|^|1|^|" & Math.Min(ifirstpointx, e.X).ToString & "|^|" & Math.Min(ifirstpointy, e.Y).ToString & "|^|" & xswitch.ToString & "|^|" & yswitch.ToString & "|^|" & sline
                             arrgraphics.Add(sdatacoord)
 
                         End If
@@ -134,7 +134,9 @@ Partial Public Class MainForm
                 ' is then drawn straight onto the panel and is never stored, so the next repaint
                 ' erases it.
                 Splitprosim.Panel2.Refresh()
-                Splitprosim.Panel2.CreateGraphics.DrawLine((System.Drawing.Pens.Black), ifirstpointx, ifirstpointy, e.X, e.Y)
+                Using g As System.Drawing.Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawLine((System.Drawing.Pens.Black), ifirstpointx, ifirstpointy, e.X, e.Y)
+                End Using
 
             End If
 
@@ -143,7 +145,9 @@ Partial Public Class MainForm
                 Splitprosim.Panel2.Refresh()
                 Dim xswitch As Single = Math.Abs(ifirstpointx - e.X)
                 Dim yswitch As Single = Math.Abs((ifirstpointy.ToString) - e.Y)
-                Splitprosim.Panel2.CreateGraphics.DrawRectangle((System.Drawing.Pens.Black), ifirstpointx, ifirstpointy, xswitch, yswitch)
+                Using g As System.Drawing.Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawRectangle((System.Drawing.Pens.Black), Math.Min(ifirstpointx, e.X), Math.Min(ifirstpointy, e.Y), xswitch, yswitch)
+                End Using
             End If
 
             If proddcircle And profirstpoint = 1 Then
@@ -151,14 +155,18 @@ Partial Public Class MainForm
                 Splitprosim.Panel2.Refresh()
                 Dim xswitch As Single = Math.Abs(ifirstpointx - e.X)
                 Dim yswitch As Single = Math.Abs((ifirstpointy.ToString) - e.Y)
-                Splitprosim.Panel2.CreateGraphics.DrawEllipse((System.Drawing.Pens.Black), ifirstpointx, ifirstpointy, xswitch, yswitch)
+                Using g As System.Drawing.Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawEllipse((System.Drawing.Pens.Black), Math.Min(ifirstpointx, e.X), Math.Min(ifirstpointy, e.Y), xswitch, yswitch)
+                End Using
 
             End If
 
             If proddlines And profirstpoint = 1 Then
 
                 Splitprosim.Panel2.Refresh()
-                Splitprosim.Panel2.CreateGraphics.DrawLine((System.Drawing.Pens.Black), ifirstpointx, ifirstpointy, e.X, e.Y)
+                Using g As System.Drawing.Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawLine((System.Drawing.Pens.Black), ifirstpointx, ifirstpointy, e.X, e.Y)
+                End Using
 
             End If
 
@@ -166,7 +174,9 @@ Partial Public Class MainForm
                 Me.Refresh()
                 Dim xswitch As Single = Math.Abs(ifirstpointx - e.X)
                 Dim yswitch As Single = Math.Abs((ifirstpointy.ToString) - e.Y)
-                Splitprosim.Panel2.CreateGraphics.DrawRectangle((System.Drawing.Pens.Red), ifirstpointx, ifirstpointy, xswitch, yswitch)
+                Using g As System.Drawing.Graphics = Splitprosim.Panel2.CreateGraphics
+                    g.DrawRectangle((System.Drawing.Pens.Red), ifirstpointx, ifirstpointy, xswitch, yswitch)
+                End Using
             End If
             ' Runs on every mouse move, with paintargs always Nothing.
             drawlines(sender, paintargs)
@@ -194,7 +204,7 @@ Partial Public Class MainForm
         Try
 
             ' Clears to white before stored shapes are redrawn over it.
-            Splitprosim.Panel2.CreateGraphics.Clear(Color.White)
+            e.Graphics.Clear(Color.White)
             drawlines(sender, e)
             bredraw = False
 
