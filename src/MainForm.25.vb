@@ -111,7 +111,7 @@ Partial Public Class MainForm
                         ' Y 3.5 give "Points:2,3.5"; otherwise "Points:3.5".
                         For x = 0 To PChart1.Series.Item(PChart1.Series.Item(i).Name.ToString).Points.Count - 1
                             If My.Settings.gphxvalues Then
-                                arfileline.Add("Points:" + (PChart1.Series.Item(PChart1.Series.Item(i).Name.ToString).Points(x).XValue).ToString + "," + PChart1.Series.Item(PChart1.Series.Item(i).Name.ToString).Points(x).YValues(0).ToString())
+                                arfileline.Add("Points:" + (PChart1.Series.Item(PChart1.Series.Item(i).Name.ToString).Points(x).XValue).ToString(System.Globalization.CultureInfo.InvariantCulture) + "," + PChart1.Series.Item(PChart1.Series.Item(i).Name.ToString).Points(x).YValues(0).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
                                 arfileline.Add("Points:" + PChart1.Series.Item(PChart1.Series.Item(i).Name.ToString).Points(x).YValues(0).ToString())
                             End If
@@ -401,7 +401,7 @@ Partial Public Class MainForm
                                     ' and stops the load.
                                     If My.Settings.gphxvalues Then
                                         arstrings = stext.Split(","c)
-                                        PChart1.Series.Item(currentseriesname).Points.AddXY(arstrings(0), arstrings(1))
+                                        PChart1.Series.Item(currentseriesname).Points.AddXY(Double.Parse(arstrings(0), System.Globalization.CultureInfo.InvariantCulture), Double.Parse(arstrings(1), System.Globalization.CultureInfo.InvariantCulture))
                                     Else
                                         PChart1.Series.Item(currentseriesname).Points.Add(stext)
                                     End If
@@ -454,7 +454,7 @@ Partial Public Class MainForm
                                 Case "Palette:"
                                     'Palette
 
-                                    PChart1.Series.Item(currentseriesname).Palette = DataVisualization.Charting.ChartColorPalette.None
+                                    PChart1.Series.Item(currentseriesname).Palette = CInt(stext)
 
                                 Case "BorderDashStyle:"
                                     '  property BorderDashStyle As ChartDashStyle
