@@ -509,9 +509,9 @@ Partial Public Class MainForm
                 intgroupnexist = 0
                 unitgrouptxt = cmd_unitsgroupadd.Text.ToUpper
                 unitconverttxt = cmb_unitslist1.Text.ToUpper
-                ' Group lookup ignores intdisplay, so a hidden group's number is still found. If
+                ' Group lookup counts only visible groups (intdisplay <> 0). If
                 ' no group matches, intgroupnexist stays 0 and the unit is stored under group 0.
-                sqlStr = "Select intgroup FROM tbl_unitgroups where fld_groupname = ?"
+                sqlStr = "Select intgroup FROM tbl_unitgroups where fld_groupname = ? AND intdisplay <> " & 0
                 command = CreateCommand(sqlStr)
                 command.Parameters.AddWithValue("?", cmd_unitsgroupadd.Text)
                 reader = command.ExecuteReader
@@ -563,6 +563,8 @@ Partial Public Class MainForm
             Catch ex As Exception
                 errordisplay("An error has ocured while updaing the database. Contact support@unitsvendor.example visit https://unitsvendor.example/support.aspx  Error details : " + (ex.Message))
             Finally
+                sqlStr = ""
+                conn.Close()
             End Try
         End If
     End Sub
