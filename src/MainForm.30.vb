@@ -187,7 +187,7 @@ Partial Public Class MainForm
                     addcnt = 0
                     reader = command.ExecuteReader
                     While reader.Read
-                        unitgroupnum = reader.Item(0) + 1
+                        unitgroupnum = If(reader.IsDBNull(0), 0, reader.Item(0)) + 1
                     End While
                     reader.Close()
                     ' intdisplay -1 makes the group appear in the lists loaded with
@@ -209,7 +209,7 @@ Partial Public Class MainForm
                     'No Recs found so break and add new record for new set of units
                     newrecsunit = True
                 Case True
-                    ' Only the last row read decides. A name that exists only in another group
+                    ' A row in this group ends the search. A name that exists only in another group
                     ' counts as new, so a second row with the same name is inserted for this
                     ' group.
                     While reader.Read
@@ -217,6 +217,7 @@ Partial Public Class MainForm
                         Select Case unitgroupnum = CInt(reader.Item(0))
                             Case True
                                 newrecsunit = False
+                                Exit While
                             Case Else
                                 newrecsunit = True
                         End Select
@@ -225,12 +226,13 @@ Partial Public Class MainForm
             reader.Close()
             Select Case newrecsunit
                 Case False
-                    ' The row is matched on name alone, so every row with this name gets this
-                    ' group number and factor.
-                    strsql = "update tbl_unitnames set intgroup = '" & unitgroupnum & "', intconvert = ? where fld_txtunitname1 = ?"
+                    ' The row is matched on name and group, so only this group's row gets this
+                    ' factor.
+                    strsql = "update tbl_unitnames set intgroup = '" & unitgroupnum & "', intconvert = ? where fld_txtunitname1 = ? and intgroup = ?"
                     command = CreateCommand(strsql)
                     command.Parameters.AddWithValue("?", Me.txt_unitvalue.Text)
                     command.Parameters.AddWithValue("?", Me.cmb_unitslist1.Text)
+                    command.Parameters.AddWithValue("?", unitgroupnum)
                     numrow = command.ExecuteNonQuery() ' update the row
                 Case True
                     'Insert new row
@@ -373,6 +375,8 @@ Partial Public Class MainForm
         Catch ex As Exception
             errordisplay("An error has ocured while updaing the database. Contact support@vendor.example visit https://vendor.example/support.aspx" & " " & " Error details : " & ex.Message)
         Finally
+            If reader IsNot Nothing Then reader.Close()
+            close_connection()
 
         End Try
     End Sub
@@ -392,7 +396,7 @@ Partial Public Class MainForm
 
 
             ' Called with -1, this lists the groups stored with intdisplay -1. The unit list below
-            ' is not filtered on intdisplay, so hidden units are shown too.
+            ' leaves out hidden units.
             Me.sqlStr = "SELECT * FROM tbl_unitgroups where intdisplay = " & deleteval
             da = Createdataconn(sqlStr)
             ds = New DataSet()
@@ -409,7 +413,7 @@ Partial Public Class MainForm
 
             set_intergroupnum(Me.cmd_unitsgroupadd.Text)
 
-            Me.sqlStr = "SELECT * FROM tbl_unitnames where  intgroup = " & intgroupnum
+            Me.sqlStr = "SELECT * FROM tbl_unitnames where  intgroup = " & intgroupnum & " and intdisplay <> 0"
             da1 = Createdataconn(sqlStr)
             ds1 = New DataSet()
             ds1.Clear()
