@@ -54,6 +54,7 @@ Partial Public Class MainForm
                         File.Copy(filetocopy, fileLocCopy, True)
                     End If
                 Catch ex As Exception
+                    Call errordisplay("The following error has occured during the backup process, Please retry the process. " & ex.Message)
                 Finally
                     Call close_connection()
                     sqlStr = ""
@@ -93,8 +94,8 @@ Partial Public Class MainForm
         '(48 - 57) - numbers permission   45-negative value receiver 
         Try
             ' Allowed keys are backspace, digits, '.', '+', '-', 'e' and 'E', so scientific input
-            ' such as 1.5E-3 can be typed. Every other key, including Enter and Tab, is undone by
-            ' the backspace below.
+            ' such as 1.5E-3 can be typed. Every other key, including Enter and Tab, is cancelled
+            ' below.
             Select Case myInt
                 Case 8
                     '//Backspace
@@ -111,9 +112,8 @@ Partial Public Class MainForm
                 Case 69
                     '//Uppercase E sign
                 Case Else
-                    ' The rejected key is not cancelled, because e.Handled is never set, so it is
-                    ' typed first and this queued backspace then removes it.
-                    SendKeys.Send("{backspace}")
+                    ' The rejected key is cancelled so it is never typed.
+                    e.Handled = True
             End Select
         Catch ex As Exception
         Finally
@@ -353,6 +353,7 @@ Partial Public Class MainForm
             End If
 
         Catch ex As Exception
+            Call close_connectionnutri()
             '//Display error message
             Call errordisplay("An error has ocured while updaing the database. Contact support@vendor.example visit https://vendor.example/support.aspx  Error details : " & ex.Message)
         Finally
