@@ -139,10 +139,9 @@ badexit:
                 '-- solve for total mass str1 & str 2
                 '-- solve for total mass in steam 0
                 t_mass_sub_1_st1 = Abs(_stream_info_4.Text * _stream_info_5.Text / 100 - _stream_info_2.Text * _stream_info_3.Text / 100)
-                ' Two unknowns in one stream cannot come from the balance alone, so per_sub_2_str1
-                ' adds an extra percentage to the component mass. Example: component 22 with 10
-                ' gives mass 24.2, and 22*100/24.2 gives 90.9%.
-                t_mass_str1 = t_mass_sub_1_st1 * (1 + per_sub_2_str1.Text / 100)
+                ' Box 0 mass is the product less feed two, and its percentage follows from the
+                ' component left. Example: 100 at 30% less 40 at 20% leaves 22 in 60, giving 36.7%.
+                t_mass_str1 = _stream_info_4.Text - _stream_info_2.Text
                 mol_1 = _stream_info_4.Text * _stream_info_5.Text / 100
                 mol_2 = _stream_info_2.Text * _stream_info_3.Text / 100
                 st_1 = mol_1 - mol_2
@@ -164,14 +163,14 @@ badexit:
                 mass_str_int = _stream_info_4.Text * _stream_info_5.Text / 100
                 mass_str_int1 = _stream_info_4.Text * (_stream_info_1.Text / 100)
                 mass_str_int2 = _stream_info_3.Text / 100 - _stream_info_1.Text / 100
-                ' When p5 equals p1 the difference below is zero, and this branch takes the
-                ' product component mass instead of dividing.
+                ' When p5 equals p1 the difference below is zero, and this branch sets feed two
+                ' mass to zero instead of dividing.
                 If mass_str_int = mass_str_int1 Then
-                    t_mass_str2 = mass_str_int
+                    t_mass_str2 = 0
                 Else
                     ' Lever rule: m2 = m4(p5 - p1)/(p3 - p1). Example: m4 100, p5 30, p1 20 and p3
                     ' 50 give 10/0.3 = 33.3, so box 0 becomes 66.7.
-                    t_mass_str2 = Abs(mass_str_int - mass_str_int1) / mass_str_int2
+                    t_mass_str2 = (mass_str_int - mass_str_int1) / mass_str_int2
                 End If
                 t_mass_str1 = Abs(_stream_info_4.Text - t_mass_str2)
                 case_04()
@@ -210,7 +209,7 @@ badexit:
                 mass_str_int1 = _stream_info_0.Text * _stream_info_1.Text
                 mass_str_int2 = Abs(_stream_info_3.Text - _stream_info_5.Text)
                 If mass_str_int = mass_str_int1 Then
-                    t_mass_str2 = mass_str_int
+                    t_mass_str2 = 0
                 Else
                     t_mass_str2 = Abs(mass_str_int - mass_str_int1) / mass_str_int2
                 End If
