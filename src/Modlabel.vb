@@ -167,6 +167,7 @@ Module Modlabel
                 End If
                 If (mPicBoxOldWidthlb - MouseDeltaXlb) < 10 Then
                     mPictureBoxSender.Width = 10
+                    mPictureBoxSender.Left = mPicBoxLeftWhenMouseDownlb + mPicBoxOldWidthlb - 10
                     mDrawRectlb = True
                 ElseIf (mPicBoxLeftWhenMouseDownlb + MouseDeltaXlb) < 0 Then
                     mPictureBoxSender.Left = 0
@@ -290,6 +291,7 @@ Module Modlabel
                 End If
                 If (mPicBoxOldWidthlb - MouseDeltaXlb) < 10 Then
                     mPictureBoxSender.Width = 10
+                    mPictureBoxSender.Left = mPicBoxLeftWhenMouseDownlb + mPicBoxOldWidthlb - 10
                     mDrawRectlb = True
                 ElseIf (mPicBoxLeftWhenMouseDownlb + MouseDeltaXlb) < 0 Then
                     mPictureBoxSender.Left = 0
@@ -306,6 +308,7 @@ Module Modlabel
                 MouseDeltaXlb = MousePointScr.X - mMousePointDownScrColb.X
                 If (mPicBoxOldWidthlb - MouseDeltaXlb) < 10 Then
                     mPictureBoxSender.Width = 10
+                    mPictureBoxSender.Left = mPicBoxLeftWhenMouseDownlb + mPicBoxOldWidthlb - 10
                     mDrawRectlb = True
                 ElseIf (mPicBoxLeftWhenMouseDownlb + MouseDeltaXlb) < 0 Then
                     mPictureBoxSender.Left = 0
@@ -588,7 +591,11 @@ Module Modlabel
             e.Graphics.DrawRectangle(PenW1, rectBottomLeftlb)
             e.Graphics.DrawRectangle(PenW1, rectCenterLeftlb)
             e.Graphics.DrawRectangle(PenW1, rectCenterRightlb)
+            PenW1.Dispose()
+            PenW2.Dispose()
         End If
+        PenB1.Dispose()
+        PenB2.Dispose()
     End Sub
     ''' <summary>
     ''' The cursor is set on the main form, not the label, so it has to be reset when the pointer
