@@ -188,7 +188,7 @@ Module Module1
                         End If
                     Next
                 End If
-            Case "2 way valves"
+            Case "TWO WAY VALVE"
                 If bnew Then ' New Two Way Valve Added To the System
                     arrvalves2way.Add(Sctrl_name & "^" & strarr(1) & "^" & "0^<Select>^<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "50" & "^" & "50" & "^" & "<Select>" & "^" & "0" & "^" & "<Select>" & "^" & "0")
                 ElseIf setstring.Contains("^") And setstring.Length > 10 Then
@@ -223,36 +223,36 @@ Module Module1
                         End If
                     Next
                 End If
-            Case "3 way valves"
+            Case "THREE WAY VALVE"
                 If bnew Then ' New Three Way Valve Added To the System
-                    arrvalves2way.Add(Sctrl_name & "^" & strarr(1) & "^" & "0^<Select>^<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "50" & "^" & "50" & "^" & "<Select>" & "^" & "0" & "^" & "<Select>" & "^" & "0")
+                    arrvalves3way.Add(Sctrl_name & "^" & strarr(1) & "^" & "0^<Select>^<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "<Select>" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "0" & "^" & "50" & "^" & "50" & "^" & "<Select>" & "^" & "0" & "^" & "<Select>" & "^" & "0")
                 ElseIf setstring.Contains("^") And setstring.Length > 10 Then
                     'Set values
-                    For icount = 0 To arrvalves2way.Count - 1
-                        Dim svalues() As String = arrvalves2way.Item(icount).split("^")
+                    For icount = 0 To arrvalves3way.Count - 1
+                        Dim svalues() As String = arrvalves3way.Item(icount).split("^")
                         Dim sctrlvalues() As String = svalues(0).Split("_")
                         If Sctrl_name.ToUpper = svalues(0).ToUpper Then
-                            arrvalves2way.Item(icount) = setstring
+                            arrvalves3way.Item(icount) = setstring
                             sctrl_ret.Add("Success")
                             Return sctrl_ret
                         End If
                     Next
                 ElseIf setstring.ToUpper = "ALL" Then
                     'Get Values
-                    For icount = 0 To arrvalves2way.Count - 1
+                    For icount = 0 To arrvalves3way.Count - 1
                         '1A_1^1^Flow^23.765^45.678^10
-                        Dim svalues() As String = arrvalves2way.Item(icount).split("^")
+                        Dim svalues() As String = arrvalves3way.Item(icount).split("^")
                         If Sctrl_name.ToUpper = svalues(0).ToUpper Then
-                            sctrl_ret.Add(arrvalves2way.Item(icount))
+                            sctrl_ret.Add(arrvalves3way.Item(icount))
                             Return sctrl_ret
                         End If
                     Next
                 Else
-                    For icount = 0 To arrvalves2way.Count - 1
+                    For icount = 0 To arrvalves3way.Count - 1
                         '1A_1^1^Flow^23.765^45.678^10
-                        Dim svalues() As String = arrvalves2way.Item(icount).split("^")
+                        Dim svalues() As String = arrvalves3way.Item(icount).split("^")
                         If Sctrl_name.ToUpper = svalues(0).ToUpper Then
-                            Dim sctrlvalues() As String = arrvalves2way.Item(icount).split("^")
+                            Dim sctrlvalues() As String = arrvalves3way.Item(icount).split("^")
                             sctrl_ret.Add(sctrlvalues(setstring))
                             Return sctrl_ret
                         End If
@@ -292,10 +292,12 @@ Module Module1
         Dim iY1 As Integer
         Dim iX2 As Integer
         Dim iY2 As Integer
+        Dim g As Graphics = Nothing
         sctrlname = ""
         snumber = ""
         irow = 0
         Try
+            g = MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics()
             With MainForm.DefInstance.grddata
                 'system items
                 For irow = 0 To .Rows.Count - 1
@@ -310,6 +312,8 @@ Module Module1
                             iX1 = iX1 + (arrctrls(0).Width / 2)
                             iY1 = iY1 + (arrctrls(0).Height / 2)
                         End If
+                    Else
+                        Continue For
                     End If
                     If Not IsNothing(.Rows(irow).Cells("coliteminput").Value) Then
                         sctrlname = .Rows(irow).Cells("coliteminput").Value
@@ -321,12 +325,12 @@ Module Module1
                             iY2 = iY2 + (arrctrls(0).Height / 2)
                             If IsNumeric(.Rows(irow).Cells("colflowin").Value) Then
                                 If CDbl(.Rows(irow).Cells("colflowin").Value) > 0 Then
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
                                 Else
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                                 End If
                             Else
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                             End If
                         End If
                     End If
@@ -340,12 +344,12 @@ Module Module1
                             iY2 = iY2 + (arrctrls(0).Height / 2)
                             If IsNumeric(.Rows(irow).Cells("colflowin1").Value) Then
                                 If CDbl(.Rows(irow).Cells("colflowin1").Value) > 0 Then
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
                                 Else
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                                 End If
                             Else
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                             End If
                         End If
                     End If
@@ -359,12 +363,12 @@ Module Module1
                             iY2 = iY2 + (arrctrls(0).Height / 2)
                             If IsNumeric(.Rows(irow).Cells("colflowout").Value) Then
                                 If CDbl(.Rows(irow).Cells("colflowout").Value) > 0 Then
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
                                 Else
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                                 End If
                             Else
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                             End If
                         End If
                     End If
@@ -378,12 +382,12 @@ Module Module1
                             iY2 = iY2 + (arrctrls(0).Height / 2)
                             If IsNumeric(.Rows(irow).Cells("colflowout1").Value) Then
                                 If CDbl(.Rows(irow).Cells("colflowout1").Value) > 0 Then
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Green, iX1, iY1, iX2, iY2)
                                 Else
-                                    MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                    g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                                 End If
                             Else
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
+                                g.DrawLine(Pens.Black, iX1, iY1, iX2, iY2)
                             End If
                         End If
                     End If
@@ -392,6 +396,8 @@ Module Module1
             drawgrapics("tabprosim")
         Catch ex As Exception
 
+        Finally
+            If g IsNot Nothing Then g.Dispose()
         End Try
     End Sub
     Public Function rtncontrols(ByVal scrltname As String, ByVal stabname As String) As Control()
@@ -429,7 +435,7 @@ Module Module1
             End If
             For irow = irowstart To irowend
                 For k = icolstart To icolend
-                    srtnstring = srtnstring & .Item(k, irow).Value.ToString & "^"
+                    srtnstring = srtnstring & Convert.ToString(.Item(k, irow).Value) & "^"
                 Next
             Next
             srtnstring = srtnstring.Substring(0, srtnstring.Length - 1)
@@ -709,14 +715,17 @@ Module Module1
                                 u.EndCap = Drawing2D.LineCap.ArrowAnchor
                         End Select
                         u.Width = My.Settings.linewidthprosim
-                        Select Case svalues(0).ToLower
-                            Case "line"
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawLine(u, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
-                            Case "square"
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawRectangle(u, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
-                            Case "circle"
-                                MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawEllipse(u, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
-                        End Select
+                        Using g As Graphics = MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics()
+                            Select Case svalues(0).ToLower
+                                Case "line"
+                                    g.DrawLine(u, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                                Case "square"
+                                    g.DrawRectangle(u, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                                Case "circle"
+                                    g.DrawEllipse(u, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                            End Select
+                        End Using
+                        u.Dispose()
                     End If
                 Next
                 'Selected graphic
@@ -725,8 +734,9 @@ Module Module1
                         svalues = spropname.Split(stringSeparators, StringSplitOptions.RemoveEmptyEntries)
                         If svalues.Length > 6 Then
                             scolour = Color.FromName(svalues(1))
-                            Dim d As New Pen(Color.FromName(svalues(1)), CSng(svalues(3)))
-                            MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics().DrawRectangle(d, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                            Using d As New Pen(Color.FromName(svalues(1)), CSng(svalues(3))), g As Graphics = MainForm.DefInstance.Splitprosim.Panel2.CreateGraphics()
+                                g.DrawRectangle(d, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                            End Using
                         End If
                     Next
                 End If
@@ -765,14 +775,17 @@ Module Module1
                                 u1.EndCap = Drawing2D.LineCap.ArrowAnchor
                         End Select
                         u1.Width = My.Settings.linewidthprosim
-                        Select Case svalues(0).ToLower
-                            Case "line"
-                                MainForm.DefInstance.tabchemdesigner.CreateGraphics().DrawLine(u1, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
-                            Case "square"
-                                MainForm.DefInstance.tabchemdesigner.CreateGraphics().DrawRectangle(u1, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
-                            Case "circle"
-                                MainForm.DefInstance.tabchemdesigner.CreateGraphics().DrawEllipse(u1, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
-                        End Select
+                        Using g As Graphics = MainForm.DefInstance.tabchemdesigner.CreateGraphics()
+                            Select Case svalues(0).ToLower
+                                Case "line"
+                                    g.DrawLine(u1, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                                Case "square"
+                                    g.DrawRectangle(u1, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                                Case "circle"
+                                    g.DrawEllipse(u1, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                            End Select
+                        End Using
+                        u1.Dispose()
                     End If
                 Next
                 'Selected graphic
@@ -781,8 +794,9 @@ Module Module1
                         svalues = spropname.Split(stringSeparators, StringSplitOptions.RemoveEmptyEntries)
                         If svalues.Length > 6 Then
                             scolour = Color.FromName(svalues(1))
-                            Dim d As New Pen(Color.FromName(svalues(1)), CSng(svalues(3)))
-                            MainForm.DefInstance.tabchemdesigner.CreateGraphics().DrawRectangle(d, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                            Using d As New Pen(Color.FromName(svalues(1)), CSng(svalues(3))), g As Graphics = MainForm.DefInstance.tabchemdesigner.CreateGraphics()
+                                g.DrawRectangle(d, CSng(svalues(4)), CSng(svalues(5)), CSng(svalues(6)), CSng(svalues(7)))
+                            End Using
                         End If
                     Next
                 End If
