@@ -647,7 +647,7 @@ err_:
 
     End Sub
     ''' <summary>
-    ''' t_mass_str1 supplies the total mass of both stream 1 and stream 2 here, split by
+    ''' t_mass_str1 and t_mass_str2 supply the total masses of stream 1 and stream 2 here, split by
     ''' _stream_info_1 and _stream_info_3 respectively.
     ''' </summary>
     Public Sub case_04()
@@ -659,10 +659,10 @@ err_:
             sub_2_total = CDbl(.DataGridView2.Item(1, 3).Value)
             .DataGridView2.Item(1, 4).Value = CStr(sub_1_total - (-sub_2_total))
 
-            ' Stream 2's masses are split from t_mass_str1 as well.
-            .DataGridView2.Item(1, 7).Value = CStr(t_mass_str1 * CDbl(._stream_info_3.Text) / 100)
+            ' Stream 2's masses are split from t_mass_str2.
+            .DataGridView2.Item(1, 7).Value = CStr(t_mass_str2 * CDbl(._stream_info_3.Text) / 100)
             sub_1_total = CDbl(.DataGridView2.Item(1, 7).Value)
-            .DataGridView2.Item(1, 8).Value = CStr((t_mass_str1) * ((100 - CDbl(._stream_info_3.Text)) / 100))
+            .DataGridView2.Item(1, 8).Value = CStr((t_mass_str2) * ((100 - CDbl(._stream_info_3.Text)) / 100))
             sub_2_total = CDbl(.DataGridView2.Item(1, 8).Value)
             .DataGridView2.Item(1, 9).Value = CStr(sub_1_total - (-sub_2_total))
 
@@ -833,8 +833,8 @@ err_:
         Call error_pro(99)
     End Sub
     ''' <summary>
-    ''' t_mass_str3 supplies the total mass of both stream 2 and stream 3, split by _stream_info_3
-    ''' and _stream_info_5.
+    ''' t_mass_str2 and t_mass_str3 supply the total masses of stream 2 and stream 3, split by
+    ''' _stream_info_3 and _stream_info_5.
     ''' </summary>
     Public Sub case_15()
         On Error GoTo err_
@@ -845,10 +845,10 @@ err_:
             sub_2_total = CDbl(.DataGridView2.Item(1, 3).Value)
             .DataGridView2.Item(1, 4).Value = CStr(sub_1_total - (-sub_2_total))
 
-            ' Stream 2's masses are split from t_mass_str3.
-            .DataGridView2.Item(1, 7).Value = CStr(t_mass_str3 * CDbl(._stream_info_3.Text) / 100)
+            ' Stream 2's masses are split from t_mass_str2.
+            .DataGridView2.Item(1, 7).Value = CStr(t_mass_str2 * CDbl(._stream_info_3.Text) / 100)
             sub_1_total = CDbl(.DataGridView2.Item(1, 7).Value)
-            .DataGridView2.Item(1, 8).Value = CStr((t_mass_str3) * ((100 - CDbl(._stream_info_3.Text)) / 100))
+            .DataGridView2.Item(1, 8).Value = CStr((t_mass_str2) * ((100 - CDbl(._stream_info_3.Text)) / 100))
             sub_2_total = CDbl(.DataGridView2.Item(1, 8).Value)
             .DataGridView2.Item(1, 9).Value = CStr(sub_1_total - (-sub_2_total))
 
