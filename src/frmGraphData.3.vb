@@ -193,15 +193,13 @@ Partial Public Class frmGraphData
 
                 graphdataview.Rows.Add(resultArr)
                 headings = ""
-                ' Rows come from series 0's point count, so every other series needs at least as
-                ' many points; a shorter one raises "Index was out of range", which the catch
-                ' below ignores, and the steps after this loop (titles, graph list, gphxvalues)
-                ' never run.
+                ' Rows come from series 0's point count; a series with fewer points is written
+                ' as 0 for each point it lacks.
                 For k = 0 To myChart.Series(0).Points.Count - 1
                     For j = 0 To myChart.Series.Count - 1
-                        ' Only the first Y value of each point is shown, and an empty point is
-                        ' written as 0.
-                        If Not myChart.Series(j).Points(k).IsEmpty Then
+                        ' Only the first Y value of each point is shown, and an empty or missing
+                        ' point is written as 0.
+                        If k < myChart.Series(j).Points.Count AndAlso Not myChart.Series(j).Points(k).IsEmpty Then
                             myLine = myLine & "," & myChart.Series(j).Points(k).YValues(0).ToString
                         Else
                             myLine = myLine + ",0"
@@ -291,11 +289,6 @@ Partial Public Class frmGraphData
                     For i = 0 To MainForm.DefInstance.PChart1.Series.Count - 1
                         ComboBox1series.Items.Add(mychart.Series(i).Name.ToString)
                     Next
-                    If ComboBox1series.Items.Count > 0 Then
-                        ' Setting the index raises ComboBox1series_SelectedIndexChanged, which
-                        ' reads the marker style list; that list is refilled only after this line.
-                        ComboBox1series.SelectedIndex = 0
-                    End If
                     cmdmarkerstyle.Items.Clear()
                     ' Each entry must match a MarkerStyle name exactly:
                     ' ComboBox1series_SelectedIndexChanged compares these items to
@@ -311,6 +304,11 @@ Partial Public Class frmGraphData
                     cmdmarkerstyle.Items.Add("Star5")
                     cmdmarkerstyle.Items.Add("Star6")
                     cmdmarkerstyle.Items.Add("Triangle")
+                    If ComboBox1series.Items.Count > 0 Then
+                        ' Setting the index raises ComboBox1series_SelectedIndexChanged, which
+                        ' reads the marker style list; that list is filled before this line.
+                        ComboBox1series.SelectedIndex = 0
+                    End If
 
             End Select
 
