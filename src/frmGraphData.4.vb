@@ -10,7 +10,9 @@ Partial Public Class frmGraphData
             llmarkerbordercolor.BackColor = MainForm.DefInstance.ColorDialog1.Color
             ' The series is looked up by ComboBox1series.Text, so that text needs to name an
             ' existing series.
-            pchart4.Series(ComboBox1series.Text).MarkerBorderColor = MainForm.DefInstance.ColorDialog1.Color
+            If pchart4.Series.IsUniqueName(ComboBox1series.Text) = False Then
+                pchart4.Series(ComboBox1series.Text).MarkerBorderColor = MainForm.DefInstance.ColorDialog1.Color
+            End If
         End If
     End Sub
 
@@ -19,7 +21,9 @@ Partial Public Class frmGraphData
         pchart4 = MainForm.DefInstance.PChart1
         If MainForm.DefInstance.ColorDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             llmarkerpointcolour.BackColor = MainForm.DefInstance.ColorDialog1.Color
-            pchart4.Series(ComboBox1series.Text).MarkerColor = MainForm.DefInstance.ColorDialog1.Color
+            If pchart4.Series.IsUniqueName(ComboBox1series.Text) = False Then
+                pchart4.Series(ComboBox1series.Text).MarkerColor = MainForm.DefInstance.ColorDialog1.Color
+            End If
         End If
 
     End Sub
@@ -29,7 +33,9 @@ Partial Public Class frmGraphData
         pchart4 = MainForm.DefInstance.PChart1
         ' Convert.ToInt32 rounds the Decimal to the nearest whole number, with halves going to the
         ' even number. For example, 2.5 gives 2 and 3.5 gives 4.
-        pchart4.Series(ComboBox1series.Text).MarkerSize = Convert.ToInt32(nummarkersize.Value)
+        If pchart4.Series.IsUniqueName(ComboBox1series.Text) = False Then
+            pchart4.Series(ComboBox1series.Text).MarkerSize = Convert.ToInt32(nummarkersize.Value)
+        End If
     End Sub
 
     Private Sub nummarkerstep_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nummarkerstep.ValueChanged
@@ -328,7 +334,7 @@ Partial Public Class frmGraphData
                                 End If
                             End If
                         Else
-                            If IsNothing(graphdataview.Item(0, j).Value) = False Then
+                            If IsNothing(graphdataview.Item(0, j).Value) = False And IsNumeric(graphdataview.Item(i, j).Value) Then
                                 If IsNumeric(graphdataview.Item(0, j).Value) Then
                                     mchart.Series(addseries).Points.AddXY(CDbl(graphdataview.Item(0, j).Value), CDbl(graphdataview.Item(i, j).Value))
                                 Else
@@ -418,11 +424,14 @@ Partial Public Class frmGraphData
     End Sub
     Private Sub ToolStripButton2insertcolumn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewColumnToolStripMenuItem.Click, ToolStripButton2insertcolumn.Click
         Try
-            ' The name is count + 1, so with one column the next one is series_2. It is not
-            ' checked against existing names. After a deletion it can repeat one: series_0,
-            ' series_2 and series_3 minus series_2 leaves two columns, and the next name is
-            ' series_3 again. DrawPlotGraph merges columns with the same header into one series.
+            ' The name is count + 1, so with one column the next one is series_2. If that name
+            ' is taken the number is raised until it is free: series_0, series_2 and series_3
+            ' minus series_2 leaves two columns, so series_3 is skipped and series_4 is used.
+            ' DrawPlotGraph merges columns with the same header into one series.
             Dim sno As Integer = graphdataview.Columns.Count + 1
+            Do While graphdataview.Columns.Contains("series_" + sno.ToString)
+                sno += 1
+            Loop
             graphdataview.Columns.Add("series_" + sno.ToString, "series_" + sno.ToString)
         Catch ex As Exception
 
@@ -465,9 +474,11 @@ Partial Public Class frmGraphData
             ' Column 0 is never deleted, and -1 means no column is selected.
             If iselectedcolumn <> 0 And iselectedcolumn <> -1 Then
                 ' Points are cleared through the series named by the column's Name before the
-                ' column is removed. If no series has that name, the lookup throws and the column
-                ' stays.
-                MainForm.DefInstance.PChart1.Series(graphdataview.Columns.Item(iselectedcolumn).Name).Points().Clear()
+                ' column is removed. If no series has that name, nothing is cleared and only the
+                ' column is removed.
+                If MainForm.DefInstance.PChart1.Series.IsUniqueName(graphdataview.Columns.Item(iselectedcolumn).Name) = False Then
+                    MainForm.DefInstance.PChart1.Series(graphdataview.Columns.Item(iselectedcolumn).Name).Points().Clear()
+                End If
                 graphdataview.Columns.RemoveAt(iselectedcolumn)
             End If
         Catch ex As Exception
@@ -483,10 +494,10 @@ Partial Public Class frmGraphData
         Try
             If ComboBox1series.Text <> "" Then
                 For i = 0 To arrseriesextra.Count - 1
-                    ' Entries look like "Sales3dTrue". Matching is by substring, so every entry
-                    ' that contains the name plus "3d" is rewritten. A new entry is added only
+                    ' Entries look like "Sales3dTrue". Matching is on the whole entry, so only
+                    ' the entry for this name is rewritten. A new entry is added only
                     ' when none matches.
-                    If arrseriesextra(i).contains(ComboBox1series.Text & "3d") = True Then
+                    If arrseriesextra(i).ToString = ComboBox1series.Text & "3dTrue" Or arrseriesextra(i).ToString = ComboBox1series.Text & "3dFalse" Then
                         arrseriesextra(i) = ComboBox1series.Text & "3d" & chkgraph3d.Checked.ToString
                         bf = True
                     End If
@@ -507,7 +518,7 @@ Partial Public Class frmGraphData
         Try
             If ComboBox1series.Text <> "" Then
                 For i = 0 To arrseriesextra.Count - 1
-                    If arrseriesextra(i).contains(ComboBox1series.Text & "newchartarea") = True Then
+                    If arrseriesextra(i).ToString = ComboBox1series.Text & "newchartareaTrue" Or arrseriesextra(i).ToString = ComboBox1series.Text & "newchartareaFalse" Then
                         arrseriesextra(i) = ComboBox1series.Text & "newchartarea" & chknewchartarea.Checked.ToString
                         bf = True
                     End If
