@@ -75,12 +75,13 @@ Friend Class frmabout
         Dim filename As String = Application.StartupPath + "\Licence.txt"
         ' A missing licence file leaves the disclaimer box empty.
         If System.IO.File.Exists(filename) = True Then
-            Dim objReader As New System.IO.StreamReader(filename)
+            Using objReader As New System.IO.StreamReader(filename)
             ' Peek returns -1 at end of file. ReadLine drops line breaks, so lines are joined with
             ' no separator.
             Do While objReader.Peek() > 0
                 rchDisclaimer.Text = rchDisclaimer.Text + objReader.ReadLine()
             Loop
+            End Using
         End If
     End Sub
 End Class
