@@ -7,7 +7,8 @@ Public Class frminfoplaylist
         playlistinfoListView.View = View.Details
         rayplaylist = rtnplaylistdata(sdefburnlist)
         For Each sdata In rayplaylist
-            ' Each entry is split on the caret; the first piece is the field key.
+            ' Each entry is split on the caret: name^bytes^folder^duration^durationString^Title^CurrentBitrate.
+            ' The seconds (piece 3) are left out, so the pieces meet the six designer columns.
             spiece = sdata.Split("^")
             Select Case spiece(0)
                 Case "size"
@@ -16,7 +17,7 @@ Public Class frminfoplaylist
 
             End Select
 
-            playlistinfoListView.Columns.Add(spiece(0))
+            playlistinfoListView.Items.Add(New ListViewItem(New String() {spiece(0), spiece(1), spiece(2), spiece(4), spiece(5), spiece(6)}))
         Next
     End Sub
 
