@@ -183,7 +183,7 @@
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(15, 37)
         Me.BackColor = System.Drawing.SystemColors.Window
-        Me.ClientSize = New System.Drawing.Size(1014, 527)
+        Me.ClientSize = New System.Drawing.Size(1605, 1310)
         Me.Controls.Add(Me.lab_ans_prs_13)
         Me.Controls.Add(Me.lab_ans_7)
         Me.Controls.Add(Me.lab_solution)
