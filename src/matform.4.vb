@@ -751,7 +751,7 @@ Partial Friend Class matform
 		Me._m1_194.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me._m1_194.ForeColor = System.Drawing.SystemColors.WindowText
 		Me.m1.SetIndex(Me._m1_194, CType(194, Short))
-		Me._m1_194.Location = New System.Drawing.Point(1139, 365)
+		Me._m1_194.Location = New System.Drawing.Point(1139, 298)
 		Me._m1_194.MaxLength = 0
 		Me._m1_194.Name = "_m1_194"
 		Me._m1_194.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -765,7 +765,7 @@ Partial Friend Class matform
 		Me._m1_195.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me._m1_195.ForeColor = System.Drawing.SystemColors.WindowText
 		Me.m1.SetIndex(Me._m1_195, CType(195, Short))
-		Me._m1_195.Location = New System.Drawing.Point(1139, 298)
+		Me._m1_195.Location = New System.Drawing.Point(1139, 365)
 		Me._m1_195.MaxLength = 0
 		Me._m1_195.Name = "_m1_195"
 		Me._m1_195.RightToLeft = System.Windows.Forms.RightToLeft.No
