@@ -22,13 +22,19 @@ Partial Friend Class matform
         Dim KeyAscii As Short = CShort(Asc(e.KeyChar))
         Select Case KeyAscii
             Case 47
-            Case 32 To 44
+                KeyAscii = 0
+            Case 32 To 42
+                KeyAscii = 0
             Case 58 To 62
+                KeyAscii = 0
             Case 64 To 68
+                KeyAscii = 0
             Case 70 To 100
+                KeyAscii = 0
             Case 102 To 126
+                KeyAscii = 0
         End Select
-        ' Only a null character is blocked; every other key reaches the box.
+        ' A key set to null above is blocked; every other key reaches the box.
         If KeyAscii = 0 Then
             e.Handled = True
         End If
