@@ -239,7 +239,7 @@ L0:
 			x11.Item(i).Visible = False
 		Next i
 		
-		For i = 1 To 99
+		For i = 0 To 99
 			smat.Item(i).Text = ""
 		Next i
 L0: 
