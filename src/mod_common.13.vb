@@ -697,13 +697,13 @@ Partial Module mod_common
                     sum1 = CStr(h_3 * (h_4 ^ (h_5)) / (h_2 ^ (h_5)))
 
                 ElseIf b_ans_2 Then
-                    sum1 = CStr(h_3 * (h_4 ^ (h_5)) / (h_1 ^ (h_5)))
+                    sum1 = CStr(h_4 / ((h_1 / h_3) ^ (1 / h_5)))
 
                 ElseIf b_ans_3 Then
                     sum1 = CStr(h_1 * (h_2 ^ (h_5)) / (h_4 ^ (h_5)))
 
                 ElseIf b_ans_4 Then
-                    sum1 = CStr(h_1 * (h_2 ^ (h_5)) / (h_3 ^ (h_5)))
+                    sum1 = CStr(h_2 * ((h_1 / h_3) ^ (1 / h_5)))
 
                 Else
                     Exit Sub
