@@ -357,7 +357,7 @@ Partial Module mod_common
 					
 				Case 15
 					Call equations_text_true(3)
-					.Lab_equs1.Text = "Xl (inductor voltage, V (volts)) ="
+					.Lab_equs1.Text = "Xl (inductive reactance, ohm) ="
 					.Lab_equs2.Text = "f (frequency, Hz) ="
 					.Lab_equs3.Text = "L (inductance, H (henry)) ="
 					
