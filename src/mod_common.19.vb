@@ -224,7 +224,7 @@ Partial Module mod_common
                         strans3 = "fbh ="
                     Case "345"
                         ' If x3 equals x2, this divides by zero.
-                        tempo = (-x3 * f1 + (x5 - x1) * f3 * s3) / -(x3 - x2)
+                        tempo = (-x3 * f1 + (x3 - x1) * f3 * s3) / -(x3 - x2)
                         sum1 = CDbl(tempo)
                         sum2 = (-f1 + (f3 * s3) + (tempo * s4))
                         sum3 = (-tempo * c4 - f3 * c3 + f2)
@@ -238,7 +238,7 @@ Partial Module mod_common
                         strans2 = "fbh ="
                     Case "04"
                         ' If x3 is 0, this divides by zero.
-                        tempo = ((-f4 * x2 * s4) - (x1 * f3 * s3)) / x3
+                        tempo = -((-f4 * x2 * s4) - (x1 * f3 * s3)) / x3
                         sum1 = CDbl(tempo)
                         sum2 = (-tempo + (f3 * s3) + (f4 * s4))
                         strans1 = "fbv ="
@@ -837,7 +837,7 @@ Partial Module mod_common
 
                         sum1 = CStr(((-f2 * s2) - (f3 * s1) + f4) / s3)
                         tempo = CDbl(sum1)
-                        sum2 = -(-(f5 * c3) - (f2 * c2) - (f3 * c1) - f6)
+                        sum2 = -(-(tempo * c3) - (f2 * c2) - (f3 * c1) - f6)
                         strans1 = "f5 ="
                         strans2 = "f1 ="
                     Case "56"
@@ -864,7 +864,7 @@ Partial Module mod_common
                     Case "58"
 
 
-                        tempo = ((-f5 * s3) - (f2 * s2) + f4) / f5
+                        tempo = ((-f2 * s2) - (f3 * s1) + f4) / f5
                         sum1 = CStr(System.Math.Atan(tempo / (System.Math.Sqrt(-tempo * tempo + 1))))
                         tempo = CDbl(sum1)
                         sum2 = f1 - (f3 * c1) - (f2 * c2) - (f5 * System.Math.Cos(tempo))
@@ -883,7 +883,7 @@ Partial Module mod_common
                     Case "07"
 
 
-                        tempo = ((-f5 * s3) - (f2 * s2) + f4) / f2
+                        tempo = ((-f5 * s3) - (f3 * s1) + f4) / f2
                         sum1 = CStr(System.Math.Atan(tempo / (System.Math.Sqrt(-tempo * tempo + 1))))
                         tempo = CDbl(sum1)
                         sum2 = -(-(f5 * c3) - (f2 * System.Math.Cos(tempo)) - (f3 * c1) - f6)
