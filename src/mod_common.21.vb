@@ -12,7 +12,7 @@ Partial Module mod_common
         With MainForm.DefInstance
             fileIO = FreeFile()
             .SaveFileDialog1.Filter = "Data File (*.dat)|*.dat"
-            .SaveFileDialog1.ShowDialog()
+            If .SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             ' Only 1, 2 and 3 write a file. Any other value still shows the dialog but writes
             ' nothing.
             Select Case general_print
@@ -23,7 +23,7 @@ Partial Module mod_common
                     ' reading k sees it changed.
                     For k = 0 To heat_total_rows
                         For i = 0 To heat_total_columns - 1
-                            len_a = Len(.DataGridHeat(i, k).Value)
+                            len_a = Len(Convert.ToString(.DataGridHeat(i, k).Value))
                             p = .DataGridHeat(i, k).Value
                             ' Each cell is padded to 20 characters so the columns line up. Longer
                             ' values are written whole, which shifts the separators on that row.
@@ -45,7 +45,7 @@ Partial Module mod_common
                     FileOpen(fileIO, .SaveFileDialog1.FileName, OpenMode.Output)
                     For k = 0 To t_rows_mol
                         For i = 0 To t_cols_mol - 1
-                            len_a = Len(.molgrid(i, k).Value)
+                            len_a = Len(Convert.ToString(.molgrid(i, k).Value))
                             num = .molgrid(i, k).Value
                             If len_a < 20 Then
                                 j = 20 - len_a
@@ -81,7 +81,8 @@ Partial Module mod_common
         End With
         Exit Sub
 ' Code 32755, and any code outside the listed ranges, leaves without a message.
-err_:   Select Case Err.Number
+err_:   FileClose(fileIO)
+        Select Case Err.Number
             Case 53
                 errordisplay("Error the File could not be found")
             Case 1 To 52, 54 To 74, 76 To 423
@@ -128,9 +129,13 @@ err_:   Select Case Err.Number
                 k = .compn.Text + 3
                 tmolw = tmolw + mol1
                 xx.Item(1, k).Value = tmolw
-                vol_c = (mol2 / tmol) * 100
+            Next
+            For j = 1 To .compn.Text
+                mol2 = xx.Item(2, j).Value
+                mol1 = xx.Item(1, j).Value
+                vol_c = ((mol2 / mol1) / tmol) * 100
                 xx.Item(4, j).Value = vol_c
-                m_vol = mol2 / tmol
+                m_vol = (mol2 / mol1) / tmol
                 xx.Item(5, j).Value = m_vol
                 k = .compn.Text + 3
                 total_c = total_c + vol_c
