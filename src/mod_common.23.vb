@@ -36,6 +36,8 @@ Partial Module mod_common
                     MainForm.DefInstance.lbcc1.Text = .lab_ans_1.Text + "  " + .lab_ans_prs_7.Text
                 End If
             Else
+                MainForm.DefInstance.lab_ans_11.Visible = False
+                MainForm.DefInstance.lab_ans_prs_71.Visible = False
                 MainForm.DefInstance.lbc1.Visible = False
                 MainForm.DefInstance.lbcc1.Visible = False
 
@@ -309,7 +311,7 @@ Partial Module mod_common
 
     ''' <summary>
     ''' Routes chemical design menu choices in the same way. Exceptions from these handlers are
-    ''' caught and dropped without any report.
+    ''' reported with this routine's name and are not rethrown.
     ''' </summary>
     Public Sub setup_chemdes_options(ByVal soption As String, ByVal sender As Object, ByVal e As System.EventArgs)
         Try
@@ -326,7 +328,7 @@ Partial Module mod_common
                     MainForm.DefInstance.Printpreviewchemdes_Click(sender, e)
             End Select
         Catch ex As Exception
-
+            genfunctions.programissue(ex.Message.ToString, "setup_chemdes_options")
         End Try
     End Sub
 
