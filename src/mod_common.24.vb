@@ -201,7 +201,7 @@ SetOper:
                         ReDim Preserve Parts(n)
                         ReDim Preserve UseOp(n)
                         'handle the case of a negative sign before a number (apowerb = -(a)^(b))
-                        If (Negate And Oper = "^") Then
+                        If (Negate And (Oper = "^" Or ((Oper = "S" Or Oper = "T" Or Oper = "C") And Num = "" And UseParent = False))) Then
                             Parts(n) = "-1"
                             UseOp(n) = "*"
                             Negate = False
@@ -391,8 +391,8 @@ SetOper:
                                         Num_monz_string = (Math.Cos(Parts(Strt + 1)))
                                     Else
                                         ' This is acos(x) written as pi/2 - asin(x), with pi/2
-                                        ' taken as the constant 1.5708.
-                                        Num_monz_string = (Math.Atan(-1 * Parts(Strt + 1) / ((-1 * Parts(Strt + 1) * Parts(Strt + 1) + 1) ^ 0.5))) + 1.5708
+                                        ' taken as Math.PI / 2.
+                                        Num_monz_string = (Math.Atan(-1 * Parts(Strt + 1) / ((-1 * Parts(Strt + 1) * Parts(Strt + 1) + 1) ^ 0.5))) + Math.PI / 2
                                     End If
                                 End If
                             ElseIf MainForm.DefInstance.ldeg.Visible Then
@@ -402,7 +402,7 @@ SetOper:
                                         Num_monz_string = Math.Cos(des)
                                     Else
                                         Dim des As Double = (Parts(Strt + 1)) * 180 / pi
-                                        des = (Math.Atan(-1 * Parts(Strt + 1) / ((-1 * Parts(Strt + 1) * Parts(Strt + 1) + 1) ^ 0.5))) + 1.5708
+                                        des = (Math.Atan(-1 * Parts(Strt + 1) / ((-1 * Parts(Strt + 1) * Parts(Strt + 1) + 1) ^ 0.5))) + Math.PI / 2
                                         Num_monz_string = des * 180 / pi
                                     End If
                                 End If
