@@ -68,6 +68,7 @@ Partial Module mod_common
                 End Select
             End With
         Catch ex As Exception
+            errordisplay("Error! Unable to calculate values. Error details : " & ex.Message)
         End Try
     End Sub
 
@@ -142,6 +143,7 @@ Partial Module mod_common
                 Next
             End With
         Catch ex As Exception
+            errordisplay("Error! Unable to calculate forces. Error details : " & ex.Message)
         End Try
     End Sub
     Public Function CreateCommand(query As String) As System.Data.IDbCommand                                          ''Create a command''
