@@ -285,12 +285,12 @@ Partial Module mod_common
     ''' deliberately does nothing, and any other value changes nothing.
     ''' </summary>
     Sub invisiable_control(ByVal intvisvalue As Integer)
-        ' New ToolTip objects are created on every call, but only mode 3 configures and attaches
-        ' them.
-        Dim toolpage As New ToolTip
-        Dim toolscreen As New ToolTip
-        Dim toolcolor As New ToolTip
-        Dim toolprint As New ToolTip
+        ' The ToolTip objects are created once and kept between calls, but only mode 3 configures
+        ' and attaches them.
+        Static toolpage As New ToolTip
+        Static toolscreen As New ToolTip
+        Static toolcolor As New ToolTip
+        Static toolprint As New ToolTip
         With MainForm.DefInstance
             Select Case intvisvalue
                 Case 1
