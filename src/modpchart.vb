@@ -133,6 +133,12 @@ Module modpchart
                 Catch ex As Exception
 
                 End Try
+            ElseIf typeofchart = "PointAndFigure" Then
+                Try
+                    MainForm.DefInstance.PChart1.Series(scurrentselectedseries).ChartType = DataVisualization.Charting.SeriesChartType.PointAndFigure
+                Catch ex As Exception
+
+                End Try
             ElseIf typeofchart = "Polar" Then
                 Try
                     MainForm.DefInstance.PChart1.Series(scurrentselectedseries).ChartType = DataVisualization.Charting.SeriesChartType.Polar
