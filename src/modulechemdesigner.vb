@@ -45,7 +45,9 @@ Public Module modulechemdesigner
         cltrchemdesitemcounter = 0
         ilabelchemdescounter = 0
         ' Wipes whatever was painted straight onto the tab before the graphics are drawn again.
-        MainForm.DefInstance.tabchemdesigner.CreateGraphics().Clear(Color.White)
+        Using gclear As Graphics = MainForm.DefInstance.tabchemdesigner.CreateGraphics()
+            gclear.Clear(Color.White)
+        End Using
         drawgrapics("tabchemdesigner")
         bredraw = False
     End Sub
@@ -136,8 +138,11 @@ Public Module modulechemdesigner
             e.Graphics.DrawRectangle(PnW, obliterate)
             e.Graphics.DrawRectangle(PnW, Left_Bottom)
             e.Graphics.DrawRectangle(PnW, Left_Lower1)
-
+            PnW.Dispose()
+            PnG.Dispose()
         End If
+        PnDash.Dispose()
+        PnDot.Dispose()
     End Sub
     ''' <summary>
     ''' With bload set, stextdata holds saved fields: 1 name, 2 text, 3 font string, 4 Y, 5 X, 6
@@ -274,13 +279,12 @@ Public Module modulechemdesigner
             For Each lstcntlname In arrdelitems
                 arrlabelchemdesitems.Remove(lstcntlname)
             Next
-            For listitem = 0 To arrchemdesgcitem.Count - 1
+            For listitem = arrchemdesgcitem.Count - 1 To 0 Step -1
                 deldata = arrchemdesgcitem(listitem).Split(stringSeparators, StringSplitOptions.RemoveEmptyEntries)
                 ' A graphic counts as inside when its start is at or past the top-left and its end
                 ' is at or before the bottom-right.
                 If deldata(4) >= shapex1 And deldata(6) <= shapex1 + shapeX2 And deldata(5) >= shapeY1 And deldata(7) <= shapeY1 + shapeY2 Then
-                    arrgraphics(listitem) = "line|^|Aquamarine|^|" & deldata(2) & "|^|" & deldata(3) & "|^|" & deldata(4) & "|^|" & deldata(5) & "|^|" & deldata(6) & "|^|" & deldata(7)
-                    arrgraphics.Remove(arrgraphics(listitem))
+                    arrchemdesgcitem.RemoveAt(listitem)
                 End If
             Next
             ' Clearing the selection means the next delete needs a new area.
