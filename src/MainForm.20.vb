@@ -81,8 +81,10 @@ NextSingleLine:
             Next
         End If
 NextSingleLine1:
-        ' An empty cell converts to 0; text that is not numeric throws.
-        manualvalue1 = dgridtanks.Rows(irow).Cells("coltxtmanualvalue").Value
+        ' An empty or non-numeric cell counts as 0.
+        If IsNumeric(dgridtanks.Rows(irow).Cells("coltxtmanualvalue").Value) Then
+            manualvalue1 = dgridtanks.Rows(irow).Cells("coltxtmanualvalue").Value
+        End If
 
         totflowin = drainflowin + flowmeterflowin + manualvalue1
 
