@@ -121,6 +121,7 @@ Partial Public Class MainForm
                             fileextension = checkext(filename)
                             If CBool(fileextension(0)) Then
                                 _nodeel = e.Node.Nodes.Add(filenamename, filename)
+                                _nodeel.Checked = e.Node.Checked
                                 _nodeel.Tag = _nodeel.Checked
 
                                 _nodeel.ImageIndex = 1
@@ -232,6 +233,7 @@ Partial Public Class MainForm
                             For nx = 0 To arrextensions.Length - 1
                                 If fileext & "1" = arrextensions(nx) Then
                                     _nodeel = e.Node.Nodes.Add(filenamewithpath, filename)
+                                    _nodeel.Checked = e.Node.Checked
 
                                     _nodeel.Tag = _nodeel.Checked
                                     _nodeel.ImageIndex = 1
