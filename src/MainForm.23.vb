@@ -33,7 +33,8 @@ Partial Public Class MainForm
 
         If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Try
-                sRead = New StreamReader(openFileDialog1.OpenFile())
+                myStream = openFileDialog1.OpenFile()
+                sRead = New StreamReader(myStream)
                 If Not IsNothing(sRead) Then
                     sline = sRead.ReadLine()
                     Do
@@ -41,7 +42,7 @@ Partial Public Class MainForm
                             ' Lines of four characters or fewer, including blank lines, are
                             ' skipped.
                             If sline.Length > 4 Then
-                                arrdata = sline.Split(stringSeparators, StringSplitOptions.RemoveEmptyEntries)
+                                arrdata = sline.Split(stringSeparators, StringSplitOptions.None)
                                 ' Field indexes follow the order SaveToolStripMenuItem_Click
                                 ' writes. 1 is name^path, 4 is top, 5 is left, 6 is height and 7
                                 ' is width. Other record types are ignored.
@@ -176,6 +177,7 @@ Partial Public Class MainForm
         saveFileDialog1.OverwritePrompt = True
         If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             writer = New StreamWriter(saveFileDialog1.FileName, False)
+            Try
             For Each xtemp In arrchemdesitem
                 crntcontrol = rtncontrols(xtemp, "tabchemdesigner")
                 ' Names with no matching control on the tab are left out of the file.
@@ -226,7 +228,9 @@ Partial Public Class MainForm
                     sstring = ""
                 End If
             Next
-            writer.Close()
+            Finally
+                writer.Close()
+            End Try
         End If
     End Sub
 
