@@ -211,9 +211,9 @@ Partial Public Class MainForm
                             y = Math.Abs(ifirstpointychem - e.Y)
                             ' For squares and circles the seventh and eighth fields hold width and
                             ' height, not a second point. Example: first click (10,20), second
-                            ' click (40,5) gives 10, 20, 30, 15. Because the sizes are absolute,
-                            ' the shape always extends right and down from the first click.
-                            strdrawing = "square" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointxchem.ToString + "|^|" + ifirstpointychem.ToString + "|^|" + x.ToString + "|^|" + y.ToString + "|^|" + propertyline
+                            ' click (40,5) gives 10, 5, 30, 15: the shape starts at the smaller
+                            ' coordinates of the two clicks, so it spans both points.
+                            strdrawing = "square" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + Math.Min(ifirstpointxchem, e.X).ToString + "|^|" + Math.Min(ifirstpointychem, e.Y).ToString + "|^|" + x.ToString + "|^|" + y.ToString + "|^|" + propertyline
                             arrchemdesgcitem.Add(strdrawing)
                         End If
                         If proddcirclechem = True Then
@@ -221,7 +221,7 @@ Partial Public Class MainForm
                             Dim y As Single
                             x = Math.Abs(ifirstpointxchem - e.X)
                             y = Math.Abs(ifirstpointychem - e.Y)
-                            strdrawing = "circle" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + ifirstpointxchem.ToString + "|^|" + ifirstpointychem.ToString + "|^|" + x.ToString + "|^|" + y.ToString + "|^|" + propertyline
+                            strdrawing = "circle" + "|^|" + strcol + "|^|" + "0" + "|^|" + "1" + "|^|" + Math.Min(ifirstpointxchem, e.X).ToString + "|^|" + Math.Min(ifirstpointychem, e.Y).ToString + "|^|" + x.ToString + "|^|" + y.ToString + "|^|" + propertyline
                             arrchemdesgcitem.Add(strdrawing)
                         End If
                         If proddlineschem = True Then
@@ -283,7 +283,9 @@ Partial Public Class MainForm
             If proddlinechem = True And profirstpointchem = 1 Then
                 ''draw line
                 tabchemdesigner.Refresh()
-                tabchemdesigner.CreateGraphics().DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics()
+                    g.DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                End Using
             End If
 
 
@@ -294,7 +296,9 @@ Partial Public Class MainForm
                 Dim y As Single
                 x = Math.Abs(ifirstpointxchem - e.X)
                 y = Math.Abs(ifirstpointychem - e.Y)
-                tabchemdesigner.CreateGraphics().DrawRectangle(Pens.Black, ifirstpointxchem, ifirstpointychem, x, y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics()
+                    g.DrawRectangle(Pens.Black, Math.Min(ifirstpointxchem, e.X), Math.Min(ifirstpointychem, e.Y), x, y)
+                End Using
             End If
             If proddcirclechem = True And profirstpointchem = 1 Then
                 ''draw circle ellipse
@@ -303,13 +307,17 @@ Partial Public Class MainForm
                 Dim y As Single
                 x = Math.Abs(ifirstpointxchem - e.X)
                 y = Math.Abs(ifirstpointychem - e.Y)
-                tabchemdesigner.CreateGraphics().DrawEllipse(Pens.Black, ifirstpointxchem, ifirstpointychem, x, y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics()
+                    g.DrawEllipse(Pens.Black, Math.Min(ifirstpointxchem, e.X), Math.Min(ifirstpointychem, e.Y), x, y)
+                End Using
             End If
 
             If proddlineschem = True And profirstpointchem = 1 Then
                 ''draw line
                 tabchemdesigner.Refresh()
-                tabchemdesigner.CreateGraphics().DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics()
+                    g.DrawLine(Pens.Black, ifirstpointxchem, ifirstpointychem, e.X, e.Y)
+                End Using
             End If
             ' select tool design square box
 
@@ -320,7 +328,9 @@ Partial Public Class MainForm
                 Dim y As Single
                 x = Math.Abs(ifirstpointxchem - e.X)
                 y = Math.Abs(ifirstpointychem - e.Y)
-                tabchemdesigner.CreateGraphics().DrawRectangle(Pens.Red, ifirstpointxchem, ifirstpointychem, x, y)
+                Using g As Graphics = tabchemdesigner.CreateGraphics()
+                    g.DrawRectangle(Pens.Red, ifirstpointxchem, ifirstpointychem, x, y)
+                End Using
 
             End If
 
@@ -350,7 +360,7 @@ Partial Public Class MainForm
 
             ' A repaint clears the tab to white and redraws every stored record. Anything not in
             ' the record lists is lost on the next paint.
-            tabchemdesigner.CreateGraphics().Clear(Color.White)
+            e.Graphics.Clear(Color.White)
             drawgrapics("tabchemdesigner")
 
         Catch ex As Exception
