@@ -49,6 +49,7 @@ Partial Public Class MainForm
                         If x >= xcnt And x <= xcnt + borderwidth And y >= ycnt And y <= ycnt + borderheight Then
                             restoredselect.Add(selecteditems)
                             tabmain.TabPages("tabchemdesigner").Controls.RemoveByKey(selecteditems)
+                            clist(0).Dispose()
                         End If
                     End If
                 Next
@@ -73,6 +74,7 @@ Partial Public Class MainForm
                             restoredselect.Add(z.ToString)
 
                             tabmain.TabPages("tabchemdesigner").Controls.RemoveByKey(tempx)
+                            clist(0).Dispose()
                         End If
                     End If
                 Next
@@ -115,7 +117,9 @@ Partial Public Class MainForm
 
             ' The repaint runs whether or not anything was deleted, so the panel always reflects
             ' the lists as they now stand.
-            tabchemdesigner.CreateGraphics.Clear(Color.White)
+            Using g As Graphics = tabchemdesigner.CreateGraphics
+                g.Clear(Color.White)
+            End Using
             drawgrapics("tabchemdesigner")
         Catch ex As Exception
             errordisplay("Error in Deleting item : " & ex.Message.ToString)
