@@ -266,12 +266,11 @@ Partial Public Class MainForm
         Try
             Select Case scan
                 ' Allowed keys are backspace, '+', '-', '.', digits and 'e'/'E', so a value such
-                ' as 1.5e-3 can be typed. Any other key is still inserted, and the queued
-                ' backspace then removes it.
+                ' as 1.5e-3 can be typed. Any other key is cancelled so it is never typed.
                 Case 8, 46, 48 To 57, 43, 45, 101, 69 'numbers, the period character
                     icount = 1
                 Case Else
-                    SendKeys.Send("{backspace}")
+                    e.Handled = True
                     icount = 1
             End Select
         Catch ex As Exception
@@ -298,7 +297,7 @@ Partial Public Class MainForm
                         errordisplay("The keypressed can not be used to enter information. Please use only Letters (a - z)")
                     End If
 
-                    SendKeys.Send("{backspace}") 'makes program beep by deleting what user preesses plus the characters entered as invalid for entry into the combobox
+                    e.Handled = True
                     Exit Sub
 
                 ' Digits are kept in ADDUNIT mode but removed in CONVERT mode, where units must
@@ -500,7 +499,7 @@ Partial Public Class MainForm
                         errordisplay("The keypressed can not be used to enter information. Please use only Letters (a - z)")
                     End If
 
-                    SendKeys.Send("{backspace}") 'makes program beep by deleting what user preesses plus the characters entered as invalid for entry into the combobox
+                    e.Handled = True
                     Exit Sub
 
                 ' Digits are kept in ADDUNIT mode but removed in CONVERT mode.
