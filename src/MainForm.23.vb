@@ -697,6 +697,7 @@ Partial Public Class MainForm
             If onleft Then
                 If mPicBoxOldWidth - dx < 10 Then
                     pic.Width = 10
+                    pic.Left = mPicBoxLeftWhenMouseDown + mPicBoxOldWidth - 10
                     mDrawRect = True
                 ElseIf mPicBoxLeftWhenMouseDown + dx < 0 Then
                     pic.Left = 0
