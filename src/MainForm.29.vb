@@ -385,7 +385,7 @@ Partial Public Class MainForm
                     While reader.Read
                         ' The new group number is one above the highest number already used,
                         ' hidden groups included. For example, a largest intgroup of 12 gives 13.
-                        intgroup = reader.Item(0) + 1
+                        intgroup = If(reader.IsDBNull(0), 0, reader.Item(0)) + 1
                     End While
                     reader.Close()
                     ' intshowerror was declared without a type and holds True, so its text is
@@ -524,12 +524,13 @@ Partial Public Class MainForm
                         End While
                 End Select
                 reader.Close()
-                ' A unit counts as existing if its name appears in any group, hidden or not. An
-                ' existing unit is moved into the selected group and given the new value instead
-                ' of being added a second time.
-                sqlStr = "Select intgroup FROM tbl_unitnames where fld_txtunitname1 = ?"
+                ' A unit counts as existing if its name appears in the selected group, hidden or
+                ' not. An existing unit is given the new value instead of being added a second
+                ' time; a unit of another group is left alone.
+                sqlStr = "Select intgroup FROM tbl_unitnames where fld_txtunitname1 = ? and intgroup = ?"
                 command = CreateCommand(sqlStr)
                 command.Parameters.AddWithValue("?", cmb_unitslist1.Text)
+                command.Parameters.AddWithValue("?", intgroupnexist)
                 reader = command.ExecuteReader
                 Select Case reader.HasRows
                     Case False
@@ -540,11 +541,12 @@ Partial Public Class MainForm
                 reader.Close()
 
                 If bolnewunitexists = False Then
-                    sqlStr = "update tbl_unitnames set intgroup = ?, intconvert = ? where fld_txtunitname1 = ?"
+                    sqlStr = "update tbl_unitnames set intgroup = ?, intconvert = ? where fld_txtunitname1 = ? and intgroup = ?"
                     command = CreateCommand(sqlStr)
                     command.Parameters.AddWithValue("?", intgroupnexist)
                     command.Parameters.AddWithValue("?", txt_unitvalue.Text)
                     command.Parameters.AddWithValue("?", cmb_unitslist1.Text.ToUpper)
+                    command.Parameters.AddWithValue("?", intgroupnexist)
                     numrow = command.ExecuteNonQuery()
                 ElseIf bolnewunitexists = intshowerror Then
                     ' New units are stored with intdisplay -1, which is non-zero and so visible to
