@@ -159,7 +159,7 @@ Partial Public Class MainForm
             unitaddsuccess = False
 
             'Check to see if A new group account exists if NOT insert the new record
-            strsql = "Select intgroup FROM tbl_unitgroups where fld_groupname = ?"
+            strsql = "Select intgroup FROM tbl_unitgroups where fld_groupname = ? AND intdisplay <> " & 0
             command = CreateCommand(strsql)
             command.Parameters.AddWithValue("?", Me.cmd_unitsgroupadd.Text)
             reader = command.ExecuteReader
