@@ -91,16 +91,16 @@ L0:
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		
 		Select Case KeyAscii
-			Case 47, 32 To 44
-				
+			Case 47, 32 To 42
+				KeyAscii = 0
 			Case 58 To 62
-				
+				KeyAscii = 0
 			Case 64 To 68
-				
+				KeyAscii = 0
 			Case 70 To 100
-				
+				KeyAscii = 0
 			Case 102 To 126
-				
+				KeyAscii = 0
 		End Select
 		If KeyAscii = 0 Then
 			eventArgs.Handled = True
