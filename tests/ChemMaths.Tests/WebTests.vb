@@ -72,6 +72,7 @@ Public Class WebTests
         GetType(Control).GetMethod("OnMouseUp", flags).Invoke(main.tabmain, {New MouseEventArgs(MouseButtons.Left, 1, r.Right - 3, r.Top + r.Height \ 2, 0)})
         Assert.Equal(count, main.tabmain.TabCount)
         Assert.True(browser.IsDisposed)
+        Assert.True(tab.IsDisposed)
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
     <Fact>
