@@ -87,7 +87,7 @@ Public Class ProsimTests
         Assert.Equal({"Vessel_1", "Pump_1", "Two Way Valve_1"}, arritems.Cast(Of String).ToArray())
         Assert.Equal("Pump_1", main.grddata.Rows(vessel).Cells("colitemoutput1").Value)
         ' The end time shown is 45 minutes on (carried into the next hour).
-        Dim ends As Func(Of Date, String) = Function(t) Format((t.Hour * 60 + t.Minute + 45) \ 60, "00") & ":" & Format((t.Minute + 45) Mod 60, "00")
+        Dim ends As Func(Of Date, String) = Function(t) Format(((t.Hour * 60 + t.Minute + 45) \ 60) Mod 24, "00") & ":" & Format((t.Minute + 45) Mod 60, "00")
         Dim before As Date = Now
         main.ToolStripTextBox1processtime.Text = "45"
         main.btnstartgo.PerformClick()
@@ -113,6 +113,48 @@ Public Class ProsimTests
         Assert.StartsWith("Item Name", lines(0))
         Assert.Equal(1 + ticks * main.grddata.Rows.Count, lines.Length)
         Assert.Contains((99.0 * ticks).ToString("f4"), lines(1 + (ticks - 1) * main.grddata.Rows.Count))
+        Leave(main)
+    End Sub
+
+    <Fact>
+    Public Sub EndTimeCarriesMinutesIntoTheHourAndWrapsAtMidnight()
+        Dim main As MainForm = OpenProsim()
+        ' 105 minutes is 1 hour 45: from 10:20 the run ends at 12:05, from 23:30 at 01:15.
+        Dim before As Date = Now
+        main.ToolStripTextBox1processtime.Text = "105"
+        main.btnstartgo.PerformClick()
+        main.ToolStripButton1stop.PerformClick()
+        Assert.Contains(main.ldstarttime.Text.Substring(0, 5), {before.AddMinutes(105).ToString("HH:mm"), Now.AddMinutes(105).ToString("HH:mm")})
+        Leave(main)
+    End Sub
+
+    <Fact>
+    Public Sub EmptyManualFlowCountsAsNoFlow()
+        Dim main As MainForm = OpenProsim()
+        Dim meter As Integer = AddItem(main, "Flowmeter"), vessel As Integer = AddItem(main, "Vessel")
+        Choose(main, vessel, "coliteminput", "Flowmeter_1")
+        Choose(main, meter, "coltxtmanualvalue", "40")
+        Choose(main, vessel, "coltxtmanualvalue", "")
+        Dim tick As Action = Sub()
+                                 main.ToolStripTextBox1processtime.Text = "5"
+                                 main.btnstartgo.PerformClick()
+                                 Dim until As Date = Now.AddSeconds(10)
+                                 Do While elasped_time < 1 AndAlso Now < until
+                                     Application.DoEvents()
+                                     Threading.Thread.Sleep(20)
+                                 Loop
+                                 main.ToolStripButton1stop.PerformClick()
+                             End Sub
+        tick()
+        ' The vessel takes the flowmeter's 40, and nothing from its empty manual cell.
+        Assert.Equal(40.0, Cell(main, vessel, "colflowin"), 6)
+        Assert.Equal(0.0, Cell(main, vessel, "colflowin1"), 6)
+        Assert.DoesNotContain("vessel_start", main.toolerror.Text)
+        ' An empty manual cell on the flowmeter gives no flow, and the run goes on.
+        Choose(main, meter, "coltxtmanualvalue", "")
+        tick()
+        Assert.True(elasped_time >= 1)
+        Assert.Equal(0.0, Cell(main, meter, "colflowout"), 6)
         Leave(main)
     End Sub
 
