@@ -176,6 +176,31 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub SavedUnderACommaCultureKeepsFractionalPointsAndPalette()
+        Dim main As MainForm = Program.Start()
+        Dim frm As frmGraphData = OpenGraphData(main)
+        frm.CheckBox1graphxvalues.Checked = True
+        TypeAndPlot(frm, {"x,a", "0.5,2.25", "1.5,4"})
+        main.PChart1.Series("a").Palette = ChartColorPalette.Berry
+        Dim file As String = Path.Combine(Path.GetTempPath(), "graphcomma.chg")
+        IO.File.Delete(file)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Program.AnswerFile(file)
+            main.ToolStripButton3savegraph.PerformClick()
+            main.ToolStripButton2newgraph.PerformClick()
+            Program.AnswerFile(file)
+            main.ToolStripButton2opengraph.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal("0.5;2.25 1.5;4", Pts(main.PChart1.Series("a")))
+        Assert.Equal(ChartColorPalette.Berry, main.PChart1.Series("a").Palette)
+        WindowsApplication4.My.MyProject.Forms.frmGraphData.Close()
+    End Sub
+
+    <Fact>
     Public Sub GraphFileReaderAppliesLinesInOrderAndStopsAtABadOne()
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.TabPgraphs

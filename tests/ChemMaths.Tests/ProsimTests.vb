@@ -259,6 +259,24 @@ Public Class ProsimTests
     End Sub
 
     <Fact>
+    Public Sub AnErrorDuringARunIsShownOnTheStatusBar()
+        Dim main As MainForm = OpenProsim()
+        Dim meter As Integer = AddItem(main, "Flowmeter")
+        Choose(main, meter, "colopenpercent", "abc")
+        main.toolerror.Text = ""
+        main.ToolStripTextBox1processtime.Text = "45"
+        main.btnstartgo.PerformClick()
+        Dim until As Date = Now.AddSeconds(3)
+        Do While main.toolerror.Text = "" AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        main.ToolStripButton1stop.PerformClick()
+        Assert.StartsWith("Tprosim_Tick", main.toolerror.Text)
+        Leave(main)
+    End Sub
+
+    <Fact>
     Public Sub OpenReadsItemsGraphicsAndTextAndNumbersNewItemsAfterThem()
         Dim main As MainForm = OpenProsim()
         Dim fields As Func(Of String, String, String) =
@@ -272,7 +290,8 @@ Public Class ProsimTests
             "abc",
             "Item:|^|Vessel_1|^|" & fields("Vessel", "1") & "|^|200|^|20",
             "Graphics:|^|line|^|Black|^|0|^|1|^|1|^|2|^|3|^|4|^|0|^|0|^|0|^|1",
-            "Text:|^|label_7|^|Feed|^|Arial, 9pt|^|70|^|80|^|-16777216|^|20|^|60"})
+            "Text:|^|label_7|^|Feed|^|Arial, 9pt|^|70|^|80|^|-16777216|^|20|^|60",
+            "Text:|^|label_8|^||^|Arial, 9pt|^|90|^|10|^|-16777216|^|20|^|60"})
         Program.AnswerFile(file)
         main.ToolStripButton2OpenDesign.PerformClick()
         With main.grddata
@@ -286,6 +305,8 @@ Public Class ProsimTests
         Dim text As Control = main.Splitprosim.Panel2.Controls("label_7")
         Assert.Equal("Feed", text.Text)
         Assert.Equal(New Rectangle(80, 70, 60, 20), text.Bounds)
+        ' A label saved with blank text (as while it is being edited) keeps its place.
+        Assert.Equal(New Rectangle(10, 90, 60, 20), main.Splitprosim.Panel2.Controls("label_8").Bounds)
         ' New items take the numbers after the loaded ones of their kind.
         Dim pump As Integer = AddItem(main, "Pump"), vessel As Integer = AddItem(main, "Vessel")
         Assert.Equal("4", main.grddata.Rows(pump).Cells("colitemnumber").Value)
