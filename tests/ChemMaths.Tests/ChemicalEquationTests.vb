@@ -12,12 +12,12 @@ Public Class ChemicalEquationTests
     End Function
 
     ''' <summary>Types the keys at the end of the box on the display, as a user does.</summary>
-    Private Shared Sub TypeKeys(ByVal main As MainForm, ByVal box As TextBox, ByVal keys As String)
+    Private Shared Sub TypeKeys(ByVal main As MainForm, ByVal box As TextBox, ByVal keys As String, Optional ByVal command As String = "type")
         Diagnostics.Process.Start("xdotool", "windowfocus " & main.Handle.ToInt64()).WaitForExit()
         box.Focus()
         Application.DoEvents()
         box.Select(box.TextLength, 0)
-        Diagnostics.Process.Start("xdotool", "type " & keys).WaitForExit()
+        Diagnostics.Process.Start("xdotool", command & " " & keys).WaitForExit()
         For i As Integer = 1 To 20
             Application.DoEvents()
             Threading.Thread.Sleep(10)
@@ -109,6 +109,27 @@ Public Class ChemicalEquationTests
         Assert.Equal("60", main.DataGridView2.Item(1, 12).Value)
         Assert.Equal("150", main.DataGridView2.Item(1, 14).Value)
         Assert.Equal("0.4", main.DataGridView2.Item(2, 12).Value)
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    ''' <summary>Two unknown masses or a mass and its %: m0 + m2 = m4 and m0*p1 + m2*p3 = m4*p5.</summary>
+    <Theory>
+    <InlineData("?", "?", "40", "20", 60, 40)>
+    <InlineData("?", "50", "?", "20", 100 / 3, 200 / 3)>
+    <InlineData("?", "30", "?", "60", 100, 0)>
+    Public Sub DilutionSolvesTwoUnknownsByTheBalance(ByVal m0 As String, ByVal p1 As String, ByVal m2 As String, ByVal p3 As String, ByVal feed1 As Double, ByVal feed2 As Double)
+        Dim main As MainForm = Choose(30, 2)
+        ' Product: 100 at 30 %.
+        main._stream_info_0.Text = m0
+        main._stream_info_1.Text = p1
+        main._stream_info_2.Text = m2
+        main._stream_info_3.Text = p3
+        main._stream_info_4.Text = "100"
+        main._stream_info_5.Text = "30"
+        main.dresults.PerformClick()
+        Assert.Equal(feed1, CDbl(main.DataGridView2.Item(1, 4).Value), 6)
+        Assert.Equal(feed2, CDbl(main.DataGridView2.Item(1, 9).Value), 6)
+        Assert.Equal(30.0, CDbl(main.DataGridView2.Item(1, 2).Value) + CDbl(main.DataGridView2.Item(1, 7).Value), 6)
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
@@ -235,6 +256,9 @@ Public Class ChemicalEquationTests
         TypeKeys(main, main.R_flux, "a")
         Assert.Equal("2", main.R_flux.Text)
         TypeKeys(main, main.R_flux, "5")
+        Assert.Equal("25", main.R_flux.Text)
+        ' Enter and Ctrl+A type nothing, so nothing is taken away.
+        TypeKeys(main, main.R_flux, "Return ctrl+a", "key")
         Assert.Equal("25", main.R_flux.Text)
         ' A box that takes "?" for an unknown.
         main.treeView1.SelectedNode = main.treeView1.Nodes(30).Nodes(4)

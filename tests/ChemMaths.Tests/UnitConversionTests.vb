@@ -90,6 +90,25 @@ Public Class UnitConversionTests
     End Sub
 
     <Fact>
+    Public Sub UnitNameInTwoGroupsKeepsEachGroupsFactor()
+        Dim main As MainForm = Open(1)
+        For Each entry As String() In {New String() {"Mass", "5"}, New String() {"Length", "3"}, New String() {"Mass", "6"}}
+            main.cmd_unitsgroupadd.Text = entry(0)
+            main.cmb_unitslist1.Text = "TEST UNIT"
+            main.txt_unitvalue.Text = entry(1)
+            main.btn_calcresults.PerformClick()
+            Assert.Equal("Unit Updated!", main.Lab_add_unit.Text)
+        Next
+        main = Open(0)
+        Pick(main.cmd_unitsgroupadd, "Mass")
+        Assert.Single(Items(main.cmb_unitslist1), "TEST UNIT")
+        ConvertIn(main, "Mass", "TEST UNIT", "1")
+        AssertResults(main, 6, 1 / 6)
+        ConvertIn(main, "Length", "TEST UNIT", "1")
+        AssertResults(main, 3, 1 / 3)
+    End Sub
+
+    <Fact>
     Public Sub DeleteHidesAndRestoreBringsBack()
         Program.MessageAnswer = DialogResult.Yes
         Try
