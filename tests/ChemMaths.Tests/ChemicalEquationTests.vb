@@ -133,6 +133,22 @@ Public Class ChemicalEquationTests
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
+    ''' <summary>With feed two's mass and the product's mass unknown, stream 2's rows split stream 2's own mass.</summary>
+    <Fact>
+    Public Sub DilutionSplitsStreamTwoFromItsOwnMass()
+        Dim main As MainForm = Choose(30, 2)
+        main._stream_info_0.Text = "100"
+        main._stream_info_1.Text = "20"
+        main._stream_info_2.Text = "?"
+        main._stream_info_3.Text = "50"
+        main._stream_info_4.Text = "?"
+        main._stream_info_5.Text = "30"
+        main.dresults.PerformClick()
+        Assert.Equal(25.0, CDbl(main.DataGridView2.Item(1, 7).Value), 6)
+        Assert.Equal(50.0, CDbl(main.DataGridView2.Item(1, 9).Value), 6)
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
     ''' <summary>
     ''' Each section solves its own operating line against its own relative volatility; a section
     ''' with no root in (0, 1) says which one it is.

@@ -123,6 +123,21 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub ShorterSeriesOpensWithItsSettings()
+        Dim main As MainForm = Program.Start()
+        Dim frm As frmGraphData = OpenGraphData(main)
+        TypeAndPlot(frm, {"x,a,b", "1,2,3", "2,4,"})
+        frm.Close()
+        frm = OpenGraphData(main)
+        Assert.Equal({"2", "4", "0"}, frm.graphdataview.Rows(2).Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray())
+        Assert.Equal(16, frm.boxGraphOptions.Items.Count)
+        frm.tabgraphsettings.SelectedTab = frm.TabPagegraphsettings
+        Assert.Equal("x", frm.ComboBox1series.Text)
+        Assert.Equal("None", frm.cmdmarkerstyle.Text)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub PredefinedSinePlotsOverTheRange()
         Dim main As MainForm = Program.Start()
         Dim frm As frmGraphData = OpenGraphData(main)
