@@ -51,6 +51,16 @@ Public Class EquationTests
     End Sub
 
     <Fact>
+    Public Sub PolytropicLeafSolvesBothVolumes()
+        Dim main As MainForm = Choose(13, 23)
+        ' P1 V1^n = P2 V2^n: V1 = 1, P2 = 2, V2 = 3 and n = 2 give P1 = 18.
+        Type(main, "18", "1", "2", "3", "2")
+        Assert.EndsWith("=  1.0000", Row(main, 2))
+        Assert.EndsWith("=  3.0000", Row(main, 4))
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
     Public Sub ReactorLeafSolvesCstrVolume()
         Dim main As MainForm = Choose(15, 7)
         Assert.StartsWith("-ra (rate of disappearance", main.Lab_equs4.Text)

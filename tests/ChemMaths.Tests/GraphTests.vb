@@ -324,4 +324,25 @@ Public Class GraphTests
         GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(chart, {New MouseEventArgs(MouseButtons.Left, 2, hit.X, hit.Y, 0)})
         Assert.Equal("Graph Area : ChartArea1" & vbNewLine & "Graph Series : a" & vbNewLine & "Point Index : 1" & vbNewLine & "Graph Point : X = 2   Y = 4", details)
     End Sub
+
+    <Fact>
+    Public Sub TextAndBlankCellsAddNoPointAgainstXValues()
+        Dim main As MainForm = Program.Start()
+        Dim frm As frmGraphData = OpenGraphData(main)
+        ' b has text in row 1 and nothing in row 3.
+        TypeAndPlot(frm, {"x,a,b", "1,2,n/a", "2,4,5", "3,1"})
+        Assert.Equal("1;2 2;4 3;1", Pts(main.PChart1.Series("a")))
+        Assert.Equal("2;5", Pts(main.PChart1.Series("b")))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MarkerSizeWithNoSeriesChosenChangesNothing()
+        Dim main As MainForm = Program.Start()
+        Dim frm As frmGraphData = OpenGraphData(main)
+        frm.tabgraphsettings.SelectedTab = frm.TabPagegraphsettings
+        frm.ComboBox1series.Text = ""
+        frm.nummarkersize.Value += 1
+        frm.Close()
+    End Sub
 End Class

@@ -181,4 +181,20 @@ Public Class MatrixTests
         Assert.Equal("", frm.La4(0).Text)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub ResetClearsEveryResultCell()
+        Dim frm As matform = OpenFromLeaf(2)
+        Enter(frm, 0, {New Double() {1, 2}, New Double() {3, 4}})
+        Enter(frm, 100, {New Double() {1, 0}, New Double() {0, 1}})
+        frm.cmdopermat.PerformClick()
+        frm.matmult.PerformClick()
+        Assert.Equal("1", frm.smat(0).Text)
+        frm.cmdmat1.PerformClick()
+        frm.mat_reset.PerformClick()
+        Assert.Equal("", frm.smat(0).Text)
+        ' Row 5 of the last column lines up with row 5 of the others.
+        Assert.Equal(frm.m1(184).Top, frm.m1(194).Top)
+        frm.Close()
+    End Sub
 End Class
