@@ -64,9 +64,17 @@ Public Class CalculatorTests
         Dim m As MainForm = OpenCalc()
         m.richcalcdisplay.Text = ""
         Assert.Equal(0.5, CDbl(Press(m, m.btnsinx, m._Number_3, m._Number_0, m.Button18, m.calc_Operator_4)), 9)
+        ' A minus before the function negates it: -sin 30, 2*-sin 30.
+        m.richcalcdisplay.Text = "-Sin(30)"
+        Assert.Equal(-0.5, CDbl(Press(m, m.calc_Operator_4)), 9)
+        m.richcalcdisplay.Text = "2*-Sin(30)"
+        Assert.Equal(-1.0, CDbl(Press(m, m.calc_Operator_4)), 9)
         ' Inv gives asin 0.5 = 30.
         m.richcalcdisplay.Text = "Sin(0.5)"
         Assert.Equal(30.0, CDbl(Press(m, m.btninv, m.calc_Operator_4)), 6)
+        ' Still Inv: acos 1 = 0.
+        m.richcalcdisplay.Text = "Cos(1)"
+        Assert.Equal(0.0, CDbl(Press(m, m.calc_Operator_4)), 9)
         Assert.Equal(1.0, CDbl(Press(m, m.btninv, m.Button26, m.btntanx, m._Number_4, m._Number_5, m.Button18, m.calc_Operator_4)), 9)
         ' Mode switches to radians: cos 0 = 1, 2*cos 3 = 2 cos(3 rad).
         m.Button23.PerformClick()
