@@ -70,6 +70,11 @@ Public Class ChemicalEquationTests
         Program.AnswerFile(file)
         main.Command2.PerformClick()
         Assert.Contains("Total Heat", IO.File.ReadAllText(file))
+        ' Cancelling a later save leaves the file as it is.
+        IO.File.WriteAllText(file, "kept")
+        Program.Answer("DialogForm", Sub(f) f.Close(), True)
+        main.Command2.PerformClick()
+        Assert.Equal("kept", IO.File.ReadAllText(file))
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
@@ -91,6 +96,12 @@ Public Class ChemicalEquationTests
         Assert.Equal(300 / 7, CDbl(main.molgrid.Item(5, 1).Value), 6)
         Assert.Equal("Totals", main.molgrid.Item(0, 4).Value)
         Assert.Equal(7.0, CDbl(main.molgrid.Item(4, 4).Value))
+        ' Save pads each cell, number or text, to 20 characters.
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "molgrid.dat")
+        IO.File.Delete(file)
+        Program.AnswerFile(file)
+        main.mol_save.PerformClick()
+        Assert.All(IO.File.ReadAllLines(file)(1).Split({" | "}, StringSplitOptions.None).Reverse().Skip(1), Sub(cell) Assert.Equal(20, cell.TrimStart(""""c).Length))
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
