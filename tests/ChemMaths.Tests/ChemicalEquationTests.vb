@@ -70,6 +70,7 @@ Public Class ChemicalEquationTests
         Program.AnswerFile(file)
         main.Command2.PerformClick()
         Assert.Contains("Total Heat", IO.File.ReadAllText(file))
+        Assert.Contains("water                | 200                  |", IO.File.ReadAllText(file))
         ' Cancelling a later save leaves the file as it is.
         IO.File.WriteAllText(file, "kept")
         Program.Answer("DialogForm", Sub(f) f.Close(), True)
