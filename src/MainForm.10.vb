@@ -23,7 +23,6 @@ Partial Public Class MainForm
     Public WithEvents mnumediaplayer As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Treewebview As System.Windows.Forms.TreeView
-    Dim treww As System.Windows.Forms.TreeView
     Private appname As String
     Private appargs As String
     Public mnuselect As String
@@ -70,10 +69,9 @@ Partial Public Class MainForm
     Private Sub btnspreadsheets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         mnuselect_previous = UCase("spreadsheets")
         spreadsheet_setup()
-        treww = treeView1
         ' Selecting Nodes(0).Nodes(0) needs spreadsheet_setup to have built a root with at least
         ' one child. Otherwise indexing throws.
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         displayinstructions(16, "")
     End Sub
     Private Sub btnchemdesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -122,8 +120,7 @@ Partial Public Class MainForm
                     ' then needs a root with at least one child.
                     mnuselect_previous = UCase("spreadsheets")
                     spreadsheet_setup()
-                    treww = treeView1
-                    treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+                    treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
                     displayinstructions(16, "")
             End Select
         End With
@@ -162,8 +159,7 @@ Partial Public Class MainForm
         mnuselect = "&CHEMICAL DATA"
         chemical_setup("INORGANIC")
         tabmain.SelectTab("Tabchemical")
-        treww = treeView1
-        treww.SelectedNode = treeView1.Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0)
         displayinstructions(2, "")
         chk_user()
 
@@ -177,14 +173,13 @@ Partial Public Class MainForm
         tabmain.SelectTab("Tabequations")
         displayinstructions(3, "")
         chk_user()
-        treww = treeView1
         Dim rootNode As TreeNode
         rootNode = treeView1.Nodes(0)
         i_parent_node = 0
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         ' The equations view is filled from the text of the first child of the first root, so
         ' equation_solvers_setup must build at least that node.
-        setup_equations(treww.SelectedNode.Text, 0, 0, treww)
+        setup_equations(treeView1.SelectedNode.Text, 0, 0, treeView1)
 
 
 
@@ -195,8 +190,7 @@ Partial Public Class MainForm
         mnuselect_previous = "&MAIN FUNCTIONS"
         setup_units()
         tabmain.SelectTab("Tabunits")
-        treww = treeView1
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         displayinstructions(0, "")
 
 
@@ -207,8 +201,7 @@ Partial Public Class MainForm
 
         heat_solvers_setup()
         tabmain.SelectTab("Tabequations")
-        treww = treeView1
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         displayinstructions(9, "")
 
     End Sub
@@ -246,8 +239,7 @@ Partial Public Class MainForm
         mnuselect_previous = "CHEMICAL &DESIGNER"
         heat_solvers_setup()
         tabmain.SelectTab("Tabequations")
-        treww = treeView1
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         displayinstructions(9, "")
 
     End Sub
@@ -257,8 +249,7 @@ Partial Public Class MainForm
 
         heat_solvers_setup()
         tabmain.SelectTab("Tabequations")
-        treww = treeView1
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         displayinstructions(9, "")
 
     End Sub
@@ -268,8 +259,7 @@ Partial Public Class MainForm
 
         heat_solvers_setup()
         tabmain.SelectTab("Tabequations")
-        treww = treeView1
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
         displayinstructions(9, "")
     End Sub
     Private Sub UNitsProToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -288,10 +278,9 @@ Partial Public Class MainForm
         displayinstructions(16, "")
         Dim bol_reg As Boolean
         bol_reg = bol_register
-        treww = treeView1
         Dim rootNode As TreeNode
         rootNode = treeView1.Nodes(0)
-        treww.SelectedNode = treeView1.Nodes(0).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
 
     End Sub
 
@@ -300,10 +289,9 @@ Partial Public Class MainForm
         mnuselect_previous = UCase("chemical data files")
         Cdatafiles.chemdatafiles_setup()
         tabmain.SelectTab("TABDATAFILES")
-        treww = treeView1
         ' This menu selects the first child of the second root, so chemdatafiles_setup must build
         ' at least two roots.
-        treww.SelectedNode = treeView1.Nodes(1).Nodes(0)
+        treeView1.SelectedNode = treeView1.Nodes(1).Nodes(0)
         displayinstructions(6, "")
     End Sub
 

@@ -30,11 +30,10 @@ Partial Public Class MainForm
                     Case "tabunits"
                         mnuselect_previous = "&MAIN FUNCTIONS"
                         Call setup_units()
-                        treww = Me.treeView1
                         ' This assumes setup_units has filled the tree with at least one child
                         ' under the first node. If not, the exception is absorbed by the Catch
                         ' below.
-                        treww.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
+                        treeView1.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.use_units, "")
                     Case "tabdatafiles"
                         Call chk_user()
@@ -42,8 +41,7 @@ Partial Public Class MainForm
                             Case 0, 2
                                 mnuselect_previous = UCase("chemical data files")
                                 Call chemdatafiles_setup()
-                                treww = Me.treeView1
-                                treww.SelectedNode = treeView1.Nodes(1).Nodes.Item(0)
+                                treeView1.SelectedNode = treeView1.Nodes(1).Nodes.Item(0)
                                 Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.Understanding_Protein_Base, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
@@ -56,8 +54,7 @@ Partial Public Class MainForm
                             Case 0, 2
                                 mnuselect_previous = "&CHEMICAL DATA"
                                 Call chemical_setup("INORGANIC")
-                                treww = Me.treeView1
-                                treww.SelectedNode = treeView1.Nodes(0)
+                                treeView1.SelectedNode = treeView1.Nodes(0)
                                 Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.Learning_Inorganic, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
@@ -69,12 +66,11 @@ Partial Public Class MainForm
                             Case 0, 1
                                 mnuselect_previous = "&EQUATION SOLVERS"
                                 Call equation_solvers_setup()
-                                treww = Me.treeView1
                                 Dim ss As System.Windows.Forms.TreeNode = treeView1.Nodes(0)
                                 clear_equas_res()
-                                treww.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
+                                treeView1.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
                                 i_parent_node = 0
-                                Call setup_equations(treww.SelectedNode.Text, 0, 0, treww)
+                                Call setup_equations(treeView1.SelectedNode.Text, 0, 0, treeView1)
                                 Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.hess_equation, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
@@ -87,8 +83,7 @@ Partial Public Class MainForm
                         Call chk_user()
                         mnuselect_previous = "&MAIN FUNCTIONS"
                         Call setup_units()
-                        treww = Me.treeView1
-                        treww.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
+                        treeView1.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.use_units, "")
                     Case "tabinfocharts"
                         ' chk_user is not called in this branch, so program_val is used as last
@@ -97,8 +92,7 @@ Partial Public Class MainForm
                             Case 0, 1, 2
                                 mnuselect_previous = "&Informational Charts"
                                 Call info_chart_setup()
-                                treww = Me.treeView1
-                                treww.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
+                                treeView1.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
                                 Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.prsure_con, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
@@ -129,7 +123,6 @@ Partial Public Class MainForm
 
                         mnuselect_previous = "&MEDIA"
                         Call setup_sidetree(1)
-                        treww = treeView1
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.USING_a_Sim_for_Polymer, "")
                         Call chk_user()
                     Case "tabwebpage"
@@ -137,13 +130,11 @@ Partial Public Class MainForm
                         If Treewebview.Nodes.Count = 0 Then Call Webfilltreenetwork()
                         mnuselect_previous = "&WEB"
                         Call setup_sidetree(0)
-                        treww = treeView1
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.explorer, "")
                     Case "tabcalc"
                         mnuselect_previous = "C&ALCULATOR"
                         Call resetcalc()
                         Call setup_sidetree(2)
-                        treww = treeView1
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.solving_equations, "")
                         Call chk_user()
                     Case "tabprosim"
