@@ -584,7 +584,7 @@ Partial Public Class MainForm
             clear_equas_res()
             cleardisplayres()
             lab_equname.Text = stext
-            displayinstructions(Enum_INSTRUC.hess_equation)
+            displayinstructions(Enum_INSTRUC.equation_solvers)
             filename = "\picclear.wmf"
             Select Case iparent
                 Case 0 To 10 ' design equations, numbered on through their categories in tree order

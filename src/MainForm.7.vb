@@ -42,7 +42,7 @@ Partial Public Class MainForm
                                 mnuselect_previous = UCase("chemical data files")
                                 Call chemdatafiles_setup()
                                 treeView1.SelectedNode = treeView1.Nodes(1).Nodes.Item(0)
-                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.Understanding_Protein_Base, "")
+                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.data_files, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
                                 ' Setting SelectedIndex raises this handler again for tab 0.
@@ -55,7 +55,7 @@ Partial Public Class MainForm
                                 mnuselect_previous = "&CHEMICAL DATA"
                                 Call chemical_setup("INORGANIC")
                                 treeView1.SelectedNode = treeView1.Nodes(0)
-                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.Learning_Inorganic, "")
+                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.chemical_data, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
                                 tabmain.SelectedIndex = 0
@@ -71,7 +71,7 @@ Partial Public Class MainForm
                                 treeView1.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
                                 i_parent_node = 0
                                 Call setup_equations(treeView1.SelectedNode.Text, 0, 0, treeView1)
-                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.hess_equation, "")
+                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.equation_solvers, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
                                 tabmain.SelectedIndex = 0
@@ -93,7 +93,7 @@ Partial Public Class MainForm
                                 mnuselect_previous = "&Informational Charts"
                                 Call info_chart_setup()
                                 treeView1.SelectedNode = treeView1.Nodes(0).Nodes.Item(0)
-                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.prsure_con, "")
+                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.info_charts, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
                                 tabmain.SelectedIndex = 0
@@ -123,7 +123,7 @@ Partial Public Class MainForm
 
                         mnuselect_previous = "&MEDIA"
                         Call setup_sidetree(1)
-                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.USING_a_Sim_for_Polymer, "")
+                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.media_player, "")
                         Call chk_user()
                     Case "tabwebpage"
                         ' The web tree is filled only on the first visit, while it is still empty.
@@ -135,7 +135,7 @@ Partial Public Class MainForm
                         mnuselect_previous = "C&ALCULATOR"
                         Call resetcalc()
                         Call setup_sidetree(2)
-                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.solving_equations, "")
+                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.calculator, "")
                         Call chk_user()
                     Case "tabprosim"
                         Select Case program_val
@@ -153,7 +153,7 @@ Partial Public Class MainForm
                             Case 0, 3
                                 mnuselect_previous = "CHEMICAL &DESIGNER"
                                 Call setup_sidetree(4)
-                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.overview, "")
+                                Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.chem_designer, "")
                             Case Else
                                 errordisplay("This function is not available for this program For further information visit https://vendor.example")
                                 tabmain.SelectedIndex = 0
@@ -173,10 +173,10 @@ Partial Public Class MainForm
                         Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.use_periodic, "")
                     Case "tabnutrition"
                         Call setup_sidetree(6)
-                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.Benifits_of_Fish, "")
+                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.nutrition, "")
                     Case "tabenumbers"
                         Call setup_sidetree(6)
-                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.Benifits_of_Fish, "")
+                        Call DISPLAYINSTRUCTIONS(Enum_INSTRUC.nutrition, "")
 
                 End Select
             End If

@@ -168,20 +168,20 @@ Partial Module mod_common
     ' The instruction texts of displayinstructions, named by the tab that shows them.
     Public Enum Enum_INSTRUC
         use_units = 0
-        Learning_Inorganic = 2
-        hess_equation = 3
-        prsure_con = 4
-        Understanding_Protein_Base = 6
+        chemical_data = 2
+        equation_solvers = 3
+        info_charts = 4
+        data_files = 6
         Ext_Programs = 20
         units_set = 21
-        USING_a_Sim_for_Polymer = 22
+        media_player = 22
         explorer = 25
-        solving_equations = 26
+        calculator = 26
         procs = 27
-        overview = 28
+        chem_designer = 28
         plotting_Graphs = 29
         use_periodic = 30
-        Benifits_of_Fish = 31
+        nutrition = 31
     End Enum
 
     Public Sub displayinstructions(ByVal icase As Integer, Optional ByVal restring As String = "")
