@@ -41,9 +41,9 @@ Partial Public Class MainForm
 
                 Dim foldernametext As String
                 If IsNothing((e.Node.Name)) Then
-                    foldernametext = CType(e.Node.Text, String)
+                    foldernametext = e.Node.Text
                 Else
-                    foldernametext = CType(e.Node.Name, String)
+                    foldernametext = e.Node.Name
                 End If
                 'Display information of directory
 
@@ -91,9 +91,9 @@ Partial Public Class MainForm
                             End If
                         Next dir
                         If IsNothing((e.Node.Name)) Then
-                            foldernametext = CType(e.Node.Text, String)
+                            foldernametext = e.Node.Text
                         Else
-                            foldernametext = CType(e.Node.Name, String)
+                            foldernametext = e.Node.Name
                         End If
 
                         foldernametext = foldernametext.Replace("PC", "")
@@ -169,9 +169,9 @@ Partial Public Class MainForm
                     e.Node.Nodes.Clear()
                 End If
                 If IsNothing((e.Node.Name)) Then
-                    foldername = CType(e.Node.Text, String)
+                    foldername = e.Node.Text
                 Else
-                    foldername = CType(e.Node.Name, String)
+                    foldername = e.Node.Name
                 End If
                 'Display information of directory
 
@@ -206,9 +206,9 @@ Partial Public Class MainForm
                             End If
                         Next file
                         If IsNothing((e.Node.Name)) Then
-                            foldername = CType(e.Node.Text, String)
+                            foldername = e.Node.Text
                         Else
-                            foldername = CType(e.Node.Name, String)
+                            foldername = e.Node.Name
                         End If
 
                         foldername = foldername.Replace("PC", "")
@@ -444,9 +444,9 @@ Handles treeburn.AfterSelect
                 End If
                 Dim foldernametext As String
                 If IsNothing((e.Node.Name)) Then
-                    foldernametext = CType(e.Node.Text, String)
+                    foldernametext = e.Node.Text
                 Else
-                    foldernametext = CType(e.Node.Name, String)
+                    foldernametext = e.Node.Name
                 End If
                 'Display information of directory
 
@@ -484,9 +484,9 @@ Handles treeburn.AfterSelect
 
                         Next dir
                         If IsNothing((e.Node.Name)) Then
-                            foldernametext = CType(e.Node.Text, String)
+                            foldernametext = e.Node.Text
                         Else
-                            foldernametext = CType(e.Node.Name, String)
+                            foldernametext = e.Node.Name
                         End If
 
                         foldernametext = foldernametext.Replace("PC", "")
@@ -544,9 +544,9 @@ Handles treeburn.AfterSelect
                     e.Node.Nodes.Clear()
                 End If
                 If IsNothing((e.Node.Name)) Then
-                    foldername = CType(e.Node.Text, String)
+                    foldername = e.Node.Text
                 Else
-                    foldername = CType(e.Node.Name, String)
+                    foldername = e.Node.Name
                 End If
 
                 'Display information of directory
@@ -582,9 +582,9 @@ Handles treeburn.AfterSelect
                             End If
                         Next file
                         If IsNothing((e.Node.Name)) Then
-                            foldername = CType(e.Node.Text, String)
+                            foldername = e.Node.Text
                         Else
-                            foldername = CType(e.Node.Name, String)
+                            foldername = e.Node.Name
                         End If
 
                         foldername = foldername.Replace("PC", "")

@@ -69,7 +69,7 @@ Partial Public Class MainForm
                 ' number, the last one wins.
                 For m = 0 To .Rows.Count - 1
                     If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
-                        If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr(values(0).ToLower) And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(values(1).ToLower) Then
+                        If .Rows(m).Cells("colitemname").Value.ToString.ToLower = values(0).ToLower And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = values(1).ToLower Then
                             ' The first input takes the upstream row's colflowout, and a
                             ' non-numeric value counts as 0.
                             If IsNumeric(.Rows(m).Cells("colflowout").Value) Then
@@ -91,7 +91,7 @@ out:
                 End If
                 For m = 0 To .Rows.Count - 1
                     If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
-                        If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr(values(0).ToLower) And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(values(1).ToLower) Then
+                        If .Rows(m).Cells("colitemname").Value.ToString.ToLower = values(0).ToLower And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = values(1).ToLower Then
                             ' The second input takes the upstream row's colflowout1, not
                             ' colflowout.
                             If IsNumeric(.Rows(m).Cells("colflowout1").Value) Then
@@ -112,7 +112,7 @@ out1:
                 For m = 0 To .Rows.Count - 1
                     ' AndAlso guards the ToString calls, so rows with an empty name or number are
                     ' skipped.
-                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr("vessel") And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower)) Then
+                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (.Rows(m).Cells("colitemname").Value.ToString.ToLower = "vessel" And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower) Then
                         If IsNumeric(.Rows(m).Cells("colvesselvolume").Value) Then
                             vesselvolume = CDbl(.Rows(m).Cells("colvesselvolume").Value)
                         Else
@@ -163,7 +163,7 @@ out1:
                 Dim valvefound As Boolean = False
                 For m = 0 To .Rows.Count - 1
                     If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
-                        If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr("two way valve") And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(.Rows(irow).Cells("colcrtlvalveno").Value.ToString.ToLower) Then
+                        If .Rows(m).Cells("colitemname").Value.ToString.ToLower = "two way valve" And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("colcrtlvalveno").Value.ToString.ToLower Then
                             pinflow = .Rows(m).Cells("colflowin").Value
                             poutflow = .Rows(m).Cells("colflowout").Value
                             valvefound = True
@@ -254,7 +254,7 @@ out1:
                     End If
                     For m = 0 To .Rows.Count - 1
                         If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
-                            If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr(values(0).ToLower) And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(values(1).ToLower) Then
+                            If .Rows(m).Cells("colitemname").Value.ToString.ToLower = values(0).ToLower And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = values(1).ToLower Then
                                 If IsNumeric(.Rows(m).Cells("colflowout").Value) Then
                                     colflowin = .Rows(m).Cells("colflowout").Value
                                 Else
@@ -321,7 +321,7 @@ out:
                     values = itemnameinput(1).ToString.Split("_")
                     For m = 0 To .Rows.Count - 1
                         If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
-                            If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr(values(0).ToLower) And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(values(1).ToLower) Then
+                            If .Rows(m).Cells("colitemname").Value.ToString.ToLower = values(0).ToLower And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = values(1).ToLower Then
                                 If IsNumeric(.Rows(m).Cells("colflowout").Value) Then
                                     colflowin = .Rows(m).Cells("colflowout").Value
                                 Else
@@ -345,7 +345,7 @@ out:
                 End If
                 For m = 0 To .Rows.Count - 1
                     If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) Then
-                        If CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr(values(0).ToLower) And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(values(1).ToLower) Then
+                        If .Rows(m).Cells("colitemname").Value.ToString.ToLower = values(0).ToLower And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = values(1).ToLower Then
                             If IsNumeric(.Rows(m).Cells("colflowout1").Value) Then
                                 colflowin1 = .Rows(m).Cells("colflowout1").Value
                             Else
@@ -362,7 +362,7 @@ out1:
             ' Only the high-level box is checked here, and the low-level box is ignored.
             If .Rows(irow).Cells("colhlevel").Value = True AndAlso (Not .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower = "<select>" And Not .Rows(irow).Cells("coltanknumber").ReadOnly) Then
                 For m = 0 To .Rows.Count - 1
-                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (CStr(.Rows(m).Cells("colitemname").Value.ToString.ToLower) = CStr("vessel") And CStr(.Rows(m).Cells("colitemnumber").Value.ToString.ToLower) = CStr(.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower)) Then
+                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (.Rows(m).Cells("colitemname").Value.ToString.ToLower = "vessel" And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower) Then
                         If IsNumeric(.Rows(m).Cells("colvesselvolume").Value) Then
                             vesselvolume = CDbl(.Rows(m).Cells("colvesselvolume").Value)
                         Else
