@@ -39,11 +39,11 @@ Partial Public Class MainForm
         Try
             Select Case pstate
 
-                Case 8
+                Case WMPPlayState.wmppsMediaEnded
                     timmusic.Stop()
-                Case 9
+                Case WMPPlayState.wmppsTransitioning
                     timmusic.Stop()
-                Case 3, 2, 1, 4, 5
+                Case WMPPlayState.wmppsPlaying, WMPPlayState.wmppsPaused, WMPPlayState.wmppsStopped, WMPPlayState.wmppsScanForward, WMPPlayState.wmppsScanReverse
 
                     ' Any exception here, including a missing current item, goes to programissue
                     ' instead of leaving the handler.
@@ -61,7 +61,7 @@ Partial Public Class MainForm
                         End If
 
                     End If
-                Case 10
+                Case WMPPlayState.wmppsReady
 
                 Case Else
             End Select
@@ -129,11 +129,9 @@ Partial Public Class MainForm
     ''' state again.
     ''' </summary>
     Private Sub mnumediaplayer_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles mnumediaplayer.Opening
-        Dim pstate As Integer
-        pstate = AxWindowsMediaPlayer1.playState
 
-        Select Case pstate
-            Case 3 '* Playing
+        Select Case AxWindowsMediaPlayer1.playState
+            Case WMPPlayState.wmppsPlaying
                 ZoomToolStripMenuItem.Enabled = True
             Case Else
                 ZoomToolStripMenuItem.Enabled = False
@@ -248,7 +246,7 @@ Partial Public Class MainForm
                         ' Playback is stopped only in states 2 to 5 before the list is cleared.
                         ' The default playlist is then cleared as well as the list view.
                         Select Case AxWindowsMediaPlayer1.playState
-                            Case 2, 3, 4, 5 '* Pausded,Playing ,scanforward,scanreverse
+                            Case WMPPlayState.wmppsPaused, WMPPlayState.wmppsPlaying, WMPPlayState.wmppsScanForward, WMPPlayState.wmppsScanReverse
 
                                 AxWindowsMediaPlayer1.Ctlcontrols.stop()
                         End Select
@@ -525,7 +523,7 @@ Partial Public Class MainForm
             ' The context menu is left disabled after the switch to full screen, whatever it was
             ' before.
             Select Case AxWindowsMediaPlayer1.playState
-                Case 3
+                Case WMPPlayState.wmppsPlaying
                     AxWindowsMediaPlayer1.enableContextMenu = True
                     AxWindowsMediaPlayer1.uiMode = "full"
                     AxWindowsMediaPlayer1.fullScreen = True
