@@ -129,7 +129,7 @@ Partial Public Class MainForm
     Public Sub Cunitsprograms(ByVal sNode As String, ByVal sParentNode As String, ByVal iCase As Integer)
 
         setup_unitset()
-        displayinstructions(21, "")
+        displayinstructions(Enum_INSTRUC.units_set, "")
     End Sub
     Private Sub ncomp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ncomp.TextChanged
         If ncomp.Text <> "" AndAlso Not (IsNothing(ncomp.Text)) AndAlso IsNumeric(ncomp.Text) Then
@@ -160,7 +160,7 @@ Partial Public Class MainForm
         chemical_setup("INORGANIC")
         tabmain.SelectTab("Tabchemical")
         treeView1.SelectedNode = treeView1.Nodes(0)
-        displayinstructions(2, "")
+        displayinstructions(Enum_INSTRUC.chemical_data, "")
         chk_user()
 
     End Sub
@@ -171,7 +171,7 @@ Partial Public Class MainForm
         mnuselect = "&EQUATION SOLVERS"
         equation_solvers_setup()
         tabmain.SelectTab("Tabequations")
-        displayinstructions(3, "")
+        displayinstructions(Enum_INSTRUC.equation_solvers, "")
         chk_user()
         Dim rootNode As TreeNode
         rootNode = treeView1.Nodes(0)
@@ -191,7 +191,7 @@ Partial Public Class MainForm
         setup_units()
         tabmain.SelectTab("Tabunits")
         treeView1.SelectedNode = treeView1.Nodes(0).Nodes(0)
-        displayinstructions(0, "")
+        displayinstructions(Enum_INSTRUC.use_units, "")
 
 
     End Sub
@@ -213,7 +213,7 @@ Partial Public Class MainForm
 
         info_chart_setup()
         tabmain.SelectTab("Tabinfocharts")
-        displayinstructions(4, "")
+        displayinstructions(Enum_INSTRUC.info_charts, "")
 
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class MainForm
         ' This menu selects the first child of the second root, so chemdatafiles_setup must build
         ' at least two roots.
         treeView1.SelectedNode = treeView1.Nodes(1).Nodes(0)
-        displayinstructions(6, "")
+        displayinstructions(Enum_INSTRUC.data_files, "")
     End Sub
 
     Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
@@ -308,9 +308,7 @@ Partial Public Class MainForm
 
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
         mnuselect = UCase("o&Line help")
-        Dim link As String
-        link = "https://www.engsoft.example/helponline.aspx"
-        launchie(link)
+        launchie("https://www.engsoft.example/helponline.aspx")
     End Sub
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         mnuselect = "&UNITSET"
@@ -325,28 +323,22 @@ Partial Public Class MainForm
     Private Sub SettingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsToolStripMenuItem.Click
         mnuselect_previous = "extunitset"
         unitsset_setup()
-        displayinstructions(21, "")
+        displayinstructions(Enum_INSTRUC.units_set, "")
     End Sub
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
         mnuselect = "&HOME"
-        Dim link As String
-        link = "https://www.engsoft.example"
-        launchie(link)
+        launchie("https://www.engsoft.example")
     End Sub
 
     Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
         mnuselect = "&PRODUCTS"
 
-        Dim link As String
-        link = "https://www.engsoft.example/products.aspx"
-        launchie(link)
+        launchie("https://www.engsoft.example/products.aspx")
     End Sub
 
     Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         mnuselect = "&SUPPORT"
-        Dim link As String
-        link = "https://www.engsoft.example/helponline.aspx"
-        launchie(link)
+        launchie("https://www.engsoft.example/helponline.aspx")
     End Sub
 
     Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click

@@ -415,7 +415,7 @@ Partial Public Class MainForm
                 End If
             Case 0
                 Call webfunctions(19) 'media monkeytab
-                Call displayinstructions(22, "") 'media monkeytab
+                Call displayinstructions(Enum_INSTRUC.media_player, "") 'media monkeytab
         End Select
     End Sub
     Private Sub treeburn_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) _

@@ -61,7 +61,7 @@ Partial Module mod_common
                 tv1.SelectedNode = .treeView1.Nodes(0).Nodes(0)
 
                 ' Case 0 is the unit-conversion text, matching the Tabunits tab selected above.
-                displayinstructions(0)
+                displayinstructions(Enum_INSTRUC.use_units)
             End With
         Catch ex As Exception
             ' Any failure here ends the layout at that step. The routine name is passed so the

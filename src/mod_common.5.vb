@@ -140,7 +140,7 @@ End Sub
 
         Select Case sParentNode
             Case 0
-                displayinstructions(0, "")
+                displayinstructions(Enum_INSTRUC.use_units, "")
                 Select Case selunit.ToUpper
                     Case "CONVERT UNIT"
                         strmenu_select = "convert"
@@ -165,7 +165,7 @@ End Sub
                         chk_user()
                 End Select
             Case 1
-                displayinstructions(2, "")
+                displayinstructions(Enum_INSTRUC.chemical_data, "")
                 invisiable_control(9)
                 Select Case selunit.ToUpper
                     Case "CHEMICAL INORGANIC PROPERTIES"
@@ -225,12 +225,12 @@ End Sub
                         surface_ten_visible()
                 End Select
             Case 2
-                displayinstructions(6, "")
+                displayinstructions(Enum_INSTRUC.data_files, "")
                 invisiable_control(10)
                 Cdatafiles.CdataFiles_Setup(selunit, sParentNode, iCase)
 
             Case 3
-                displayinstructions(4, "")
+                displayinstructions(Enum_INSTRUC.info_charts, "")
                 invisiable_control(11)
                 info_charts(selunit)
 
@@ -241,7 +241,7 @@ End Sub
                 displayinstructions(19, "")
                 MainForm.DefInstance.launchunitspro()
             Case 6
-                displayinstructions(21, "")
+                displayinstructions(Enum_INSTRUC.units_set, "")
                 frmsettings.ShowDialog()
         End Select
 
