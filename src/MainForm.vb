@@ -70,7 +70,7 @@ Partial Public Class MainForm
         createcontectmnu()
         changecolorback()
         changefontsize()
-        setlayout(ioreitmain)
+        setlayout(iorientmain)
         ' Under Mono the legacy scaling leaves the anchored container the anchor distances of the
         ' unscaled window, so it is laid out 0 high and its window unmapped. Two real size changes
         ' map it again and make the anchors measure the client area below the menu.
@@ -102,11 +102,11 @@ Partial Public Class MainForm
             ichkdrag = CInt(rkey.GetValue("chkdrag", 0))
             ichksearch = CInt(rkey.GetValue("chksearch", 0))
             ichkshortcut = CInt(rkey.GetValue("chkshortcut", 0))
-            irvists = CInt(rkey.GetValue("rvisits", 10))
+            irecentvisits = CInt(rkey.GetValue("rvisits", 10))
             icache = CInt(rkey.GetValue("chkcache", 0))
             strhome = CStr(rkey.GetValue("homepage", strhome))
             strunit_set = CStr(rkey.GetValue("unitstr", strunit_set))
-            ioreitmain = CInt(rkey.GetValue("oreitmain", ioreitmain))
+            iorientmain = CInt(rkey.GetValue("oreitmain", iorientmain))
             iwebdbclk = CInt(rkey.GetValue("iwebdbclk", iwebdbclk))
         Catch ex As Exception
             programissue(ex.Message, "readsettings")

@@ -118,9 +118,9 @@ Public Class frmsettings
                 chkshortcut.Checked = False
             End If
 
-            ' This throws if irvists is outside the control's Minimum and Maximum, which the
+            ' This throws if irecentvisits is outside the control's Minimum and Maximum, which the
             ' designer leaves at their defaults.
-            numrecentvisits.Value = irvists
+            numrecentvisits.Value = irecentvisits
 
             ' Any other icache value leaves all three buttons unchecked. Saving then keeps the old
             ' icache.
@@ -159,7 +159,7 @@ Public Class frmsettings
             Else
                 chkscinotation.Checked = False
             End If
-            If ioreitmain = 0 Then
+            If iorientmain = 0 Then
                 radorienthorz.Checked = True
             Else
                 radorientvert.Checked = True
@@ -298,10 +298,10 @@ Public Class frmsettings
                 ichkshortcut = 0
             End If
             rkey.SetValue("chkshortcut", ichkshortcut)
-            ' A Decimal is not an Int32, so the registry stores this as a string. irvists gets the
+            ' A Decimal is not an Int32, so the registry stores this as a string. irecentvisits gets the
             ' integer form.
             rkey.SetValue("rvisits", numrecentvisits.Value)
-            irvists = Convert.ToInt32(numrecentvisits.Value)
+            irecentvisits = Convert.ToInt32(numrecentvisits.Value)
 
             If cacherad1.Checked = True Then
                 icache = 0
@@ -332,14 +332,14 @@ Public Class frmsettings
             rkey.SetValue("unitstr", strunit_set)
             strindex = CStr(numdecplaces.Value - 1)
             If radorienthorz.Checked Then
-                ioreitmain = 0
+                iorientmain = 0
             End If
             If radorientvert.Checked Then
-                ioreitmain = 1
+                iorientmain = 1
             End If
-            rkey.SetValue("oreitmain", ioreitmain)
+            rkey.SetValue("oreitmain", iorientmain)
             ' The layout is applied to the main form right away, not on its next start.
-            MainForm.DefInstance.setlayout(ioreitmain)
+            MainForm.DefInstance.setlayout(iorientmain)
             If chkwebnodedbclk.Checked Then
                 iwebdbclk = 1
             Else

@@ -56,7 +56,7 @@ Module genfunctions
     Public isurscript As Integer = 1
     Public strhome As String = "https://home.example/"
     Public icache As Integer
-    Public irvists As Integer
+    Public irecentvisits As Integer
     Public ichkdrag As Integer
     Public ichksearch As Integer
     Public ichkshortcut As Integer
@@ -66,7 +66,7 @@ Module genfunctions
     ''' Sum in bytes counted by the last rtnplaylistdata call, which resets it to 0 at its start.
     ''' </summary>
     Public ltotalfilesize As Long = 0
-    Public ioreitmain As Integer = 0
+    Public iorientmain As Integer = 0
     Public iwebdbclk As Integer = 0
 
     ''' <summary>
@@ -1049,33 +1049,33 @@ Module genfunctions
         Dim bOT As Boolean
         Dim strext As String = ""
         Dim itype As Integer
-        Dim jtpye As Integer
-        Dim idot As Integer = 0
+        Dim ipos As Integer
+        Dim iext As Integer = 0
         Dim arrret As New ArrayList
 
         bAV = False
         bOT = False
-        idot = 0
+        iext = 0
         Try
-            jtpye = strfile.LastIndexOf(".")
+            ipos = strfile.LastIndexOf(".")
             ' With no dot, LastIndexOf gives -1, so the whole string is compared as the extension.
             ' "a.mp3" gives "mp3".
-            strext = strfile.Substring(jtpye + 1, strfile.Length - (jtpye + 1))
-            For idot = LBound(arrextensions) To UBound(arrextensions)
+            strext = strfile.Substring(ipos + 1, strfile.Length - (ipos + 1))
+            For iext = LBound(arrextensions) To UBound(arrextensions)
                 ' An entry minus its last character is the extension, compared ignoring case. The
                 ' last character is the enable flag, and only "1" accepts the entry.
-                If strext.ToUpper = arrextensions(idot).Substring(0, arrextensions(idot).Length - 1).ToUpper And Right(arrextensions(idot), 1) = 1 Then
+                If strext.ToUpper = arrextensions(iext).Substring(0, arrextensions(iext).Length - 1).ToUpper And Right(arrextensions(iext), 1) = 1 Then
                     bAV = True
                     Exit For
                 End If
             Next
             If bAV = False Then
                 ' check for other url
-                jtpye = strfile.IndexOf(":")
-                If jtpye > 0 Then
-                    strext = strfile.Substring(0, jtpye)
-                    For idot = LBound(arrprocolsweb) To UBound(arrprocolsweb)
-                        If strext.ToUpper = arrprocolsweb(idot).Substring(0, arrprocolsweb(idot).Length - 1).ToUpper And Right(arrprocolsweb(idot), 1) = 1 Then
+                ipos = strfile.IndexOf(":")
+                If ipos > 0 Then
+                    strext = strfile.Substring(0, ipos)
+                    For iext = LBound(arrprocolsweb) To UBound(arrprocolsweb)
+                        If strext.ToUpper = arrprocolsweb(iext).Substring(0, arrprocolsweb(iext).Length - 1).ToUpper And Right(arrprocolsweb(iext), 1) = 1 Then
                             bAV = True
                             bOT = True
                             Exit For
