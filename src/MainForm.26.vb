@@ -90,11 +90,11 @@ Partial Public Class MainForm
                                 ' Each row picks its own delimiter, so rows may mix commas, tabs
                                 ' and spaces.
                                 For Each sch In sRows
-                                    If sch.ToString.Contains(",") = True Then
+                                    If sch.Contains(",") = True Then
                                         scolvalues = sch.Split(",")
-                                    ElseIf sch.ToString.Contains(vbTab) Then
+                                    ElseIf sch.Contains(vbTab) Then
                                         scolvalues = sch.Split(vbTab)
-                                    ElseIf sch.ToString.Contains(" ") Then
+                                    ElseIf sch.Contains(" ") Then
                                         scolvalues = sch.Split(" ")
                                     Else
                                         scolvalues = sch.Split(vbNullChar)
@@ -129,11 +129,11 @@ Partial Public Class MainForm
                                     arlSeriesname.Add(nsf)
                                 Next
                                 For Each sch In sRows
-                                    If sch.ToString.Contains(",") = True Then
+                                    If sch.Contains(",") = True Then
                                         scolvalues = sch.Split(",")
-                                    ElseIf sch.ToString.Contains(vbTab) Then
+                                    ElseIf sch.Contains(vbTab) Then
                                         scolvalues = sch.Split(vbTab)
-                                    ElseIf sch.ToString.Contains(" ") Then
+                                    ElseIf sch.Contains(" ") Then
                                         scolvalues = sch.Split(" ")
                                     Else
                                         scolvalues = sch.Split(vbNullChar)
@@ -168,11 +168,11 @@ Partial Public Class MainForm
                                 arlSeriesname.Add(nsf)
                             Next
                             For Each sch In sRows
-                                If sch.ToString.Contains(",") = True Then
+                                If sch.Contains(",") = True Then
                                     scolvalues = sch.Split(",")
-                                ElseIf sch.ToString.Contains(vbTab) Then
+                                ElseIf sch.Contains(vbTab) Then
                                     scolvalues = sch.Split(vbTab)
-                                ElseIf sch.ToString.Contains(" ") Then
+                                ElseIf sch.Contains(" ") Then
                                     scolvalues = sch.Split(" ")
                                 Else
                                     scolvalues = sch.Split(vbNullChar)
@@ -235,11 +235,11 @@ Partial Public Class MainForm
 
                                 End If
                                 For Each sch In sList
-                                    If sch.ToString.Contains(",") = True Then
+                                    If sch.Contains(",") = True Then
                                         scolvalues = sch.Split(",")
-                                    ElseIf sch.ToString.Contains(vbTab) Then
+                                    ElseIf sch.Contains(vbTab) Then
                                         scolvalues = sch.Split(vbTab)
-                                    ElseIf sch.ToString.Contains(" ") Then
+                                    ElseIf sch.Contains(" ") Then
                                         scolvalues = sch.Split(" ")
                                     Else
                                         scolvalues = sch.Split(vbNullChar)
@@ -267,11 +267,11 @@ Partial Public Class MainForm
                                     Next
                                 End If
                                 For Each sch In sList
-                                    If sch.ToString.Contains(",") = True Then
+                                    If sch.Contains(",") = True Then
                                         scolvalues = sch.Split(",")
-                                    ElseIf sch.ToString.Contains(vbTab) Then
+                                    ElseIf sch.Contains(vbTab) Then
                                         scolvalues = sch.Split(vbTab)
-                                    ElseIf sch.ToString.Contains(" ") Then
+                                    ElseIf sch.Contains(" ") Then
                                         scolvalues = sch.Split(" ")
                                     Else
                                         scolvalues = sch.Split(vbNullChar)
