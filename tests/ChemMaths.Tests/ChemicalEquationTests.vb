@@ -124,40 +124,27 @@ Public Class ChemicalEquationTests
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
-    ''' <summary>Two unknown masses or a mass and its %: m0 + m2 = m4 and m0*p1 + m2*p3 = m4*p5.</summary>
+    ''' <summary>
+    ''' Two unknowns: m0 + m2 = m4 and m0*p1 + m2*p3 = m4*p5, with the product at 30 %. Each
+    ''' stream's component rows split that stream's own mass.
+    ''' </summary>
     <Theory>
-    <InlineData("?", "?", "40", "20", 60, 40)>
-    <InlineData("?", "50", "?", "20", 100 / 3, 200 / 3)>
-    <InlineData("?", "30", "?", "60", 100, 0)>
-    Public Sub DilutionSolvesTwoUnknownsByTheBalance(ByVal m0 As String, ByVal p1 As String, ByVal m2 As String, ByVal p3 As String, ByVal feed1 As Double, ByVal feed2 As Double)
+    <InlineData("?", "?", "40", "20", "100", 60, 40, 100)>
+    <InlineData("?", "50", "?", "20", "100", 100 / 3, 200 / 3, 100)>
+    <InlineData("?", "30", "?", "60", "100", 100, 0, 100)>
+    <InlineData("100", "20", "?", "50", "?", 100, 50, 150)>
+    Public Sub DilutionSolvesTwoUnknownsByTheBalance(ByVal m0 As String, ByVal p1 As String, ByVal m2 As String, ByVal p3 As String, ByVal m4 As String, ByVal feed1 As Double, ByVal feed2 As Double, ByVal product As Double)
         Dim main As MainForm = Choose(30, 2)
-        ' Product: 100 at 30 %.
         main._stream_info_0.Text = m0
         main._stream_info_1.Text = p1
         main._stream_info_2.Text = m2
         main._stream_info_3.Text = p3
-        main._stream_info_4.Text = "100"
+        main._stream_info_4.Text = m4
         main._stream_info_5.Text = "30"
         main.dresults.PerformClick()
         Assert.Equal(feed1, CDbl(main.DataGridView2.Item(1, 4).Value), 6)
         Assert.Equal(feed2, CDbl(main.DataGridView2.Item(1, 9).Value), 6)
-        Assert.Equal(30.0, CDbl(main.DataGridView2.Item(1, 2).Value) + CDbl(main.DataGridView2.Item(1, 7).Value), 6)
-        main.tabmain.SelectedTab = main.Tabunits
-    End Sub
-
-    ''' <summary>With feed two's mass and the product's mass unknown, stream 2's rows split stream 2's own mass.</summary>
-    <Fact>
-    Public Sub DilutionSplitsStreamTwoFromItsOwnMass()
-        Dim main As MainForm = Choose(30, 2)
-        main._stream_info_0.Text = "100"
-        main._stream_info_1.Text = "20"
-        main._stream_info_2.Text = "?"
-        main._stream_info_3.Text = "50"
-        main._stream_info_4.Text = "?"
-        main._stream_info_5.Text = "30"
-        main.dresults.PerformClick()
-        Assert.Equal(25.0, CDbl(main.DataGridView2.Item(1, 7).Value), 6)
-        Assert.Equal(50.0, CDbl(main.DataGridView2.Item(1, 9).Value), 6)
+        Assert.Equal(product * 0.3, CDbl(main.DataGridView2.Item(1, 2).Value) + CDbl(main.DataGridView2.Item(1, 7).Value), 6)
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
