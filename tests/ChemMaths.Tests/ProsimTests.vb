@@ -29,6 +29,15 @@ Public Class ProsimTests
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
 
+    ''' <summary>Lets the run's timer tick while waiting holds, for at most the given seconds.</summary>
+    Private Shared Sub TickWhile(ByVal waiting As Func(Of Boolean), ByVal seconds As Integer)
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do While waiting() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     Private Shared Function OpenProsim() As MainForm
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.tabprosim
@@ -92,11 +101,7 @@ Public Class ProsimTests
         main.ToolStripTextBox1processtime.Text = "45"
         main.btnstartgo.PerformClick()
         Assert.Contains(main.ldstarttime.Text.Substring(0, 5), {ends(before), ends(Now)})
-        Dim until As Date = Now.AddSeconds(10)
-        Do While elasped_time < 3 AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        TickWhile(Function() elasped_time < 3, 10)
         main.ToolStripButton1stop.PerformClick()
         WindowsApplication4.My.MySettings.Default.saveprosimfile = False
         Dim ticks As Integer = elasped_time
@@ -138,11 +143,7 @@ Public Class ProsimTests
         Dim tick As Action = Sub()
                                  main.ToolStripTextBox1processtime.Text = "5"
                                  main.btnstartgo.PerformClick()
-                                 Dim until As Date = Now.AddSeconds(10)
-                                 Do While elasped_time < 1 AndAlso Now < until
-                                     Application.DoEvents()
-                                     Threading.Thread.Sleep(20)
-                                 Loop
+                                 TickWhile(Function() elasped_time < 1, 10)
                                  main.ToolStripButton1stop.PerformClick()
                              End Sub
         tick()
@@ -266,11 +267,7 @@ Public Class ProsimTests
         main.toolerror.Text = ""
         main.ToolStripTextBox1processtime.Text = "45"
         main.btnstartgo.PerformClick()
-        Dim until As Date = Now.AddSeconds(3)
-        Do While main.toolerror.Text = "" AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        TickWhile(Function() main.toolerror.Text = "", 3)
         main.ToolStripButton1stop.PerformClick()
         Assert.StartsWith("Tprosim_Tick", main.toolerror.Text)
         Leave(main)
