@@ -293,7 +293,7 @@ Partial Module mod_common
                     ElseIf b_ans_3 = True Then
                         sum1 = CStr(q0 / (q1 ^ 2 * q3))
                     ElseIf b_ans_4 = True Then
-                        sum1 = CStr(q0 / (q2 / q1 ^ 2))
+                        sum1 = CStr(q0 / (q2 * q1 ^ 2))
                     End If
 
                 ' q0 = q1²·q3/q2. For example, q1 = 4, q2 = 2, q3 = 3 gives 24, and b_ans_4 gives
@@ -605,9 +605,9 @@ Partial Module mod_common
                     ElseIf b_ans_3 = True Then
                         sum1 = CStr((CDbl(.TextBox_equ1.Text) * (CDbl(.TextBox_equ4.Text) * CDbl(.TextBox_equ5.Text)) ^ 0.75 / CDbl(.TextBox_equ2.Text)) ^ 2)
                     ElseIf b_ans_4 = True Then
-                        sum1 = CStr((CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) ^ 0.5 / CDbl(.TextBox_equ5.Text) ^ 0.75 * CDbl(.TextBox_equ1.Text)) ^ 4 / 3)
+                        sum1 = CStr((CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) ^ 0.5 / (CDbl(.TextBox_equ5.Text) ^ 0.75 * CDbl(.TextBox_equ1.Text))) ^ (4 / 3))
                     ElseIf b_ans_5 = True Then
-                        sum1 = CStr((CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) ^ 0.5 / CDbl(.TextBox_equ4.Text) ^ 0.75 * CDbl(.TextBox_equ1.Text)) ^ 4 / 3)
+                        sum1 = CStr((CDbl(.TextBox_equ2.Text) * CDbl(.TextBox_equ3.Text) ^ 0.5 / (CDbl(.TextBox_equ4.Text) ^ 0.75 * CDbl(.TextBox_equ1.Text))) ^ (4 / 3))
                     End If
 
                 Case 25

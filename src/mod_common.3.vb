@@ -1005,9 +1005,9 @@ Partial Module mod_common
                         displayinstructions(9, inst)
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = q0 / q1
+                        sum1 = q1 / q0
                         sum2 = q2 / sum1
-                        sum3 = 0.5 * sum2 * (sum1 ^ 2)
+                        sum3 = 0.5 * sum1 * (sum2 ^ 2)
 
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Acceleration of trailer, m/s^2"
@@ -1034,7 +1034,7 @@ Partial Module mod_common
                         displayinstructions(9, inst)
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = -q1 / (2 * q2)
+                        sum1 = -(q1 ^ 2) / (2 * q2)
                         sum2 = q0 * sum1
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Decceleration of object, m/s^2"
@@ -1059,7 +1059,7 @@ Partial Module mod_common
                         displayinstructions(9, inst)
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = (-q2 - (q1 / q3))
+                        sum1 = (q2 - q1) / q3
                         sum2 = sum1 * q0
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Acceleration of object, m/s^2"

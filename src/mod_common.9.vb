@@ -288,10 +288,10 @@ Public Sub reactorcstr(ByVal receq As Byte)
                                 CDbl(CStr((val0 / (1 - (-val2 * val3)))))
                         ElseIf b_ans_3 Then
                             sum1 = _
-                                CDbl(CStr((val0 / (val1 - 1) / val3)))
+                                CDbl(CStr(((val0 / val1 - 1) / val3)))
                         ElseIf b_ans_4 Then
                             sum1 = _
-                                CDbl(CStr((val0 / (val1 - 1) / val2)))
+                                CDbl(CStr(((val0 / val1 - 1) / val2)))
                         End If
                     ' Cases 169 and 170 repeat these formulas, so each copy has to be changed on
                     ' its own.
@@ -414,10 +414,10 @@ Public Sub reactorcstr(ByVal receq As Byte)
                                 CDbl(CStr((val1 / (val0 * (1 - (-val3 * val4))))))
                         ElseIf b_ans_4 Then
                             sum1 = _
-                                CDbl(CStr((val1 / ((val0 * val2) - 1) / val4)))
+                                CDbl(CStr(((val1 / (val0 * val2) - 1) / val4)))
                         ElseIf b_ans_5 Then
                             sum1 = _
-                                CDbl(CStr((val1 / ((val0 * val2) - 1) / val3)))
+                                CDbl(CStr(((val1 / (val0 * val2) - 1) / val3)))
                         End If
                     Case 172
                         If b_ans_1 Then

@@ -114,6 +114,28 @@ Public Class EquationTests
         main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(5)
         Type(main, "2", "0.5236", "10", "9.81")
         Assert.Equal({"Acceleration of object,(m/s^2)  4.9050", "Time to slide down plane,(s)  2.0193"}, {Row(main, 1), Row(main, 2)})
+        ' Cable towing: 1000 kg pulled by 2000 N up to 10 m/s.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(0)
+        Type(main, "1000", "2000", "10")
+        Assert.Equal({"Acceleration of trailer, m/s^2  2.0000", "Time taken to reach velocity, s  5.0000", "Distance travelled, m  25.0000"}, {Row(main, 1), Row(main, 2), Row(main, 3)})
+        ' Stopping 1000 kg from 20 m/s in 40 m, and 2 kg slowed from 10 to 4 m/s in 3 s.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(1)
+        Type(main, "1000", "20", "40")
+        Assert.Equal({"Decceleration of object, m/s^2  -5.0000", "Force required to stop object, N  -5000.0000"}, {Row(main, 1), Row(main, 2)})
+        main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(2)
+        Type(main, "2", "10", "4", "3")
+        Assert.Equal({"Acceleration of object, m/s^2  -2.0000", "Force acting on object, N  -4.0000"}, {Row(main, 1), Row(main, 2)})
+        ' q0 = q1^2 q3 q2: 60 = 2^2 * 5 * 3.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(12).Nodes(19)
+        Type(main, "60", "2", "3", "5")
+        Assert.EndsWith("=  5.0000", Row(main, 4))
+        ' 1.2 = 1 (1 + 0.5 * 0.4), and 2 = 6/(2 (1 + 0.5 * 1)): the rows solve each factor back.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(2)
+        Type(main, "1.2", "1", "0.5", "0.4")
+        Assert.Equal({"=  0.5000", "=  0.4000"}, {Right(Row(main, 3), 9), Right(Row(main, 4), 9)})
+        main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(11)
+        Type(main, "2", "6", "2", "0.5", "1")
+        Assert.Equal({"=  0.5000", "=  1.0000"}, {Right(Row(main, 4), 9), Right(Row(main, 5), 9)})
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
