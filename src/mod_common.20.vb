@@ -877,8 +877,8 @@ Err_SaveAs:
 
 
         Dim b_teststatus As Boolean
-        Dim feedt As Integer
-        Dim prodt As Integer
+        Dim feedt As Double
+        Dim prodt As Double
         Dim column As Integer
         Dim linez As Integer
         Dim streamnum As Integer
@@ -888,11 +888,7 @@ Err_SaveAs:
             linez = t_rows + 3
             .DataGridHeat.Item(0, linez).Value = "Feed Totals"
             For streamnum = 1 To CInt(CDbl(.fstreams.Text))
-                ' feedt is an Integer and is rounded by CInt, to even on halves, after every
-                ' addition. Total Feed is therefore whole while the per-stream cells keep
-                ' decimals: 1.4 and 1.4 give 2, not 2.8. Sums beyond the Integer range raise an
-                ' overflow.
-                feedt = CInt(feed(1, streamnum) + feedt)
+                feedt = feed(1, streamnum) + feedt
                 .DataGridHeat.Item(streamnum, linez).Value = Format(feed(1, streamnum), strunit_set)
 
             Next
@@ -902,8 +898,7 @@ Err_SaveAs:
             linez = t_rows + 5
             .DataGridHeat.Item(0, linez).Value = "Prod. Totals"
             For streamnum = 1 To CInt(.pstreams.Text)
-                ' Products are rounded the same way.
-                prodt = CInt(prod(1, streamnum) + prodt)
+                prodt = prod(1, streamnum) + prodt
                 column = CInt(.fstreams.Text) + streamnum
                 .DataGridHeat.Item(column, linez).Value = Format(prod(1, streamnum), strunit_set)
             Next

@@ -46,7 +46,7 @@ Public Class ChemicalEquationTests
         main.ncomp.Text = "1"
         main.com_name.Text = "mix"
         main._Text5_1.Text = "7"
-        main._Text5_2.Text = "4"
+        main._Text5_2.Text = "4.05"
         main.prod_comp.PerformClick()
         main.prod_comp.PerformClick()
         ' Phase change: 5 evolved at a flowrate of 2.
@@ -60,10 +60,11 @@ Public Class ChemicalEquationTests
         Assert.Equal("Feed stream 1", main.DataGridHeat.Item(1, 0).Value)
         Assert.Equal(200.0, rows("water"))
         Assert.Equal("260.0000", rows("Total Feed"))
-        Assert.Equal("280.0000", rows("TotalProd."))
+        ' Totals keep their fractions.
+        Assert.Equal("283.5000", rows("TotalProd."))
         Assert.Equal("10.0000", rows("Phase Change"))
-        ' 280 - 260 - 10.
-        Assert.Equal("10.0000", rows("Total Heat"))
+        ' 283.5 - 260 - 10.
+        Assert.Equal("13.5000", rows("Total Heat"))
         ' Save writes the grid, a quoted line a row.
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "heatbalance.dat")
         IO.File.Delete(file)
