@@ -56,14 +56,11 @@ Module Cdatafiles
 
         a1 = New Control
 
-        ' Both readers open before the Try, so a missing or locked file throws from these
-        ' constructors and never reaches the error message below.
-        stream = New System.IO.StreamReader(sDataFilename)
-        ' A second reader is needed because the first is used up counting rows; it rereads the
-        ' file from the start to fill the cells.
-        stream2 = New System.IO.StreamReader(sDataFilename)
-
         Try
+            stream = New System.IO.StreamReader(sDataFilename)
+            ' A second reader is needed because the first is used up counting rows; it rereads the
+            ' file from the start to fill the cells.
+            stream2 = New System.IO.StreamReader(sDataFilename)
             With MainForm.DefInstance
                 ' An empty file skips everything and leaves the grid as cleared by the caller.
                 If Not stream.EndOfStream Then

@@ -88,6 +88,7 @@ Public Class DataFilesTests
         Dim main As MainForm = Program.Start()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "chemmaths_rules_" & Guid.NewGuid().ToString("N") & ".csv")
         IO.File.WriteAllText(path, "pH,pKa,Name" & vbLf & "a,b" & vbLf & "1,2,3,4" & vbLf & "x,y,z" & vbLf)
+        Dim table As String = IO.Path.Combine(Application.StartupPath, "DataGridFiles", "Acid_and_Base_Dissociation_Constants_in_Water.csv")
         Try
             main.toolerror.Text = ""
             Program.AnswerFile(path)
@@ -100,7 +101,13 @@ Public Class DataFilesTests
             Assert.Equal("3", Cell(main, 2, 1))
             Assert.StartsWith("An error has occured opening the file.", main.toolerror.Text)
             Assert.Null(main.DataGridViewData(0, 2).Value)
+            ' A table whose file is missing gives the same message.
+            main.toolerror.Text = ""
+            IO.File.Move(table, table & ".away")
+            Pick(main, 2, 5)
+            Assert.StartsWith("An error has occured opening the file.", main.toolerror.Text)
         Finally
+            If IO.File.Exists(table & ".away") Then IO.File.Move(table & ".away", table)
             IO.File.Delete(path)
         End Try
     End Sub
