@@ -43,13 +43,12 @@ Partial Public Class MainForm
         Dim sList() As String
         Try
             Select Case imethod
-                ' Method 0 takes its text from the clipboard; the sValues argument is read only by
-                ' method 1.
+                ' Method 0 plots sValues, a drop on the chart, or else the clipboard's text.
                 Case 0 'clipboard data
-
-                    If Len(Clipboard.GetText()) > 0 Then  'clipboard not empty
+                    If sValues = "" Then sValues = Clipboard.GetText()
+                    If Len(sValues) > 0 Then  'text not empty
                         ' A row ends at CR-LF, a lone CR or a lone LF.
-                        sRows = Clipboard.GetText().ToString.Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
+                        sRows = sValues.Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None)
                         din = sRows.Length
                         ' The first row alone fixes the column count, checking comma, then tab,
                         ' then space, so a comma wins when a row holds several of these.
@@ -60,10 +59,8 @@ Partial Public Class MainForm
                         ElseIf sRows(0).ToString.Contains(" ") Then
                             svalue = sRows(0).Split(" ")
                         Else
-                            ' With no delimiter in the first row, the column count becomes the row
-                            ' count, while each later row yields a single value, so only the first
-                            ' series receives points.
-                            svalue = sRows
+                            ' With no delimiter in the first row, each row holds one value.
+                            svalue = sRows(0).Split(vbNullChar)
                         End If
                         icnt2 = svalue.Length
                     End If
@@ -207,7 +204,7 @@ Partial Public Class MainForm
                         ElseIf sList(0).ToString.Contains(" ") Then
                             svalue = sList(0).Split(" ")
                         Else
-                            svalue = sList
+                            svalue = sList(0).Split(vbNullChar)
                         End If
                         icnt2 = svalue.Length
                         ' Text is added only when the grid already has rows; with an empty grid

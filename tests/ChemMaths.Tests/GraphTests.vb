@@ -96,6 +96,23 @@ Public Class GraphTests
     End Sub
 
     <Fact>
+    Public Sub OneColumnPasteAndTextDroppedOnTheChartPlotTheirOwnValues()
+        Dim main As MainForm = Program.Start()
+        main.tabmain.SelectedTab = main.TabPgraphs
+        main.ToolStripButton2newgraph.PerformClick()
+        ' A column of numbers is one series.
+        Clipboard.SetText("4" & vbCrLf & "5" & vbCrLf & "6")
+        main.ToolStripButton2pastegraph.PerformClick()
+        Assert.Equal({"4 5 6"}, main.PChart1.Series.Select(Function(s) String.Join(" ", s.Points.Select(Function(p) p.YValues(0)))).ToArray())
+        ' Text dropped from another program is plotted, not the clipboard (Yes: the chart is cleared first).
+        Program.MessageAnswer = DialogResult.Yes
+        MediaTests.Raise(main.PChart1, "OnDragDrop", New DragEventArgs(New DataObject("7,8"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Program.MessageAnswer = DialogResult.OK
+        Assert.Equal({"7", "8"}, main.PChart1.Series.Select(Function(s) String.Join(" ", s.Points.Select(Function(p) p.YValues(0)))).ToArray())
+        WindowsApplication4.My.MyProject.Forms.frmGraphData.Close()
+    End Sub
+
+    <Fact>
     Public Sub SettingsGiveASeriesItsOwnChartAreaIn3DAndTitlesTheirColour()
         Dim main As MainForm = Program.Start()
         Dim frm As frmGraphData = OpenGraphData(main)

@@ -29,7 +29,7 @@ Public Class MediaTests
         End Using
     End Sub
 
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As Object)
+    Friend Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As Object)
         Dim t As Type = target.GetType()
         While t.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing) Is Nothing
             t = t.BaseType
