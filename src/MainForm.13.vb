@@ -119,7 +119,7 @@ Partial Public Class MainForm
                             ' Only the first item of checkext's result is read here. A True value
                             ' decides whether the file gets a node.
                             fileextension = checkext(filename)
-                            If CBool(fileextension(0)) Then
+                            If CBool(fileextension(0)) AndAlso e.Node.Nodes.Find(filenamename, False).Length = 0 Then
                                 _nodeel = e.Node.Nodes.Add(filenamename, filename)
                                 _nodeel.Checked = e.Node.Checked
                                 _nodeel.Tag = _nodeel.Checked
@@ -507,8 +507,9 @@ Handles treeburn.AfterSelect
                             dotpos = filename.LastIndexOf(".")
                             fileext = filename.Substring(dotpos + 1, filename.Length - (dotpos + 1))
                             fileextension = checkext(filename)
-                            ' Every file is listed with no extension filter. checkext is called,
-                            ' but its result does not decide whether the node is added.
+                            ' Every file not yet listed is added with no extension filter. checkext
+                            ' is called, but its result does not decide whether the node is added.
+                            If e.Node.Nodes.Find(filenamename, False).Length > 0 Then Continue For
                             _nodeel = e.Node.Nodes.Add(filenamename, filename)
 
                             ' Image 31 marks files in the burn tree. The drive tree uses 1.

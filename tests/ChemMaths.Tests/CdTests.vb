@@ -120,6 +120,24 @@ Public Class CdTests
     End Sub
 
     <Fact>
+    Public Sub FolderSelectedAgainListsEachFileOnce()
+        NewDisc(0)
+        Dim files As String = Path.Combine(root, "songs")
+        Directory.CreateDirectory(files)
+        File.WriteAllBytes(Path.Combine(files, "a.wav"), {1})
+        File.WriteAllBytes(Path.Combine(files, "b.wav"), {2})
+        Dim main As MainForm = OpenPage(Function(m) m.tabburn)
+        ' The burn page's tree: the folder collapsed, left and selected again.
+        SelectFolder(main.treeburn, files)
+        Dim node As TreeNode = main.treeburn.SelectedNode
+        node.Collapse()
+        main.treeburn.SelectedNode = node.Parent
+        main.treeburn.SelectedNode = node
+        Assert.Equal({"a.wav", "b.wav"}, node.Nodes.Cast(Of TreeNode).Select(Function(n) Path.GetFileName(n.Name)).OrderBy(Function(t) t).ToArray())
+        main.tabmain.SelectedTab = main.Tabunits
+    End Sub
+
+    <Fact>
     Public Sub BurnCopiesListOntoBlankDiscThenEjectAndErase()
         NewDisc(0)
         Dim disc As String = Path.Combine(root, "disc")
