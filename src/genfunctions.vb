@@ -1670,7 +1670,7 @@ Module genfunctions
                 oFolderv = oShellFldrv.NameSpace(Path.GetDirectoryName(afilenameanddir(0)))
 
                 For k = 0 To afilenameanddir.Count - 1
-
+                    bCDrom = False
                     arrreturn = rtnnameandpath(afilenameanddir(k))
 
                     sfilename = arrreturn(0).ToString
