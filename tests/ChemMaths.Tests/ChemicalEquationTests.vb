@@ -36,7 +36,7 @@ Public Class ChemicalEquationTests
         ' Heat of a component = flowrate * heat capacity * temperature change (10).
         main.Temp_change.Text = "10"
         main.ncomp.Text = "2"
-        For Each c As String() In {New String() {"water", "5", "4"}, New String() {"salt", "2", "3"}}
+        For Each c As String() In {New String() {"water", "5", "4"}, New String() {"salt", "2", "3.025"}}
             main.com_name.Text = c(0)
             main._Text5_1.Text = c(1)
             main._Text5_2.Text = c(2)
@@ -59,12 +59,12 @@ Public Class ChemicalEquationTests
         Next
         Assert.Equal("Feed stream 1", main.DataGridHeat.Item(1, 0).Value)
         Assert.Equal(200.0, rows("water"))
-        Assert.Equal("260.0000", rows("Total Feed"))
         ' Totals keep their fractions.
+        Assert.Equal("260.5000", rows("Total Feed"))
         Assert.Equal("283.5000", rows("TotalProd."))
         Assert.Equal("10.0000", rows("Phase Change"))
-        ' 283.5 - 260 - 10.
-        Assert.Equal("13.5000", rows("Total Heat"))
+        ' 283.5 - 260.5 - 10.
+        Assert.Equal("13.0000", rows("Total Heat"))
         ' Save writes the grid, a quoted line a row.
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "heatbalance.dat")
         IO.File.Delete(file)

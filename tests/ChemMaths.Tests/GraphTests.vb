@@ -109,7 +109,15 @@ Public Class GraphTests
         MediaTests.Raise(main.PChart1, "OnDragDrop", New DragEventArgs(New DataObject("7,8"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
         Program.MessageAnswer = DialogResult.OK
         Assert.Equal({"7", "8"}, main.PChart1.Series.Select(Function(s) String.Join(" ", s.Points.Select(Function(p) p.YValues(0)))).ToArray())
-        WindowsApplication4.My.MyProject.Forms.frmGraphData.Close()
+        ' A column pasted into the data grid, cleared first, is one grid column (under the legend row).
+        Dim frm As frmGraphData = WindowsApplication4.My.MyProject.Forms.frmGraphData
+        Clipboard.SetText("9" & vbCrLf & "10")
+        Program.MessageAnswer = DialogResult.Yes
+        frm.PasteRowsToolStripMenuItem.PerformClick()
+        Program.MessageAnswer = DialogResult.OK
+        Assert.Equal(1, frm.graphdataview.Columns.Count)
+        Assert.Equal({"series_0", "9", "10"}, {frm.graphdataview.Item(0, 0).Value, frm.graphdataview.Item(0, 1).Value, frm.graphdataview.Item(0, 2).Value})
+        frm.Close()
     End Sub
 
     <Fact>
