@@ -100,15 +100,16 @@ Public Class GraphTests
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.TabPgraphs
         main.ToolStripButton2newgraph.PerformClick()
+        Dim seriesValues As Func(Of String()) = Function() main.PChart1.Series.Select(Function(s) String.Join(" ", s.Points.Select(Function(p) p.YValues(0)))).ToArray()
         ' A column of numbers is one series.
         Clipboard.SetText("4" & vbCrLf & "5" & vbCrLf & "6")
         main.ToolStripButton2pastegraph.PerformClick()
-        Assert.Equal({"4 5 6"}, main.PChart1.Series.Select(Function(s) String.Join(" ", s.Points.Select(Function(p) p.YValues(0)))).ToArray())
+        Assert.Equal({"4 5 6"}, seriesValues())
         ' Text dropped from another program is plotted, not the clipboard (Yes: the chart is cleared first).
         Program.MessageAnswer = DialogResult.Yes
         MediaTests.Raise(main.PChart1, "OnDragDrop", New DragEventArgs(New DataObject("7,8"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
         Program.MessageAnswer = DialogResult.OK
-        Assert.Equal({"7", "8"}, main.PChart1.Series.Select(Function(s) String.Join(" ", s.Points.Select(Function(p) p.YValues(0)))).ToArray())
+        Assert.Equal({"7", "8"}, seriesValues())
         ' A column pasted into the data grid, cleared first, is one grid column (under the legend row).
         Dim frm As frmGraphData = WindowsApplication4.My.MyProject.Forms.frmGraphData
         Clipboard.SetText("9" & vbCrLf & "10")
