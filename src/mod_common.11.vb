@@ -85,13 +85,13 @@ Partial Module mod_common
 
                 ElseIf b_ans_2 = True Then
                     'Eq 2
-                    'val0*val2(n)+val3,val1/val2(n)(c)/val0(n′)(c)+val3,val1/val0(n1)(c)+val3,val0/val4(n)(c)+val3,val0 * val1/val2*val3(z)(sign function)
-                    sum1 = CStr(val0 * val2)
+                    'val0/val2(n)+val3,val1/val2(n)(c)/val0(n′)(c)+val3,val1/val0(n1)(c)+val3,val0/val4(n)(c)+val3,val0 * val1/val2*val3(z)(sign function)
+                    sum1 = CStr(val0 / val2)
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
-                    ' val1/val0(c)+val3,val1/val0(n1)(c)+val3,val0/val4(n)(c)+val3,val0 * val1/val2*val3(sign function)
-                    sum1 = CStr(val1 / val0)
+                    ' val0/val1(c)+val3,val1/val0(n1)(c)+val3,val0/val4(n)(c)+val3,val0 * val1/val2*val3(sign function)
+                    sum1 = CStr(val0 / val1)
 
                 End If
 
@@ -711,13 +711,13 @@ Partial Module mod_common
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
-                    '1/(1 / (val0 * (val1 - 1))-val3)
-                    sum1 = CStr(1 / ((1 / (val0 * (val1 - 1))) - val3))
+                    '1/(1 / (val0 * (val1 - 1))-1/val3)
+                    sum1 = CStr(1 / ((1 / (val0 * (val1 - 1))) - 1 / val3))
 
                 ElseIf b_ans_4 = True Then
                     'Eq 4  
-                    '1/(1 / (val0 * (val1 - 1))-val2)
-                    sum1 = CStr(1 / ((1 / (val0 * (val1 - 1))) - val2))
+                    '1/(1 / (val0 * (val1 - 1))-1/val2)
+                    sum1 = CStr(1 / ((1 / (val0 * (val1 - 1))) - 1 / val2))
 
                 End If
             Case 134 'sd3 'Electric Circuits
@@ -725,7 +725,7 @@ Partial Module mod_common
             Case 135 'double acting expressions in electric field
                 'sd3 ,val0-val1*val2=val3
                 Call sd3(val0, val1, val2, 1, 1, 1)
-            ' In b_ans_2, val2 = 1 gives 0. In b_ans_3, val0 = 1 divides by zero and prints
+            ' In b_ans_2, val0 = 1 gives 0. In b_ans_3, val0 = 1 divides by zero and prints
             ' infinity, or NaN if val1 is also 0.
             Case 136 'Dielectrical e of a condenser
                 If b_ans_1 = True Then
@@ -735,8 +735,8 @@ Partial Module mod_common
 
                 ElseIf b_ans_2 = True Then
                     'Eq 2
-                    'val0*(val2-1)=val1
-                    sum1 = CStr(val0 * (val2 - 1))
+                    '(val0-1)*val2=val1
+                    sum1 = CStr((val0 - 1) * val2)
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
@@ -834,13 +834,13 @@ Partial Module mod_common
 
                 ElseIf b_ans_3 = True Then
                     'Eq 3  
-                    'val0/val1*sin(val3)=val2
-                    sum1 = CStr(val0 / val1 * Math.Sin(val3))
+                    'asin(val0/val1*sin(val3))=val2
+                    sum1 = CStr(Math.Asin(val0 / val1 * Math.Sin(val3)))
 
                 ElseIf b_ans_4 = True Then
                     'Eq 4  
-                    ' val1*sin(val2)/val0=val3
-                    sum1 = CStr(val1 * Math.Sin(val2) / val0)
+                    ' asin(val1*sin(val2)/val0)=val3
+                    sum1 = CStr(Math.Asin(val1 * Math.Sin(val2) / val0))
 
                 End If
 
@@ -985,8 +985,8 @@ Partial Module mod_common
 
                 ElseIf b_ans_5 = True Then
                     'Eq 5  
-                    ' -1*sqrt(val0^2*val2/val1-val3^2)=val4
-                    sum1 = CStr(-1 * Math.Sqrt(Math.Pow(val0, 2) * val2 / val1 - Math.Pow(val3, 2)))
+                    ' -1*sqrt(val3^2-val0^2*val2/val1)=val4
+                    sum1 = CStr(-1 * Math.Sqrt(Math.Pow(val3, 2) - Math.Pow(val0, 2) * val2 / val1))
 
                 End If
             ' b_ans_4 uses Math.Pow(..., 0.5), so it returns only the non-negative root, or NaN.

@@ -353,7 +353,7 @@ Partial Module mod_common
                     End If
                 Case 357
                     If b_ans_1 Then
-                        sum1 = pi / (64 * (q1 ^ 4 - q2 ^ 4))
+                        sum1 = pi * (q1 ^ 4 - q2 ^ 4) / 64
                     Else
                         str_msg = "Only Iv is solved for in this equation"
                         sum1 = 0

@@ -974,7 +974,7 @@ Partial Module mod_common
                         inst = "Situation : Calculations of the heat flow through Fins. Problem solved :  Surface Area for Heat Transfer, Stationary, Convection Free, Moving Convection Forced.(Enter the required information for the calculations.)"
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = ((2 * q7) * Pi * (q0 ^ 2 - q1 ^ 2)) / 4
+                        sum1 = (2 * Pi * (q0 ^ 2 - q1 ^ 2)) / 4
                         ' Both convection results share the area sum1 and the difference q2 - q6,
                         ' and differ only in the coefficient, q3 or q4.
                         sum2 = (q3 * sum1 * (q2 - q6))
@@ -1140,7 +1140,7 @@ Partial Module mod_common
                         ' sum3 feeds sum2, which feeds sum1 on the next line, so this order must
                         ' be kept. Math.Sin and Math.Cos take radians.
                         sum3 = q0 * q3
-                        sum2 = sum3 / (((Math.Cos(q2)) / (Math.Cos(q1))) * (Math.Sin(q1) + Math.Sin(q2)))
+                        sum2 = sum3 / (((Math.Cos(q2)) / (Math.Cos(q1))) * Math.Sin(q1) + Math.Sin(q2))
 
                         sum1 = (Math.Cos(q2) / Math.Cos(q1)) * sum2
 
@@ -1360,14 +1360,15 @@ Partial Module mod_common
                         filename = "\sliding_block_inclined_plane.gif"
                         heat_options_true(7)
                         .Lab_equs1.Text = "Mass of Object,(kg)"
-                        .Lab_equs2.Text = "Velocity of Object(m/s)"
-                        .Lab_equs3.Text = "Inclined angle,(radians)"
-                        .Lab_equs4.Text = "Length of plane,(m)"
-                        .Lab_equs5.Text = "Coefficient of Friction,(m)"
-                        .Lab_equs6.Text = "Gravity,(m/s^2)"
+                        .Lab_equs2.Text = "Initial Velocity of Object(m/s)"
+                        .Lab_equs3.Text = "Final Velocity of Object(m/s)"
+                        .Lab_equs4.Text = "Inclined angle,(radians)"
+                        .Lab_equs5.Text = "Length of plane,(m)"
+                        .Lab_equs6.Text = "Coefficient of Friction,(m)"
+                        .Lab_equs7.Text = "Gravity,(m/s^2)"
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = (((q2 ^ 2) - (q1) ^ 2)) / ((2 * q6) * Math.Sin(q3) - (q5 * Math.Cos(q3)))
+                        sum1 = (((q2 ^ 2) - (q1) ^ 2)) / ((2 * q6) * (Math.Sin(q3) - (q5 * Math.Cos(q3))))
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Distance travelled ,(m)"
                             anssol_true(1)

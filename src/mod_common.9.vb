@@ -427,16 +427,14 @@ Public Sub reactorcstr(ByVal receq As Byte)
                             sum1 = _
                                 CDbl(CStr((val0 / (val2 - (val3 / val4)))))
                         ElseIf b_ans_3 Then
-                            ' val4 - -val3 is val4 + val3.
                             sum1 = _
-                                CDbl(CStr(((val0 / val1) * (val4 - -val3))))
+                                CDbl(CStr(((val0 / val1) + (val3 / val4))))
                         ElseIf b_ans_4 Then
-                            ' val4 - -val2 is val4 + val2, and the whole product is negated.
                             sum1 = _
-                                CDbl(CStr(-((val0 / val1) * (val4 - -val2))))
+                                CDbl(CStr((val4 * (val2 - (val0 / val1)))))
                         ElseIf b_ans_5 Then
                             sum1 = _
-                                CDbl(CStr((val1 * (val2 - (val3 / val0)))))
+                                CDbl(CStr((val3 / (val2 - (val0 / val1)))))
                         End If
                 End Select
             End With

@@ -10,7 +10,7 @@ Public Class EquationTests
 
     ''' <summary>Types the values into the boxes from the first on, as a user does.</summary>
     Private Shared Sub Type(ByVal main As MainForm, ParamArray values() As String)
-        Dim boxes() As TextBox = {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6}
+        Dim boxes() As TextBox = {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6, main.TextBox_equ7}
         For i As Integer = 0 To values.Length - 1
             boxes(i).Text = values(i)
         Next
@@ -136,6 +136,38 @@ Public Class EquationTests
         main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(11)
         Type(main, "2", "6", "2", "0.5", "1")
         Assert.Equal({"=  0.5000", "=  1.0000"}, {Right(Row(main, 4), 9), Right(Row(main, 5), 9)})
+        ' 4 = 2 (5 - 6/2): each of the last three boxes comes back.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(15).Nodes(12)
+        Type(main, "4", "2", "5", "6", "2")
+        Assert.Equal({"=  5.0000", "=  6.0000", "=  2.0000"}, {Right(Row(main, 3), 9), Right(Row(main, 4), 9), Right(Row(main, 5), 9)})
+        ' 1 = 1/((2 - 1)(1/2 + 1/2)): each resistance is 2 again.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(19)
+        Type(main, "1", "2", "2", "2")
+        Assert.Equal({"=  2.0000", "=  2.0000"}, {Right(Row(main, 3), 9), Right(Row(main, 4), 9)})
+        ' 4 = 6/2 + 1.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(22)
+        Type(main, "4", "6", "2")
+        Assert.EndsWith("=  6.0000", Row(main, 2))
+        ' nb/na = sin a/sin b: the angles 0.5 and 0.3 come back.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(28)
+        Type(main, CStr(Math.Sin(0.5) / Math.Sin(0.3)), "1", "0.5", "0.3")
+        Assert.Equal({"=  0.5000", "=  0.3000"}, {Right(Row(main, 3), 9), Right(Row(main, 4), 9)})
+        ' 4 = (1/1 (5^2 - 3^2))^0.5: the last box gives the negative root, -3.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(34)
+        Type(main, "4", "1", "1", "5", "3")
+        Assert.EndsWith("=  -3.0000", Row(main, 5))
+        ' Luminous flux = solid angle * intensity: 6 = 2 * 3.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(55)
+        Type(main, "6", "2", "3")
+        Assert.Equal({"=  2.0000", "=  3.0000"}, {Right(Row(main, 2), 9), Right(Row(main, 3), 9)})
+        ' 10 kg on ropes at 30 and 60 degrees: T1 = mg cos 60, T2 = mg cos 30.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(4)
+        Type(main, "10", CStr(Math.PI / 6), CStr(Math.PI / 3), "9.81")
+        Assert.Equal({"Tension 1 in rope,(N)  49.0500", "Tension 2 in rope,(N)  84.9571", "Tension 3 in rope,(N)  98.1000"}, {Row(main, 1), Row(main, 2), Row(main, 3)})
+        ' Fin of 0.1 and 0.05 m, both faces: 2 pi (0.1^2 - 0.05^2)/4, 80 degrees above the air.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(34).Nodes(3)
+        Type(main, "0.1", "0.05", "100", "10", "50", "20", "20")
+        Assert.Equal({"Surface Area for Heat Transfer,(m^2)  0.0118", "Stationary, Convection Free (W)  9.4248", "Moving, Convection Forced(W)  47.1239"}, {Row(main, 1), Row(main, 2), Row(main, 3)})
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
