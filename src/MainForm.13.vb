@@ -48,7 +48,7 @@ Partial Public Class MainForm
                 'Display information of directory
 
                 'display files
-                foldernametext = foldernametext.Replace("PC", "")
+                foldernametext = If(foldernametext.ToUpper = "PC", "", foldernametext)
                 If Directory.Exists(foldernametext) Then
                     'display the files in each folder
                     Try
@@ -96,7 +96,7 @@ Partial Public Class MainForm
                             foldernametext = e.Node.Name
                         End If
 
-                        foldernametext = foldernametext.Replace("PC", "")
+                        foldernametext = If(foldernametext.ToUpper = "PC", "", foldernametext)
                         For Each file As String In Directory.GetFiles(foldernametext)
                             Dim aryfilename As String() = file.Split("\")
                             Dim filename As String
@@ -176,7 +176,7 @@ Partial Public Class MainForm
                 'Display information of directory
 
                 'display files
-                foldername = foldername.Replace("PC", "")
+                foldername = If(foldername.ToUpper = "PC", "", foldername)
                 If Directory.Exists(foldername) Then
                     'display the files in each folder
                     Try
@@ -211,7 +211,7 @@ Partial Public Class MainForm
                             foldername = e.Node.Name
                         End If
 
-                        foldername = foldername.Replace("PC", "")
+                        foldername = If(foldername.ToUpper = "PC", "", foldername)
                         For Each file In Directory.GetFiles(foldername)
 
                             arrext1 = file.Split("\")
@@ -231,7 +231,7 @@ Partial Public Class MainForm
                             ' case-sensitive. Exit For stops after the first match, so each file
                             ' gets one node.
                             For nx = 0 To arrextensions.Length - 1
-                                If fileext & "1" = arrextensions(nx) Then
+                                If fileext & "1" = arrextensions(nx) AndAlso e.Node.Nodes.Find(filenamewithpath, False).Length = 0 Then
                                     _nodeel = e.Node.Nodes.Add(filenamewithpath, filename)
                                     _nodeel.Checked = e.Node.Checked
 
@@ -451,7 +451,7 @@ Handles treeburn.AfterSelect
                 'Display information of directory
 
                 'display files
-                foldernametext = foldernametext.Replace("PC", "")
+                foldernametext = If(foldernametext.ToUpper = "PC", "", foldernametext)
                 If Directory.Exists(foldernametext) Then
                     'display the files in each folder
                     Try
@@ -489,7 +489,7 @@ Handles treeburn.AfterSelect
                             foldernametext = e.Node.Name
                         End If
 
-                        foldernametext = foldernametext.Replace("PC", "")
+                        foldernametext = If(foldernametext.ToUpper = "PC", "", foldernametext)
                         For Each file As String In Directory.GetFiles(foldernametext)
                             Dim aryfilename As String() = file.Split("\")
                             Dim filenamename As String
@@ -554,7 +554,7 @@ Handles treeburn.AfterSelect
 
 
                 'display files
-                foldername = foldername.Replace("PC", "")
+                foldername = If(foldername.ToUpper = "PC", "", foldername)
                 If Directory.Exists(foldername) Then
                     'display the files in each folder
                     Try
@@ -588,7 +588,7 @@ Handles treeburn.AfterSelect
                             foldername = e.Node.Name
                         End If
 
-                        foldername = foldername.Replace("PC", "")
+                        foldername = If(foldername.ToUpper = "PC", "", foldername)
 
                         For Each file In Directory.GetFiles(foldername)
                             arrext1 = file.Split("\")
@@ -601,8 +601,9 @@ Handles treeburn.AfterSelect
                             End If
 
 
-                            ' All files are added regardless of extension, matching
+                            ' All files not yet listed are added regardless of extension, matching
                             ' treeburn_AfterSelect.
+                            If e.Node.Nodes.Find(filenamewithpath, False).Length > 0 Then Continue For
                             _nodeel = e.Node.Nodes.Add(filenamewithpath, filename)
 
                             _nodeel.ImageIndex = 31

@@ -122,18 +122,27 @@ Public Class CdTests
     <Fact>
     Public Sub FolderSelectedAgainListsEachFileOnce()
         NewDisc(0)
-        Dim files As String = Path.Combine(root, "songs")
-        Directory.CreateDirectory(files)
+        ' The letters PC in a folder's path are part of its name.
+        Dim files As String = Path.Combine(root, "PCsongs")
+        Directory.CreateDirectory(Path.Combine(files, "more", "deeper"))
         File.WriteAllBytes(Path.Combine(files, "a.wav"), {1})
         File.WriteAllBytes(Path.Combine(files, "b.wav"), {2})
+        File.WriteAllBytes(Path.Combine(files, "more", "c.wav"), {3})
         Dim main As MainForm = OpenPage(Function(m) m.tabburn)
+        Dim names As Func(Of TreeNode, String()) = Function(folder) folder.Nodes.Cast(Of TreeNode).Select(Function(n) Path.GetFileName(n.Name)).OrderBy(Function(t) t).ToArray()
         ' The burn page's tree: the folder collapsed, left and selected again.
         SelectFolder(main.treeburn, files)
         Dim node As TreeNode = main.treeburn.SelectedNode
         node.Collapse()
         main.treeburn.SelectedNode = node.Parent
         main.treeburn.SelectedNode = node
-        Assert.Equal({"a.wav", "b.wav"}, node.Nodes.Cast(Of TreeNode).Select(Function(n) Path.GetFileName(n.Name)).OrderBy(Function(t) t).ToArray())
+        Assert.Equal({"a.wav", "b.wav", "more"}, names(node))
+        ' A subfolder expanded, collapsed and expanded again without being selected.
+        Dim subfolder As TreeNode = node.Nodes(Path.Combine(files, "more"))
+        subfolder.Expand()
+        subfolder.Collapse()
+        subfolder.Expand()
+        Assert.Equal({"c.wav", "deeper"}, names(subfolder))
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
