@@ -242,7 +242,7 @@ Partial Public Class MainForm
                                         scolvalues = sch.Split(vbNullChar)
                                     End If
                                     ' Each field becomes one cell in column order; more fields
-                                    ' than columns raise an error that the outer Catch swallows.
+                                    ' than columns raise an error that the outer Catch shows.
                                     frmGraphData.graphdataview.Rows.Add(scolvalues)
                                 Next
                             Else  'if user wants to apped the data 
@@ -280,7 +280,7 @@ Partial Public Class MainForm
                     End If
             End Select
         Catch ex As Exception
-
+            programissue(ex.Message.ToString, "paste_data")
         End Try
     End Sub
     'to get the data from the datagrid and plot in 

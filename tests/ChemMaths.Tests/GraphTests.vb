@@ -119,6 +119,12 @@ Public Class GraphTests
         Assert.Equal(1, frm.graphdataview.Columns.Count)
         Assert.Equal({"series_0", "9", "10"}, {frm.graphdataview.Item(0, 0).Value, frm.graphdataview.Item(0, 1).Value, frm.graphdataview.Item(0, 2).Value})
         frm.Close()
+        ' A row longer than the first stops the paste with a message on the status bar.
+        main.ToolStripButton2newgraph.PerformClick()
+        main.toolerror.Text = ""
+        Clipboard.SetText("1" & vbCrLf & "2,3")
+        main.ToolStripButton2pastegraph.PerformClick()
+        Assert.StartsWith("paste_data : ", main.toolerror.Text)
     End Sub
 
     <Fact>
