@@ -112,7 +112,7 @@ out1:
                 For m = 0 To .Rows.Count - 1
                     ' AndAlso guards the ToString calls, so rows with an empty name or number are
                     ' skipped.
-                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (.Rows(m).Cells("colitemname").Value.ToString.ToLower = "vessel" And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower) Then
+                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (.Rows(m).Cells("colitemname").Value.ToString.ToLower = "vessel" And "vessel_" & .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower) Then
                         If IsNumeric(.Rows(m).Cells("colvesselvolume").Value) Then
                             vesselvolume = CDbl(.Rows(m).Cells("colvesselvolume").Value)
                         Else
@@ -137,7 +137,7 @@ out1:
                             If pertotvolume >= CDbl(.Rows(irow).Cells("colhighpercentage").Value) Then
                                 ' This replaces the linked vessel's coltotvolume outright and does
                                 ' not add to it.
-                                .Rows(m).Cells("coltotvolume").Value = total * (.Rows(m).Cells("colouthighpercent").Value / 100)
+                                .Rows(m).Cells("coltotvolume").Value = total * (.Rows(irow).Cells("colouthighpercent").Value / 100)
                             End If
                         End If
 
@@ -146,7 +146,7 @@ out1:
                         ' both fire, the low-level value is the one kept.
                         If .Rows(irow).Cells("collowlevel").Value = True And IsNumeric(.Rows(irow).Cells("Collowpercentage").Value) Then
                             If pertotvolume <= CDbl(.Rows(irow).Cells("Collowpercentage").Value) Then
-                                .Rows(m).Cells("coltotvolume").Value = total * (.Rows(m).Cells("Coloutlowpercent").Value / 100)
+                                .Rows(m).Cells("coltotvolume").Value = total * (.Rows(irow).Cells("Coloutlowpercent").Value / 100)
                             End If
                         End If
                     End If
@@ -362,7 +362,7 @@ out1:
             ' Only the high-level box is checked here, and the low-level box is ignored.
             If .Rows(irow).Cells("colhlevel").Value = True AndAlso (Not .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower = "<select>" And Not .Rows(irow).Cells("coltanknumber").ReadOnly) Then
                 For m = 0 To .Rows.Count - 1
-                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (.Rows(m).Cells("colitemname").Value.ToString.ToLower = "vessel" And .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower) Then
+                    If Not IsNothing(.Rows(m).Cells("colitemname").Value) And Not IsNothing(.Rows(m).Cells("colitemnumber").Value) AndAlso (.Rows(m).Cells("colitemname").Value.ToString.ToLower = "vessel" And "vessel_" & .Rows(m).Cells("colitemnumber").Value.ToString.ToLower = .Rows(irow).Cells("coltanknumber").Value.ToString.ToLower) Then
                         If IsNumeric(.Rows(m).Cells("colvesselvolume").Value) Then
                             vesselvolume = CDbl(.Rows(m).Cells("colvesselvolume").Value)
                         Else
@@ -380,9 +380,8 @@ out1:
                             pvessflowoutpercent = 0
                         End If
                         If pvessflowoutpercent >= pertotvolume Then
-                            ' The percentage applied comes from the vessel row's colopenpercent,
-                            ' not from this row.
-                            .Rows(m).Cells("coltotvolume").Value = total * (.Rows(m).Cells("colopenpercent").Value / 100)
+                            ' The percentage applied comes from this row's colopenpercent.
+                            .Rows(m).Cells("coltotvolume").Value = total * (.Rows(irow).Cells("colopenpercent").Value / 100)
                         End If
                     End If
                 Next

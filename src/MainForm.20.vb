@@ -96,11 +96,11 @@ NextSingleLine1:
         If dgridtanks.Rows(irow).Cells("colhlevel").Value = True Then
             If dgridtanks.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower <> "<select>" And dgridtanks.Rows(irow).Cells("coltanknumber").ReadOnly = False Then
 
-                ' The vessel row is found by the name "vessel" and a number equal to this row's
-                ' coltanknumber; it is that vessel's coltotvolume that gets overwritten.
+                ' The vessel row is found by its name and number, joined as "Vessel_1", equal to this
+                ' row's coltanknumber; it is that vessel's coltotvolume that gets overwritten.
                 For rownumber = 0 To dgridtanks.Rows.Count - 1         '---finds the vessel position
                     If Not IsNothing(dgridtanks.Rows(rownumber).Cells("colitemname").Value) And Not IsNothing(dgridtanks.Rows(rownumber).Cells("colitemnumber").Value) Then
-                        If dgridtanks.Rows(rownumber).Cells("colitemname").Value.ToString.ToLower = "vessel" And dgridtanks.Rows(rownumber).Cells("colitemnumber").Value.ToString.ToLower = dgridtanks.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower Then
+                        If dgridtanks.Rows(rownumber).Cells("colitemname").Value.ToString.ToLower = "vessel" And "vessel_" & dgridtanks.Rows(rownumber).Cells("colitemnumber").Value.ToString.ToLower = dgridtanks.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower Then
                             If IsNumeric(dgridtanks.Rows(rownumber).Cells("colvesselvolume").Value) Then
                                 maxvolume = CType(dgridtanks.Rows(rownumber).Cells("colvesselvolume").Value, Double)
                             Else
@@ -121,7 +121,7 @@ NextSingleLine1:
                             End If
 
                             If vesselpercentflowout >= sv Then
-                                dgridtanks.Rows(rownumber).Cells("coltotvolume").Value = (totflowin * (dgridtanks.Rows(rownumber).Cells("colopenpercent").Value / 100))
+                                dgridtanks.Rows(rownumber).Cells("coltotvolume").Value = (totflowin * (dgridtanks.Rows(irow).Cells("colopenpercent").Value / 100))
                             End If
                         End If
                     End If
@@ -232,7 +232,7 @@ NextSingleLine1:
 
                 For rownumber = 0 To dgridtanks.Rows.Count - 1         '---finds the vessel position
                     If Not IsNothing(dgridtanks.Rows(rownumber).Cells("colitemname").Value) And Not IsNothing(dgridtanks.Rows(rownumber).Cells("colitemnumber").Value) Then
-                        If dgridtanks.Rows(rownumber).Cells("colitemname").Value.ToString.ToLower = "vessel" And dgridtanks.Rows(rownumber).Cells("colitemnumber").Value.ToString.ToLower = dgridtanks.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower Then
+                        If dgridtanks.Rows(rownumber).Cells("colitemname").Value.ToString.ToLower = "vessel" And "vessel_" & dgridtanks.Rows(rownumber).Cells("colitemnumber").Value.ToString.ToLower = dgridtanks.Rows(irow).Cells("coltanknumber").Value.ToString.ToLower Then
                             If IsNumeric(dgridtanks.Rows(rownumber).Cells("colvesselvolume").Value) Then
                                 maxvolume = CType(dgridtanks.Rows(rownumber).Cells("colvesselvolume").Value, Double)
                             Else
@@ -253,7 +253,7 @@ NextSingleLine1:
                             End If
 
                             If vesselpercentflowout >= sv Then
-                                dgridtanks.Rows(rownumber).Cells("coltotvolume").Value = (totflowin * (dgridtanks.Rows(rownumber).Cells("colopenpercent").Value / 100))
+                                dgridtanks.Rows(rownumber).Cells("coltotvolume").Value = (totflowin * (dgridtanks.Rows(irow).Cells("colopenpercent").Value / 100))
                             End If
                         End If
                     End If

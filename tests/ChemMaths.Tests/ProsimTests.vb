@@ -256,6 +256,14 @@ Public Class ProsimTests
         run()
         Assert.Equal(1.5, Cell(main, two, "colflowout"), 6)
         Assert.Equal(Color.Red, main.Splitprosim.Panel2.Controls("Vessel_1").BackColor)
+
+        ' A pump's high level: past 25 % full, its vessel is set to the pump's 40 % (of 3).
+        Choose(main, pump, "coltanknumber", "Vessel_1")
+        main.grddata.Rows(pump).Cells("colhlevel").Value = True
+        main.grddata.Rows(pump).Cells("colhighpercentage").Value = "25"
+        main.grddata.Rows(pump).Cells("colouthighpercent").Value = "40"
+        main.pump_start(main.getsaveitemdata(pump, False, Nothing), pump)
+        Assert.Equal(1.2, Cell(main, vessel, "coltotvolume"), 6)
         Leave(main)
     End Sub
 
