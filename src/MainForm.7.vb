@@ -320,12 +320,12 @@ Partial Public Class MainForm
         If Val(pstreams.Text) > 0 And Val(fstreams.Text) > 0 Then
             next_comp.Enabled = True
             ' h_count counts down the heat changes still to enter in h_change_Click_1.
-            h_count = pchange.Text
+            h_count = Val(pchange.Text)
             ' ReDim without Preserve clears the arrays. The upper bound is the stream count, so
             ' indices 0..n exist.
             ReDim feed(1, fstreams.Text)
             ReDim prod(1, pstreams.Text)
-            ReDim heat(1, pchange.Text)
+            ReDim heat(1, Val(pchange.Text))
             n_num_lab.Enabled = True
             _Label10_1.Enabled = True
             nstream.Enabled = True

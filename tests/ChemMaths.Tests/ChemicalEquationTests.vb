@@ -77,6 +77,12 @@ Public Class ChemicalEquationTests
         Program.Answer("DialogForm", Sub(f) f.Close(), True)
         main.Command2.PerformClick()
         Assert.Equal("kept", IO.File.ReadAllText(file))
+        ' A blank heat-change box counts as no heat change.
+        Choose(30, 1)
+        main = Choose(30, 0)
+        main.pchange.Text = ""
+        main.en_okay.PerformClick()
+        Assert.True(main.next_comp.Enabled)
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
