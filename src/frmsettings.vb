@@ -201,18 +201,18 @@ Public Class frmsettings
             Else
                 rkey.SetValue("deflist", "")
             End If
-            ' ptypes is cleared first. If nothing is checked it stays empty, and arrextensions
+            ' ptypes is cleared first. If the list is empty it stays empty, and arrextensions
             ' keeps its earlier entries.
             rkey.SetValue("ptypes", "")
-            If lviewfiletypes.CheckedItems.Count > 0 Then
+            If lviewfiletypes.Items.Count > 0 Then
 
-                For i = 0 To lviewfiletypes.CheckedItems.Count - 1
-                    extens = lviewfiletypes.CheckedItems.Item(i).Text()
+                For i = 0 To lviewfiletypes.Items.Count - 1
+                    extens = lviewfiletypes.Items.Item(i).Text()
 
-                    ' Only checked types are written, each with a "1" flag and a "|" separator.
-                    ' The last "|" is cut off, so "mp3" and "wav" become "mp31|wav1". Unchecked
-                    ' types are not kept, so they do not appear in the list next time.
-                    extor = extor & extens & "1" & "|"
+                    ' Every type is written with its flag, "1" checked or "0" unchecked, and a "|"
+                    ' separator. The last "|" is cut off, so a checked "mp3" and an unchecked "wav"
+                    ' become "mp31|wav0", and both appear in the list next time.
+                    extor = extor & extens & If(lviewfiletypes.Items.Item(i).Checked, "1", "0") & "|"
                 Next
                 extor = extor.Trim()
                 extor = extor.Substring(0, extor.Length - 1)

@@ -43,6 +43,7 @@ Public Class OptionsTests
     Public Sub SettingsAreSavedAndShownWhenReopened()
         Dim main As MainForm = Program.Start()
         main.tabmain.SelectedTab = main.tabmediaweb
+        Dim wavItem As Func(Of frmsettings, ListViewItem) = Function(s) s.lviewfiletypes.Items.Cast(Of ListViewItem).FirstOrDefault(Function(i) i.Text = "wav")
         Program.Answer("frmsettings", Sub(f)
                                           Dim settings As frmsettings = CType(f, frmsettings)
                                           settings.numdecplaces.Value = 2
@@ -50,6 +51,7 @@ Public Class OptionsTests
                                           settings.chkwebnodedbclk.Checked = True
                                           settings.chkfillplaynow.Checked = True
                                           settings.chksupse.Checked = False
+                                          wavItem(settings).Checked = False
                                           settings.Button1.PerformClick()
                                       End Sub)
         main.ToolStripmnusettings.PerformClick()
@@ -58,17 +60,24 @@ Public Class OptionsTests
         Assert.Equal(1, SavedValue("iplaynow"))
         Assert.Equal(0, SavedValue("surscript"))
         Dim places As Decimal = -1, scientific, webclick As Boolean
+        Dim wav As String = ""
+        ' The unchecked type is still listed, and is checked again.
         Program.Answer("frmsettings", Sub(f)
                                           Dim settings As frmsettings = CType(f, frmsettings)
                                           places = settings.numdecplaces.Value
                                           scientific = settings.chkscinotation.Checked
                                           webclick = settings.chkwebnodedbclk.Checked
-                                          settings.Button2.PerformClick()
+                                          Dim item As ListViewItem = wavItem(settings)
+                                          wav = If(item Is Nothing, "", item.Text & item.Checked)
+                                          If item IsNot Nothing Then item.Checked = True
+                                          settings.Button1.PerformClick()
                                       End Sub)
         main.ToolStripmnusettings.PerformClick()
         Assert.Equal(2D, places)
         Assert.True(scientific)
         Assert.True(webclick)
+        Assert.Equal("wavFalse", wav)
+        Assert.Contains("|wav1|", CStr(SavedValue("ptypes")))
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 End Class
