@@ -878,8 +878,8 @@ Partial Module mod_common
                 'derivative function with coefficints of values with f(x) respect to x
                 If b_ans_1 = True Then
                     'Eq 1 
-                    ' val1*val2^2/val3=val0
-                    sum1 = CStr(val1 * Math.Pow(val2, 2) / val3)
+                    ' atan(val1*val2^2/val3)=val0
+                    sum1 = CStr(Math.Atan(val1 * Math.Pow(val2, 2) / val3))
 
                 ElseIf b_ans_2 = True Then
                     'Eq 2
@@ -901,8 +901,8 @@ Partial Module mod_common
             Case 145  'val0=val1/tan(val2)=  1/tan(val1/val2) 
                 If b_ans_1 = True Then
                     'Eq 1 
-                    ' val1/val2=val0
-                    sum1 = CStr(val1 / val2)
+                    ' atan(val1/val2)=val0
+                    sum1 = CStr(Math.Atan(val1 / val2))
 
                 ElseIf b_ans_2 = True Then
                     'Eq 2

@@ -374,11 +374,11 @@ Partial Module mod_common
                             anssol_true(7)
                             .lab_ans_prs_7.Text = Format(sum1, strunit_set)
                             .lab_ans_prs_8.Text = Format(sum2, strunit_set)
-                            .lab_ans_prs_9.Text = Format(sum3, strunit_set)
-                            .lab_ans_prs_10.Text = Format(sum4, strunit_set)
-                            .lab_ans_prs_11.Text = Format(sum1, strunit_set)
-                            .lab_ans_prs_12.Text = Format(sum3, strunit_set)
-                            .lab_ans_prs_13.Text = Format(sum4, strunit_set)
+                            .lab_ans_prs_9.Text = Format(sum1 + sum2, strunit_set)
+                            .lab_ans_prs_10.Text = Format(sum3, strunit_set)
+                            .lab_ans_prs_11.Text = Format(sum4, strunit_set)
+                            .lab_ans_prs_12.Text = Format(sum5, strunit_set)
+                            .lab_ans_prs_13.Text = Format(sum1 + sum2 + sum3 + sum4 + sum5, strunit_set)
                             .lab_solution.Text = selheat
                         End With
                     End If
@@ -696,10 +696,10 @@ Partial Module mod_common
                         inst = "Situation : counter flow through a heat exchanger. Problem solved : Arithmetic Mean Temperature Difference (Deg. C), Log mean temperature difference (Deg. C). (Enter the inlet and outlet temperatures of the fluids (Deg. C)"
 
                     ElseIf TypeOf sender_type Is Button Then
-                        ' Same formulas and pairing as the parallel-flow case, so identical inputs
-                        ' give identical results here.
-                        sum1 = (Math.Abs(q2 - q0) + Math.Abs(q3 - q1)) / 2
-                        sum2 = (Math.Abs(q2 - q0) - Math.Abs(q3 - q1)) / Math.Log(Math.Abs(q2 - q0) / Math.Abs(q3 - q1))
+                        ' Same formulas as the parallel-flow case, but each end pairs one fluid's
+                        ' inlet with the other's outlet: |q3 - q0| and |q2 - q1|.
+                        sum1 = (Math.Abs(q3 - q0) + Math.Abs(q2 - q1)) / 2
+                        sum2 = (Math.Abs(q3 - q0) - Math.Abs(q2 - q1)) / Math.Log(Math.Abs(q3 - q0) / Math.Abs(q2 - q1))
 
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Arithmetric Mean Temperature Difference, Degrees C"
@@ -870,8 +870,8 @@ Partial Module mod_common
                         ' Steps down from q7 across layer a and up from q6 across layer c. With
                         ' the example these are 77.14 and 31.43 °C, and their gap of 45.71 equals
                         ' the drop across layer b.
-                        sum6 = q7 - (sum5 * sum1) * q8
-                        sum7 = q6 + (sum5 * sum3) * q8
+                        sum6 = q7 - (sum5 * sum1) / q8
+                        sum7 = q6 + (sum5 * sum3) / q8
 
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Material a, 1/Ua"
@@ -1252,7 +1252,8 @@ Partial Module mod_common
                         displayinstructions(9, inst)
 
                     ElseIf TypeOf sender_type Is Button Then
-                        sum1 = ((q1 * q3 * q0 * q3) * Math.Sin(q2)) / (q0 + q1)
+                        ' a = g*(m2 - m1*sin(angle))/(m1 + m2), with object 1 on the plane.
+                        sum1 = ((q1 - (q0 * Math.Sin(q2))) * q3) / (q0 + q1)
                         sum2 = (q0 * q3 * Math.Sin(q2)) + (q0 * sum1)
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Acceleration of blocks,(m/s^2)"
@@ -1490,13 +1491,13 @@ Partial Module mod_common
                         heat_options_true(2)
                         .Lab_equs1.Text = "Mole:"
                         .Lab_equs2.Text = "Atom:"
-                        inst = "SITUATION :Atoms to mole, Mole = Atom * 6.0221415E+23 where Atom = No. of atoms, 1 Mole = 6.0221415E+23 Atom"
+                        inst = "SITUATION :Atoms to mole, Atom = Mole * 6.0221415E+23 where Atom = No. of atoms, 1 Mole = 6.0221415E+23 Atom"
 
                     ElseIf TypeOf sender_type Is Button Then
-                        ' 6.0221415E+23 is Avogadro's constant, used as a multiplier here and as a
-                        ' divisor on the next line.
-                        sum1 = q1 * 6.0221415E+23
-                        sum2 = q0 / 6.0221415E+23
+                        ' 6.0221415E+23 is Avogadro's constant, used as a divisor here and as a
+                        ' multiplier on the next line.
+                        sum1 = q1 / 6.0221415E+23
+                        sum2 = q0 * 6.0221415E+23
 
                         With frmsolutions.DefInstance
                             .lab_ans_1.Text = "Mole="
@@ -1952,7 +1953,7 @@ Partial Module mod_common
                             sum1 = q0 * q2
                             .lab_ans_2.Text = "Density of gas = "
                             .lab_ans_prs_8.Text = Format(sum1, strunit_set)
-                            sum1 = q1 * q0
+                            sum1 = q1 / q0
                             .lab_ans_3.Text = "Density of hydrogen = "
                             .lab_ans_prs_9.Text = Format(sum1, strunit_set)
                             .lab_solution.Text = selheat
@@ -1969,7 +1970,7 @@ Partial Module mod_common
                     ElseIf TypeOf sender_type Is Button Then
                         With frmsolutions.DefInstance
                             anssol_true(1)
-                            sum1 = (q0 / q1) * 100
+                            sum1 = (q0 / (q0 + q1)) * 100
                             .lab_ans_1.Text = "Mass Percent(%)= "
                             .lab_ans_prs_7.Text = Format(sum1, strunit_set)
                             .lab_solution.Text = selheat

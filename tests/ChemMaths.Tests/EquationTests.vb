@@ -10,7 +10,7 @@ Public Class EquationTests
 
     ''' <summary>Types the values into the boxes from the first on, as a user does.</summary>
     Private Shared Sub Type(ByVal main As MainForm, ParamArray values() As String)
-        Dim boxes() As TextBox = {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6, main.TextBox_equ7}
+        Dim boxes() As TextBox = {main.TextBox_equ1, main.TextBox_equ2, main.TextBox_equ3, main.TextBox_equ4, main.TextBox_equ5, main.TextBox_equ6, main.TextBox_equ7, main.TextBox_equ8, main.TextBox_equ9}
         For i As Integer = 0 To values.Length - 1
             boxes(i).Text = values(i)
         Next
@@ -18,7 +18,7 @@ Public Class EquationTests
 
     ''' <summary>The text of result row k on the main window.</summary>
     Private Shared Function Row(ByVal main As MainForm, ByVal k As Integer) As String
-        Return New Label() {main.lab_ans_11, main.lab_ans_21, main.lab_ans_31, main.lab_ans_41, main.lab_ans_51}(k - 1).Text
+        Return New Label() {main.lab_ans_11, main.lab_ans_21, main.lab_ans_31, main.lab_ans_41, main.lab_ans_51, main.lab_ans_61, main.lab_ans_71}(k - 1).Text
     End Function
 
     <Fact>
@@ -168,6 +168,40 @@ Public Class EquationTests
         main.treeView1.SelectedNode = main.treeView1.Nodes(34).Nodes(3)
         Type(main, "0.1", "0.05", "100", "10", "50", "20", "20")
         Assert.Equal({"Surface Area for Heat Transfer,(m^2)  0.0118", "Stationary, Convection Free (W)  9.4248", "Moving, Convection Forced(W)  47.1239"}, {Row(main, 1), Row(main, 2), Row(main, 3)})
+        ' tan a = r w^2/g and tan a = r/h: the first box gives the angle, atan 0.4587 and atan 0.5.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(30)
+        Type(main, "0.4", "2", "1.5", "9.81")
+        Assert.EndsWith("=  0.4301", Row(main, 1))
+        main.treeView1.SelectedNode = main.treeView1.Nodes(14).Nodes(31)
+        Type(main, "0.4", "1", "2")
+        Assert.EndsWith("=  0.4636", Row(main, 1))
+        ' 2 kg on a plane at 30 degrees, pulled by 3 kg hanging: a = g (3 - 2 sin 30)/5.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(35).Nodes(8)
+        Type(main, "2", "3", "0.5236", "9.81")
+        Assert.Equal({"Acceleration of blocks,(m/s^2)  3.9240", "Tension in rope,(N)  17.6580"}, {Row(main, 1), Row(main, 2)})
+        ' Plates of 0.1 m at k 1, 0.5 and 2 on 2 m^2, 20 to 100 degrees C: the interfaces lie at 77.14 and 31.43.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(34).Nodes(0)
+        Type(main, "1", "0.5", "2", "0.1", "0.1", "0.1", "20", "100", "2")
+        Assert.Equal({"  77.1429", "  31.4286"}, {Right(Row(main, 6), 9), Right(Row(main, 7), 9)})
+        ' Counter flow, 150 to 90 against 20 to 60: the ends differ by 90 and 70.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(32).Nodes(9)
+        Type(main, "150", "90", "20", "60")
+        Assert.EndsWith("  " & Format(20 / Math.Log(90 / 70), "0.0000"), Row(main, 2))
+        ' 1 kg vessel at 0.5 and 2 kg fluid at 4.19 from 20 to 80 degrees C, on to 100 and 10 % boiled at 2257.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(32).Nodes(0)
+        Type(main, "1000", "20", "80", "0.5", "2000", "4.19", "10", "100", "2257")
+        Assert.Equal({"Total Heat, J  532800.0000", "At Boil temperature, additional heat for vessel, J  10000.0000", "At Boil temperature, additional heat for Fluid, J  167600.0000", "Latent Heat Required for Fliud, J  451400.0000", "Total Heat Required for Boiling, J  1161800.0000"},
+                     {Row(main, 3), Row(main, 4), Row(main, 5), Row(main, 6), Row(main, 7)})
+        ' 2 moles are 1.2044283E+24 atoms; vapour density 12 = 24/2; 25 g in 75 g of solvent is 25 %.
+        main.treeView1.SelectedNode = main.treeView1.Nodes(36).Nodes(5)
+        Type(main, "2", "1.2044283E+24")
+        Assert.Equal({"Mole=  2.0000", "Atom=  1204428300000000000000000.0000"}, {Row(main, 1), Row(main, 2)})
+        main.treeView1.SelectedNode = main.treeView1.Nodes(36).Nodes(22)
+        Type(main, "12", "24", "2")
+        Assert.EndsWith(" 2.0000", Row(main, 3))
+        main.treeView1.SelectedNode = main.treeView1.Nodes(36).Nodes(23)
+        Type(main, "25", "75")
+        Assert.EndsWith(" 25.0000", Row(main, 1))
         main.tabmain.SelectedTab = main.Tabunits
     End Sub
 
